@@ -1,0 +1,8 @@
+Module Program
+    <STAThread()>
+    Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+    End Sub
+
+End Module

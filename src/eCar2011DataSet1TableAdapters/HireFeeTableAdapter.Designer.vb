@@ -1,0 +1,7 @@
+Namespace eCar2011DataSet1TableAdapters
+
+    Public Class HireFeeTableAdapter
+
+    End Class
+
+End Namespace

@@ -1,0 +1,77 @@
+Imports DevComponents.DotNetBar
+
+Partial Class frmBook
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents AppCatOrange As ButtonItem
+    Private WithEvents AppCatPurple As ButtonItem
+    Private WithEvents AppCatRed As ButtonItem
+    Private WithEvents AppCatYellow As ButtonItem
+    Private WithEvents AllDayPanelContextMenu As ButtonItem
+    Private WithEvents AllDayShrinkContextItem As ButtonItem
+    Private WithEvents AllDayGrowContextItem As ButtonItem
+    Private WithEvents AllDayReset As ButtonItem
+    Private WithEvents InTabContextMenu As ButtonItem
+    Private WithEvents InTabRemoveTab As ButtonItem
+    Private WithEvents InTabAddNewTab As LabelItem
+    Private WithEvents InTabReplaceTab As LabelItem
+    Private WithEvents TimeRulerPanelContextMenu As ButtonItem
+    Private WithEvents labelItem5 As LabelItem
+    Private WithEvents TimeDuration30 As ButtonItem
+    Private WithEvents buttonItem6 As ButtonItem
+    Private WithEvents buttonItem7 As ButtonItem
+    Private WithEvents buttonItem8 As ButtonItem
+    Private WithEvents buttonItem9 As ButtonItem
+    Private WithEvents buttonItem11 As ButtonItem
+    Private WithEvents buttonItem12 As ButtonItem
+    Private WithEvents buttonItem13 As ButtonItem
+    Private WithEvents buttonItem15 As ButtonItem
+    Private WithEvents buttonItem16 As ButtonItem
+    Private WithEvents buttonItem22 As ButtonItem
+    Private WithEvents PeriodHeaderContextMenu As ButtonItem
+    Private WithEvents lblPeriodHeader As LabelItem
+    Private WithEvents InPeriodHeaderHide As ButtonItem
+    Private WithEvents labelItem6 As LabelItem
+    Private WithEvents btnPeriodMinutes As ButtonItem
+    Private WithEvents btnPeriodHours As ButtonItem
+    Private WithEvents btnPeriodDays As ButtonItem
+    Private WithEvents btnPeriodYears As ButtonItem
+    Private WithEvents IntervalHeaderContextMenu As ButtonItem
+    Private WithEvents lblPeriodHeader2 As LabelItem
+    Private WithEvents btnIntervalHeaderShow As ButtonItem
+    Private WithEvents labelItem7 As LabelItem
+    Private WithEvents CondensedViewContextMenu As ButtonItem
+    Private WithEvents labelItem8 As LabelItem
+    Private WithEvents btnCondensedViewAll As ButtonItem
+    Private WithEvents btnCondensedViewSelected As ButtonItem
+    Private WithEvents btnCondensedViewHidden As ButtonItem
+    Private WithEvents InMonthHeaderContextMenu As ButtonItem
+    Private WithEvents InMonthHeaderHideGridLinesContextItem As ButtonItem
+    Private WithEvents InMonthHeaderShowGridLinesContextItem As ButtonItem
+    Private WithEvents InMonthHeaderCycleStyle As ButtonItem
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ECar2011DataSet1 As eCar2011.eCar2011DataSet1
+    Friend WithEvents CustomerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomerTableAdapter As eCar2011.eCar2011DataSet1TableAdapters.CustomerTableAdapter
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents AgreementBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AgreementTableAdapter As eCar2011.eCar2011DataSetTableAdapters.AgreementTableAdapter
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents ECar2011DataSet2 As eCar2011.eCar2011DataSet
+    Friend WithEvents DataTable1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataTable1TableAdapter As eCar2011.eCar2011DataSetTableAdapters.DataTable1TableAdapter
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents GeneralOptionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GeneralOptionsTableAdapter As eCar2011.eCar2011DataSetTableAdapters.GeneralOptionsTableAdapter
+    Friend WithEvents DateNavigator1 As DevComponents.DotNetBar.Schedule.DateNavigator
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+End Class
