@@ -630,7 +630,7 @@ Partial Public Class eCommDBCall
                 objVeType = New LX
                 With objVeType
                     .ID = CorrectStringSyntax(readers("lxID").ToString, 401)
-                    .b = CorrectStringSyntax(readers("lx").ToString, 224)
+                    .MC = CorrectStringSyntax(readers("lx").ToString, 224)
                 End With
                 objVeTypes.Add(objVeType)
             Loop
@@ -668,7 +668,7 @@ Partial Public Class eCommDBCall
                 objVeType = New LX
                 With objVeType
                     .ID = CorrectStringSyntax(readers("LXID").ToString, 401)
-                    .b = CorrectStringSyntax(readers("lx").ToString, 224)
+                    .MC = CorrectStringSyntax(readers("lx").ToString, 224)
                 End With
                 objVeTypes.Add(objVeType)
             Loop
@@ -706,7 +706,7 @@ Partial Public Class eCommDBCall
                 With objVeType
                     .ID = CorrectStringSyntax(readers("MCID").ToString, 401)
                     .LXID = CorrectStringSyntax(readers("LXID").ToString, 222)
-                    .c = CorrectStringSyntax(readers("mc").ToString, 253)
+                    .MC = CorrectStringSyntax(readers("mc").ToString, 253)
                 End With
                 objVeTypes.Add(objVeType)
             Loop

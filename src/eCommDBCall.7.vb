@@ -517,7 +517,7 @@ Partial Public Class eCommDBCall
     Private Sub Class_Initialize_Renamed()
         On Error GoTo Err_Di
         DB_Cn_Suss = False
-        DBConn.ConnectDB()
+        DBConn.Connect()
         If DBConn.ErrConnect = False Then
             DB_Cn_Suss = True
         Else

@@ -497,4 +497,22 @@ Partial Public Class eCommDBCall
 
     End Enum
 
+    ' Field lengths passed to CorrectStringSyntax by the purchasing readers of eCommDBCall.4.vb.
+    Private Enum BEfieldLenth
+        pkCGSQID
+        pkCGSQNRID
+        feBH
+        feBM
+        feCK
+        feDateOn
+        feDescri
+        feEmployee
+        feGuiG
+        feJLDW
+        feLX
+        feMC
+        feSL
+        feStatus
+    End Enum
+
 End Class 'eCommDBCall
