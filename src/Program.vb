@@ -3,6 +3,7 @@ Module Program
     Sub Main()
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
+        Application.Run(frmLogin)
     End Sub
 
 End Module
