@@ -52,6 +52,49 @@ Partial Public Class eCommDBCall
     End Function
 
 
+    Public Function ShowEmployee() As Collection
+        Dim MyReader As OleDbDataReader
+        Dim DBCmd1 As New OleDbCommand
+
+        On Error Resume Next
+
+        DBCmd1.CommandType = CommandType.Text
+        DBCmd1.CommandText = "Select * From Employee"
+        If Me.DB_Cn_Suss = True Then
+            DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
+            MyReader = DBCmd1.ExecuteReader
+
+            Dim NewCol As New Collection
+            Dim NewEmployee As Employee
+            Do While MyReader.Read
+                NewEmployee = New Employee
+                With NewEmployee
+                    .ID = CorrectStringSyntax(MyReader("EmployeeID").ToString, 401)
+                    .EmployeeName = CorrectStringSyntax(MyReader("EmployeeName").ToString, 400)
+                    .Address = CorrectStringSyntax(MyReader("Address").ToString, 421)
+                    .License = CorrectStringSyntax(MyReader("License").ToString, 399)
+                    .Card = CorrectStringSyntax(MyReader("Card").ToString, 405)
+                    .Phone = CorrectStringSyntax(MyReader("Phone").ToString, 408)
+                    .Sex = CorrectStringSyntax(MyReader("Sex").ToString, 438)
+                    .PyTime = CorrectStringSyntax(MyReader("PyTime").ToString, 437)
+                    .Age = CorrectStringSyntax(MyReader("Age").ToString, 397)
+                    .Degreen = CorrectStringSyntax(MyReader("Degreen").ToString, 339)
+                    .EType = CorrectStringSyntax(MyReader("EType").ToString, 337)
+                    .Descri = CorrectStringSyntax(MyReader("Descri").ToString, 386)
+                    .Posi = CorrectStringSyntax(MyReader("Posi").ToString, 333)
+                    .Status = CorrectStringSyntax(MyReader("Status").ToString, 426)
+                    .Logo = CorrectStringSyntax(MyReader("Logo").ToString, 340)
+                    .Password = CorrectStringSyntax(MyReader("Password").ToString, 410)
+                    NewCol.Add(Item:=NewEmployee)
+                End With
+            Loop
+            NewEmployee = Nothing
+
+            ShowEmployee = NewCol
+            NewCol = Nothing
+        End If
+    End Function
+
     Public Function ShowEmployeeByNM(ByVal sEmployeeName As String) As Collection
         Dim ThisConnection As New OleDb.OleDbConnection
         Dim MyReader As OleDbDataReader
@@ -197,6 +240,63 @@ Partial Public Class eCommDBCall
         End If
 
     End Sub
+    Public Function ShowBM() As Collection
+        Dim readers As OleDbDataReader
+        Dim cmdDBSelect As New OleDbCommand
+        Dim objBM As BM
+        Dim objBMs As Collection
+
+        On Error Resume Next
+        objBMs = New Collection
+        cmdDBSelect.CommandText = "Select * from bm"
+
+        If DB_Cn_Suss Then
+            cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
+            readers = cmdDBSelect.ExecuteReader()
+            Do While readers.Read()
+                objBM = New BM
+                With objBM
+                    .ID = CorrectStringSyntax(readers("bmID").ToString, 401)
+                    .BH = CorrectStringSyntax(readers("BH").ToString, 401)
+                    .MC = CorrectStringSyntax(readers("MC").ToString, 253)
+                    .Phone = CorrectStringSyntax(readers("Phone").ToString, 408)
+                    .FZR = CorrectStringSyntax(readers("FZR").ToString, 451)
+                End With
+                objBMs.Add(objBM)
+            Loop
+            objBM = Nothing
+            ShowBM = objBMs
+            objBMs = Nothing
+        End If
+    End Function
+
+    Public Function ShowRepairShop() As Collection
+        Dim readers As OleDbDataReader
+        Dim cmdDBSelect As New OleDbCommand
+        Dim objRepairShop As RepairShop
+        Dim objRepairShops As Collection
+
+        On Error Resume Next
+        objRepairShops = New Collection
+        cmdDBSelect.CommandText = "Select * from RepairShop"
+
+        If DB_Cn_Suss Then
+            cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
+            readers = cmdDBSelect.ExecuteReader()
+            Do While readers.Read()
+                objRepairShop = New RepairShop
+                With objRepairShop
+                    .ID = CorrectStringSyntax(readers("RepairShopID").ToString, 401)
+                    .RepairShopName = CorrectStringSyntax(readers("RepairShopName").ToString, 253)
+                End With
+                objRepairShops.Add(objRepairShop)
+            Loop
+            objRepairShop = Nothing
+            ShowRepairShop = objRepairShops
+            objRepairShops = Nothing
+        End If
+    End Function
+
     Public Sub DeleteBM(ByVal sBMID As String)
 
         Dim MySQL As String = "delete  from bm"
