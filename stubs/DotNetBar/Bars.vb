@@ -27,6 +27,12 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
+        ' Settings made after the items were added (such as BeginGroup) show once the bar is created.
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ItemsChanged(Nothing, True)
+        End Sub
+
         Private Sub ItemsChanged(ByVal item As BaseItem, ByVal structural As Boolean)
             If Not structural AndAlso item IsNot Nothing AndAlso _entries.ContainsKey(item) Then
                 ApplyToBarEntry(item, _entries(item))

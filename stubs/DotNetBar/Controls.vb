@@ -58,6 +58,7 @@ Namespace DevComponents.DotNetBar.Controls
                                      End Sub
             _open.Add(f)
             f.Show()
+            f.BringToFront()
             closer.Start()
         End Sub
     End Class

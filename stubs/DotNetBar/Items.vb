@@ -46,16 +46,43 @@ Namespace DevComponents.DotNetBar
         Public Property BeginGroup As Boolean
 
         Public Property ImageFixedSize As Size
-
-        Public Property ImageIndex As Integer = -1
+            Get
+                Return _imageFixedSize
+            End Get
+            Set(ByVal value As Size)
+                _imageFixedSize = value
+                OnItemChanged()
+            End Set
+        End Property
+        Private _imageFixedSize As Size
 
         Public Property ImagePosition As eImagePosition
+            Get
+                Return _imagePosition
+            End Get
+            Set(ByVal value As eImagePosition)
+                _imagePosition = value
+                OnItemChanged()
+            End Set
+        End Property
+        Private _imagePosition As eImagePosition
+
+        Public Property Tooltip As String
+            Get
+                Return _tooltip
+            End Get
+            Set(ByVal value As String)
+                _tooltip = value
+                OnItemChanged()
+            End Set
+        End Property
+        Private _tooltip As String = ""
+
+        Public Property ImageIndex As Integer = -1
 
         Public Property ButtonStyle As eButtonStyle
 
         Public Property PopupSide As ePopupSide
-
-        Public Property Tooltip As String = ""
 
         ' Shows the SubItems as a context menu at the given screen point.
         Public Sub Popup(ByVal p As Point)

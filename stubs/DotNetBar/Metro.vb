@@ -150,11 +150,31 @@ Namespace DevComponents.DotNetBar.Metro
         End Property
 
         Public Property AutoRotateFramesInterval As Integer
+            Get
+                Return _rotate
+            End Get
+            Set(ByVal value As Integer)
+                _rotate = value
+                OnItemChanged()
+            End Set
+        End Property
+        Private _rotate As Integer
+
+        Public Property TileSize As Size
+            Get
+                Return _tileSize
+            End Get
+            Set(ByVal value As Size)
+                _tileSize = value
+                OnItemChanged()
+            End Set
+        End Property
+        Private _tileSize As Size
+
         Public Property ImageIndent As Point
         Public Property ImageTextAlignment As ContentAlignment
         Public Property SymbolColor As Color
         Public Property TileColor As eMetroTileColor
-        Public Property TileSize As Size
         Public ReadOnly Property TileStyle As New ElementStyle()
 
         Friend Sub PerformMouseEnter()
@@ -205,10 +225,8 @@ Namespace DevComponents.DotNetBar.Metro
             Visible = _item.Visible
             Enabled = _item.Enabled
             Cursor = _item.Cursor
-            If _item.AutoRotateFramesInterval > 0 Then
-                _timer.Interval = _item.AutoRotateFramesInterval
-                _timer.Enabled = True
-            End If
+            If _item.AutoRotateFramesInterval > 0 Then _timer.Interval = _item.AutoRotateFramesInterval
+            _timer.Enabled = _item.AutoRotateFramesInterval > 0
             Invalidate()
         End Sub
 

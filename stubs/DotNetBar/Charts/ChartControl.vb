@@ -178,7 +178,11 @@ Namespace DevComponents.DotNetBar.Charts
 
             ' The pie, with room around it for the slice labels.
             Dim pieArea As New Rectangle(area.X, area.Y, area.Width - legendW, area.Height)
-            Dim d As Integer = Math.Max(10, Math.Min(pieArea.Width, pieArea.Height) - 2 * (font.Height + 24))
+            Dim labelW As Integer = 0
+            For Each p As PieSeriesPoint In points
+                labelW = Math.Max(labelW, CInt(g.MeasureString(Convert.ToString(p.ValueX) & ": " & NumberText(ToNumber(p.ValueY)), font).Width))
+            Next
+            Dim d As Integer = Math.Max(10, Math.Min(pieArea.Width - 2 * (labelW + 12), pieArea.Height - 2 * (font.Height + 12)))
             Dim pie As New Rectangle(pieArea.X + (pieArea.Width - d) \ 2, pieArea.Y + (pieArea.Height - d) \ 2, d, d)
             Dim angle As Single = -90
             For i As Integer = 0 To points.Count - 1
@@ -193,7 +197,8 @@ Namespace DevComponents.DotNetBar.Charts
                 Dim sz As SizeF = g.MeasureString(label, font)
                 Dim cx As Single = CSng(pie.X + d / 2 + Math.Cos(mid) * (d / 2 + 8 + sz.Width / 2))
                 Dim cy As Single = CSng(pie.Y + d / 2 + Math.Sin(mid) * (d / 2 + 6 + sz.Height / 2))
-                g.DrawString(label, font, Brushes.Black, cx - sz.Width / 2, cy - sz.Height / 2)
+                Dim lx As Single = Math.Max(pieArea.X, Math.Min(pieArea.Right - sz.Width, cx - sz.Width / 2))
+                g.DrawString(label, font, Brushes.Black, lx, cy - sz.Height / 2)
                 angle += sweep
             Next
             Return area

@@ -248,7 +248,6 @@ Namespace DevComponents.DotNetBar.Schedule
             Dim first As Date, days As Integer
             GetRange(first, days)
             Dim last As Date = first.AddDays(days)
-            Dim colW As Single = ColumnWidth(days)
 
             Dim byOwner As New Dictionary(Of String, List(Of Appointment))
             If _model IsNot Nothing Then
@@ -260,9 +259,11 @@ Namespace DevComponents.DotNetBar.Schedule
                 Next
             End If
 
+            ' Rows first: each owner's appointments go in lanes, one above the other where they overlap.
             _rowTops.Clear()
             _rowHeights.Clear()
             _bars.Clear()
+            Dim placed As New List(Of Tuple(Of Appointment, Integer))
             Dim top As Integer = 0
             For Each owner As String In _owners
                 Dim lanes As New List(Of Date)
@@ -277,10 +278,7 @@ Namespace DevComponents.DotNetBar.Schedule
                         Else
                             lanes(lane) = a.EndTime
                         End If
-                        Dim x1 As Single = XOf(If(a.StartTime < first, first, a.StartTime), first, colW)
-                        Dim x2 As Single = XOf(If(a.EndTime > last, last, a.EndTime), first, colW)
-                        Dim r As New Rectangle(CInt(x1), top + RowPadding \ 2 + lane * LaneHeight, Math.Max(3, CInt(x2 - x1)), LaneHeight - 2)
-                        _bars.Add(New KeyValuePair(Of Appointment, Rectangle)(a, r))
+                        placed.Add(Tuple.Create(a, top + RowPadding \ 2 + lane * LaneHeight))
                     Next
                 End If
                 Dim h As Integer = Math.Max(26, RowPadding + Math.Max(1, lanes.Count) * LaneHeight)
@@ -290,13 +288,23 @@ Namespace DevComponents.DotNetBar.Schedule
             Next
             _rowsHeight = top
 
+            ' The scroll bar shows only when the rows do not fit; then the columns take the width left.
             Dim visible As Integer = Math.Max(1, ClientSize.Height - HeaderHeight)
+            _scroll.Visible = _rowsHeight > visible
             _scroll.Maximum = Math.Max(0, _rowsHeight - 1)
             _scroll.LargeChange = visible
             _scroll.SmallChange = LaneHeight
-            _scroll.Enabled = _rowsHeight > visible
-            If Not _scroll.Enabled Then _scroll.Value = 0
+            If Not _scroll.Visible Then _scroll.Value = 0
             If _scroll.Value > Math.Max(0, _rowsHeight - visible) Then _scroll.Value = Math.Max(0, _rowsHeight - visible)
+
+            Dim colW As Single = ColumnWidth(days)
+            For Each p As Tuple(Of Appointment, Integer) In placed
+                Dim a As Appointment = p.Item1
+                Dim x1 As Single = XOf(If(a.StartTime < first, first, a.StartTime), first, colW)
+                Dim x2 As Single = XOf(If(a.EndTime > last, last, a.EndTime), first, colW)
+                Dim r As New Rectangle(CInt(x1), p.Item2, Math.Max(3, CInt(x2 - x1)), LaneHeight - 2)
+                _bars.Add(New KeyValuePair(Of Appointment, Rectangle)(a, r))
+            Next
         End Sub
 
         ' The row under a client y, or -1.
@@ -428,7 +436,7 @@ Namespace DevComponents.DotNetBar.Schedule
 
         Protected Overrides Sub OnMouseWheel(ByVal e As MouseEventArgs)
             MyBase.OnMouseWheel(e)
-            If Not _scroll.Enabled Then Return
+            If Not _scroll.Visible Then Return
             Dim maxValue As Integer = Math.Max(0, _scroll.Maximum - _scroll.LargeChange + 1)
             _scroll.Value = Math.Max(0, Math.Min(maxValue, _scroll.Value - Math.Sign(e.Delta) * 3 * LaneHeight))
         End Sub
