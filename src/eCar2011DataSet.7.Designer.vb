@@ -8,6 +8,249 @@ Partial Public Class eCar2011DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAgreement = CType(Me.Table,AgreementDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property AgreementID() As Decimal
+            Get
+                Return CType(Me(Me.tableAgreement.AgreementIDColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAgreement.AgreementIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property AgreementNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.AgreementNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""AgreementNr""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.AgreementNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ActionType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.ActionTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""ActionType""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.ActionTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VeClass() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.VeClassColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""VeClass""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.VeClassColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VeYear() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.VeYearColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""VeYear""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.VeYearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VeBrand() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.VeBrandColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""VeBrand""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.VeBrandColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VeModel() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.VeModelColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""VeModel""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.VeModelColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VePlateNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.VePlateNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""VePlateNr""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.VePlateNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CusNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CusNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CusNr""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CusNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property FName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.FNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""FName""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.FNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property LName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.LNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""LName""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.LNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CusBirth() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CusBirthColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CusBirth""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CusBirthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Cell() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CellColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""Cell""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CellColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Address() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.AddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""Address""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.AddressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property DLicense() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.DLicenseColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""DLicense""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.DLicenseColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ExpDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.ExpDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""ExpDate""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.ExpDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ADFName() As String
             Get
                 Try 
@@ -591,6 +834,237 @@ Partial Public Class eCar2011DataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""Status""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property RefuelOption() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.RefuelOptionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""RefuelOption""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.RefuelOptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property EMCharges() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.EMChargesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""EMCharges""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.EMChargesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property EM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.EMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""EM""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.EMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property EFuelCharges() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.EFuelChargesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""EFuelCharges""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.EFuelChargesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property EFuel() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.EFuelColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""EFuel""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.EFuelColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ETHCharges() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.ETHChargesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""ETHCharges""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.ETHChargesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ETH() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.ETHColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""ETH""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.ETHColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CheckoutTime() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CheckoutTimeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CheckoutTime""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CheckoutTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CheckinTime() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CheckinTimeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CheckinTime""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CheckinTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property OtherCharges() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.OtherChargesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""OtherCharges""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.OtherChargesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CheckinOdometer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CheckinOdometerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CheckinOdometer""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CheckinOdometerColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CheckinEFuel() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAgreement.CheckinEFuelColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表""Agreement""中列""CheckinEFuel""的值为 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAgreement.CheckinEFuelColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Class AgreementRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As AgreementRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub New(ByVal row As AgreementRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property Row() As AgreementRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
