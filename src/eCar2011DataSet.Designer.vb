@@ -1272,7 +1272,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable1DataTable
+    Public Class DataTable1DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnVehicleTypeName As Global.System.Data.DataColumn
@@ -1435,7 +1435,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class YZHSDataTable
+    Public Class YZHSDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnYZHSID As Global.System.Data.DataColumn
@@ -1548,7 +1548,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class FixDataTable
+    Public Class FixDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnFixID As Global.System.Data.DataColumn
@@ -1676,7 +1676,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class BuySafetyDataTable
+    Public Class BuySafetyDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnBuySafetyID As Global.System.Data.DataColumn
@@ -1799,7 +1799,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable2DataTable
+    Public Class DataTable2DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnSerialNumber As Global.System.Data.DataColumn
@@ -1892,7 +1892,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class YuDingDataTable
+    Public Class YuDingDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnYuDingID As Global.System.Data.DataColumn
@@ -2025,7 +2025,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable3DataTable
+    Public Class DataTable3DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2063,7 +2063,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class OtherFeeDataTable
+    Public Class OtherFeeDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnOtherFeeID As Global.System.Data.DataColumn
@@ -2171,7 +2171,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class BXGSDataTable
+    Public Class BXGSDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnBXGSID As Global.System.Data.DataColumn
@@ -2264,7 +2264,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class ZFFSDataTable
+    Public Class ZFFSDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2302,7 +2302,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class EmployeeDataTable
+    Public Class EmployeeDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnEmployeeID As Global.System.Data.DataColumn
@@ -2470,7 +2470,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable4DataTable
+    Public Class DataTable4DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2508,7 +2508,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable5DataTable
+    Public Class DataTable5DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2546,7 +2546,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class YHDLJLDataTable
+    Public Class YHDLJLDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2584,7 +2584,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable6DataTable
+    Public Class DataTable6DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2622,7 +2622,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class TaxAndChargesDataTable
+    Public Class TaxAndChargesDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnTaxAndChargesID As Global.System.Data.DataColumn
@@ -2715,7 +2715,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class RepairShopDataTable
+    Public Class RepairShopDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnRepairShopID As Global.System.Data.DataColumn
@@ -2838,7 +2838,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class CanInDataTable
+    Public Class CanInDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnCompanyName As Global.System.Data.DataColumn
@@ -2956,7 +2956,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class GeneralOptionsDataTable
+    Public Class GeneralOptionsDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnGeneralOptionsID As Global.System.Data.DataColumn
@@ -3064,7 +3064,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class DataTable7DataTable
+    Public Class DataTable7DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnorder_id As Global.System.Data.DataColumn
@@ -3168,7 +3168,7 @@ Partial Public Class eCar2011DataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnorder_id = New Global.System.Data.DataColumn("order_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnorder_id = New Global.System.Data.DataColumn("order_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnorder_id)
             Me.columnMC = New Global.System.Data.DataColumn("MC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMC)
@@ -3207,7 +3207,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class InvoiceDataTable
+    Public Class InvoiceDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnInvoiceID As Global.System.Data.DataColumn
@@ -3380,7 +3380,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class PaymentDataTable
+    Public Class PaymentDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnPaymentID As Global.System.Data.DataColumn
@@ -3493,7 +3493,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class FuelLevelDataTable
+    Public Class FuelLevelDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3531,7 +3531,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class RefulOptionDataTable
+    Public Class RefulOptionDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnRefulOptionID As Global.System.Data.DataColumn
@@ -3614,7 +3614,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class VehicleItem1DataTable
+    Public Class VehicleItem1DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3652,7 +3652,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class Agreement1DataTable
+    Public Class Agreement1DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3690,7 +3690,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class Agreement2DataTable
+    Public Class Agreement2DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnFName As Global.System.Data.DataColumn
@@ -3793,7 +3793,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class VehicleItem2DataTable
+    Public Class VehicleItem2DataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnVehicleItemID As Global.System.Data.DataColumn
@@ -3891,7 +3891,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class WelraLioDataTable
+    Public Class WelraLioDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         Private columnCompanyName As Global.System.Data.DataColumn
@@ -4009,7 +4009,7 @@ Partial Public Class eCar2011DataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class YDXQDataTable
+    Public Class YDXQDataTable
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
