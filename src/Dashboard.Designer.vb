@@ -536,7 +536,7 @@ Partial Public Class Dashboard
         Private Sub InitClass()
             Me.columnRe = New Global.System.Data.DataColumn("Re", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRe)
-            Me.columnweek = New Global.System.Data.DataColumn("week", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnweek = New Global.System.Data.DataColumn("week", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnweek)
         End Sub
         

@@ -89,8 +89,9 @@ Namespace DashboardTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT SUM(InvoiceTotal) AS Re, DATENAME(week, PickupDate) AS week FROM Agreemen"& _ 
-                "t WHERE (YEAR(PickupDate) = @Year) GROUP BY DATENAME(week, PickupDate)"
+            Me._commandCollection(0).CommandText = "SELECT SUM(InvoiceTotal) AS Re, DATEPART(week, PickupDate) AS week FROM Agreemen"& _ 
+                "t WHERE (YEAR(PickupDate) = @Year) GROUP BY DATEPART(week, PickupDate) ORDER BY "& _ 
+                "DATEPART(week, PickupDate)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Year", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
