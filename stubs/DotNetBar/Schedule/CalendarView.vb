@@ -305,6 +305,8 @@ Namespace DevComponents.DotNetBar.Schedule
                 Dim r As New Rectangle(CInt(x1), p.Item2, Math.Max(3, CInt(x2 - x1)), LaneHeight - 2)
                 _bars.Add(New KeyValuePair(Of Appointment, Rectangle)(a, r))
             Next
+            ' Setting the scroll bar above can paint the control before the bars are placed.
+            Invalidate()
         End Sub
 
         ' The row under a client y, or -1.
