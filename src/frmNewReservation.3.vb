@@ -13,6 +13,146 @@ Partial Public Class frmNewReservation
 
     End Sub
 
+    Private Sub InCondensedViewMouseUp(ByVal e As MouseEventArgs)
+        ShowContextMenu(CondensedViewContextMenu)
+    End Sub
+
+    Private Sub ShowContextMenu(ByVal cm As ButtonItem)
+        ' Pops up at the current screen position of the cursor, not at the event's client
+        ' location.
+        Dim p As Point = Control.MousePosition
+        cm.Popup(p)
+    End Sub
+
+    Private Sub ResetTabContextMenu()
+        ' Walks backwards so RemoveAt does not shift items not yet checked. Only unnamed items go,
+        ' which are the per-user entries AddAltUsersToMenu inserts; named designer items stay.
+        For i As Integer = InTabContextMenu.SubItems.Count - 1 To 0 Step -1
+            If InTabContextMenu.SubItems(i).Name = "" Then
+                InTabContextMenu.SubItems.RemoveAt(i)
+            End If
+        Next
+    End Sub
+
+    Private Sub InTabMouseUp(ByVal e As MouseEventArgs)
+        ' Must run before the inserts below, or the user entries from earlier right-clicks pile up
+        ' in the menu.
+        ResetTabContextMenu()
+
+        ' Remove is offered only while more than one owner tab is shown, so at least one tab
+        ' always remains.
+        If CalendarView1.DisplayedOwners.Count > 1 Then
+            InTabRemoveTab.Visible = True
+            InTabRemoveTab.Text = "Remove Tab '" & CalendarView1.SelectedOwner & "'"
+        Else
+            InTabRemoveTab.Visible = False
+        End If
+
+        Dim index As Integer = InTabContextMenu.SubItems.IndexOf(InTabAddNewTab)
+        Dim count As Integer = AddAltUsersToMenu(index + 1, AddressOf miAddOwnerTab_Click)
+        ' With every user already displayed there is nothing to add, so the item is disabled.
+        If count <= 0 Then
+            InTabAddNewTab.Enabled = False
+        End If
+
+        InTabReplaceTab.Text = "Replace Tab '" & CalendarView1.SelectedOwner & "'"
+        ' Looked up again after the first insert, because the added user items shifted
+        ' InTabReplaceTab's position.
+        index = InTabContextMenu.SubItems.IndexOf(InTabReplaceTab)
+        count = AddAltUsersToMenu(index + 1, AddressOf Me.miReplaceTab_Click)
+        If count <= 0 Then
+            InTabReplaceTab.Enabled = False
+        End If
+
+        ShowContextMenu(InTabContextMenu)
+    End Sub
+
+    Private Sub miAddOwnerTab_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim bi As ButtonItem = TryCast(sender, ButtonItem)
+        If bi IsNot Nothing Then
+            ' Inserting at the selected index places the new tab before the selected one.
+            CalendarView1.DisplayedOwners.Insert(CalendarView1.SelectedOwnerIndex, bi.Text)
+        End If
+    End Sub
+
+    Private Sub miReplaceTab_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim bi As ButtonItem = TryCast(sender, ButtonItem)
+        ' Reads the user from Tag, which AddAltUsersToMenu sets to the same name as the item text.
+        CalendarView1.DisplayedOwners(CalendarView1.SelectedOwnerIndex) = DirectCast(bi.Tag, String)
+    End Sub
+
+    Private Function AddAltUsersToMenu(ByVal index As Integer, ByVal evh As EventHandler) As Integer
+        Dim orig_index As Integer = index
+        For i As Integer = 0 To allUsers.Length - 1
+            If Not CalendarView1.DisplayedOwners.Contains(allUsers(i)) Then
+                Dim bi As New ButtonItem("", allUsers(i))
+                bi.Tag = allUsers(i)
+                AddHandler bi.Click, evh
+                InTabContextMenu.SubItems.Insert(index, bi)
+                index += 1
+            End If
+        Next
+        ' Counts the entries inserted. For example, with five users of which two are displayed,
+        ' three items are added and 3 is returned.
+        Return index - orig_index
+    End Function
+    Private Function IsDateSelected(ByVal startDate As Date, ByVal endDate As Date) As Boolean
+        If CalendarView1.DateSelectionStart.HasValue AndAlso CalendarView1.DateSelectionEnd.HasValue Then
+            ' True only when the range given lies wholly inside the current selection.
+            If CalendarView1.DateSelectionStart.Value <= startDate AndAlso (Not CalendarView1.DateSelectionEnd.Value < endDate) Then
+                Return True
+            End If
+        End If
+
+        Return False
+    End Function
+
+    Private Sub InContentMouseUp(ByVal view As BaseView, ByVal e As MouseEventArgs)
+        Dim startTime As Date, endTime As Date
+        If CalendarView1.GetDateSelectionFromPoint(e.Location, startTime, endTime) Then
+            ' A right-click inside an existing wider selection keeps that selection rather than
+            ' collapsing it to the clicked cell.
+            If Not IsDateSelected(startTime, endTime) Then
+                CalendarView1.DateSelectionStart = startTime
+                CalendarView1.DateSelectionEnd = endTime
+            End If
+        End If
+
+        ' Stops at index 1, so the first item stays and only the items added on earlier clicks are
+        ' removed.
+        For i As Integer = InContentContextMenu.SubItems.Count - 1 To 1 Step -1
+            InContentContextMenu.SubItems.RemoveAt(i)
+        Next
+
+        If TypeOf view Is TimeLineView Then
+            Dim bi As New ButtonItem()
+            ' The label reflects the current state, because the click handler toggles the setting.
+            If CalendarView1.TimeLineShowPageNavigation Then
+                bi.Text = "Hide Page Navigator"
+            Else
+                bi.Text = "Show Page Navigator"
+            End If
+            ' BeginGroup draws a separator between the kept first item and the timeline entries.
+            bi.BeginGroup = True
+            AddHandler bi.Click, AddressOf Me.bi_PageNavigatorClick
+            InContentContextMenu.SubItems.Add(bi)
+
+            ' Offered only while the condensed view is hidden. Choosing it shows the condensed
+            ' view for all resources.
+            If CalendarView1.TimeLineCondensedViewVisibility = eCondensedViewVisibility.Hidden Then
+                bi = New ButtonItem("", "Show Condensed View")
+                AddHandler bi.Click, AddressOf Me.bi_CondensedClick
+                InContentContextMenu.SubItems.Add(bi)
+            End If
+        End If
+
+        ShowContextMenu(InContentContextMenu)
+    End Sub
+
+    Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As EventArgs)
+        CalendarView1.TimeLineCondensedViewVisibility = eCondensedViewVisibility.AllResources
+    End Sub
+
     Private Sub InDayOfWeekHeaderMouseUp(ByVal view As BaseView, ByVal e As MouseEventArgs)
 
         'Show the Hide/Show Week SideBar, based on State of View
@@ -543,5 +683,44 @@ Partial Public Class frmNewReservation
             ShowService()
             ShowOverDue()
         End If
+    End Sub
+
+    Private Sub btnTimeLine_Click(sender As Object, e As EventArgs) Handles btnTimeLine.Click
+        CalendarView1.SelectedView = eCalendarView.TimeLine
+    End Sub
+
+    Private Sub btnYear_Click(sender As Object, e As EventArgs) Handles btnYear.Click
+        CalendarView1.SelectedView = eCalendarView.Year
+    End Sub
+
+    Private Sub ButtonMonth_Click(sender As Object, e As EventArgs) Handles ButtonMonth.Click
+        CalendarView1.SelectedView = eCalendarView.Month
+    End Sub
+
+    Private Sub ButtonWeek_Click(sender As Object, e As EventArgs) Handles ButtonWeek.Click
+        CalendarView1.SelectedView = eCalendarView.Week
+    End Sub
+
+    Private Sub ButtonDay_Click(sender As Object, e As EventArgs) Handles ButtonDay.Click
+        CalendarView1.SelectedView = eCalendarView.Day
+    End Sub
+
+    Private Sub CalendarView1_ItemClick(sender As Object, e As EventArgs) Handles CalendarView1.ItemClick
+        Label8.Text = ""
+        Label8.Text = CalendarView1.SelectedOwner.ToString
+    End Sub
+
+    Private Sub Label8_TextChanged(sender As Object, e As EventArgs) Handles Label8.TextChanged
+        Try
+            Me.DataTable1TableAdapter.FillByBooking(Me.ECar2011DataSet2.DataTable1, Label8.Text)
+            Me.DataTable1TableAdapter.Connection.Close()
+        Catch ex As System.Data.DBConcurrencyException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
+
+        Catch ex As Exception
+
+
+        End Try
+
     End Sub
 End Class

@@ -4,7 +4,7 @@ Imports DevComponents.Schedule.Model
 Partial Public Class frmNewReservation
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmNewReservation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmNewReservation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = Today
         ' Return date defaults to one day after the pickup date.
         DateTimePicker2.Value = DateTimePicker1.Value.AddDays(1)
