@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar.Schedule
 Partial Public Class frmBook
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmBook_Load(sender As Object, e As EventArgs)
+    Private Sub frmBook_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DataTable2TableAdapter1.FillByYJS(Me.DataSet1.DataTable2)
         DataTable2TableAdapter1.Connection.Close()
         DateTimePicker1.Value = Today

@@ -552,4 +552,295 @@ Partial Public Class frmBook
         ShowContextMenu(TimeRulerPanelContextMenu)
     End Sub
 
+    Private Sub TimeLineHeaderPanelMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim thp As TimeLineHeaderPanel = TryCast(sender, TimeLineHeaderPanel)
+        If thp IsNot Nothing Then
+            Dim eva As eViewArea = thp.GetViewAreaFromPoint(e.Location)
+            If eva = eViewArea.InPeriodHeader Then
+                InPeriodHeaderMouseUp(e)
+            ElseIf eva = eViewArea.InIntervalHeader Then
+                InIntervalHeaderMouseUp(e)
+            End If
+        End If
+    End Sub
+
+    Private Sub InPeriodHeaderMouseUp(ByVal e As System.Windows.Forms.MouseEventArgs)
+        ShowContextMenu(Me.PeriodHeaderContextMenu)
+    End Sub
+
+    Private Sub InIntervalHeaderMouseUp(ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim i As Integer
+        ' The first three items are fixed. The interval numbers after them are rebuilt each time.
+        Dim count As Integer = Me.IntervalHeaderContextMenu.SubItems.Count - 1
+        For i = count To 3 Step -1
+            Me.IntervalHeaderContextMenu.SubItems.RemoveAt(i)
+        Next i
+        Me.lblPeriodHeader2.Visible = Not Me.CalendarView1.TimeLineShowPeriodHeader
+        Me.btnIntervalHeaderShow.Visible = Not Me.CalendarView1.TimeLineShowPeriodHeader
+        ' Any other period leaves only the three fixed items.
+        Select Case Me.CalendarView1.TimeLinePeriod
+            Case eTimeLinePeriod.Minutes
+                AddIntervalMinutes()
+            Case eTimeLinePeriod.Hours
+                AddIntervalHours()
+            Case eTimeLinePeriod.Days
+                AddIntervalDays()
+            Case eTimeLinePeriod.Years
+                AddIntervalYears()
+        End Select
+        ShowContextMenu(Me.IntervalHeaderContextMenu)
+    End Sub
+
+    Private Sub AddIntervalMinutes()
+        Dim i As Integer
+        ' Only divisors of 60 are offered: 1, 2, 3, 4, 5, 6, 10, 12, 15, 20, 30 and 60.
+        For i = 1 To 60
+            If 60 Mod i = 0 Then
+                AddIntervalItem(i)
+            End If
+        Next i
+    End Sub
+
+    Private Sub AddIntervalHours()
+        Dim i As Integer
+        ' Only divisors of 24 are offered: 1, 2, 3, 4, 6, 8, 12 and 24.
+        For i = 1 To 24
+            If 24 Mod i = 0 Then
+                AddIntervalItem(i)
+            End If
+        Next i
+    End Sub
+
+    Private Sub AddIntervalDays()
+        Dim i As Integer
+        For i = 1 To 10
+            AddIntervalItem(i)
+        Next i
+        ' Adds 30, 60, 90, 120, 150 and 180; 210 is past 199.
+        For i = 30 To 199 Step 30
+            AddIntervalItem(i)
+        Next i
+        AddIntervalItem(365)
+    End Sub
+
+    Private Sub AddIntervalYears()
+        Dim i As Integer
+        For i = 1 To 10
+            AddIntervalItem(i)
+        Next i
+    End Sub
+
+    Private Sub AddIntervalItem(ByVal i As Integer)
+        Dim mi As New ButtonItem("", i.ToString)
+        AddHandler mi.Click, AddressOf bi_IntervalClick
+        ' If the current interval is not in the list, no item is checked.
+        If Me.CalendarView1.TimeLineInterval = i Then
+            mi.Checked = True
+        End If
+        Me.IntervalHeaderContextMenu.SubItems.Add(mi)
+    End Sub
+
+    Private Sub bi_IntervalClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim mi As ButtonItem = TryCast(sender, ButtonItem)
+        Dim interval As Integer
+        ' This handler is attached only in AddIntervalItem, whose text is i.ToString, so the parse
+        ' gets an integer.
+        If Integer.TryParse(mi.Text, interval) Then
+            Me.CalendarView1.TimeLineInterval = interval
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each colour item's text is stored as the category, so the text must be the category value
+    ''' wanted.
+    ''' </summary>
+    Private Sub CategoryColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AppCatBlue.Click, AppCatDefault.Click, _
+         AppCatGreen.Click, AppCatOrange.Click, AppCatPurple.Click, AppCatRed.Click, AppCatYellow.Click
+        Dim mi As ButtonItem = TryCast(sender, ButtonItem)
+        Dim avp As AppointmentView = _
+            TryCast(mi.Parent.Tag, AppointmentView)
+        If Not (avp Is Nothing) Then
+            avp.Appointment.CategoryColor = mi.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The combos are ComboBox1 = class, ComboBox2 = location, ComboBox3 = make and ComboBox4 =
+    ''' model, as the argument order shows. The conditions are mutually exclusive, so at most one
+    ''' block runs. Model alone, class with model, location with model, class with location and
+    ''' model, and class with make and model match no block and load nothing. Each matched block
+    ''' then runs the same six Show calls in the same order.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ComboBox1.Text = "" And ComboBox2.Text = "" And ComboBox3.Text = "" And ComboBox4.Text = "" Then
+            AddAppointmentByAll()
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        ' Every combo has text, so all four filters apply.
+        If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" Then
+            AddAppointmentByMakeModelClassLocation(ComboBox3.Text, ComboBox4.Text, ComboBox1.Text, ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text = "" Then
+            AddAppointmentByMakeClassLocation(ComboBox3.Text, ComboBox1.Text, ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text = "" And ComboBox4.Text = "" Then
+            AddAppointmentByClassLocation(ComboBox1.Text, ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox1.Text <> "" And ComboBox3.Text <> "" And ComboBox2.Text = "" And ComboBox4.Text = "" Then
+            AddAppointmentByMakeClass(ComboBox3.Text, ComboBox1.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text = "" Then
+            AddAppointmentByMakeLocation(ComboBox3.Text, ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox3.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text = "" And ComboBox2.Text = "" Then
+            AddAppointmentByMake(ComboBox3.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox1.Text <> "" And ComboBox3.Text = "" And ComboBox4.Text = "" And ComboBox2.Text = "" Then
+            AddAppointmentByClass(ComboBox1.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text = "" And ComboBox3.Text = "" Then
+            AddAppointmentByLocation(ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+        ' Make and model only. ComboBox3_TextChanged has no such case, so this pair loads only
+        ' from Button2.
+        If ComboBox2.Text = "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
+            AddAppointmentByMakeModel(ComboBox3.Text, ComboBox4.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+
+        If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
+            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            ShowAgreenment()
+            ShowInsurance()
+            ShowBook()
+            ShowReservation()
+            ShowService()
+            ShowOverDue()
+        End If
+
+    End Sub
+
+    Private Sub Button2_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.GotFocus
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim days As Long
+        days = DateDiff(DateInterval.Day, DateTimePicker1.Value, DateTimePicker2.Value)
+        If days < 1 Then
+            MsgBox("取车时间不能晚于还车时间!", MsgBoxStyle.Exclamation, "Message")
+        ElseIf TextBox6.Text = "" Then
+            MsgBox("车牌号不能为空!", MsgBoxStyle.Exclamation, "Message")
+        Else
+            frmBookingNew.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub Label8_TextChanged(sender As Object, e As EventArgs) Handles Label8.TextChanged
+        Try
+            Me.DataTable1TableAdapter.FillByBooking(Me.ECar2011DataSet2.DataTable1, Label8.Text)
+            Me.DataTable1TableAdapter.Connection.Close()
+        Catch ex As System.Data.DBConcurrencyException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
+
+        Catch ex As Exception
+
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' The clicked online order goes to the labels and dates that frmBookingNew reads: order id,
+    ''' contact and phone, pickup at the order's start, return Days later, and the order's outlet
+    ''' and booked model (dict_label) in the filter boxes.
+    ''' </summary>
+    Private Sub WZDataGridView_Click(sender As Object, e As EventArgs) Handles WZDataGridView.Click
+        If WZDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim row As DataGridViewRow = WZDataGridView.CurrentRow
+        Label18.Text = row.Cells(order_id.Index).Value.ToString
+        Label15.Text = row.Cells(MC.Index).Value.ToString
+        Label16.Text = row.Cells(Phone.Index).Value.ToString
+        Dim startDate As Date = row.Cells(startTime.Index).Value
+        Dim returnDate As Date = startDate.AddDays(row.Cells(Days.Index).Value)
+        DateTimePicker1.Value = startDate
+        DateTimePicker3.Value = startDate
+        DateTimePicker2.Value = returnDate
+        DateTimePicker4.Value = returnDate
+        ComboBox2.Text = row.Cells(RepairShopName.Index).Value.ToString
+        ComboBox4.Text = row.Cells(DictlabelDataGridViewTextBoxColumn.Index).Value.ToString
+    End Sub
+
+    Private Sub WZDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles WZDataGridView.CellContentClick
+
+    End Sub
+
 End Class
