@@ -617,4 +617,24 @@ Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As System.EventArg
         Me.VehicleTableAdapter.Fill(Me.ECar2011DataSet.Vehicle, Me.TextBox5.Text)
         Me.VehicleTableAdapter.Connection.Close()
     End Sub
+
+    Private Sub btnTimeLine_Click(sender As Object, e As EventArgs) Handles btnTimeLine.Click
+        CalendarView1.SelectedView = eCalendarView.TimeLine
+    End Sub
+
+    Private Sub btnYear_Click(sender As Object, e As EventArgs) Handles btnYear.Click
+        CalendarView1.SelectedView = eCalendarView.Year
+    End Sub
+
+    Private Sub ButtonMonth_Click(sender As Object, e As EventArgs) Handles ButtonMonth.Click
+        CalendarView1.SelectedView = eCalendarView.Month
+    End Sub
+
+    Private Sub ButtonWeek_Click(sender As Object, e As EventArgs) Handles ButtonWeek.Click
+        CalendarView1.SelectedView = eCalendarView.Week
+    End Sub
+
+    Private Sub ButtonDay_Click(sender As Object, e As EventArgs) Handles ButtonDay.Click
+        CalendarView1.SelectedView = eCalendarView.Day
+    End Sub
 End Class

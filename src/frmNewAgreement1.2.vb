@@ -10,7 +10,7 @@ Partial Public Class frmNewAgreement1
 
     Private WithEvents CalendarView1 As DevComponents.DotNetBar.Schedule.CalendarView
 
-    Private Sub frmNewAgreement1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmNewAgreement1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         DateTimePicker1.Value = Today
         ' The return date defaults to one day after the pick-up date.

@@ -7,6 +7,13 @@ Imports DevComponents.Schedule.Model.ScheduleHelper
 Partial Public Class frmNewAgreement1
     Inherits System.Windows.Forms.Form
 
+    Private Sub ShowContextMenu(ByVal cm As ButtonItem)
+        ' Pops up at the current screen position of the cursor, not at the event's client
+        ' location.
+        Dim p As Point = Control.MousePosition
+        cm.Popup(p)
+    End Sub
+
     Private Sub InIntervalHeaderMouseUp(ByVal e As System.Windows.Forms.MouseEventArgs)
         ' Items from index 3 up are rebuilt each time the menu opens, so the first three fixed
         ' entries must stay at the top.
@@ -332,7 +339,7 @@ Partial Public Class frmNewAgreement1
         End If
     End Sub
 
-    Private Sub frmNewAgreement1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmNewAgreement1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.Dispose()
 
     End Sub
@@ -448,6 +455,26 @@ Partial Public Class frmNewAgreement1
             ShowService()
             ShowOverDue()
         End If
+    End Sub
+
+    Private Sub btnTimeLine_Click(sender As Object, e As EventArgs) Handles btnTimeLine.Click
+        CalendarView1.SelectedView = eCalendarView.TimeLine
+    End Sub
+
+    Private Sub btnYear_Click(sender As Object, e As EventArgs) Handles btnYear.Click
+        CalendarView1.SelectedView = eCalendarView.Year
+    End Sub
+
+    Private Sub ButtonMonth_Click(sender As Object, e As EventArgs) Handles ButtonMonth.Click
+        CalendarView1.SelectedView = eCalendarView.Month
+    End Sub
+
+    Private Sub ButtonWeek_Click(sender As Object, e As EventArgs) Handles ButtonWeek.Click
+        CalendarView1.SelectedView = eCalendarView.Week
+    End Sub
+
+    Private Sub ButtonDay_Click(sender As Object, e As EventArgs) Handles ButtonDay.Click
+        CalendarView1.SelectedView = eCalendarView.Day
     End Sub
 
 End Class

@@ -4,8 +4,670 @@ Imports DevComponents.DotNetBar.Schedule
 Partial Public Class frmNewAgreement1
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker3 = New System.Windows.Forms.DateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker4 = New System.Windows.Forms.DateTimePicker()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.ComboBox4 = New System.Windows.Forms.ComboBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.ButtonDay = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonWeek = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonMonth = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnYear = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnTimeLine = New DevComponents.DotNetBar.ButtonItem()
+        Me.Bar1 = New DevComponents.DotNetBar.Bar()
+        Me.CalendarView1 = New DevComponents.DotNetBar.Schedule.CalendarView()
+        Me.DataTable1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ECar2011DataSet2 = New eCar2011.eCar2011DataSet()
+        Me.DataTable1TableAdapter = New eCar2011.eCar2011DataSetTableAdapters.DataTable1TableAdapter()
+        Me.InContentAddAppContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.InContentContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.InHeaderShowSideBarContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.InHeaderHideSideBarContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.InHeaderContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.InSideBarContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppDeleteContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.labelItem3 = New DevComponents.DotNetBar.LabelItem()
+        Me.AppCatDefault = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatBlue = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatGreen = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatOrange = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatPurple = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatRed = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppCatYellow = New DevComponents.DotNetBar.ButtonItem()
+        Me.AppointmentContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.AllDayShrinkContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.AllDayGrowContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.AllDayReset = New DevComponents.DotNetBar.ButtonItem()
+        Me.AllDayPanelContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.InTabRemoveTab = New DevComponents.DotNetBar.ButtonItem()
+        Me.InTabAddNewTab = New DevComponents.DotNetBar.LabelItem()
+        Me.InTabReplaceTab = New DevComponents.DotNetBar.LabelItem()
+        Me.InTabContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.TimeRulerPanelContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.PeriodHeaderContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.lblPeriodHeader2 = New DevComponents.DotNetBar.LabelItem()
+        Me.btnIntervalHeaderShow = New DevComponents.DotNetBar.ButtonItem()
+        Me.labelItem7 = New DevComponents.DotNetBar.LabelItem()
+        Me.IntervalHeaderContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.CondensedViewContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.InMonthHeaderHideGridLinesContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.InMonthHeaderShowGridLinesContextItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.InMonthHeaderContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.contextMenuBar1 = New DevComponents.DotNetBar.ContextMenuBar()
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        CType(Me.DataTable1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ECar2011DataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(10, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "取车时间"
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DateTimePicker1.Location = New System.Drawing.Point(10, 34)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(125, 23)
+        Me.DateTimePicker1.TabIndex = 1
+        '
+        'DateTimePicker3
+        '
+        Me.DateTimePicker3.Format = System.Windows.Forms.DateTimePickerFormat.Time
+        Me.DateTimePicker3.Location = New System.Drawing.Point(140, 34)
+        Me.DateTimePicker3.Name = "DateTimePicker3"
+        Me.DateTimePicker3.Size = New System.Drawing.Size(115, 23)
+        Me.DateTimePicker3.TabIndex = 2
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(10, 64)
+        Me.Label2.Name = "Label2"
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "还车时间"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DateTimePicker2.Location = New System.Drawing.Point(10, 86)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Size = New System.Drawing.Size(125, 23)
+        Me.DateTimePicker2.TabIndex = 4
+        '
+        'DateTimePicker4
+        '
+        Me.DateTimePicker4.Format = System.Windows.Forms.DateTimePickerFormat.Time
+        Me.DateTimePicker4.Location = New System.Drawing.Point(140, 86)
+        Me.DateTimePicker4.Name = "DateTimePicker4"
+        Me.DateTimePicker4.Size = New System.Drawing.Size(115, 23)
+        Me.DateTimePicker4.TabIndex = 5
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(10, 118)
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = "车辆品牌"
+        '
+        'ComboBox3
+        '
+        Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Location = New System.Drawing.Point(10, 140)
+        Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.Size = New System.Drawing.Size(245, 25)
+        Me.ComboBox3.TabIndex = 7
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(10, 170)
+        Me.Label4.Name = "Label4"
+        Me.Label4.TabIndex = 8
+        Me.Label4.Text = "型号"
+        '
+        'ComboBox4
+        '
+        Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Location = New System.Drawing.Point(10, 192)
+        Me.ComboBox4.Name = "ComboBox4"
+        Me.ComboBox4.Size = New System.Drawing.Size(245, 25)
+        Me.ComboBox4.TabIndex = 9
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(10, 222)
+        Me.Label5.Name = "Label5"
+        Me.Label5.TabIndex = 10
+        Me.Label5.Text = "车辆级别"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(10, 244)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(245, 25)
+        Me.ComboBox1.TabIndex = 11
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(10, 274)
+        Me.Label6.Name = "Label6"
+        Me.Label6.TabIndex = 12
+        Me.Label6.Text = "网点"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Location = New System.Drawing.Point(10, 296)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(245, 25)
+        Me.ComboBox2.TabIndex = 13
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(10, 328)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(245, 28)
+        Me.Button2.TabIndex = 14
+        Me.Button2.Text = "查询"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(10, 364)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(245, 20)
+        Me.Label8.TabIndex = 15
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(10, 392)
+        Me.Label9.Name = "Label9"
+        Me.Label9.TabIndex = 16
+        Me.Label9.Text = "车辆品牌"
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "VehicleTypeName", True))
+        Me.TextBox4.Location = New System.Drawing.Point(80, 389)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.ReadOnly = True
+        Me.TextBox4.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox4.TabIndex = 17
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(10, 420)
+        Me.Label10.Name = "Label10"
+        Me.Label10.TabIndex = 18
+        Me.Label10.Text = "型号"
+        '
+        'TextBox5
+        '
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "VehicleName", True))
+        Me.TextBox5.Location = New System.Drawing.Point(80, 417)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.ReadOnly = True
+        Me.TextBox5.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox5.TabIndex = 19
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(10, 448)
+        Me.Label11.Name = "Label11"
+        Me.Label11.TabIndex = 20
+        Me.Label11.Text = "车牌号"
+        '
+        'TextBox6
+        '
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "SerialNumber", True))
+        Me.TextBox6.Location = New System.Drawing.Point(80, 445)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.ReadOnly = True
+        Me.TextBox6.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox6.TabIndex = 21
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(10, 476)
+        Me.Label12.Name = "Label12"
+        Me.Label12.TabIndex = 22
+        Me.Label12.Text = "网点"
+        '
+        'TextBox7
+        '
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "RShopName", True))
+        Me.TextBox7.Location = New System.Drawing.Point(80, 473)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.ReadOnly = True
+        Me.TextBox7.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox7.TabIndex = 23
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(10, 504)
+        Me.Label13.Name = "Label13"
+        Me.Label13.TabIndex = 24
+        Me.Label13.Text = "车型年款"
+        '
+        'TextBox8
+        '
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy"))
+        Me.TextBox8.Location = New System.Drawing.Point(80, 501)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.ReadOnly = True
+        Me.TextBox8.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox8.TabIndex = 25
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(10, 532)
+        Me.Label14.Name = "Label14"
+        Me.Label14.TabIndex = 26
+        Me.Label14.Text = "车辆级别"
+        '
+        'TextBox9
+        '
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "EmployeeName", True))
+        Me.TextBox9.Location = New System.Drawing.Point(80, 529)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.ReadOnly = True
+        Me.TextBox9.Size = New System.Drawing.Size(175, 23)
+        Me.TextBox9.TabIndex = 27
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(10, 563)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(245, 28)
+        Me.Button4.TabIndex = 28
+        Me.Button4.Text = "新增租车"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(10, 597)
+        Me.Label7.Name = "Label7"
+        Me.Label7.TabIndex = 29
+        Me.Label7.Visible = False
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(80, 597)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(60, 23)
+        Me.TextBox1.TabIndex = 30
+        Me.TextBox1.Visible = False
+        '
+        'ButtonDay
+        '
+        Me.ButtonDay.Name = "ButtonDay"
+        Me.ButtonDay.Text = "日"
+        '
+        'ButtonWeek
+        '
+        Me.ButtonWeek.Name = "ButtonWeek"
+        Me.ButtonWeek.Text = "周"
+        '
+        'ButtonMonth
+        '
+        Me.ButtonMonth.Name = "ButtonMonth"
+        Me.ButtonMonth.Text = "月"
+        '
+        'btnYear
+        '
+        Me.btnYear.Name = "btnYear"
+        Me.btnYear.Text = "年"
+        '
+        'btnTimeLine
+        '
+        Me.btnTimeLine.Name = "btnTimeLine"
+        Me.btnTimeLine.Text = "时间线"
+        '
+        'Bar1
+        '
+        Me.Bar1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonDay, Me.ButtonWeek, Me.ButtonMonth, Me.btnYear, Me.btnTimeLine})
+        Me.Bar1.Location = New System.Drawing.Point(0, 0)
+        Me.Bar1.Name = "Bar1"
+        Me.Bar1.TabIndex = 31
+        Me.Bar1.Text = "Bar1"
+        '
+        'CalendarView1
+        '
+        Me.CalendarView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CalendarView1.Location = New System.Drawing.Point(0, 25)
+        Me.CalendarView1.Name = "CalendarView1"
+        Me.CalendarView1.TabIndex = 32
+        '
+        'DataTable1BindingSource
+        '
+        Me.DataTable1BindingSource.DataMember = "DataTable1"
+        Me.DataTable1BindingSource.DataSource = Me.ECar2011DataSet2
+        '
+        'ECar2011DataSet2
+        '
+        Me.ECar2011DataSet2.DataSetName = "eCar2011DataSet"
+        Me.ECar2011DataSet2.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DataTable1TableAdapter
+        '
+        Me.DataTable1TableAdapter.ClearBeforeFill = True
+        '
+        'InContentAddAppContextItem
+        '
+        Me.InContentAddAppContextItem.Name = "InContentAddAppContextItem"
+        Me.InContentAddAppContextItem.Text = "新增租车"
+        '
+        'InContentContextMenu
+        '
+        Me.InContentContextMenu.Name = "InContentContextMenu"
+        Me.InContentContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.InContentAddAppContextItem})
+        Me.InContentContextMenu.Text = "InContentContextMenu"
+        '
+        'InHeaderShowSideBarContextItem
+        '
+        Me.InHeaderShowSideBarContextItem.Name = "InHeaderShowSideBarContextItem"
+        Me.InHeaderShowSideBarContextItem.Text = "Show SideBar"
+        '
+        'InHeaderHideSideBarContextItem
+        '
+        Me.InHeaderHideSideBarContextItem.Name = "InHeaderHideSideBarContextItem"
+        Me.InHeaderHideSideBarContextItem.Text = "Hide SideBar"
+        '
+        'InHeaderContextMenu
+        '
+        Me.InHeaderContextMenu.Name = "InHeaderContextMenu"
+        Me.InHeaderContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.InHeaderShowSideBarContextItem, Me.InHeaderHideSideBarContextItem})
+        Me.InHeaderContextMenu.Text = "InHeaderContextMenu"
+        '
+        'InSideBarContextMenu
+        '
+        Me.InSideBarContextMenu.Name = "InSideBarContextMenu"
+        Me.InSideBarContextMenu.Text = "InSideBarContextMenu"
+        '
+        'AppDeleteContextItem
+        '
+        Me.AppDeleteContextItem.Name = "AppDeleteContextItem"
+        Me.AppDeleteContextItem.Text = "Delete"
+        '
+        'labelItem3
+        '
+        Me.labelItem3.Name = "labelItem3"
+        Me.labelItem3.Text = "Category"
+        '
+        'AppCatDefault
+        '
+        Me.AppCatDefault.Name = "AppCatDefault"
+        Me.AppCatDefault.Text = "Default"
+        '
+        'AppCatBlue
+        '
+        Me.AppCatBlue.Name = "AppCatBlue"
+        Me.AppCatBlue.Text = "Blue"
+        '
+        'AppCatGreen
+        '
+        Me.AppCatGreen.Name = "AppCatGreen"
+        Me.AppCatGreen.Text = "Green"
+        '
+        'AppCatOrange
+        '
+        Me.AppCatOrange.Name = "AppCatOrange"
+        Me.AppCatOrange.Text = "Orange"
+        '
+        'AppCatPurple
+        '
+        Me.AppCatPurple.Name = "AppCatPurple"
+        Me.AppCatPurple.Text = "Purple"
+        '
+        'AppCatRed
+        '
+        Me.AppCatRed.Name = "AppCatRed"
+        Me.AppCatRed.Text = "Red"
+        '
+        'AppCatYellow
+        '
+        Me.AppCatYellow.Name = "AppCatYellow"
+        Me.AppCatYellow.Text = "Yellow"
+        '
+        'AppointmentContextMenu
+        '
+        Me.AppointmentContextMenu.Name = "AppointmentContextMenu"
+        Me.AppointmentContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.AppDeleteContextItem, Me.labelItem3, Me.AppCatDefault, Me.AppCatBlue, Me.AppCatGreen, Me.AppCatOrange, Me.AppCatPurple, Me.AppCatRed, Me.AppCatYellow})
+        Me.AppointmentContextMenu.Text = "AppointmentContextMenu"
+        '
+        'AllDayShrinkContextItem
+        '
+        Me.AllDayShrinkContextItem.Name = "AllDayShrinkContextItem"
+        Me.AllDayShrinkContextItem.Text = "Shrink"
+        '
+        'AllDayGrowContextItem
+        '
+        Me.AllDayGrowContextItem.Name = "AllDayGrowContextItem"
+        Me.AllDayGrowContextItem.Text = "Grow"
+        '
+        'AllDayReset
+        '
+        Me.AllDayReset.Name = "AllDayReset"
+        Me.AllDayReset.Text = "Reset"
+        '
+        'AllDayPanelContextMenu
+        '
+        Me.AllDayPanelContextMenu.Name = "AllDayPanelContextMenu"
+        Me.AllDayPanelContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.AllDayShrinkContextItem, Me.AllDayGrowContextItem, Me.AllDayReset})
+        Me.AllDayPanelContextMenu.Text = "AllDayPanelContextMenu"
+        '
+        'InTabRemoveTab
+        '
+        Me.InTabRemoveTab.Name = "InTabRemoveTab"
+        Me.InTabRemoveTab.Text = "Remove Tab"
+        '
+        'InTabAddNewTab
+        '
+        Me.InTabAddNewTab.Name = "InTabAddNewTab"
+        Me.InTabAddNewTab.Text = "Add Tab"
+        '
+        'InTabReplaceTab
+        '
+        Me.InTabReplaceTab.Name = "InTabReplaceTab"
+        Me.InTabReplaceTab.Text = "Replace Tab"
+        '
+        'InTabContextMenu
+        '
+        Me.InTabContextMenu.Name = "InTabContextMenu"
+        Me.InTabContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.InTabRemoveTab, Me.InTabAddNewTab, Me.InTabReplaceTab})
+        Me.InTabContextMenu.Text = "InTabContextMenu"
+        '
+        'TimeRulerPanelContextMenu
+        '
+        Me.TimeRulerPanelContextMenu.Name = "TimeRulerPanelContextMenu"
+        Me.TimeRulerPanelContextMenu.Text = "TimeRulerPanelContextMenu"
+        '
+        'PeriodHeaderContextMenu
+        '
+        Me.PeriodHeaderContextMenu.Name = "PeriodHeaderContextMenu"
+        Me.PeriodHeaderContextMenu.Text = "PeriodHeaderContextMenu"
+        '
+        'lblPeriodHeader2
+        '
+        Me.lblPeriodHeader2.Name = "lblPeriodHeader2"
+        Me.lblPeriodHeader2.Text = "Period Header"
+        '
+        'btnIntervalHeaderShow
+        '
+        Me.btnIntervalHeaderShow.Name = "btnIntervalHeaderShow"
+        Me.btnIntervalHeaderShow.Text = "Show Period Header"
+        '
+        'labelItem7
+        '
+        Me.labelItem7.Name = "labelItem7"
+        Me.labelItem7.Text = "Interval"
+        '
+        'IntervalHeaderContextMenu
+        '
+        Me.IntervalHeaderContextMenu.Name = "IntervalHeaderContextMenu"
+        Me.IntervalHeaderContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lblPeriodHeader2, Me.btnIntervalHeaderShow, Me.labelItem7})
+        Me.IntervalHeaderContextMenu.Text = "IntervalHeaderContextMenu"
+        '
+        'CondensedViewContextMenu
+        '
+        Me.CondensedViewContextMenu.Name = "CondensedViewContextMenu"
+        Me.CondensedViewContextMenu.Text = "CondensedViewContextMenu"
+        '
+        'InMonthHeaderHideGridLinesContextItem
+        '
+        Me.InMonthHeaderHideGridLinesContextItem.Name = "InMonthHeaderHideGridLinesContextItem"
+        Me.InMonthHeaderHideGridLinesContextItem.Text = "Hide Grid Lines"
+        '
+        'InMonthHeaderShowGridLinesContextItem
+        '
+        Me.InMonthHeaderShowGridLinesContextItem.Name = "InMonthHeaderShowGridLinesContextItem"
+        Me.InMonthHeaderShowGridLinesContextItem.Text = "Show Grid Lines"
+        '
+        'InMonthHeaderContextMenu
+        '
+        Me.InMonthHeaderContextMenu.Name = "InMonthHeaderContextMenu"
+        Me.InMonthHeaderContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.InMonthHeaderHideGridLinesContextItem, Me.InMonthHeaderShowGridLinesContextItem})
+        Me.InMonthHeaderContextMenu.Text = "InMonthHeaderContextMenu"
+        '
+        'contextMenuBar1
+        '
+        Me.contextMenuBar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.InContentContextMenu, Me.InHeaderContextMenu, Me.InSideBarContextMenu, Me.AppointmentContextMenu, Me.AllDayPanelContextMenu, Me.InTabContextMenu, Me.TimeRulerPanelContextMenu, Me.PeriodHeaderContextMenu, Me.IntervalHeaderContextMenu, Me.CondensedViewContextMenu, Me.InMonthHeaderContextMenu})
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.DateTimePicker1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.DateTimePicker3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.DateTimePicker2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.DateTimePicker4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.ComboBox3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.ComboBox4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label5)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.ComboBox1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label6)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.ComboBox2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label8)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label9)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label10)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox5)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label11)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox6)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label12)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox7)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label13)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox8)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label14)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox9)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label7)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox1)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.CalendarView1)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Bar1)
+        Me.SplitContainer1.Size = New System.Drawing.Size(1200, 720)
+        Me.SplitContainer1.SplitterDistance = 300
+        Me.SplitContainer1.TabIndex = 0
+        '
+        'frmNewAgreement1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1200, 720)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.Font = New System.Drawing.Font("Microsoft YaHei", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Name = "frmNewAgreement1"
+        Me.Text = "新增租车"
+        CType(Me.DataTable1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ECar2011DataSet2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.PerformLayout()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
 
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
