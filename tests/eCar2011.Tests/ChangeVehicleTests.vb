@@ -1,0 +1,38 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>frmChangeVehicle1: the agreement open in frmReservationsAgreement gets another vehicle.</summary>
+<Collection("db")>
+Public Class ChangeVehicleTests
+    Private ReadOnly db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.db = db
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheVehicleUpdatesTheAgreementAndLogsTheSwap()
+        Dim oldPlate = Unique("P"), newMake = Unique("MK"), newPlate = Unique("P"), nr = Unique("A")
+        Dim oldMake = Unique("MK"), oldModel = Unique("MD")
+        AddVehicle(db, oldMake, oldModel, oldPlate)
+        AddVehicle(db, newMake, Unique("MD"), newPlate)
+        Dim id = Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal) " &
+                          "VALUES (@p0, '取车', '取车', @p1, @p2, @p3, '张', '三', @p4, @p5, 600); SELECT SCOPE_IDENTITY()", nr, oldMake, oldModel, oldPlate, Today, Today.AddDays(3))
+        Dim agreements = eCar2011.My.MyProject.Forms.frmReservationsAgreement
+        agreements.TextBox1.Text = nr
+        agreements.TextBox2.Text = nr
+        agreements.TextBox7.Text = oldPlate
+        agreements.TextBox18.Text = id.ToString
+
+        Using f As New eCar2011.frmChangeVehicle1, d As New Dialogs
+            f.Show()
+            f.ComboBox3.Text = newMake
+            f.Button2.PerformClick()
+            ClickAt(f.CalendarView1, New Drawing.Point(f.CalendarView1.Width - 40, 30), MouseButtons.Right)
+            f.Button4.PerformClick()
+            Assert.Equal(New String() {"The vehicle has been replaced!"}, d.Messages.ToArray())
+        End Using
+        Assert.Equal(newPlate, Exec(db, "SELECT VePlateNr FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal(oldPlate, Exec(db, "SELECT OldVePlateNr FROM ReplaceVe WHERE AgreementNr = @p0 AND NewVePlateNr = @p1", nr, newPlate))
+    End Sub
+End Class
