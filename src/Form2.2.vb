@@ -547,7 +547,7 @@ Partial Public Class Form2
     ''' calls DisableMenu and never enables anything, so menus not listed keep whatever state they
     ''' already have.
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs)
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim NoPower As String
         Dim I As Integer
         ' The list is read from a label on frmLogin, so frmLogin must still exist with Label3
@@ -713,7 +713,7 @@ Partial Public Class Form2
     ''' Re-enables the first side-bar sub-item whenever this form is activated and PictureBox131 is
     ''' enabled. It never disables the item, so turning it off is left to other code.
     ''' </summary>
-    Private Sub Form2_Activated(sender As Object, e As EventArgs)
+    Private Sub Form2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         If PictureBox131.Enabled Then
             sideBarPanelItem1.SubItems(0).Enabled = True
         End If
@@ -738,8 +738,8 @@ Partial Public Class Form2
     End Sub
 
     Private Sub bOutbox_Click(sender As Object, e As EventArgs) Handles bOutbox.Click
-        frmRentPlanner.MdiParent = frmMain
-        frmRentPlanner.Show()
+        frmBook.MdiParent = frmMain
+        frmBook.Show()
     End Sub
 
     Private Sub bSentItems_Click(sender As Object, e As EventArgs) Handles bSentItems.Click
@@ -931,6 +931,35 @@ Partial Public Class Form2
 
     Private Sub PictureBox7_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox7.MouseEnter
         PictureBox7.Cursor = Cursors.Hand
+    End Sub
+
+    Private Sub ButtonItem18_Click(sender As Object, e As EventArgs) Handles ButtonItem18.Click
+        frmRentalsByDatePrint.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem19_Click(sender As Object, e As EventArgs) Handles ButtonItem19.Click
+        frmRentalsByVehiclePrint.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem20_Click(sender As Object, e As EventArgs) Handles ButtonItem20.Click
+        frmRentalsGroupByCustomerPrint.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem21_Click(sender As Object, e As EventArgs) Handles ButtonItem21.Click
+        frmPaymentsByTypesPrint.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem22_Click(sender As Object, e As EventArgs) Handles ButtonItem22.Click
+        frmInvoiceByDatePrint.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem23_Click(sender As Object, e As EventArgs) Handles ButtonItem23.Click
+        frmPaymentsList.MdiParent = frmMain
+        frmPaymentsList.Show()
+    End Sub
+
+    Private Sub ButtonItem26_Click(sender As Object, e As EventArgs) Handles ButtonItem26.Click
+        frmDBPrint.Show()
     End Sub
 
 End Class

@@ -815,10 +815,10 @@ Partial Public Class Form2
     End Sub
 
     Private Sub PictureBox75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox75.Click
-        ' frmRentPlanner opens inside frmMain. The MdiParent assignment must stay before Show so
+        ' frmBook opens inside frmMain. The MdiParent assignment must stay before Show so
         ' the form is never briefly shown as a top-level window.
-        frmRentPlanner.MdiParent = frmMain
-        frmRentPlanner.Show()
+        frmBook.MdiParent = frmMain
+        frmBook.Show()
     End Sub
 
     Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label42.Click

@@ -524,8 +524,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        frmRentPlanner.MdiParent = Me
-        frmRentPlanner.Show()
+        frmBook.MdiParent = Me
+        frmBook.Show()
     End Sub
 
     Private Sub 会员活动ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 会员活动ToolStripMenuItem.Click
@@ -715,7 +715,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub 关于ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于ToolStripMenuItem.Click
-        frmAbout.ShowDialog()
+        frmSJKSZ.ShowDialog()
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
