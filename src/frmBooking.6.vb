@@ -233,7 +233,7 @@ Partial Public Class frmBooking
 
     End Sub
 
-    Private Sub frmBooking_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmBooking_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Me.Dispose()
     End Sub

@@ -72,7 +72,7 @@ Partial Public Class frmBooking
         Return BitConverter.ToInt32(bytes, 0)
     End Function
 
-    Private Sub frmBooking_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBooking_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Customer2TableAdapter.Fill(Me.DataSet1.Customer2)
         Me.Customer2TableAdapter.Connection.Close()
 

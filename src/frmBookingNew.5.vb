@@ -14,6 +14,15 @@ Partial Public Class frmBookingNew
         End Try
     End Sub
 
+    Private Sub Amount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox40.TextChanged, TextBox41.TextChanged, TextBox43.TextChanged, TextBox44.TextChanged, TextBox45.TextChanged, TextBox46.TextChanged, TextBox47.TextChanged, TextBox48.TextChanged, TextBox50.TextChanged, TextBox52.TextChanged
+        Dim box As TextBox = CType(sender, TextBox)
+        Try
+            box.Text = FormatCurrency(CStr(box.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub DateTimePicker6_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker6.ValueChanged
     End Sub
 

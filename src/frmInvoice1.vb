@@ -51,7 +51,7 @@ Public Class frmInvoice1
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Me.Close()
     End Sub
-    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             'for even-numbered rows, set color to antique white
             e.CellStyle.BackColor = Color.AntiqueWhite
