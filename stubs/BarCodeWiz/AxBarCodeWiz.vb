@@ -29,13 +29,21 @@ Namespace AxBARCODEWIZLib
             End Get
         End Property
 
-        ' Writes the control's picture, at its size, as a .bmp file.
+        ' Writes the control's picture, at its size, as a .bmp file. A Windows path (the program saves to its
+        ' folder & "\agreementCode.bmp" and loads it back into a PictureBox) is also written where MONO_IOMAP
+        ' maps it: Mono looks for a picture file through that mapping but GDI+ opens the path as given, so
+        ' loading it back needs both.
         Public Sub SaveAs(fileName As String)
             Using picture As New Bitmap(Width, Height)
                 Using g As Graphics = Graphics.FromImage(picture)
                     Draw(g)
                 End Using
                 picture.Save(fileName, ImageFormat.Bmp)
+                If fileName.Contains("\") AndAlso IO.Path.DirectorySeparatorChar <> "\"c Then
+                    Using file As New IO.FileStream(fileName, IO.FileMode.Create)
+                        picture.Save(file, ImageFormat.Bmp)
+                    End Using
+                End If
             End Using
         End Sub
 
