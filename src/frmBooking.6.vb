@@ -388,6 +388,15 @@ Partial Public Class frmBooking
 
     End Sub
 
+    Private Sub Rate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged, TextBox30.TextChanged, TextBox56.TextChanged, TextBox57.TextChanged
+        Dim box As TextBox = CType(sender, TextBox)
+        Try
+            box.Text = FormatCurrency(box.Text, 2, TriState.True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub ComboBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.TextChanged
         If ComboBox6.Text = "预付" Then
             If ComboBox7.Text = "汽油" Then

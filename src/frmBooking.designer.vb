@@ -1074,7 +1074,7 @@ Partial Class frmBooking
         '
         'TextBox61
         '
-        Me.TextBox61.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox61.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox61.Location = New System.Drawing.Point(380, 566)
         Me.TextBox61.Size = New System.Drawing.Size(90, 23)
         Me.TextBox61.ReadOnly = True
@@ -1083,7 +1083,7 @@ Partial Class frmBooking
         '
         'TextBox65
         '
-        Me.TextBox65.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox65.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox65.Location = New System.Drawing.Point(475, 566)
         Me.TextBox65.Size = New System.Drawing.Size(95, 23)
         Me.TextBox65.ReadOnly = True
@@ -1100,7 +1100,7 @@ Partial Class frmBooking
         '
         'TextBox60
         '
-        Me.TextBox60.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox60.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox60.Location = New System.Drawing.Point(380, 594)
         Me.TextBox60.Size = New System.Drawing.Size(90, 23)
         Me.TextBox60.ReadOnly = True
@@ -1109,7 +1109,7 @@ Partial Class frmBooking
         '
         'TextBox64
         '
-        Me.TextBox64.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox64.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox64.Location = New System.Drawing.Point(475, 594)
         Me.TextBox64.Size = New System.Drawing.Size(95, 23)
         Me.TextBox64.ReadOnly = True
@@ -1152,7 +1152,7 @@ Partial Class frmBooking
         '
         'TextBox31
         '
-        Me.TextBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "DailyHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "DailyHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox31.Location = New System.Drawing.Point(670, 10)
         Me.TextBox31.Size = New System.Drawing.Size(190, 23)
         Me.TextBox31.TabIndex = 97
@@ -1168,7 +1168,7 @@ Partial Class frmBooking
         '
         'TextBox54
         '
-        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "HourPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "HourPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox54.Location = New System.Drawing.Point(670, 38)
         Me.TextBox54.Size = New System.Drawing.Size(190, 23)
         Me.TextBox54.TabIndex = 99
@@ -1184,7 +1184,7 @@ Partial Class frmBooking
         '
         'TextBox30
         '
-        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "WeekHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C2"))
+        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "WeekHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox30.Location = New System.Drawing.Point(670, 66)
         Me.TextBox30.Size = New System.Drawing.Size(190, 23)
         Me.TextBox30.TabIndex = 101
@@ -1200,7 +1200,7 @@ Partial Class frmBooking
         '
         'TextBox29
         '
-        Me.TextBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "MonthHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C2"))
+        Me.TextBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "MonthHireCharge", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox29.Location = New System.Drawing.Point(670, 94)
         Me.TextBox29.Size = New System.Drawing.Size(190, 23)
         Me.TextBox29.TabIndex = 103
@@ -1216,7 +1216,7 @@ Partial Class frmBooking
         '
         'TextBox55
         '
-        Me.TextBox55.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "Limit", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox55.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "Limit", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox55.Location = New System.Drawing.Point(670, 122)
         Me.TextBox55.Size = New System.Drawing.Size(190, 23)
         Me.TextBox55.TabIndex = 105
@@ -1232,7 +1232,7 @@ Partial Class frmBooking
         '
         'TextBox56
         '
-        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "UnitPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C2"))
+        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "UnitPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox56.Location = New System.Drawing.Point(670, 150)
         Me.TextBox56.Size = New System.Drawing.Size(190, 23)
         Me.TextBox56.TabIndex = 107
@@ -1248,7 +1248,7 @@ Partial Class frmBooking
         '
         'TextBox57
         '
-        Me.TextBox57.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "HourPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C2"))
+        Me.TextBox57.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "HourPaiy", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox57.Location = New System.Drawing.Point(670, 178)
         Me.TextBox57.Size = New System.Drawing.Size(190, 23)
         Me.TextBox57.TabIndex = 109
@@ -1280,7 +1280,7 @@ Partial Class frmBooking
         '
         'TextBox16
         '
-        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "Deposit", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, ""))
+        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VehicleBindingSource, "Deposit", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox16.Location = New System.Drawing.Point(670, 236)
         Me.TextBox16.Size = New System.Drawing.Size(190, 23)
         Me.TextBox16.TabIndex = 113

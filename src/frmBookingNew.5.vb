@@ -14,7 +14,7 @@ Partial Public Class frmBookingNew
         End Try
     End Sub
 
-    Private Sub Amount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox40.TextChanged, TextBox41.TextChanged, TextBox43.TextChanged, TextBox44.TextChanged, TextBox45.TextChanged, TextBox46.TextChanged, TextBox47.TextChanged, TextBox48.TextChanged, TextBox50.TextChanged, TextBox52.TextChanged
+    Private Sub Amount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged, TextBox30.TextChanged, TextBox31.TextChanged, TextBox40.TextChanged, TextBox41.TextChanged, TextBox43.TextChanged, TextBox44.TextChanged, TextBox45.TextChanged, TextBox46.TextChanged, TextBox47.TextChanged, TextBox48.TextChanged, TextBox50.TextChanged, TextBox52.TextChanged, TextBox54.TextChanged, TextBox56.TextChanged, TextBox57.TextChanged
         Dim box As TextBox = CType(sender, TextBox)
         Try
             box.Text = FormatCurrency(CStr(box.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
