@@ -1,0 +1,153 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' A new rental (issue 15): frmBooking for the vehicle picked in frmNewAgreement1, frmBookingNew for frmBook's
+''' choice, then the invoice, payment and agreement print opened from frmBooking.
+''' </summary>
+<Collection("db")>
+Public Class RentalTests
+    Private ReadOnly db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.db = db
+    End Sub
+
+    ''' <summary>
+    ''' A vehicle at 200 a day and a customer, the vehicle put in frmNewAgreement1's boxes as its calendar
+    ''' does, for 3 days from tomorrow; then frmBooking opened and the customer found by phone.
+    ''' </summary>
+    Private Function OpenRental(ByRef plate As String) As eCar2011.frmBooking
+        Dim make = Unique("MK"), model = Unique("MD"), phone = Unique("139")
+        plate = Unique("P")
+        AddVehicle(db, make, model, plate)
+        Exec(db, "INSERT INTO Customer (Contract, CustomerName, DPhone, Address, Licence, CustomerNumber, Age, MDate) VALUES (@p0, '李四', @p1, '北京路1号', 'L1', 'K1', @p2, @p3)",
+             Unique("客户"), phone, New Date(1990, 1, 2), Today.AddYears(3))
+        Dim picked = eCar2011.My.MyProject.Forms.frmNewAgreement1
+        picked.DateTimePicker1.Value = Today.AddDays(1)
+        picked.DateTimePicker2.Value = Today.AddDays(4)
+        picked.TextBox9.Text = "经济型" : picked.TextBox8.Text = "2020" : picked.TextBox4.Text = make : picked.TextBox5.Text = model : picked.TextBox6.Text = plate
+
+        Dim f = eCar2011.My.MyProject.Forms.frmBooking
+        f.Show()
+        f.ComboBox5.Text = "手机号"
+        f.TextBox18.Text = phone
+        f.Button1.PerformClick()
+        Return f
+    End Function
+
+    Private Shared Sub Click(grid As DataGridView, row As DataGridViewRow)
+        grid.CurrentCell = row.Cells(1)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ThreeDayRentalWithOneChargeSavesAgreementBarcodeChargeAndVehicleOnRent()
+        Dim fee = Unique("儿童座椅"), plate As String = Nothing
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按次计费', '总额', 50, '+')", fee)
+        Using d As New Dialogs, f = OpenRental(plate)
+            Click(f.DataGridView1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee))
+            Assert.Equal(650D, CDec(f.TextBox42.Text))
+            f.Button3.PerformClick()
+
+            Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
+            Dim nr = f.TextBox2.Text
+            Assert.Equal("取车", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", nr))
+            Assert.Equal(650D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+            Assert.Equal(f.ContractTextBox.Text, Exec(db, "SELECT FName FROM Agreement WHERE AgreementNr = @p0", nr))
+            Assert.NotEmpty(CType(Exec(db, "SELECT TXM FROM Agreement WHERE AgreementNr = @p0", nr), Byte()))
+            Assert.Equal(50D, CDec(Exec(db, "SELECT Amount FROM ChargesTax WHERE AgreementNr = @p0 AND Descri = @p1 AND CTType = '其它费用'", nr, fee)))
+            Assert.Equal("在租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PickupAfterReturnIsRefused()
+        Dim plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            f.DateTimePicker5.Value = Today.AddDays(5)
+            f.Button3.PerformClick()
+            Assert.Equal(New String() {"取车时间不能晚于还车时间!"}, d.Messages.ToArray())
+            Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Agreement WHERE AgreementNr = @p0", f.TextBox2.Text)))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayingTheInvoiceWritesAPaymentAndLowersTheAmountDue()
+        Dim plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            f.Button3.PerformClick()
+            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash.
+            d.OnDialog = Sub(dialog) dialog.BeginInvoke(New Action(
+                Sub()
+                    If TypeOf dialog Is eCar2011.frmInvoice1 Then
+                        CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
+                    ElseIf TypeOf dialog Is eCar2011.frmPayment3 Then
+                        Dim pay = CType(dialog, eCar2011.frmPayment3)
+                        pay.ComboBox4.Text = "现金"
+                        pay.TextBox1.Text = "200"
+                        pay.Button1.PerformClick()
+                    End If
+                    dialog.Close()
+                End Sub))
+            f.Button9.PerformClick()
+
+            Dim nr = f.TextBox2.Text
+            Assert.Equal(New String() {"操作成功.", "付款成功"}, d.Messages.ToArray())
+            Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '现金'", nr)))
+            Assert.Equal(400D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AgreementPrintShowsTheSavedAgreement()
+        Dim plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            f.Button3.PerformClick()
+            Dim shown As String = Nothing
+            d.OnDialog = Sub(dialog)
+                             shown = CType(dialog, eCar2011.frmAgreementPrint1).eCar2011DataSet.Agreement.Single().AgreementNr
+                             dialog.Close()
+                         End Sub
+            f.Button10.PerformClick()
+            Assert.Equal(f.TextBox2.Text, shown)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BookingModeWritesABookingAndMarksTheOnlineOrderPlanned()
+        Dim make = Unique("MK"), model = Unique("MD"), contact = Unique("C")
+        Dim owner = AddVehicle(db, make, model, Unique("P"))
+        Dim vehicleId = CInt(Exec(db, "SELECT VehicleID FROM Vehicle WHERE VehicleName = @p0", model))
+        Exec(db, "INSERT INTO sys_dict_data (dict_sort, dict_label) VALUES (@p0, @p1)", CInt(Exec(db, "SELECT VehicleTypeID FROM VehicleType WHERE VehicleTypeName = @p0", make)), make)
+        Dim shopId = CInt(Exec(db, "INSERT INTO RepairShop (RepairShopName) VALUES (@p0); SELECT SCOPE_IDENTITY()", Unique("S")))
+        Dim orderId = CInt(Exec(db, "INSERT INTO Orders (repairShopID, VehicleID, MC, Phone, startTime, Days, Status1) VALUES (@p0, @p1, @p2, '13800000000', @p3, 3, '接受'); SELECT SCOPE_IDENTITY()",
+                                shopId, vehicleId, contact, Today.AddDays(5).AddHours(10)))
+        Using d As New Dialogs
+            ' In frmBook: the online order clicked, then the vehicle picked on the calendar.
+            Dim book = eCar2011.My.MyProject.Forms.frmBook
+            book.Show()
+            Click(book.WZDataGridView, book.WZDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(book.MC.Index).Value) = contact))
+            book.Label8.Text = owner
+
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            f.RadioButton2.Checked = True
+            f.Button3.PerformClick()
+
+            Assert.Equal(New String() {"预订完成."}, d.Messages.ToArray())
+            Dim nr = f.TextBox1.Text
+            Assert.Equal("预订", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", nr))
+            Assert.Equal(contact, Exec(db, "SELECT FName FROM Agreement WHERE AgreementNr = @p0", nr))
+            Assert.Equal(600D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+            Assert.Equal("已计划", Exec(db, "SELECT Status FROM Orders WHERE order_id = @p0", orderId))
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
+End Class
