@@ -379,6 +379,7 @@ Partial Public Class frmBook
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(175, 20)
         Me.Label18.TabIndex = 30
+        Me.Label18.Text = "0"
         '
         'Label15
         '

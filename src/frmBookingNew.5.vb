@@ -23,6 +23,10 @@ Partial Public Class frmBookingNew
         End Try
     End Sub
 
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        AxBarCodeWiz3.Barcode = TextBox1.Text
+    End Sub
+
     Private Sub DateTimePicker6_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker6.ValueChanged
     End Sub
 

@@ -146,6 +146,32 @@ Public Class RentalTests
             Assert.Equal(contact, Exec(db, "SELECT FName FROM Agreement WHERE AgreementNr = @p0", nr))
             Assert.Equal(600D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
             Assert.Equal("已计划", Exec(db, "SELECT Status FROM Orders WHERE order_id = @p0", orderId))
+            Assert.Equal(nr, f.AxBarCodeWiz3.Barcode)
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WalkInHoldFromFrmBookIsSavedAndHoldsTheVehicle()
+        Dim plate = Unique("P")
+        Dim owner = AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Using d As New Dialogs
+            Dim book = eCar2011.My.MyProject.Forms.frmBook
+            book.Show()
+            book.DateTimePicker1.Value = Today.AddDays(2)
+            book.DateTimePicker2.Value = Today.AddDays(4)
+            book.Label8.Text = owner
+
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            f.ContractTextBox.Text = Unique("客户")
+            f.RadioButton1.Checked = True
+            f.Button3.PerformClick()
+
+            Assert.Equal(New String() {"预订完成."}, d.Messages.ToArray())
+            Assert.Equal("预留", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", f.TextBox1.Text))
+            Assert.Equal("预留", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
             f.Close()
             book.Close()
         End Using
