@@ -370,8 +370,8 @@ Partial Class frmBooking
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(225, 39)
-        Me.Button1.Size = New System.Drawing.Size(55, 25)
+        Me.Button1.Location = New System.Drawing.Point(225, 36)
+        Me.Button1.Size = New System.Drawing.Size(55, 30)
         Me.Button1.Text = "查询"
         Me.Button1.UseVisualStyleBackColor = True
         Me.Button1.TabIndex = 4
@@ -980,8 +980,8 @@ Partial Class frmBooking
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(425, 387)
-        Me.Button7.Size = New System.Drawing.Size(30, 25)
+        Me.Button7.Location = New System.Drawing.Point(425, 385)
+        Me.Button7.Size = New System.Drawing.Size(30, 30)
         Me.Button7.Text = "+"
         Me.Button7.UseVisualStyleBackColor = True
         Me.Button7.TabIndex = 77
@@ -989,8 +989,8 @@ Partial Class frmBooking
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(460, 387)
-        Me.Button8.Size = New System.Drawing.Size(30, 25)
+        Me.Button8.Location = New System.Drawing.Point(460, 385)
+        Me.Button8.Size = New System.Drawing.Size(30, 30)
         Me.Button8.Text = "-"
         Me.Button8.UseVisualStyleBackColor = True
         Me.Button8.TabIndex = 78
@@ -1447,7 +1447,7 @@ Partial Class frmBooking
         'Button2
         '
         Me.Button2.Location = New System.Drawing.Point(670, 492)
-        Me.Button2.Size = New System.Drawing.Size(190, 27)
+        Me.Button2.Size = New System.Drawing.Size(190, 30)
         Me.Button2.Text = "计算租金"
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.TabIndex = 134
@@ -1584,7 +1584,7 @@ Partial Class frmBooking
         'Button5
         '
         Me.Button5.Location = New System.Drawing.Point(960, 236)
-        Me.Button5.Size = New System.Drawing.Size(90, 27)
+        Me.Button5.Size = New System.Drawing.Size(90, 30)
         Me.Button5.Text = "计算税费"
         Me.Button5.UseVisualStyleBackColor = True
         Me.Button5.TabIndex = 151
@@ -1593,7 +1593,7 @@ Partial Class frmBooking
         'Button6
         '
         Me.Button6.Location = New System.Drawing.Point(1060, 236)
-        Me.Button6.Size = New System.Drawing.Size(90, 27)
+        Me.Button6.Size = New System.Drawing.Size(90, 30)
         Me.Button6.Text = "合计"
         Me.Button6.UseVisualStyleBackColor = True
         Me.Button6.TabIndex = 152
