@@ -150,7 +150,7 @@ Partial Class frmInvoice1
         '
         'TextBox48
         '
-        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True))
+        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox48.ForeColor = System.Drawing.Color.Red
         Me.TextBox48.Location = New System.Drawing.Point(617, 564)
         Me.TextBox48.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -242,7 +242,7 @@ Partial Class frmInvoice1
         '
         'TextBox56
         '
-        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True))
+        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox56.ForeColor = System.Drawing.Color.Red
         Me.TextBox56.Location = New System.Drawing.Point(617, 502)
         Me.TextBox56.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -254,7 +254,7 @@ Partial Class frmInvoice1
         '
         'TextBox54
         '
-        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True))
+        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox54.ForeColor = System.Drawing.Color.Red
         Me.TextBox54.Location = New System.Drawing.Point(617, 470)
         Me.TextBox54.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -266,7 +266,7 @@ Partial Class frmInvoice1
         '
         'TextBox52
         '
-        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True))
+        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox52.ForeColor = System.Drawing.Color.Red
         Me.TextBox52.Location = New System.Drawing.Point(617, 439)
         Me.TextBox52.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -286,7 +286,7 @@ Partial Class frmInvoice1
         '
         'TextBox14
         '
-        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True))
+        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox14.Enabled = False
         Me.TextBox14.ForeColor = System.Drawing.Color.Red
         Me.TextBox14.Location = New System.Drawing.Point(617, 657)
@@ -458,7 +458,7 @@ Partial Class frmInvoice1
         '
         'TextBox15
         '
-        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True))
+        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox15.Enabled = False
         Me.TextBox15.ForeColor = System.Drawing.Color.Red
         Me.TextBox15.Location = New System.Drawing.Point(617, 687)
@@ -470,7 +470,7 @@ Partial Class frmInvoice1
         '
         'TextBox13
         '
-        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True))
+        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox13.Enabled = False
         Me.TextBox13.ForeColor = System.Drawing.Color.Red
         Me.TextBox13.Location = New System.Drawing.Point(617, 719)
@@ -482,7 +482,7 @@ Partial Class frmInvoice1
         '
         'TextBox12
         '
-        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True))
+        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox12.Enabled = False
         Me.TextBox12.ForeColor = System.Drawing.Color.Red
         Me.TextBox12.Location = New System.Drawing.Point(617, 595)
@@ -495,7 +495,7 @@ Partial Class frmInvoice1
         '
         'TextBox11
         '
-        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True))
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox11.ForeColor = System.Drawing.Color.Red
         Me.TextBox11.Location = New System.Drawing.Point(617, 533)
         Me.TextBox11.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
@@ -507,7 +507,7 @@ Partial Class frmInvoice1
         '
         'TextBox10
         '
-        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True))
+        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox10.Enabled = False
         Me.TextBox10.ForeColor = System.Drawing.Color.Red
         Me.TextBox10.Location = New System.Drawing.Point(617, 409)
@@ -520,7 +520,7 @@ Partial Class frmInvoice1
         '
         'TextBox6
         '
-        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True))
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox6.Enabled = False
         Me.TextBox6.ForeColor = System.Drawing.Color.Red
         Me.TextBox6.Location = New System.Drawing.Point(617, 626)

@@ -80,23 +80,26 @@ Public Class RentalTests
         Dim plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
             f.Button3.PerformClick()
-            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash.
+            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash. Each closes
+            ' with its own button.
             d.OnDialog = Sub(dialog) dialog.BeginInvoke(New Action(
                 Sub()
                     If TypeOf dialog Is eCar2011.frmInvoice1 Then
                         CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
+                        CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
                     ElseIf TypeOf dialog Is eCar2011.frmPayment3 Then
                         Dim pay = CType(dialog, eCar2011.frmPayment3)
                         pay.ComboBox4.Text = "现金"
                         pay.TextBox1.Text = "200"
                         pay.Button1.PerformClick()
+                        pay.Button4.PerformClick()
                     End If
-                    dialog.Close()
                 End Sub))
             f.Button9.PerformClick()
 
             Dim nr = f.TextBox2.Text
             Assert.Equal(New String() {"操作成功.", "付款成功"}, d.Messages.ToArray())
+            Assert.True(f.Enabled)
             Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '现金'", nr)))
             Assert.Equal(400D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
             f.Close()
