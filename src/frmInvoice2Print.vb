@@ -3,9 +3,9 @@ Public Class frmInvoice2Print
     Private Sub frmInvoice2Print_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CanInTableAdapter.Fill(Me.eCar2011DataSet.CanIn)
         CanInTableAdapter.Connection.Close()
-        ' Reads the agreement number from the default frmInvoice2 instance, which must be filled
+        ' Reads the agreement number from the default frmInvoice instance, which must be filled
         ' before this form loads.
-        InvoiceTableAdapter.FillByAgreementNr(Me.eCar2011DataSet.Invoice, frmInvoice2.TextBox16.Text)
+        InvoiceTableAdapter.FillByAgreementNr(Me.eCar2011DataSet.Invoice, frmInvoice.TextBox16.Text)
         InvoiceTableAdapter.Connection.Close()
         PaymentTableAdapter.FillByNr(Me.eCar2011DataSet.Payment, frmInvoice.TextBox1.Text)
         PaymentTableAdapter.Connection.Close()

@@ -77,7 +77,7 @@ FROM      Customer where DPhone=?"
 
         If Not IsNumeric(TextBox1.Text.Remove(0, 1)) Then
             ErrorProvider1.SetError(TextBox1, "请输入付款金额")
-            Me.TextBox1.Text = CSng(frmCheckIn.TextBox40.Text.Remove(0, 1))
+            Me.TextBox1.Text = CSng(frmCheckIn1.TextBox40.Text.Remove(0, 1))
             Return
         Else
             ErrorProvider1.SetError(TextBox1, "")

@@ -339,7 +339,7 @@ Partial Public Class frmReservationsAgreement
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         TextBox59.Text = CInt(TextBox59.Text) + 1
 
     End Sub
@@ -402,7 +402,7 @@ Partial Public Class frmReservationsAgreement
         End If
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         TextBox59.Text = CInt(TextBox59.Text) - 1
     End Sub
 
