@@ -1,0 +1,226 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>frmReservationsAgreement, the agreement manager, and the forms it opens, through their own buttons.</summary>
+<Collection("db")>
+Public Class AgreementTests
+    Private ReadOnly db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.db = db
+    End Sub
+
+    ''' <summary>An agreement on the given vehicle, picked up yesterday for three days (600, unpaid), its number.</summary>
+    Private Function AddAgreement(plate As String, status As Object) As String
+        Dim nr = Unique("A")
+        Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, Address, Cell, PickupDate, ReturnDate, " &
+                 "Totaldays, F1, F2, F3, F4, F5, ChangesTotal, TaxTotal, DiscountTotal, OtherCharges, InvoiceTotal, AmountPaid, AmountDue, DepositAmount, " &
+                 "CheckoutFuel, Odometer, FreeKperDay, ExMiR, ExTiR) " &
+                 "VALUES (@p0, '预订', @p1, '大众', '捷达', @p2, '张', '三', '北京', '13800000000', @p3, @p4, 3, 0, 0, 0, 600, 0, 0, 0, 0, 0, 600, 0, 600, 500, " &
+                 "'12', '1000', '100', '1', '10')", nr, If(status, DBNull.Value), plate, Today.AddDays(-1), Today.AddDays(2))
+        Return nr
+    End Function
+
+    ''' <summary>frmReservationsAgreement as frmMain opens it, for a user holding every permission.</summary>
+    Private Function ShowAgreements() As eCar2011.frmReservationsAgreement
+        eCar2011.My.MyProject.Forms.frmLogin.Label3.Text = String.Concat(Enumerable.Range(0, 239).Select(Function(i) "," & i & ","))
+        Dim f = eCar2011.My.MyProject.Forms.frmReservationsAgreement
+        f.Show()
+        Return f
+    End Function
+
+    Private Sub Search(f As eCar2011.frmReservationsAgreement, field As String, value As String)
+        f.ToolStripComboBox1.Text = field
+        f.ToolStripTextBox1.Text = value
+        f.ToolStripButton5.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action on a modal form once the form's own message loop runs, so that the message
+    ''' boxes it opens get answered, then closes the form if the action left it open.
+    ''' </summary>
+    Private Shared Sub Later(dialog As Form, action As Action)
+        dialog.BeginInvoke(Sub()
+                               action()
+                               If Not dialog.IsDisposed Then dialog.Close()
+                           End Sub)
+    End Sub
+
+    Private Function Scalar(sql As String, nr As String) As Object
+        Return Exec(db, sql, nr)
+    End Function
+
+    <Fact>
+    Public Sub SearchByPlateFindsOnlyThatVehiclesAgreements()
+        Dim plate = Unique("P")
+        AddAgreement(plate, Nothing)
+        AddAgreement(plate, "完成")
+        AddAgreement(Unique("P"), Nothing)
+        Using f = ShowAgreements()
+            Search(f, "车牌号", plate)
+            Dim plates = f.WZDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("VePlateNrDataGridViewTextBoxColumn").Value))
+            Assert.Equal(New String() {plate, plate}, plates.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FuelButtonsStepTheLevelUpAndDown()
+        Using f = ShowAgreements()
+            f.Button9.PerformClick()
+            f.Button9.PerformClick()
+            f.Button8.PerformClick()
+            Assert.Equal("1", f.TextBox59.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckOutOfAnInvoicedBookingPicksItUpAndPutsTheVehicleOnRent()
+        Dim plate = Unique("P")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Dim nr = AddAgreement(plate, Nothing)
+        Exec(db, "INSERT INTO Invoice (AgreementNr, InvoiceNr, DateOn) VALUES (@p0, @p1, @p2)", nr, Unique("I"), Today)
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog) Later(dialog, Sub() CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick())
+            f.ToolStripButton10.PerformClick()
+        End Using
+        Assert.Equal("取车", Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal("在租", Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+    End Sub
+
+    <Fact>
+    Public Sub CheckOutWithoutAnInvoiceIsRefused()
+        Dim plate = Unique("P")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Dim nr = AddAgreement(plate, Nothing)
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog) Later(dialog, Sub() CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick())
+            f.ToolStripButton10.PerformClick()
+            Assert.Equal(New String() {"注意! 该合同还未付款."}, d.Messages.ToArray())
+        End Using
+        Assert.Equal(DBNull.Value, Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal(DBNull.Value, Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+    End Sub
+
+    <Fact>
+    Public Sub CheckInADayLateWithHalfATankAddsTheLateAndFuelChargesAndFreesTheVehicle()
+        Dim plate = Unique("P"), refuel = Unique("RO")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Exec(db, "UPDATE Vehicle SET TankVol = '50', TypeEn = '汽油' WHERE VehicleID = (SELECT VehicleID FROM VehicleItem WHERE SerialNumber = @p0)", plate)
+        Exec(db, "INSERT INTO RefulOption (MC, GasPrice, Diesel) VALUES (@p0, 8, 7)", refuel)
+        Dim nr = AddAgreement(plate, "取车")
+        Exec(db, "UPDATE Agreement SET RefuelOption = @p1, ReturnDate = @p2 WHERE AgreementNr = @p0", nr, refuel, Today.AddDays(-1).AddHours(Now.Hour))
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmCheckIn Then
+                                 Dim checkIn = CType(dialog, eCar2011.frmCheckIn)
+                                 Later(dialog, Sub()
+                                                   checkIn.TextBox10.Text = "6"
+                                                   checkIn.Button2.PerformClick()
+                                                   checkIn.Button3.PerformClick()
+                                               End Sub)
+                             Else
+                                 dialog.Close()
+                             End If
+                         End Sub
+            f.ToolStripButton13.PerformClick()
+            Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
+        End Using
+        Assert.Equal("完成", Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal(240D, CDec(Scalar("SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(200D, CDec(Scalar("SELECT EFuelCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(1040D, CDec(Scalar("SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal("待租", Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+    End Sub
+
+    <Fact>
+    Public Sub QuickReturnPaidAtCheckInWritesAPayment()
+        Dim plate = Unique("P")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Exec(db, "UPDATE Vehicle SET TankVol = '50', TypeEn = '汽油' WHERE VehicleID = (SELECT VehicleID FROM VehicleItem WHERE SerialNumber = @p0)", plate)
+        Dim nr = AddAgreement(plate, "取车")
+        Using f = eCar2011.My.MyProject.Forms.frmCheckIn1, d As New Dialogs
+            f.Show()
+            f.TextBox1.Text = nr
+            f.Button1.PerformClick()
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmPaymentCheckinQuick Then
+                                 Dim pay = CType(dialog, eCar2011.frmPaymentCheckinQuick)
+                                 Later(dialog, Sub()
+                                                   pay.ComboBox4.Text = "现金"
+                                                   pay.Button1.PerformClick()
+                                               End Sub)
+                             Else
+                                 dialog.Close()
+                             End If
+                         End Sub
+            f.Button3.PerformClick()
+        End Using
+        Assert.Equal(600D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Scalar("SELECT AmountPaid FROM Agreement WHERE AgreementNr = @p0", nr)))
+    End Sub
+
+    <Fact>
+    Public Sub ChargeAddedInFrmChargesTaxAddShowsInTheAgreementsCharges()
+        Dim charge = Unique("C")
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '固定', '金额', 50, '+')", charge)
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog)
+                             Dim add = CType(dialog, eCar2011.frmChargesTaxAdd)
+                             Later(dialog, Sub()
+                                               add.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = charge).Cells(0).Value = True
+                                               add.Button1.PerformClick()
+                                           End Sub)
+                         End Sub
+            f.ToolStripButton6.PerformClick()
+            ' The list comes back active once the dialog closes (no window manager here to say so).
+            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+            Assert.Contains(charge, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        End Using
+        Assert.Equal("其它费用", Scalar("SELECT CTType FROM ChargesTax WHERE AgreementNr = @p0", nr))
+    End Sub
+
+    <Fact>
+    Public Sub PayingTheAgreementsInvoiceWritesTheInvoiceAndThePayment()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmInvoice Then
+                                 Dim invoice = CType(dialog, eCar2011.frmInvoice)
+                                 Later(dialog, Sub()
+                                                   invoice.ComboBox4.Text = "现金"
+                                                   invoice.Button1.PerformClick()
+                                               End Sub)
+                             Else
+                                 dialog.Close()
+                             End If
+                         End Sub
+            f.ToolStripButton11.PerformClick()
+            Assert.Equal(New String() {"付款成功"}, d.Messages.ToArray())
+        End Using
+        Assert.Equal(600D, CDec(Scalar("SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(0D, CDec(Scalar("SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
+    End Sub
+
+    <Fact>
+    Public Sub PrintingAnAgreementLoadsItIntoTheReport()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Dim printed As Integer = -1
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            d.OnDialog = Sub(dialog)
+                             printed = CType(dialog, eCar2011.frmAgreementPrint).eCar2011DataSet.Agreement.Count
+                             dialog.Close()
+                         End Sub
+            f.ToolStripButton3.PerformClick()
+        End Using
+        Assert.Equal(1, printed)
+    End Sub
+End Class
