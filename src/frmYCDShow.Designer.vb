@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmYCDShow
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1471,6 +1487,7 @@ Partial Class frmYCDShow
         '
         'TextBox4
         '
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "HSM", True))
         Me.TextBox4.Location = New System.Drawing.Point(1119, 113)
         Me.TextBox4.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
         Me.TextBox4.Multiline = True
@@ -1480,6 +1497,7 @@ Partial Class frmYCDShow
         '
         'TextBox3
         '
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "FSM", True))
         Me.TextBox3.Location = New System.Drawing.Point(781, 114)
         Me.TextBox3.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
         Me.TextBox3.Multiline = True
@@ -1641,7 +1659,7 @@ Partial Class frmYCDShow
         '
         'ComboBox41
         '
-        Me.ComboBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "HSCSC", True))
+        Me.ComboBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "HCCSJ", True))
         Me.ComboBox41.Font = New System.Drawing.Font("SimSun", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.ComboBox41.FormattingEnabled = True
         Me.ComboBox41.Items.AddRange(New Object() {"√", "N", "—", "×", "○", "●", "☆"})
@@ -1655,7 +1673,7 @@ Partial Class frmYCDShow
         '
         'ComboBox42
         '
-        Me.ComboBox42.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "FSCSC", True))
+        Me.ComboBox42.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.YCDBindingSource, "FCCSJ", True))
         Me.ComboBox42.Font = New System.Drawing.Font("SimSun", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.ComboBox42.FormattingEnabled = True
         Me.ComboBox42.Items.AddRange(New Object() {"√", "N", "—", "×", "○", "●", "☆"})
@@ -2866,5 +2884,78 @@ Partial Class frmYCDShow
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox45 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox46 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox47 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox48 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox49 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox50 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox51 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox52 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox57 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox58 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox59 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox60 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox61 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox62 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox63 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox64 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox27 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox25 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox26 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox15 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents BHTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox55 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox56 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox31 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox32 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox29 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox30 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox23 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox24 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox21 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox22 As System.Windows.Forms.ComboBox
+    Friend WithEvents YCDIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SNDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HTBHDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PhoneDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FGLSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HGLSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FYLDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HYLDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

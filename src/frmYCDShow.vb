@@ -12,6 +12,85 @@ Partial Public Class frmYCDShow
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
 
+    Private Sub frmYCDShow_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.YcdTableAdapter1.Fill(Me.ECar2011DataSet1.YCD)
+        YcdTableAdapter1.Connection.Close()
+        ' No permission code covers this screen, so its toolbar is open to every user.
+        ToolStripButton1.Enabled = True
+        ToolStripButton2.Enabled = True
+        ToolStripButton3.Enabled = True
+        ToolStripButton8.Enabled = True
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        frmYanCheDan.ShowDialog()
+        ' Disposed once closed, so the next pickup opens a blank sheet.
+        frmYanCheDan.Dispose()
+        YcdTableAdapter1.Fill(ECar2011DataSet1.YCD)
+        YcdTableAdapter1.Connection.Close()
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        Button1.Visible = True
+        Button2.Visible = True
+        ' A sheet not yet returned has no return fuel level; it starts from the pickup level.
+        If TextBox8.Text = "" Then TextBox8.Text = TextBox59.Text
+        Button5.Enabled = True
+        Button6.Enabled = True
+        ' Turns the up button off at 12 and the down button off at 0.
+        TextBox8_TextChanged(sender, e)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If TextBox10.Text = "" Then
+            MsgBox("内容为空!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+            Exit Sub
+        End If
+        ' The return (H) values of the sheet shown, by its YCDID.
+        YcdTableAdapter1.UpdateQuery(TextBox7.Text, TextBox4.Text, TextBox8.Text, ComboBox2.Text, ComboBox4.Text, ComboBox5.Text, ComboBox7.Text, ComboBox9.Text, ComboBox11.Text, ComboBox13.Text, ComboBox15.Text, ComboBox17.Text, ComboBox63.Text, ComboBox61.Text, ComboBox59.Text, ComboBox57.Text, ComboBox55.Text, ComboBox51.Text, ComboBox49.Text, ComboBox47.Text, ComboBox95.Text, ComboBox93.Text, ComboBox91.Text, ComboBox89.Text, ComboBox87.Text, ComboBox85.Text, ComboBox83.Text, ComboBox81.Text, ComboBox79.Text, ComboBox21.Text, ComboBox23.Text, ComboBox25.Text, ComboBox27.Text, ComboBox29.Text, ComboBox39.Text, ComboBox37.Text, ComboBox31.Text, ComboBox35.Text, ComboBox33.Text, ComboBox41.Text, ComboBox77.Text, ComboBox75.Text, ComboBox45.Text, ComboBox43.Text, ComboBox19.Text, "已还车", CInt(TextBox10.Text))
+        YcdTableAdapter1.Fill(ECar2011DataSet1.YCD)
+        YcdTableAdapter1.Connection.Close()
+        Button1.Visible = False
+        Button2.Visible = False
+        MsgBox("保存成功。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Reloading drops the unsaved return values.
+        YcdTableAdapter1.Fill(ECar2011DataSet1.YCD)
+        YcdTableAdapter1.Connection.Close()
+        Button1.Visible = False
+        Button2.Visible = False
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        frmfrmYCDPrint.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        If ToolStripComboBox1.Text = "全部" Then
+            YcdTableAdapter1.Fill(ECar2011DataSet1.YCD)
+        End If
+        If ToolStripComboBox1.Text = "合同编号" Then
+            YcdTableAdapter1.FillByHTBH(ECar2011DataSet1.YCD, ToolStripTextBox1.Text)
+        End If
+        If ToolStripComboBox1.Text = "车牌号" Then
+            YcdTableAdapter1.FillBySN(ECar2011DataSet1.YCD, ToolStripTextBox1.Text)
+        End If
+        If ToolStripComboBox1.Text = "客户名称" Then
+            YcdTableAdapter1.FillByName(ECar2011DataSet1.YCD, ToolStripTextBox1.Text)
+        End If
+        YcdTableAdapter1.Connection.Close()
+    End Sub
+
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+        Me.Close()
+    End Sub
+
+    Private Sub DataTable1DataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataTable1DataGridView.CellContentClick
+
+    End Sub
+
     Private Sub DataTable1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataTable1DataGridView.CellFormatting '处理表格显示 隔行 不同颜色显示
         ' Colour follows the displayed row index, not the record, so even rows are AntiqueWhite
         ' and odd rows PowderBlue after any sort or refill.
@@ -214,10 +293,11 @@ Partial Public Class frmYCDShow
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-
+        TextBox59.Text = CStr(CInt(TextBox59.Text) + 1)
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        TextBox59.Text = CStr(CInt(TextBox59.Text) - 1)
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -230,7 +310,7 @@ Partial Public Class frmYCDShow
         TextBox8.Text = CStr(CInt(TextBox8.Text) - 1)
     End Sub
 
-    Private Sub frmYCDShow_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmYCDShow_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Me.Dispose()
     End Sub
 
