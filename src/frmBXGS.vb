@@ -14,6 +14,7 @@ Public Class frmBXGS
         ' to match.
         For i = 154 To 158
             If InStr(1, ss, "," & i & ",", vbTextCompare) > 0 Then
+                Call DisableMenu(i)
             Else
             End If
         Next

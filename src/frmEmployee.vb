@@ -146,7 +146,7 @@ Public Class frmEmployee
 
         End Function
     End Class
-    Private Sub lstEmployee_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub lstEmployee_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstEmployee.ColumnClick
 
         lstEmployee.ListViewItemSorter = New ListViewItemComparer(e.Column)
 
@@ -265,11 +265,11 @@ Public Class frmEmployee
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
-        If ToolStripComboBox1.Text = "All" Then
+        If ToolStripComboBox1.Text = "全部" Then
             EmployeeSerach()
         End If
 
-        If ToolStripComboBox1.Text = "Employee name" Then
+        If ToolStripComboBox1.Text = "员工姓名" Then
             Dim sStr As String
 
             ' The query always starts with "employeeID>=1", so each filter can be appended with "
@@ -284,7 +284,7 @@ Public Class frmEmployee
             EmployeeSerachWN(sStr)
 
         End If
-        If ToolStripComboBox1.Text = "Gender" Then
+        If ToolStripComboBox1.Text = "性别" Then
             Dim sStr As String
 
             sStr = "select * from employee where employeeID>=1"
@@ -296,7 +296,7 @@ Public Class frmEmployee
 
         End If
 
-        If ToolStripComboBox1.Text = "Location" Then
+        If ToolStripComboBox1.Text = "网点" Then
             Dim sStr As String
 
             sStr = "select * from employee where employeeID>=1"

@@ -36,7 +36,6 @@ Partial Class frmGYSLX
         '
         Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Button1.Enabled = False
         Me.Button1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button1.Location = New System.Drawing.Point(442, 21)
         Me.Button1.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
@@ -117,7 +116,6 @@ Partial Class frmGYSLX
         '
         Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Button2.Enabled = False
         Me.Button2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button2.Location = New System.Drawing.Point(442, 77)
         Me.Button2.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
