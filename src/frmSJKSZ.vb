@@ -3,11 +3,12 @@ Public Class frmSJKSZ
     Private Sub frmSJKSZ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temp As New DataSet
         temp.ReadXml(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        ' Settings are read by position: second inferred table, rows 0 to 2, second column. A file
-        ' with fewer tables or rows throws here.
-        TBCopy.Text = CStr(temp.Tables(1).Rows(0).Item(1))
-        TBCompany.Text = CStr(temp.Tables(1).Rows(1).Item(1))
-        TBComUrl.Text = CStr(temp.Tables(1).Rows(2).Item(1))
+        ' Settings are read by position: the table inferred from the <add> elements, rows 0 to 2
+        ' (the first three appSettings entries), second column (value). A file with fewer rows
+        ' throws here.
+        TBCopy.Text = CStr(temp.Tables("add").Rows(0).Item(1))
+        TBCompany.Text = CStr(temp.Tables("add").Rows(1).Item(1))
+        TBComUrl.Text = CStr(temp.Tables("add").Rows(2).Item(1))
 
         temp.Dispose()
     End Sub
