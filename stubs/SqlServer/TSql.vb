@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server: turns the T-SQL that eCar2011 sends into SQLite's dialect.
 ' Only what the program sends is handled: [brackets] (SQLite reads them), dbo. names, N'' literals,
-' DELETE without FROM, SCOPE_IDENTITY(), DATEPART/DATENAME(part, d), YEAR/MONTH/DAY(d), + between
-' strings, and in the schema script CREATE TABLE with T-SQL types and IDENTITY columns.
+' DELETE without FROM, the column name Limit, SCOPE_IDENTITY(), DATEPART/DATENAME(part, d),
+' YEAR/MONTH/DAY(d), + between strings, and in the schema script CREATE TABLE with T-SQL types and
+' IDENTITY columns.
 Imports System.Text
 
 Friend Enum TokKind
@@ -190,6 +191,8 @@ Friend Module TSql
         For i As Integer = 0 To st.Count - 1
             Dim t As Tok = st(i)
             If t.Kind = TokKind.Word Then
+                ' T-SQL has no LIMIT clause: the word is Vehicle's column Limit, a keyword in SQLite.
+                If t.Up = "LIMIT" Then t.Text = "[" & t.Text & "]"
                 Dim open As Integer = NextSig(st, i)
                 If open < 0 OrElse Not st(open).Is_("(") Then Continue For
                 Select Case t.Up
