@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class frmPowers
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPowers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPowers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '员工状态
         Me.YHDLJL1TableAdapter.Fill(Me.DataSet1.YHDLJL1)
         Me.YHDLJL1TableAdapter.Connection.Close()

@@ -206,7 +206,7 @@ Partial Public Class frmPowers
 
     End Sub
 
-    Private Sub frmPowers_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmPowers_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dispose()
     End Sub
 
