@@ -46,6 +46,8 @@ Partial Class frmGeneralOptions
         'DataGridView1
         '
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GeneralOptionsIDDataGridViewTextBoxColumn, Me.InspectionDateDataGridViewTextBoxColumn, Me.NextServiceDateDataGridViewTextBoxColumn, Me.TaxExpirationDateDataGridViewTextBoxColumn, Me.InsuranceExpDateDataGridViewTextBoxColumn, Me.KilometerDataGridViewTextBoxColumn, Me.MonthsDataGridViewTextBoxColumn, Me.CurrencystringDataGridViewTextBoxColumn, Me.DistanceStringDataGridViewTextBoxColumn})
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
