@@ -163,7 +163,7 @@ Public Class frmBXTB
             ' updates and deletes match on.
             Me.BuySafetyTableAdapter1.InsertQuery(Me.SNComboBox.Text, Me.ZRRComboBox.Text, Me.ComboBox1.Text, Me.DateOnDateTimePicker.Value, Me.DateTimePicker1.Value, Me.EmployeeComboBox.Text, Me.WZJETextBox.Text, Me.DescriTextBox.Text, " ", Me.BHTextBox.Text)
             Me.YzhsTableAdapter1.InsertQuery(Me.SNComboBox.Text, Me.DateOnDateTimePicker.Value, 0, 0, 0, Me.WZJETextBox.Text, 0, 0, Me.BHTextBox.Text)
-            Me.BuySafetyTableAdapter1.Fill(Me.ECar2011DataSet1.BuySafety)
+            Me.BuySafetyTableAdapter1.Fill(Me.ECar2011DataSet.BuySafety)
             Me.BuySafetyTableAdapter1.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
@@ -209,7 +209,7 @@ Public Class frmBXTB
             ' BH. Changing BH here breaks that match.
             Me.BuySafetyTableAdapter1.UpdateQuery(Me.SNComboBox.Text, Me.ZRRComboBox.Text, Me.ComboBox1.Text, Me.DateOnDateTimePicker.Value, Me.DateTimePicker1.Value, Me.EmployeeComboBox.Text, Me.WZJETextBox.Text, Me.DescriTextBox.Text, " ", Me.BHTextBox.Text, Me.WZIDTextBox.Text)
             Me.YzhsTableAdapter1.UpdateQuery(Me.SNComboBox.Text, Me.DateOnDateTimePicker.Value, 0, 0, 0, Me.WZJETextBox.Text, 0, 0, Me.BHTextBox.Text)
-            Me.BuySafetyTableAdapter1.Fill(Me.ECar2011DataSet1.BuySafety)
+            Me.BuySafetyTableAdapter1.Fill(Me.ECar2011DataSet.BuySafety)
             Me.BuySafetyTableAdapter1.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
