@@ -522,7 +522,7 @@ Partial Class frmOtherFee
         '
         'DateOnDateTimePicker
         '
-        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OtherFeeBindingSource, "DatePut", True))
+        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OtherFeeBindingSource, "DatePut", True))
         Me.DateOnDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateOnDateTimePicker.Location = New System.Drawing.Point(472, 33)
         Me.DateOnDateTimePicker.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
