@@ -79,7 +79,6 @@ Partial Class frmRefuelingOption
         '
         'ToolStripButton8
         '
-        Me.ToolStripButton8.Enabled = False
         Me.ToolStripButton8.Image = My.Resources.Resources.eTrash_empty
         Me.ToolStripButton8.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton8.Name = "ToolStripButton8"
