@@ -1,6 +1,7 @@
 ' Stand-in for SQL Server: the T-SQL functions eCar2011's statements call, registered in SQLite:
 ' GETDATE(), FORMAT(d, fmt), DATEPART(part, d), DATENAME(part, d), YEAR(d), MONTH(d), DAY(d).
 ' TSql.Translate quotes the part name and wraps the numeric ones in CAST(... AS INTEGER).
+' STANDIN_DATE(v) is the stand-in's own: the schema's triggers keep dates in the sortable text form.
 Imports System.Globalization
 Imports Mono.Data.Sqlite
 
@@ -15,6 +16,7 @@ Friend Module Functions
         SqliteFunction.RegisterFunction(GetType(YearFunction))
         SqliteFunction.RegisterFunction(GetType(MonthFunction))
         SqliteFunction.RegisterFunction(GetType(DayFunction))
+        SqliteFunction.RegisterFunction(GetType(DateTextFunction))
     End Sub
 
     Public Function Part(name As Object, v As Object) As Object
@@ -108,5 +110,15 @@ Public Class DayFunction
     Inherits SqliteFunction
     Public Overrides Function Invoke(args() As Object) As Object
         Return Functions.Part("day", args(0))
+    End Function
+End Class
+
+<SqliteFunction(Name:="STANDIN_DATE", Arguments:=1, FuncType:=FunctionType.Scalar)>
+Public Class DateTextFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args() As Object) As Object
+        If Not TypeOf args(0) Is String Then Return args(0)
+        Dim d As Object = TypeMap.ToDate(args(0))
+        Return If(d Is DBNull.Value, args(0), TypeMap.DateText(CDate(d)))
     End Function
 End Class

@@ -250,7 +250,8 @@ Friend Module TSql
     ''' CREATE TABLE of the schema script. T-SQL types are kept as SQLite's declared types, so results
     ''' carry them. An IDENTITY column keeps its type and gets its number from the row id through a
     ''' trigger (the second statement returned); its key constraint goes, since the trigger fills it in.
-    ''' Text columns compare without case, as under the Chinese_PRC_CI_AS collation.
+    ''' Dates written as text in any form are turned into the sortable form by triggers, as SQL Server
+    ''' converts them on the way in. Text columns compare without case, as under Chinese_PRC_CI_AS.
     ''' </summary>
     Public Function CreateTable(st As List(Of Tok)) As List(Of String)
         Dim open As Integer = st.FindIndex(Function(x) x.Is_("("))
@@ -275,6 +276,7 @@ Friend Module TSql
         elements.Add(cur)
 
         Dim identity As String = Nothing
+        Dim dates As New List(Of String)
         Dim cols As New List(Of String)
         Dim constraints As New List(Of List(Of Tok))
         For Each el In elements
@@ -321,6 +323,7 @@ Friend Module TSql
                 identity = colName
                 restText = ""
             End If
+            If TypeMap.KindOf(typeName) = ColKind.DateTime Then dates.Add("[" & colName & "] = STANDIN_DATE([" & colName & "])")
             Dim isTextType As Boolean = TypeMap.KindOf(typeName) = ColKind.Text
             cols.Add("[" & colName & "] " & typeName & If(restText = "", "", " " & restText) & If(isTextType, " COLLATE NOCASE", ""))
         Next
@@ -346,6 +349,12 @@ Friend Module TSql
         If identity IsNot Nothing Then
             result.Add("CREATE TRIGGER [" & tableName & "_identity] AFTER INSERT ON [" & tableName & "] FOR EACH ROW WHEN NEW.[" & identity &
                        "] IS NULL BEGIN UPDATE [" & tableName & "] SET [" & identity & "] = NEW.rowid WHERE rowid = NEW.rowid; END")
+        End If
+        If dates.Count > 0 Then
+            For Each e In {"INSERT", "UPDATE"}
+                result.Add("CREATE TRIGGER [" & tableName & "_dates_" & e.ToLowerInvariant() & "] AFTER " & e & " ON [" & tableName & "] FOR EACH ROW BEGIN UPDATE [" &
+                           tableName & "] SET " & String.Join(", ", dates) & " WHERE rowid = NEW.rowid; END")
+            Next
         End If
         Return result
     End Function
