@@ -35,7 +35,8 @@ Friend Module Functions
             Case "minute", "mi", "n" : Return dt.Minute
             Case "second", "ss", "s" : Return dt.Second
         End Select
-        Throw New ArgumentException("DATEPART: unknown part " & CStr(name))
+        ' An exception must not leave a SQLite callback; an unknown part gives NULL.
+        Return DBNull.Value
     End Function
 
     Public Function Name(partName As Object, v As Object) As Object

@@ -46,6 +46,9 @@ Friend Class Session
             Loop
         Catch ex As IOException
         Catch ex As SocketException
+        Catch ex As Exception
+            ' One client's failure closes its connection, not the server.
+            Console.Error.WriteLine("SqlServer stand-in: " & ex.ToString())
         Finally
             If InTran Then
                 Try
