@@ -1,0 +1,95 @@
+Imports System.Data.SqlClient
+Imports Xunit
+Imports eCar2011.My.MyProject
+
+''' <summary>frmVehicle, frmVehicleIdPrint and frmCLZT against the SQL Server stand-in.</summary>
+<Collection("db")>
+Public Class VehicleTests
+    Private ReadOnly Db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.Db = db
+        Forms.frmLogin.Label3.Text = "," & String.Join(",,", Enumerable.Range(0, 239)) & ","
+    End Sub
+
+    Private Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(Db.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Adds a vehicle of a new brand and model through frmVehicle's add and save buttons, then searches it by plate.</summary>
+    Private Function AddVehicle(plate As String) As eCar2011.frmVehicle
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Scalar("INSERT INTO VehicleType (VehicleTypeName) VALUES (@p0); INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (SCOPE_IDENTITY(), @p1)", "B" & tag, "M" & tag)
+        Dim f = Forms.frmVehicle
+        f.Show()
+        f.ToolStripButton1.PerformClick()
+        f.VehicleTypeNameComboBox.SelectedItem = "B" & tag
+        f.VehicleTypeNameComboBox.Focus()
+        f.SerialNumberTextBox.Focus()
+        f.VehicleNameComboBox.SelectedItem = "M" & tag
+        f.SerialNumberTextBox.Text = plate
+        f.RShopNameComboBox.Text = "总店"
+        f.Button1.PerformClick()
+        f.ToolStripComboBox1.SelectedItem = "车牌号"
+        f.ToolStripTextBox1.Text = plate
+        f.ToolStripButton5.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AddVehicleThenFindItByPlate()
+        Dim plate As String = "沪A" & Guid.NewGuid().ToString("N").Substring(0, 5)
+        Using d As New Dialogs
+            Dim f = AddVehicle(plate)
+            Assert.Contains("新增成功。", d.Messages)
+            Assert.Equal(1, f.ECar2011DataSet.DataTable1.Count)
+            Assert.Equal(plate, f.ECar2011DataSet.DataTable1(0)("SerialNumber"))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VehicleIdPrintShowsTheChosenVehicle()
+        Dim plate As String = "沪B" & Guid.NewGuid().ToString("N").Substring(0, 5)
+        Dim shown As New List(Of Object)
+        Using d As New Dialogs
+            Dim f = AddVehicle(plate)
+            d.OnDialog = Sub(p)
+                             Dim source = CType(p, eCar2011.frmVehicleIdPrint).ReportViewer1.LocalReport.DataSources(0)
+                             For Each row As DataRowView In CType(source.Value, System.Windows.Forms.BindingSource)
+                                 shown.Add(row("SerialNumber"))
+                             Next
+                             p.Close()
+                         End Sub
+            f.Button5.PerformClick()
+            f.Close()
+        End Using
+        Assert.Equal(New Object() {plate}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeStatusAndOutletInCLZT()
+        Dim plate As String = "沪C" & Guid.NewGuid().ToString("N").Substring(0, 5)
+        Scalar("INSERT INTO VehicleItem (SerialNumber, Status, RShopName) VALUES (@p0, '待租', '总店')", plate)
+        Using d As New Dialogs
+            Dim f = Forms.frmCLZT
+            f.Show()
+            f.ToolStripComboBox1.SelectedItem = "车牌号"
+            f.ToolStripTextBox1.Text = plate
+            f.ToolStripButton5.PerformClick()
+            f.ZRRComboBox.Text = "In Repair"
+            f.ComboBox1.Text = "分店"
+            f.Button1.PerformClick()
+            Assert.Contains("修改成功.", d.Messages)
+            f.Close()
+        End Using
+        Assert.Equal("In Repair|分店", Scalar("SELECT Status + '|' + RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
+    End Sub
+End Class
