@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server: turns the T-SQL that eCar2011 sends into SQLite's dialect.
 ' Only what the program sends is handled: [brackets] (SQLite reads them), dbo. names, N'' literals,
-' DELETE without FROM, SCOPE_IDENTITY(), DATEPART/DATENAME(part, d), YEAR/MONTH/DAY(d), + between
-' strings, and in the schema script CREATE TABLE with T-SQL types and IDENTITY columns.
+' DELETE without FROM, the column name Limit, SCOPE_IDENTITY(), DATEPART/DATENAME(part, d),
+' YEAR/MONTH/DAY(d), + between strings, and in the schema script CREATE TABLE with T-SQL types and
+' IDENTITY columns.
 Imports System.Text
 
 Friend Enum TokKind
@@ -190,6 +191,8 @@ Friend Module TSql
         For i As Integer = 0 To st.Count - 1
             Dim t As Tok = st(i)
             If t.Kind = TokKind.Word Then
+                ' T-SQL has no LIMIT clause: the word is Vehicle's column Limit, a keyword in SQLite.
+                If t.Up = "LIMIT" Then t.Text = "[" & t.Text & "]"
                 Dim open As Integer = NextSig(st, i)
                 If open < 0 OrElse Not st(open).Is_("(") Then Continue For
                 Select Case t.Up
@@ -247,7 +250,8 @@ Friend Module TSql
     ''' CREATE TABLE of the schema script. T-SQL types are kept as SQLite's declared types, so results
     ''' carry them. An IDENTITY column keeps its type and gets its number from the row id through a
     ''' trigger (the second statement returned); its key constraint goes, since the trigger fills it in.
-    ''' Text columns compare without case, as under the Chinese_PRC_CI_AS collation.
+    ''' Dates written as text in any form are turned into the sortable form by triggers, as SQL Server
+    ''' converts them on the way in. Text columns compare without case, as under Chinese_PRC_CI_AS.
     ''' </summary>
     Public Function CreateTable(st As List(Of Tok)) As List(Of String)
         Dim open As Integer = st.FindIndex(Function(x) x.Is_("("))
@@ -272,6 +276,7 @@ Friend Module TSql
         elements.Add(cur)
 
         Dim identity As String = Nothing
+        Dim dates As New List(Of String)
         Dim cols As New List(Of String)
         Dim constraints As New List(Of List(Of Tok))
         For Each el In elements
@@ -318,6 +323,7 @@ Friend Module TSql
                 identity = colName
                 restText = ""
             End If
+            If TypeMap.KindOf(typeName) = ColKind.DateTime Then dates.Add("[" & colName & "] = STANDIN_DATE([" & colName & "])")
             Dim isTextType As Boolean = TypeMap.KindOf(typeName) = ColKind.Text
             cols.Add("[" & colName & "] " & typeName & If(restText = "", "", " " & restText) & If(isTextType, " COLLATE NOCASE", ""))
         Next
@@ -343,6 +349,12 @@ Friend Module TSql
         If identity IsNot Nothing Then
             result.Add("CREATE TRIGGER [" & tableName & "_identity] AFTER INSERT ON [" & tableName & "] FOR EACH ROW WHEN NEW.[" & identity &
                        "] IS NULL BEGIN UPDATE [" & tableName & "] SET [" & identity & "] = NEW.rowid WHERE rowid = NEW.rowid; END")
+        End If
+        If dates.Count > 0 Then
+            For Each e In {"INSERT", "UPDATE"}
+                result.Add("CREATE TRIGGER [" & tableName & "_dates_" & e.ToLowerInvariant() & "] AFTER " & e & " ON [" & tableName & "] FOR EACH ROW BEGIN UPDATE [" &
+                           tableName & "] SET " & String.Join(", ", dates) & " WHERE rowid = NEW.rowid; END")
+            Next
         End If
         Return result
     End Function
