@@ -3,6 +3,8 @@
 ' slices labelled with name and value, with a legend; a ChartXy draws its series' points as bars
 ' (upright, or from the left for HorizontalBar) labelled with category and value, with a value
 ' scale. Each container draws its first title above it. Containers share the control's height.
+' A ChartXy raises the control's PreRenderContentBackground before it draws its bars, and the
+' bar under the pointer gets a crosshair label whose text passes through GetCrosshairLabelItem.
 Imports System.Collections.Generic
 Imports System.Drawing
 Imports System.Globalization
@@ -34,8 +36,45 @@ Namespace DevComponents.DotNetBar.Charts
 
         Public Property LicenseKey As String = ""
 
+        Public Event PreRenderContentBackground As EventHandler(Of PreRenderContentBackgroundEventArgs)
+        Public Event GetCrosshairLabelItem As EventHandler(Of GetCrosshairLabelItemEventArgs)
+
+        ' The crosshair label shown, where, and on what colour.
+        Private _label As String
+        Private _labelAt As Point
+        Private _labelBack As Color
+
+        Friend Sub OnPreRenderContentBackground(ByVal e As PreRenderContentBackgroundEventArgs)
+            RaiseEvent PreRenderContentBackground(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            _label = Nothing
+            For Each c As ChartContainer In _panel.ChartContainers
+                Dim xy As ChartXy = TryCast(c, ChartXy)
+                If xy Is Nothing OrElse Not xy.ChartCrosshair.ShowCrosshairLabels Then Continue For
+                Dim hit As CrosshairPoint = xy.PointAt(e.Location)
+                If hit Is Nothing Then Continue For
+                Dim args As New GetCrosshairLabelItemEventArgs With {.CrosshairPoint = hit, .Text = ChartContainer.NumberText(CDbl(hit.ValueY))}
+                RaiseEvent GetCrosshairLabelItem(Me, args)
+                _label = args.Text
+                _labelAt = e.Location
+                Dim back As Background = xy.ChartCrosshair.CrosshairLabelVisualStyle.Background
+                _labelBack = If(back Is Nothing, Color.White, back.Color1)
+            Next
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
+            MyBase.OnMouseLeave(e)
+            _label = Nothing
+            Invalidate()
+        End Sub
+
         Private Sub ContainersChanged(ByVal sender As Object, ByVal e As EventArgs)
             For Each c As ChartContainer In _panel.ChartContainers
+                c.Owner = Me
                 RemoveHandler c.Changed, AddressOf ContainerChanged
                 AddHandler c.Changed, AddressOf ContainerChanged
             Next
@@ -55,6 +94,15 @@ Namespace DevComponents.DotNetBar.Charts
                 Dim r As New Rectangle(0, i * h, ClientSize.Width - 1, h - 1)
                 _panel.ChartContainers(i).Render(e.Graphics, r, Font)
             Next
+            If _label IsNot Nothing Then
+                Dim sz As SizeF = e.Graphics.MeasureString(_label, Font)
+                Dim box As New RectangleF(_labelAt.X + 12, _labelAt.Y + 12, sz.Width + 6, sz.Height + 4)
+                Using b As New SolidBrush(_labelBack)
+                    e.Graphics.FillRectangle(b, box)
+                End Using
+                e.Graphics.DrawRectangle(Pens.DimGray, box.X, box.Y, box.Width, box.Height)
+                e.Graphics.DrawString(_label, Font, Brushes.Black, box.X + 3, box.Y + 2)
+            End If
         End Sub
     End Class
 
@@ -85,6 +133,7 @@ Namespace DevComponents.DotNetBar.Charts
             AddHandler Titles.Changed, AddressOf PartsChanged
         End Sub
 
+        Friend Owner As ChartControl
         Public Property Name As String = ""
         Public ReadOnly Property Titles As New ChartCollection(Of ChartTitle)()
         Public ReadOnly Property Legend As New ChartLegend()
@@ -108,7 +157,7 @@ Namespace DevComponents.DotNetBar.Charts
             Return 0
         End Function
 
-        Protected Shared Function NumberText(ByVal d As Double) As String
+        Friend Shared Function NumberText(ByVal d As Double) As String
             Return d.ToString("#,##0.##", CultureInfo.CurrentCulture)
         End Function
 
@@ -221,6 +270,16 @@ Namespace DevComponents.DotNetBar.Charts
         Public Property BarShadingEnabled As Tbool
         Public Property MinContentSize As Size
 
+        ' The bars of the last drawing, with the point each shows.
+        Private ReadOnly _bars As New List(Of KeyValuePair(Of RectangleF, CrosshairPoint))
+
+        Friend Function PointAt(ByVal pt As Point) As CrosshairPoint
+            For Each bar As KeyValuePair(Of RectangleF, CrosshairPoint) In _bars
+                If bar.Key.Contains(pt) Then Return bar.Value
+            Next
+            Return Nothing
+        End Function
+
         ' Points from GetPointFromValue are already in the control's coordinates.
         Public Function GetLocalAdjustedPoint(ByVal pt As Point) As Point
             Return pt
@@ -244,6 +303,7 @@ Namespace DevComponents.DotNetBar.Charts
 
         Friend Overrides Function Render(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal font As Font) As Rectangle
             Dim area As Rectangle = MyBase.Render(g, bounds, font)
+            _bars.Clear()
             ' Categories in order of first appearance, and each series' value per category.
             Dim cats As New List(Of String)
             Dim values As New List(Of Dictionary(Of String, Double))
@@ -314,6 +374,7 @@ Namespace DevComponents.DotNetBar.Charts
                 AxisX.Mapper = Function(v) New Point(CInt(catCenter(CInt(ToNumber(v)))), plot.Bottom)
                 AxisY.Mapper = Function(v) New Point(plot.X, CInt(toPx(ToNumber(v))))
             End If
+            If Owner IsNot Nothing Then Owner.OnPreRenderContentBackground(New PreRenderContentBackgroundEventArgs With {.Graphics = g, .ChartXy = Me, .Bounds = area})
 
             ' Scale lines and labels.
             Using fmtC As New StringFormat() With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
@@ -357,6 +418,7 @@ Namespace DevComponents.DotNetBar.Charts
                         Using b As New SolidBrush(Palette(si Mod Palette.Length))
                             g.FillRectangle(b, r)
                         End Using
+                        _bars.Add(New KeyValuePair(Of RectangleF, CrosshairPoint)(r, New CrosshairPoint With {.ValueX = cats(ci), .ValueY = val}))
                         Dim vt As String = NumberText(val)
                         If horizontal Then
                             g.DrawString(vt, font, Brushes.Black, r.Right + 2, r.Y + (r.Height - font.Height) / 2)

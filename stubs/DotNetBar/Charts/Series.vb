@@ -1,6 +1,6 @@
 ' Stand-in for the chart parts of DevComponents DotNetBar (DevComponents.DotNetBar.Charts) that a
 ' ChartControl draws: series and their points, pie series and slices, titles, legends, axes,
-' the crosshair settings, the two event-argument types of the dashboard's (unjoined) chart
+' the crosshair settings, the event arguments of the dashboard's two chart
 ' handlers, and the chart enums. Style settings are stored only.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
