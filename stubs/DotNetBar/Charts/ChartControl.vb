@@ -82,6 +82,7 @@ Namespace DevComponents.DotNetBar.Charts
         End Sub
 
         Private Sub ContainerChanged(ByVal sender As Object, ByVal e As EventArgs)
+            _label = Nothing
             Invalidate()
         End Sub
 
