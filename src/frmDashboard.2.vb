@@ -679,6 +679,7 @@ Partial Public Class frmDashboard
         Dim objTmp As New eCommDBCall
         ComboBox3.Items.Add("All")
         Dim objCol As Collection
+        objCol = objTmp.ShowCLMCByLX(CInt(Label4.Text))
         Dim objGYSDJ As Vehicle
         For Each objGYSDJ In objCol
             ComboBox3.Items.Add(objGYSDJ.VehicleName)
@@ -698,16 +699,15 @@ Partial Public Class frmDashboard
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Each filter is tested on its own. With both set, InitializeChart1, InitializeChart2 and
-        ' InitializeChart3 run in that order. With one set, InitializeChart also runs next to the
-        ' filtered routine. With neither set, InitializeChart runs twice.
+        ' With both set, InitializeChart1, InitializeChart2 and InitializeChart3 run in that order,
+        ' so the last one, filtered by both, is what shows. With neither set, InitializeChart runs twice.
         If RShopNameComboBox.Text = "All" Then
             InitializeChart()
         End If
         If RShopNameComboBox.Text <> "All" Then
             InitializeChart1()
         End If
-        If EmployeeNameComboBox.Text = "All" Then
+        If EmployeeNameComboBox.Text = "All" And RShopNameComboBox.Text = "All" Then
             InitializeChart()
         End If
         If EmployeeNameComboBox.Text <> "All" Then
@@ -738,6 +738,17 @@ Partial Public Class frmDashboard
         For Each objGYSDJ In objCol
             Me.Label4.Text = objGYSDJ.ID
         Next
+    End Sub
+
+    Private Sub ComboBox2_LostFocus(sender As Object, e As EventArgs) Handles ComboBox2.LostFocus
+        Try
+            CLLXShowByMC(ComboBox2.Text)
+            If ComboBox2.Text <> "" And ComboBox2.Text <> "All" Then
+                ModelShow()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        End Try
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged

@@ -182,6 +182,229 @@ Partial Public Class frmDashboard
 
     End Sub
 
+    ''' <summary>
+    ''' Styles the shared ChartControl2 chart and fills it with revenue per class, over all classes.
+    ''' </summary>
+    Private Sub InitChart()
+        ' Fetch the designtime chart container
+        Dim Chart As ChartXy
+        Chart = ChartControl2.ChartPanel.ChartContainers("ChartXy1")
+
+        ' Change the definition of the x-axis grid lines
+        Chart.AxisX.GridSpacing = 100000
+        Chart.AxisX.MajorTickmarks.LabelVisualStyle.TextFormat = "###,###;###,###;0"
+        Chart.AxisX.MinorTickmarks.TickmarkCount = 3
+
+        ' Set an axis margin of 10% of total pixels
+        Chart.AxisY.AxisMargins = 10
+
+        ' Adjust the ChartAxis.LabelVisualStyle and ChartTickmark
+        ' properties for the y-axis
+        With Chart.AxisY
+            .MajorTickmarks.LabelVisualStyle.TextColor = Color.Navy
+            .MajorTickmarks.LabelVisualStyle.Font = New Font("Georgia", 9)
+            .MinorTickmarks.TickmarkCount = 0
+        End With
+
+        ' Position the legend at the bottom center of the chart
+        Chart.Legend.Alignment = Alignment.BottomCenter
+        Chart.Legend.Direction = Direction.LeftToRight
+
+        Chart.BarOverlayEnabled = True
+        ' Adjust the ChartCrosshair visual styles
+        Chart.ChartCrosshair.CrosshairLabelVisualStyle.Background = New Background(Color.Linen)
+
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LinePattern = LinePattern.Dash
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LineColor = Color.Indigo
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LinePattern = LinePattern.Dash
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LineColor = Color.Indigo
+
+        Chart.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Class", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VeClass from Agreement group by VeClass"
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        Chart.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Styles the shared ChartControl2 chart and fills it with revenue per plate number, over all vehicles.
+    ''' </summary>
+    Private Sub InitChartPlate()
+        ' Fetch the designtime chart container
+        Dim Chart As ChartXy
+        Chart = ChartControl2.ChartPanel.ChartContainers("ChartXy1")
+
+        ' Change the definition of the x-axis grid lines
+        Chart.AxisX.GridSpacing = 100000
+        Chart.AxisX.MajorTickmarks.LabelVisualStyle.TextFormat = "###,###;###,###;0"
+        Chart.AxisX.MinorTickmarks.TickmarkCount = 3
+
+        ' Set an axis margin of 10% of total pixels
+        Chart.AxisY.AxisMargins = 10
+
+        ' Adjust the ChartAxis.LabelVisualStyle and ChartTickmark
+        ' properties for the y-axis
+        With Chart.AxisY
+            .MajorTickmarks.LabelVisualStyle.TextColor = Color.Navy
+            .MajorTickmarks.LabelVisualStyle.Font = New Font("Georgia", 9)
+            .MinorTickmarks.TickmarkCount = 0
+        End With
+
+        ' Position the legend at the bottom center of the chart
+        Chart.Legend.Alignment = Alignment.BottomCenter
+        Chart.Legend.Direction = Direction.LeftToRight
+
+        Chart.BarOverlayEnabled = True
+        ' Adjust the ChartCrosshair visual styles
+        Chart.ChartCrosshair.CrosshairLabelVisualStyle.Background = New Background(Color.Linen)
+
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LinePattern = LinePattern.Dash
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LineColor = Color.Indigo
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LinePattern = LinePattern.Dash
+        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LineColor = Color.Indigo
+
+        Chart.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Plate", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VePlateNr from Agreement group by VePlateNr"
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        Chart.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+
+    End Sub
+
+    '*************************** Series for ChartControl2: one bar per make, model, plate
+    Private Sub AddSeriesRevenuesMakeAll(ByVal chartXy As ChartXy)
+        chartXy.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Make", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VeBrand from Agreement group by VeBrand"
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+    End Sub
+
+    Private Sub AddSeriesRevenuesMake(ByVal chartXy As ChartXy, ByVal sMake As String)
+        chartXy.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Model", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VeModel from Agreement where VeBrand=? group by VeModel"
+        cmd.Parameters.AddWithValue("@VeBrand", If(sMake, ""))
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+    End Sub
+
+    Private Sub AddSeriesRevenuesPlateMakeModel(ByVal chartXy As ChartXy, ByVal sMake As String, ByVal sModel As String)
+        chartXy.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Plate", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VePlateNr from Agreement where VeBrand=? and VeModel=? group by VePlateNr"
+        cmd.Parameters.AddWithValue("@VeBrand", If(sMake, ""))
+        cmd.Parameters.AddWithValue("@VeModel", If(sModel, ""))
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+    End Sub
+
+    Private Sub AddSeriesRevenuesByClass(ByVal chartXy As ChartXy, ByVal sClass As String)
+        chartXy.ChartSeries.Clear()
+        Dim serie1 As New ChartSeries("Revenue By Make", SeriesType.HorizontalBar)
+        serie1.BarWidthRatio = 8
+        '*************************** Query
+        Dim conn As New OleDbConnection(myConnection)
+        conn.Open()
+        Dim cmd As New OleDbCommand
+        cmd = conn.CreateCommand
+        cmd.CommandText = "select sum(InvoiceTotal),VeBrand from Agreement where VeClass=? group by VeBrand"
+        cmd.Parameters.AddWithValue("@VeClass", If(sClass, ""))
+        Dim rdr As OleDbDataReader
+        rdr = cmd.ExecuteReader()
+        Dim Revenues As Single
+        Dim Site As String
+        While rdr.Read()
+            Site = rdr.GetValue(1)
+            Revenues = CStr(rdr.GetValue(0))
+            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
+        End While
+        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
+        rdr.Close()
+        conn.Close()
+    End Sub
+
     Public Sub New()
     End Sub
 
@@ -203,7 +426,7 @@ Partial Public Class frmDashboard
     ''' side sit on a blue tint and positive ones on a rose tint. Both halves start from WhiteSmoke
     ''' at the zero line and deepen toward the outer edges.
     ''' </summary>
-    Private Sub PreRenderContentBackground(ByVal sender As Object, ByVal e As PreRenderContentBackgroundEventArgs)
+    Private Sub PreRenderContentBackground(ByVal sender As Object, ByVal e As PreRenderContentBackgroundEventArgs) Handles ChartControl2.PreRenderContentBackground
         Dim graphics As System.Drawing.Graphics = e.Graphics
         Dim Chart As ChartXy = e.ChartXy
         Dim gridPt As Point = Chart.AxisX.GetPointFromValue(0)
@@ -235,7 +458,7 @@ Partial Public Class frmDashboard
     ''' Runs for each crosshair label. It pairs with the unsigned axis format so that negative
     ''' values read as plain magnitudes.
     ''' </summary>
-    Private Sub GetCrosshairLabelItem(ByVal sender As Object, ByVal e As GetCrosshairLabelItemEventArgs)
+    Private Sub GetCrosshairLabelItem(ByVal sender As Object, ByVal e As GetCrosshairLabelItemEventArgs) Handles ChartControl2.GetCrosshairLabelItem
         ' Si el valor Y del crosshair es negativo, quitamos el signo del texto del label
         Dim valor As Integer = Fix(e.CrosshairPoint.ValueY)
         If valor < 0 Then
