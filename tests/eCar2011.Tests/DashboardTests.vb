@@ -36,10 +36,10 @@ Public Class DashboardTests
         Return If(after.ContainsKey(key), after(key), 0) - If(before.ContainsKey(key), before(key), 0)
     End Function
 
-    Private Shared Sub AddAgreement(db As StandIn, plate As String, pickup As Date, total As Decimal, due As Decimal)
+    Private Shared Sub AddAgreement(db As StandIn, plate As String, pickup As Date, total As Decimal, due As Decimal, Optional make As String = "大众", Optional model As String = "桑塔纳")
         Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeClass, VeBrand, VeModel, VePlateNr, FName, LName, Cell, PickupDate, ReturnDate, " &
-                 "PickupLocation, ReturnLocation, InvoiceTotal, AmountDue) VALUES (@p0, '取车', '完成', '经济型', '大众', '桑塔纳', @p1, '张', '三', '13800000000', @p2, @p3, '总店', '总店', @p4, @p5)",
-             Unique("A"), plate, pickup, pickup.AddDays(2), total, due)
+                 "PickupLocation, ReturnLocation, InvoiceTotal, AmountDue) VALUES (@p0, '取车', '完成', '经济型', @p6, @p7, @p1, '张', '三', '13800000000', @p2, @p3, '总店', '总店', @p4, @p5)",
+             Unique("A"), plate, pickup, pickup.AddDays(2), total, due, make, model)
     End Sub
 
     <Fact>
@@ -57,6 +57,25 @@ Public Class DashboardTests
             Dim pie = DirectCast(f.ChartControl1.ChartPanel.ChartContainers(0), PieChart)
             Dim slices = pie.ChartSeries(0).SeriesPoints.ToDictionary(Function(p) CStr(p.ValueX), Function(p) CStr(p.ValueY))
             Assert.Equal(New Dictionary(Of String, String) From {{"待租", "2"}, {"在租", "1"}}, slices)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeavingTheMakeListsItsModelsAndAModelChartsRevenuePerPlate()
+        Dim make = Unique("MK"), model = Unique("MD"), plate = Unique("P"), other = Unique("P")
+        AddVehicle(db, make, model, plate)
+        AddAgreement(db, plate, #2/1/2030#, 200D, 0D, make, model)
+        AddAgreement(db, plate, #2/9/2030#, 400D, 0D, make, model)
+        AddAgreement(db, other, #2/3/2030#, 100D, 0D, make, model)
+
+        Using f = OpenDashboard(db), d As New Dialogs
+            f.ComboBox2.Text = make
+            GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.ComboBox2, {EventArgs.Empty})
+            Assert.Equal(New Object() {"All", model}, f.ComboBox3.Items.Cast(Of Object).ToArray())
+            f.ComboBox3.SelectedIndex = 1
+            Dim revenues = Bars(f.GroupBox2.Controls.OfType(Of ChartControl).Single())
+            Assert.Equal(New Dictionary(Of String, Single) From {{plate, 600.0F}, {other, 100.0F}}, revenues)
+            Assert.Empty(d.Messages)
         End Using
     End Sub
 
