@@ -28,7 +28,9 @@ Public Class Dialogs
                 Messages.Add(CStr(text.GetValue(f)))
                 f.DialogResult = Answer
             ElseIf OnDialog IsNot Nothing Then
-                OnDialog.Invoke(f)
+                ' Later, so that the timer is free to answer what the callback's clicks open.
+                Dim form As Form = f
+                f.BeginInvoke(New MethodInvoker(Sub() OnDialog.Invoke(form)))
             Else
                 f.Close()
             End If
