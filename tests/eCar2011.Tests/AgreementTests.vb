@@ -36,17 +36,6 @@ Public Class AgreementTests
         f.ToolStripButton5.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Runs the action on a modal form once the form's own message loop runs, so that the message
-    ''' boxes it opens get answered, then closes the form if the action left it open.
-    ''' </summary>
-    Private Shared Sub Later(dialog As Form, action As Action)
-        dialog.BeginInvoke(Sub()
-                               action()
-                               If Not dialog.IsDisposed Then dialog.Close()
-                           End Sub)
-    End Sub
-
     Private Function Scalar(sql As String, nr As String) As Object
         Return Exec(db, sql, nr)
     End Function
@@ -82,7 +71,10 @@ Public Class AgreementTests
         Exec(db, "INSERT INTO Invoice (AgreementNr, InvoiceNr, DateOn) VALUES (@p0, @p1, @p2)", nr, Unique("I"), Today)
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
-            d.OnDialog = Sub(dialog) Later(dialog, Sub() CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick())
+            d.OnDialog = Sub(dialog)
+                             CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick()
+                             dialog.Close()
+                         End Sub
             f.ToolStripButton10.PerformClick()
         End Using
         Assert.Equal("取车", Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
@@ -96,7 +88,10 @@ Public Class AgreementTests
         Dim nr = AddAgreement(plate, Nothing)
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
-            d.OnDialog = Sub(dialog) Later(dialog, Sub() CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick())
+            d.OnDialog = Sub(dialog)
+                             CType(dialog, eCar2011.frmCheckOut).Button5.PerformClick()
+                             dialog.Close()
+                         End Sub
             f.ToolStripButton10.PerformClick()
             Assert.Equal(New String() {"注意! 该合同还未付款."}, d.Messages.ToArray())
         End Using
@@ -117,14 +112,11 @@ Public Class AgreementTests
             d.OnDialog = Sub(dialog)
                              If TypeOf dialog Is eCar2011.frmCheckIn Then
                                  Dim checkIn = CType(dialog, eCar2011.frmCheckIn)
-                                 Later(dialog, Sub()
-                                                   checkIn.TextBox10.Text = "6"
-                                                   checkIn.Button2.PerformClick()
-                                                   checkIn.Button3.PerformClick()
-                                               End Sub)
-                             Else
-                                 dialog.Close()
+                                 checkIn.TextBox10.Text = "6"
+                                 checkIn.Button2.PerformClick()
+                                 checkIn.Button3.PerformClick()
                              End If
+                             If Not dialog.IsDisposed Then dialog.Close()
                          End Sub
             f.ToolStripButton13.PerformClick()
             Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
@@ -149,13 +141,10 @@ Public Class AgreementTests
             d.OnDialog = Sub(dialog)
                              If TypeOf dialog Is eCar2011.frmPaymentCheckinQuick Then
                                  Dim pay = CType(dialog, eCar2011.frmPaymentCheckinQuick)
-                                 Later(dialog, Sub()
-                                                   pay.ComboBox4.Text = "现金"
-                                                   pay.Button1.PerformClick()
-                                               End Sub)
-                             Else
-                                 dialog.Close()
+                                 pay.ComboBox4.Text = "现金"
+                                 pay.Button1.PerformClick()
                              End If
+                             If Not dialog.IsDisposed Then dialog.Close()
                          End Sub
             f.Button3.PerformClick()
         End Using
@@ -172,10 +161,8 @@ Public Class AgreementTests
             Search(f, "合同编号", nr)
             d.OnDialog = Sub(dialog)
                              Dim add = CType(dialog, eCar2011.frmChargesTaxAdd)
-                             Later(dialog, Sub()
-                                               add.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = charge).Cells(0).Value = True
-                                               add.Button1.PerformClick()
-                                           End Sub)
+                             add.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = charge).Cells(0).Value = True
+                             add.Button1.PerformClick()
                          End Sub
             f.ToolStripButton6.PerformClick()
             ' The list comes back active once the dialog closes (no window manager here to say so).
@@ -193,13 +180,10 @@ Public Class AgreementTests
             d.OnDialog = Sub(dialog)
                              If TypeOf dialog Is eCar2011.frmInvoice Then
                                  Dim invoice = CType(dialog, eCar2011.frmInvoice)
-                                 Later(dialog, Sub()
-                                                   invoice.ComboBox4.Text = "现金"
-                                                   invoice.Button1.PerformClick()
-                                               End Sub)
-                             Else
-                                 dialog.Close()
+                                 invoice.ComboBox4.Text = "现金"
+                                 invoice.Button1.PerformClick()
                              End If
+                             If Not dialog.IsDisposed Then dialog.Close()
                          End Sub
             f.ToolStripButton11.PerformClick()
             Assert.Equal(New String() {"付款成功"}, d.Messages.ToArray())
@@ -222,5 +206,40 @@ Public Class AgreementTests
             f.ToolStripButton3.PerformClick()
         End Using
         Assert.Equal(1, printed)
+    End Sub
+
+    <Fact>
+    Public Sub SearchByDateListsTheAgreementsPickedUpInTheRange()
+        Dim plate = Unique("P")
+        Dim inRange = AddAgreement(plate, Nothing), later = AddAgreement(plate, Nothing)
+        Exec(db, "UPDATE Agreement SET PickupDate = @p1 WHERE AgreementNr = @p0", inRange, New Date(1999, 3, 2))
+        Exec(db, "UPDATE Agreement SET PickupDate = @p1 WHERE AgreementNr = @p0", later, New Date(1999, 3, 20))
+        Using f = ShowAgreements(), d As New Dialogs
+            d.OnDialog = Sub(dialog)
+                             Dim range = CType(dialog, eCar2011.frmReservationsAgreementDate)
+                             range.DateTimePicker1.Value = New Date(1999, 3, 1)
+                             range.DateTimePicker2.Value = New Date(1999, 3, 10)
+                             range.Button4.PerformClick()
+                             range.Close()
+                         End Sub
+            f.ToolStripComboBox1.Text = "时间"
+            f.ToolStripButton5.PerformClick()
+            Dim numbers = f.WZDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("AgreementNrDataGridViewTextBoxColumn").Value))
+            Assert.Equal(New String() {inRange}, numbers.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAChargeRemovesItFromTheAgreement()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Exec(db, "INSERT INTO ChargesTax (AgreementNr, Descri, Calculation, ValuesIn, Rate, Applicable, Amount, CTType) VALUES (@p0, '保险', '固定', '金额', 30, '+', 30, '其它费用')", nr)
+        Using f = ShowAgreements(), d As New Dialogs
+            Search(f, "合同编号", nr)
+            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+            f.ToolStripButton12.PerformClick()
+            Assert.Equal(New String() {"您确定要删除该项记录?", "删除成功。"}, d.Messages.ToArray())
+            Assert.Equal(0, f.DataGridView1.Rows.Count)
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM ChargesTax WHERE AgreementNr = @p0", nr)))
     End Sub
 End Class
