@@ -113,7 +113,6 @@ Public Class frmPayment2
                                        Me.TextBox3.Text, frmCheckIn.TextBox2.Text)
                 PaymentTableAdapter.Connection.Close()
 
-                InvoiceTableAdapter.UpdatePayment(CSng(TextBox1.Text.Remove(0, 1)), sInvoiceNr)
                 InvoiceTableAdapter.Connection.Close()
                 AgreementTableAdapter.UpdatePayment(CSng(TextBox1.Text.Remove(0, 1)), frmCheckIn.TextBox2.Text)
                 AgreementTableAdapter.Connection.Close()

@@ -111,12 +111,11 @@ FROM      Customer where DPhone=?"
                                     CSng(frmCheckIn1.TextBox37.Text.Remove(0, 1)), frmCheckIn1.TextBox42.Text, CSng(frmCheckIn1.TextBox33.Text.Remove(0, 1)),
                                     CSng(frmCheckIn1.TextBox34.Text.Remove(0, 1)), frmCheckIn1.TextBox30.Text, frmCheckIn1.TextBox42.Text,
                                     frmCheckIn1.TextBox35.Text, CSng(Me.TextBox1.Text.Remove(0, 1)), (REPAID1), frmCheckIn1.TextBox15.Text, frmCheckIn1.TextBox16.Text, frmCheckIn1.TextBox17.Text)
-                ' The payment and the total update refer to the invoice inserted just above by
-                ' rnOut.
+                ' The payment refers to the invoice inserted just above by rnOut, which already
+                ' holds it.
                 PaymentTableAdapter.InsertQuery(rnOut, DateTimePicker1.Value, ComboBox4.Text, TextBox1.Text.Remove(0, 1),
                                                 TextBox2.Text, ComboBox1.Text, TextBox17.Text, TextBox3.Text, frmCheckIn1.TextBox2.Text)
                 Me.PaymentTableAdapter.Connection.Close()
-                InvoiceTableAdapter.UpdatePayment(CSng(Me.TextBox1.Text.Remove(0, 1)), rnOut)
                 Me.InvoiceTableAdapter.Connection.Close()
                 AgreementTableAdapter.UpdatePayment(CSng(Me.TextBox1.Text.Remove(0, 1)), frmCheckIn1.TextBox2.Text)
                 Me.AgreementTableAdapter.Connection.Close()

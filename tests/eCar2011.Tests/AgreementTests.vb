@@ -149,6 +149,7 @@ Public Class AgreementTests
             f.Button3.PerformClick()
         End Using
         Assert.Equal(600D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Scalar("SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
         Assert.Equal(600D, CDec(Scalar("SELECT AmountPaid FROM Agreement WHERE AgreementNr = @p0", nr)))
     End Sub
 
