@@ -246,7 +246,7 @@ Public Class frmCus
     ''' <summary>
     ''' Clears the number and returns focus to it when the number is already in use.
     ''' </summary>
-    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomerNumberTextBox.LostFocus
         Call NShowByMC(CustomerNumberTextBox.Text)
         If TextBox1.Text <> "" Then
             MsgBox("客户编号不能重复!", vbExclamation + vbOK, "Message")
@@ -277,7 +277,7 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub MyTypeComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyTypeComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyTypeComboBox.TextChanged
         Call HFShow(MyTypeComboBox.Text)
 
     End Sub
