@@ -297,7 +297,7 @@ Public Class frmCus
         End If
 
         If ToolStripComboBox1.Text = "客户名称" Then
-            CustomerTableAdapter.FillByMC(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
+            CustomerTableAdapter.FillByFirstName(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
             CustomerTableAdapter.Connection.Close()
         End If
         If ToolStripComboBox1.Text = "电话" Then
@@ -318,7 +318,7 @@ Public Class frmCus
 
         End If
         If ToolStripComboBox1.Text = "联系人" Then
-            CustomerTableAdapter.FillByFirstName(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
+            CustomerTableAdapter.FillByMC(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
             CustomerTableAdapter.Connection.Close()
 
         End If
