@@ -81,7 +81,7 @@ Public Class frmCus
         TextBox1.Text = ""
         Dim m_eCommDBCall As New eCommDBCall
         Dim CustomerList As Collection = m_eCommDBCall.ShowHYLXByKH(sMC)
-        For Each Customer As Cus In CustomerList
+        For Each Customer As Customer In CustomerList
             TextBox1.Text = Customer.CustomerName
         Next
     End Sub
