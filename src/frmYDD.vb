@@ -140,6 +140,14 @@ Public Class frmYDD
         frmCusAdd.ShowDialog()
     End Sub
 
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        DataTable2TableAdapter.UpdateQueryJH("已计划", TextBox1.Text)
+        DataTable2TableAdapter.Fill(DataSet1.DataTable2)
+        DataTable2TableAdapter.Connection.Close()
+        frmBook.MdiParent = MdiParent
+        frmBook.Show()
+    End Sub
+
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         ' Adding a customer is offered only while no Customer3 row matched, so TextBox13 is empty.
         If String.IsNullOrEmpty(TextBox13.Text) Then

@@ -167,6 +167,24 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub AddingAnOrderToThePlanMarksItPlannedAndOpensThePlanner()
+        Dim tag As String = Unique("")
+        NewOrder("丁" & tag, "4" & tag, "接受")
+        Using d As New Dialogs
+            Dim f As New eCar2011.frmYDD
+            f.Show()
+            f.ToolStripComboBox1.Text = "手机"
+            f.ToolStripTextBox1.Text = "4" & tag
+            f.ToolStripButton5.PerformClick()
+            f.Button4.PerformClick()
+            Assert.True(Forms.frmBook.Visible)
+            Forms.frmBook.Close()
+            f.Close()
+        End Using
+        Assert.Equal("已计划", Exec(Db, "SELECT Status FROM Orders WHERE Phone = @p0", "4" & tag))
+    End Sub
+
+    <Fact>
     Public Sub CustomerFromOnlineOrderCarriesItsNameAndPhone()
         Dim tag As String = Unique("")
         NewOrder("丙" & tag, "3" & tag, "接受")
