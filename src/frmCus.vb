@@ -81,7 +81,7 @@ Public Class frmCus
         TextBox1.Text = ""
         Dim m_eCommDBCall As New eCommDBCall
         Dim CustomerList As Collection = m_eCommDBCall.ShowHYLXByKH(sMC)
-        For Each Customer As Cus In CustomerList
+        For Each Customer As Customer In CustomerList
             TextBox1.Text = Customer.CustomerName
         Next
     End Sub
@@ -246,7 +246,7 @@ Public Class frmCus
     ''' <summary>
     ''' Clears the number and returns focus to it when the number is already in use.
     ''' </summary>
-    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomerNumberTextBox.LostFocus
         Call NShowByMC(CustomerNumberTextBox.Text)
         If TextBox1.Text <> "" Then
             MsgBox("客户编号不能重复!", vbExclamation + vbOK, "Message")
@@ -277,7 +277,7 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub MyTypeComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyTypeComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyTypeComboBox.TextChanged
         Call HFShow(MyTypeComboBox.Text)
 
     End Sub
@@ -297,7 +297,7 @@ Public Class frmCus
         End If
 
         If ToolStripComboBox1.Text = "客户名称" Then
-            CustomerTableAdapter.FillByMC(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
+            CustomerTableAdapter.FillByFirstName(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
             CustomerTableAdapter.Connection.Close()
         End If
         If ToolStripComboBox1.Text = "电话" Then
@@ -318,7 +318,7 @@ Public Class frmCus
 
         End If
         If ToolStripComboBox1.Text = "联系人" Then
-            CustomerTableAdapter.FillByFirstName(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
+            CustomerTableAdapter.FillByMC(Me.ECar2011DataSet1.Customer, ToolStripTextBox1.Text)
             CustomerTableAdapter.Connection.Close()
 
         End If
