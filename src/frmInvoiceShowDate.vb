@@ -1,0 +1,18 @@
+Public Class frmInvoiceShowDate
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fills frmInvoiceShow's invoice list (its default instance) with the invoices dated in the range.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        frmInvoiceShow.InvoiceTableAdapter.FillByDate(frmInvoiceShow.ECar2011DataSet.Invoice, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        frmInvoiceShow.InvoiceTableAdapter.Connection.Close()
+    End Sub
+
+    Private Sub frmInvoiceShowDate_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        Me.Dispose()
+    End Sub
+End Class

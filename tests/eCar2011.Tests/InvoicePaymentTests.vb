@@ -1,0 +1,148 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports Xunit
+Imports eCar2011.My.MyProject
+
+''' <summary>frmInvoiceShow with frmPayment1 and frmInvoiceShowDate, frmPaymentsList with frmPaymentsListDate, against the SQL Server stand-in.</summary>
+<Collection("db")>
+Public Class InvoicePaymentTests
+    Private ReadOnly Db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.Db = db
+        Forms.frmLogin.Label3.Text = "," & String.Join(",,", Enumerable.Range(0, 239)) & ","
+    End Sub
+
+    Private Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(Db.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>An invoice of its own (agreement "A" + number) with a balance of 500, dated dateOn.</summary>
+    Private Function AddInvoice(dateOn As Date) As String
+        Dim nr As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        Scalar("INSERT INTO Invoice (AgreementNr, InvoiceNr, Billto, DateOn, Payments, AmountDue, BalanceDue) VALUES (@p0, @p1, '王五', @p2, 0, 500, 500)", "A" & nr, nr, dateOn)
+        Return nr
+    End Function
+
+    Private Sub AddPayment(invoiceNr As String, dateOn As Date)
+        Scalar("INSERT INTO Payment (InvoiceNr, DateOn, PaymentType, PaymentAmount, AgreementNr) VALUES (@p0, @p1, '现金', 100, @p2)", invoiceNr, dateOn, "A" & invoiceNr)
+    End Sub
+
+    Private Shared Function Column(grid As DataGridView, name As String) As List(Of Object)
+        Dim values As New List(Of Object)
+        For Each row As DataGridViewRow In grid.Rows
+            values.Add(CType(row.DataBoundItem, DataRowView)(name))
+        Next
+        Return values
+    End Function
+
+    ''' <summary>Opens the invoice list searched by the invoice number, so that invoice is the current row.</summary>
+    Private Function OpenOn(nr As String) As eCar2011.frmInvoiceShow
+        Dim f = Forms.frmInvoiceShow
+        f.Show()
+        f.ToolStripComboBox1.SelectedItem = "付款单编号"
+        f.ToolStripTextBox1.Text = nr
+        f.ToolStripButton5.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PayingAnInvoiceWritesAPaymentAndLowersItsBalance()
+        Dim nr As String = AddInvoice(Date.Now)
+        Scalar("INSERT INTO Agreement (AgreementNr, AmountPaid, AmountDue) VALUES (@p0, 0, 500)", "A" & nr)
+        Using d As New Dialogs
+            Dim f = OpenOn(nr)
+            ' The click runs after the timer's tick returns, so the timer can answer the message box it opens.
+            d.OnDialog = Sub(p) p.BeginInvoke(Sub()
+                                                  Dim pay = CType(p, eCar2011.frmPayment1)
+                                                  pay.ComboBox4.Text = "现金"
+                                                  pay.TextBox1.Text = "200"
+                                                  pay.Button1.PerformClick()
+                                                  p.Close()
+                                              End Sub)
+            f.ToolStripButton6.PerformClick()
+            Dim shown = Column(f.DataGridView2, "InvoiceNr")
+            f.Close()
+            Assert.Contains("付款成功", d.Messages)
+            Assert.Equal(New Object() {nr}, shown)
+        End Using
+        Assert.Equal(200D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE InvoiceNr = @p0 AND AgreementNr = @p1", nr, "A" & nr)))
+        Assert.Equal(300D, CDec(Scalar("SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(300D, CDec(Scalar("SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", "A" & nr)))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceDateFilterShowsOnlyInvoicesInTheRange()
+        Dim inside As String = AddInvoice(New Date(1991, 5, 10))
+        Dim outside As String = AddInvoice(New Date(1991, 7, 10))
+        Using d As New Dialogs
+            Dim f = Forms.frmInvoiceShow
+            f.Show()
+            d.OnDialog = Sub(p)
+                             Dim range = CType(p, eCar2011.frmInvoiceShowDate)
+                             range.DateTimePicker1.Value = New Date(1991, 5, 1)
+                             range.DateTimePicker2.Value = New Date(1991, 5, 31)
+                             range.Button4.PerformClick()
+                             p.Close()
+                         End Sub
+            f.ToolStripComboBox1.SelectedItem = "时间"
+            f.ToolStripButton5.PerformClick()
+            Dim numbers = Column(f.DataGridView1, "InvoiceNr")
+            Dim dates = Column(f.DataGridView1, "DateOn")
+            f.Close()
+            Assert.Contains(inside, numbers)
+            Assert.DoesNotContain(outside, numbers)
+            Assert.All(dates, Sub(x) Assert.InRange(CDate(x), New Date(1991, 5, 1), New Date(1991, 5, 31)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PaymentDateFilterShowsOnlyPaymentsInTheRange()
+        Dim inside As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        Dim outside As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        AddPayment(inside, New Date(1992, 3, 15))
+        AddPayment(outside, New Date(1992, 4, 15))
+        Using d As New Dialogs
+            Dim f = Forms.frmPaymentsList
+            f.Show()
+            d.OnDialog = Sub(p)
+                             Dim range = CType(p, eCar2011.frmPaymentsListDate)
+                             range.DateTimePicker1.Value = New Date(1992, 3, 1)
+                             range.DateTimePicker2.Value = New Date(1992, 3, 31)
+                             range.Button4.PerformClick()
+                             p.Close()
+                         End Sub
+            f.ToolStripComboBox1.SelectedItem = "时间"
+            f.ToolStripButton5.PerformClick()
+            Dim numbers = Column(f.DataGridView2, "InvoiceNr")
+            Dim dates = Column(f.DataGridView2, "DateOn")
+            f.Close()
+            Assert.Contains(inside, numbers)
+            Assert.DoesNotContain(outside, numbers)
+            Assert.All(dates, Sub(x) Assert.InRange(CDate(x), New Date(1992, 3, 1), New Date(1992, 3, 31)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAnInvoiceRemovesItAndItsPayments()
+        Dim nr As String = AddInvoice(Date.Now)
+        AddPayment(nr, Date.Now)
+        Using d As New Dialogs
+            Dim f = OpenOn(nr)
+            f.ToolStripButton8.PerformClick()
+            Dim numbers = Column(f.DataGridView1, "InvoiceNr")
+            f.Close()
+            Assert.Contains("删除成功", d.Messages)
+            Assert.DoesNotContain(nr, numbers)
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Invoice WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
+    End Sub
+End Class
