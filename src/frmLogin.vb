@@ -27,7 +27,7 @@ Public Class frmLogin
         eComm.AddDLXX(My.Computer.Name, HostAddress(), Label4.Text, TextBox5.Text, "")
 
         Me.Hide()
-        'TEMP frmMain.Show()
+        frmMain.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
