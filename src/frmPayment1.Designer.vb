@@ -182,7 +182,7 @@ Partial Class frmPayment1
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Location = New System.Drawing.Point(100, 12)
         Me.DateTimePicker1.Margin = New System.Windows.Forms.Padding(2)
         Me.DateTimePicker1.Name = "DateTimePicker1"

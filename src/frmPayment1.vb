@@ -4,9 +4,14 @@ Public Class frmPayment1
     ''' cell 13 = BalanceDue). The balance is offered as the amount.
     ''' </summary>
     Private Sub frmPayment1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Button1.Enabled = True
         Call GYSLYShow()
-        TextBox1.Text = frmInvoiceShow.DataGridView1.CurrentRow.Cells(13).Value.ToString
+        ' An empty invoice list has no current row: there is nothing to pay, so the OK button stays off.
+        If frmInvoiceShow.DataGridView1.CurrentRow Is Nothing Then
+            Button1.Enabled = False
+        Else
+            Button1.Enabled = True
+            TextBox1.Text = frmInvoiceShow.DataGridView1.CurrentRow.Cells(13).Value.ToString
+        End If
     End Sub
     Public Sub GYSLYShow()
         ComboBox4.Items.Clear()

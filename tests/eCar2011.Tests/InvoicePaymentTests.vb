@@ -79,9 +79,24 @@ Public Class InvoicePaymentTests
     End Sub
 
     <Fact>
+    Public Sub WithNoInvoiceListedThereIsNothingToPay()
+        Dim enabled As Boolean = True
+        Using d As New Dialogs
+            Dim f = OpenOn(Guid.NewGuid().ToString("N"))
+            d.OnDialog = Sub(p)
+                             enabled = CType(p, eCar2011.frmPayment1).Button1.Enabled
+                             p.Close()
+                         End Sub
+            f.ToolStripButton6.PerformClick()
+            f.Close()
+        End Using
+        Assert.False(enabled)
+    End Sub
+
+    <Fact>
     Public Sub InvoiceDateFilterShowsOnlyInvoicesInTheRange()
         Dim inside As String = AddInvoice(New Date(1991, 5, 10))
-        Dim outside As String = AddInvoice(New Date(1991, 7, 10))
+        Dim outside As String = AddInvoice(Date.Now)
         Using d As New Dialogs
             Dim f = Forms.frmInvoiceShow
             f.Show()
@@ -144,5 +159,49 @@ Public Class InvoicePaymentTests
         End Using
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Invoice WHERE InvoiceNr = @p0", nr)))
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
+    End Sub
+
+    <Fact>
+    Public Sub InvoicePrintShowsTheCurrentInvoiceAndItsPayments()
+        Dim nr As String = AddInvoice(Date.Now)
+        AddPayment(nr, Date.Now)
+        Dim invoices As New List(Of Object), payments As New List(Of Object)
+        Using d As New Dialogs
+            Dim f = OpenOn(nr)
+            d.OnDialog = Sub(p)
+                             For Each source In CType(p, eCar2011.frmInvoicePrint).ReportViewer1.LocalReport.DataSources
+                                 Dim rows = If(source.Name = "DataSet3", invoices, If(source.Name = "DataSet2", payments, Nothing))
+                                 If rows Is Nothing Then Continue For
+                                 For Each row As DataRowView In CType(source.Value, BindingSource)
+                                     rows.Add(row("InvoiceNr"))
+                                 Next
+                             Next
+                             p.Close()
+                         End Sub
+            f.ToolStripButton3.PerformClick()
+            f.Close()
+        End Using
+        Assert.Equal(New Object() {nr}, invoices)
+        Assert.Equal(New Object() {nr}, payments)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentListPrintShowsThePayments()
+        Dim nr As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        AddPayment(nr, Date.Now)
+        Dim shown As New List(Of Object)
+        Using d As New Dialogs
+            Dim f = Forms.frmPaymentsList
+            f.Show()
+            d.OnDialog = Sub(p)
+                             For Each row As DataRowView In CType(CType(p, eCar2011.frmPaymentListPrint).ReportViewer1.LocalReport.DataSources(0).Value, BindingSource)
+                                 shown.Add(row("InvoiceNr"))
+                             Next
+                             p.Close()
+                         End Sub
+            f.ToolStripButton3.PerformClick()
+            f.Close()
+        End Using
+        Assert.Contains(nr, shown)
     End Sub
 End Class
