@@ -233,7 +233,7 @@ Partial Public Class frmBooking
 
     End Sub
 
-    Private Sub frmBooking_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmBooking_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Me.Dispose()
     End Sub
@@ -386,6 +386,15 @@ Partial Public Class frmBooking
 
         End Try
 
+    End Sub
+
+    Private Sub Rate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged, TextBox30.TextChanged, TextBox56.TextChanged, TextBox57.TextChanged
+        Dim box As TextBox = CType(sender, TextBox)
+        Try
+            box.Text = FormatCurrency(box.Text, 2, TriState.True)
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub ComboBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.TextChanged
