@@ -59,14 +59,13 @@ Public Class InvoicePaymentTests
         Scalar("INSERT INTO Agreement (AgreementNr, AmountPaid, AmountDue) VALUES (@p0, 0, 500)", "A" & nr)
         Using d As New Dialogs
             Dim f = OpenOn(nr)
-            ' The click runs after the timer's tick returns, so the timer can answer the message box it opens.
-            d.OnDialog = Sub(p) p.BeginInvoke(Sub()
-                                                  Dim pay = CType(p, eCar2011.frmPayment1)
-                                                  pay.ComboBox4.Text = "现金"
-                                                  pay.TextBox1.Text = "200"
-                                                  pay.Button1.PerformClick()
-                                                  p.Close()
-                                              End Sub)
+            d.OnDialog = Sub(p)
+                             Dim pay = CType(p, eCar2011.frmPayment1)
+                             pay.ComboBox4.Text = "现金"
+                             pay.TextBox1.Text = "200"
+                             pay.Button1.PerformClick()
+                             p.Close()
+                         End Sub
             f.ToolStripButton6.PerformClick()
             Dim shown = Column(f.DataGridView2, "InvoiceNr")
             f.Close()
