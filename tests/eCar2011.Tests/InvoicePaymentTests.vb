@@ -161,6 +161,23 @@ Public Class InvoicePaymentTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAPaymentGivesItsAmountBackToTheInvoice()
+        Dim nr As String = AddInvoice(Date.Now)
+        Scalar("UPDATE Invoice SET Payments = 100, BalanceDue = 400 WHERE InvoiceNr = @p0", nr)
+        AddPayment(nr, Date.Now)
+        Using d As New Dialogs
+            Dim f = OpenOn(nr)
+            ' A click on the invoice grid lists that invoice's payments.
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+            f.ToolStripButton12.PerformClick()
+            f.Close()
+            Assert.Contains("删除成功", d.Messages)
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(500D, CDec(Scalar("SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
+    End Sub
+
+    <Fact>
     Public Sub InvoicePrintShowsTheCurrentInvoiceAndItsPayments()
         Dim nr As String = AddInvoice(Date.Now)
         AddPayment(nr, Date.Now)
