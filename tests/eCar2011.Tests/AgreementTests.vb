@@ -36,10 +36,6 @@ Public Class AgreementTests
         f.ToolStripButton5.PerformClick()
     End Sub
 
-    Private Function Scalar(sql As String, nr As String) As Object
-        Return Exec(db, sql, nr)
-    End Function
-
     <Fact>
     Public Sub SearchByPlateFindsOnlyThatVehiclesAgreements()
         Dim plate = Unique("P")
@@ -77,8 +73,8 @@ Public Class AgreementTests
                          End Sub
             f.ToolStripButton10.PerformClick()
         End Using
-        Assert.Equal("取车", Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
-        Assert.Equal("在租", Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+        Assert.Equal("取车", Exec(db, "SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal("在租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 
     <Fact>
@@ -95,8 +91,8 @@ Public Class AgreementTests
             f.ToolStripButton10.PerformClick()
             Assert.Equal(New String() {"注意! 该合同还未付款."}, d.Messages.ToArray())
         End Using
-        Assert.Equal(DBNull.Value, Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
-        Assert.Equal(DBNull.Value, Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+        Assert.Equal(DBNull.Value, Exec(db, "SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal(DBNull.Value, Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 
     <Fact>
@@ -121,11 +117,11 @@ Public Class AgreementTests
             f.ToolStripButton13.PerformClick()
             Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
         End Using
-        Assert.Equal("完成", Scalar("SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
-        Assert.Equal(240D, CDec(Scalar("SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(200D, CDec(Scalar("SELECT EFuelCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(1040D, CDec(Scalar("SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
-        Assert.Equal("待租", Scalar("SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+        Assert.Equal("完成", Exec(db, "SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
+        Assert.Equal(240D, CDec(Exec(db, "SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(200D, CDec(Exec(db, "SELECT EFuelCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(1040D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal("待租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 
     <Fact>
@@ -148,9 +144,9 @@ Public Class AgreementTests
                          End Sub
             f.Button3.PerformClick()
         End Using
-        Assert.Equal(600D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(600D, CDec(Scalar("SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(600D, CDec(Scalar("SELECT AmountPaid FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Exec(db, "SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Exec(db, "SELECT AmountPaid FROM Agreement WHERE AgreementNr = @p0", nr)))
     End Sub
 
     <Fact>
@@ -170,7 +166,7 @@ Public Class AgreementTests
             GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
             Assert.Contains(charge, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
         End Using
-        Assert.Equal("其它费用", Scalar("SELECT CTType FROM ChargesTax WHERE AgreementNr = @p0", nr))
+        Assert.Equal("其它费用", Exec(db, "SELECT CTType FROM ChargesTax WHERE AgreementNr = @p0", nr))
     End Sub
 
     <Fact>
@@ -189,9 +185,9 @@ Public Class AgreementTests
             f.ToolStripButton11.PerformClick()
             Assert.Equal(New String() {"付款成功"}, d.Messages.ToArray())
         End Using
-        Assert.Equal(600D, CDec(Scalar("SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(600D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(0D, CDec(Scalar("SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Exec(db, "SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(600D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(0D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
     End Sub
 
     <Fact>
@@ -241,6 +237,6 @@ Public Class AgreementTests
             Assert.Equal(New String() {"您确定要删除该项记录?", "删除成功。"}, d.Messages.ToArray())
             Assert.Equal(0, f.DataGridView1.Rows.Count)
         End Using
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM ChargesTax WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM ChargesTax WHERE AgreementNr = @p0", nr)))
     End Sub
 End Class

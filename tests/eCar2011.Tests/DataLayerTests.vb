@@ -1,23 +1,13 @@
-Imports System.Data.SqlClient
 Imports Xunit
 
 ''' <summary>The typed datasets eCar2011DataSet1, DataSet1 and Dashboard against the SQL Server stand-in (issue 9).</summary>
 <Collection("db")>
 Public Class DataLayerTests
-    ''' <summary>Runs one statement with @p0, @p1, ... on the program's database and returns the first value it gives.</summary>
-    Private Shared Function Sql(text As String, ParamArray values() As Object) As Object
-        Using con As New SqlConnection(eCar2011.My.MySettings.Default.eCar2011ConnectionString), cmd As New SqlCommand(text, con)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-            Next
-            con.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
+    Private ReadOnly db As StandIn
 
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
+    Public Sub New(db As StandIn)
+        Me.db = db
+    End Sub
 
     <Fact>
     Public Sub CustomerInsertQueryThenFillByMCFindsTheNewCustomer()
@@ -57,12 +47,12 @@ Public Class DataLayerTests
     <Fact>
     Public Sub OnlineOrdersFillByYJSPicksOnlyAcceptedOrders()
         Dim typeId As Integer = New Random().Next(100000, 999999)
-        Dim shop As Object = Sql("INSERT INTO RepairShop (RepairShopName) VALUES (@p0); SELECT SCOPE_IDENTITY()", "总店")
-        Dim vehicle As Object = Sql("INSERT INTO Vehicle (VehicleName, VehicleTypeID, DailyHireCharge) VALUES (@p0, @p1, 200); SELECT SCOPE_IDENTITY()", "捷达", typeId)
-        Sql("INSERT INTO sys_dict_data (dict_sort, dict_label) VALUES (@p0, @p1)", typeId, "经济型")
+        Dim shop As Object = Exec(db, "INSERT INTO RepairShop (RepairShopName) VALUES (@p0); SELECT SCOPE_IDENTITY()", "总店")
+        Dim vehicle As Object = Exec(db, "INSERT INTO Vehicle (VehicleName, VehicleTypeID, DailyHireCharge) VALUES (@p0, @p1, 200); SELECT SCOPE_IDENTITY()", "捷达", typeId)
+        Exec(db, "INSERT INTO sys_dict_data (dict_sort, dict_label) VALUES (@p0, @p1)", typeId, "经济型")
         Dim customer As String = Unique("客户")
         For Each status In {"接受", "取消", Nothing, "接受"}
-            Sql("INSERT INTO Orders (repairShopID, VehicleID, MC, Phone, startTime, Days, Status1) VALUES (@p0, @p1, @p2, '13900000000', @p3, 3, @p4)",
+            Exec(db, "INSERT INTO Orders (repairShopID, VehicleID, MC, Phone, startTime, Days, Status1) VALUES (@p0, @p1, @p2, '13900000000', @p3, 3, @p4)",
                 shop, vehicle, customer, #5/1/2030 10:00:00 AM#, status)
         Next
 
@@ -83,7 +73,7 @@ Public Class DataLayerTests
         Dim other As String = Unique("user")
         Dim login As Date = #6/1/2030 8:00:00 AM#
         For Each row In {New Object() {user, login}, New Object() {user, login.AddHours(2)}, New Object() {other, login}}
-            Sql("INSERT INTO YHDLJL1 (ZJM, IPADDRESS, DLMC, DLSJ) VALUES ('PC1', '127.0.0.1', @p0, @p1)", row(0), row(1))
+            Exec(db, "INSERT INTO YHDLJL1 (ZJM, IPADDRESS, DLMC, DLSJ) VALUES ('PC1', '127.0.0.1', @p0, @p1)", row(0), row(1))
         Next
 
         Dim adapter As New DataSet1TableAdapters.YHDLJL1TableAdapter()
@@ -100,7 +90,7 @@ Public Class DataLayerTests
     <Fact>
     Public Sub DashboardFillRevenuesMonthsSumsOneYearByMonth()
         For Each row In {New Object() {#1/5/2031#, 100D}, New Object() {#1/20/2031#, 50D}, New Object() {#3/3/2031#, 30D}, New Object() {#1/9/2032#, 999D}}
-            Sql("INSERT INTO Agreement (AgreementNr, PickupDate, InvoiceTotal) VALUES (@p0, @p1, @p2)", Unique("A"), row(0), row(1))
+            Exec(db, "INSERT INTO Agreement (AgreementNr, PickupDate, InvoiceTotal) VALUES (@p0, @p1, @p2)", Unique("A"), row(0), row(1))
         Next
 
         Dim ds As New Dashboard()

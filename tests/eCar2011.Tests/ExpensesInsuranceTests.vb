@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Xunit
 Imports eCar2011.My.MyProject
 
@@ -11,15 +10,6 @@ Public Class ExpensesInsuranceTests
         Me.Db = db
         Forms.frmLogin.Label3.Text = "," & String.Join(",,", Enumerable.Range(0, 239)) & ","
     End Sub
-
-    Private Function Count(sql As String, value As String) As Integer
-        Using c As New SqlConnection(Db.ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand(sql, c)
-            cmd.Parameters.AddWithValue("@p0", value)
-            Return CInt(cmd.ExecuteScalar())
-        End Using
-    End Function
 
     ''' <summary>Adds an expense through frmOtherFee's add and save buttons, then searches it by plate; returns its BH.</summary>
     Private Function AddExpense(plate As String, Optional ByRef bh As String = Nothing) As eCar2011.frmOtherFee
@@ -45,13 +35,13 @@ Public Class ExpensesInsuranceTests
             Dim f = AddExpense(plate, bh)
 
             Assert.Contains("新增成功.", d.Messages)
-            Assert.Equal(1, Count("SELECT COUNT(*) FROM OtherFee WHERE SN = @p0", plate))
-            Assert.Equal(1, Count("SELECT COUNT(*) FROM YZHS WHERE BH = @p0", bh))
+            Assert.Equal(1, CInt(Exec(Db, "SELECT COUNT(*) FROM OtherFee WHERE SN = @p0", plate)))
+            Assert.Equal(1, CInt(Exec(Db, "SELECT COUNT(*) FROM YZHS WHERE BH = @p0", bh)))
             f.ToolStripButton8.PerformClick()
             Assert.Contains("删除成功.", d.Messages)
             f.Close()
-            Assert.Equal(0, Count("SELECT COUNT(*) FROM OtherFee WHERE SN = @p0", plate))
-            Assert.Equal(0, Count("SELECT COUNT(*) FROM YZHS WHERE BH = @p0", bh))
+            Assert.Equal(0, CInt(Exec(Db, "SELECT COUNT(*) FROM OtherFee WHERE SN = @p0", plate)))
+            Assert.Equal(0, CInt(Exec(Db, "SELECT COUNT(*) FROM YZHS WHERE BH = @p0", bh)))
         End Using
     End Sub
 

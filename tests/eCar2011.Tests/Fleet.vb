@@ -17,7 +17,7 @@ Friend Module Fleet
             cn.Open()
             Using cmd As New SqlCommand(sql, cn)
                 For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                    cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
                 Next
                 Return cmd.ExecuteScalar()
             End Using

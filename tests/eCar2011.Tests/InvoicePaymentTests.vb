@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports Xunit
 Imports eCar2011.My.MyProject
@@ -13,26 +12,15 @@ Public Class InvoicePaymentTests
         Forms.frmLogin.Label3.Text = "," & String.Join(",,", Enumerable.Range(0, 239)) & ","
     End Sub
 
-    Private Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(Db.ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand(sql, c)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>An invoice of its own (agreement "A" + number) with a balance of 500, dated dateOn.</summary>
     Private Function AddInvoice(dateOn As Date) As String
         Dim nr As String = Guid.NewGuid().ToString("N").Substring(0, 10)
-        Scalar("INSERT INTO Invoice (AgreementNr, InvoiceNr, Billto, DateOn, Payments, AmountDue, BalanceDue) VALUES (@p0, @p1, '王五', @p2, 0, 500, 500)", "A" & nr, nr, dateOn)
+        Exec(db, "INSERT INTO Invoice (AgreementNr, InvoiceNr, Billto, DateOn, Payments, AmountDue, BalanceDue) VALUES (@p0, @p1, '王五', @p2, 0, 500, 500)", "A" & nr, nr, dateOn)
         Return nr
     End Function
 
     Private Sub AddPayment(invoiceNr As String, dateOn As Date)
-        Scalar("INSERT INTO Payment (InvoiceNr, DateOn, PaymentType, PaymentAmount, AgreementNr) VALUES (@p0, @p1, '现金', 100, @p2)", invoiceNr, dateOn, "A" & invoiceNr)
+        Exec(db, "INSERT INTO Payment (InvoiceNr, DateOn, PaymentType, PaymentAmount, AgreementNr) VALUES (@p0, @p1, '现金', 100, @p2)", invoiceNr, dateOn, "A" & invoiceNr)
     End Sub
 
     Private Shared Function Column(grid As DataGridView, name As String) As List(Of Object)
@@ -56,7 +44,7 @@ Public Class InvoicePaymentTests
     <Fact>
     Public Sub PayingAnInvoiceWritesAPaymentAndLowersItsBalance()
         Dim nr As String = AddInvoice(Date.Now)
-        Scalar("INSERT INTO Agreement (AgreementNr, AmountPaid, AmountDue) VALUES (@p0, 0, 500)", "A" & nr)
+        Exec(db, "INSERT INTO Agreement (AgreementNr, AmountPaid, AmountDue) VALUES (@p0, 0, 500)", "A" & nr)
         Using d As New Dialogs
             Dim f = OpenOn(nr)
             d.OnDialog = Sub(p)
@@ -72,9 +60,9 @@ Public Class InvoicePaymentTests
             Assert.Contains("付款成功", d.Messages)
             Assert.Equal(New Object() {nr}, shown)
         End Using
-        Assert.Equal(200D, CDec(Scalar("SELECT PaymentAmount FROM Payment WHERE InvoiceNr = @p0 AND AgreementNr = @p1", nr, "A" & nr)))
-        Assert.Equal(300D, CDec(Scalar("SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
-        Assert.Equal(300D, CDec(Scalar("SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", "A" & nr)))
+        Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE InvoiceNr = @p0 AND AgreementNr = @p1", nr, "A" & nr)))
+        Assert.Equal(300D, CDec(Exec(db, "SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(300D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", "A" & nr)))
     End Sub
 
     <Fact>
@@ -156,14 +144,14 @@ Public Class InvoicePaymentTests
             Assert.Contains("删除成功", d.Messages)
             Assert.DoesNotContain(nr, numbers)
         End Using
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Invoice WHERE InvoiceNr = @p0", nr)))
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Invoice WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
     End Sub
 
     <Fact>
     Public Sub DeletingAPaymentGivesItsAmountBackToTheInvoice()
         Dim nr As String = AddInvoice(Date.Now)
-        Scalar("UPDATE Invoice SET Payments = 100, BalanceDue = 400 WHERE InvoiceNr = @p0", nr)
+        Exec(db, "UPDATE Invoice SET Payments = 100, BalanceDue = 400 WHERE InvoiceNr = @p0", nr)
         AddPayment(nr, Date.Now)
         Using d As New Dialogs
             Dim f = OpenOn(nr)
@@ -173,8 +161,8 @@ Public Class InvoicePaymentTests
             f.Close()
             Assert.Contains("删除成功", d.Messages)
         End Using
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
-        Assert.Equal(500D, CDec(Scalar("SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE InvoiceNr = @p0", nr)))
+        Assert.Equal(500D, CDec(Exec(db, "SELECT BalanceDue FROM Invoice WHERE InvoiceNr = @p0", nr)))
     End Sub
 
     <Fact>

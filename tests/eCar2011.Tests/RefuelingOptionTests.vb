@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Xunit
 Imports eCar2011.My.MyProject
 
@@ -11,18 +10,9 @@ Public Class RefuelingOptionTests
         Me.Db = db
     End Sub
 
-    Private Function Scalar(sql As String, name As String) As Object
-        Using c As New SqlConnection(Db.ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand(sql, c)
-            cmd.Parameters.AddWithValue("@p0", name)
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Opens the list with one option of its own and makes that option's row current.</summary>
     Private Function OpenOn(name As String) As eCar2011.frmRefuelingOption
-        Scalar("INSERT INTO RefulOption (MC, GasPrice, Diesel) VALUES (@p0, 7.10, 6.80)", name)
+        Exec(db, "INSERT INTO RefulOption (MC, GasPrice, Diesel) VALUES (@p0, 7.10, 6.80)", name)
         Dim f = Forms.frmRefuelingOption
         f.Show()
         For Each row As System.Windows.Forms.DataGridViewRow In f.DataGridView1.Rows
@@ -52,7 +42,7 @@ Public Class RefuelingOptionTests
             f.Close()
             Assert.Contains(name, names)
         End Using
-        Assert.Equal(7.35D, Scalar("SELECT GasPrice FROM RefulOption WHERE MC = @p0", name))
+        Assert.Equal(7.35D, Exec(db, "SELECT GasPrice FROM RefulOption WHERE MC = @p0", name))
     End Sub
 
     <Fact>
@@ -68,7 +58,7 @@ Public Class RefuelingOptionTests
             f.ToolStripButton2.PerformClick()
             f.Close()
         End Using
-        Assert.Equal(8.25D, Scalar("SELECT GasPrice FROM RefulOption WHERE MC = @p0", name))
+        Assert.Equal(8.25D, Exec(db, "SELECT GasPrice FROM RefulOption WHERE MC = @p0", name))
     End Sub
 
     <Fact>
@@ -81,6 +71,6 @@ Public Class RefuelingOptionTests
             Assert.Contains("删除成功。", d.Messages)
             f.Close()
         End Using
-        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM RefulOption WHERE MC = @p0", name))
+        Assert.Equal(0, Exec(db, "SELECT COUNT(*) FROM RefulOption WHERE MC = @p0", name))
     End Sub
 End Class

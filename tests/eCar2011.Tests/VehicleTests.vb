@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Xunit
 Imports eCar2011.My.MyProject
 
@@ -12,21 +11,10 @@ Public Class VehicleTests
         Forms.frmLogin.Label3.Text = "," & String.Join(",,", Enumerable.Range(0, 239)) & ","
     End Sub
 
-    Private Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(Db.ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Adds a vehicle of a new brand and model through frmVehicle's add and save buttons, then searches it by plate.</summary>
     Private Function AddVehicle(plate As String) As eCar2011.frmVehicle
         Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Scalar("INSERT INTO VehicleType (VehicleTypeName) VALUES (@p0); INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (SCOPE_IDENTITY(), @p1)", "B" & tag, "M" & tag)
+        Exec(db, "INSERT INTO VehicleType (VehicleTypeName) VALUES (@p0); INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (SCOPE_IDENTITY(), @p1)", "B" & tag, "M" & tag)
         Dim f = Forms.frmVehicle
         f.Show()
         f.ToolStripButton1.PerformClick()
@@ -77,7 +65,7 @@ Public Class VehicleTests
     <Fact>
     Public Sub ChangeStatusAndOutletInCLZT()
         Dim plate As String = "沪C" & Guid.NewGuid().ToString("N").Substring(0, 5)
-        Scalar("INSERT INTO VehicleItem (SerialNumber, Status, RShopName) VALUES (@p0, '待租', '总店')", plate)
+        Exec(db, "INSERT INTO VehicleItem (SerialNumber, Status, RShopName) VALUES (@p0, '待租', '总店')", plate)
         Using d As New Dialogs
             Dim f = Forms.frmCLZT
             f.Show()
@@ -90,6 +78,6 @@ Public Class VehicleTests
             Assert.Contains("修改成功.", d.Messages)
             f.Close()
         End Using
-        Assert.Equal("In Repair|分店", Scalar("SELECT Status + '|' + RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
+        Assert.Equal("In Repair|分店", Exec(db, "SELECT Status + '|' + RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 End Class

@@ -11,10 +11,6 @@ Public Class eCar2011DataSetTests
         Me.Db = db
     End Sub
 
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>An agreement as frmBooking.5.vb saves it (AgreementTableAdapter.InsertQuery).</summary>
     Private Shared Sub AddAgreement(nr As String, plate As String, pickup As Date)
         Call New AgreementTableAdapter().InsertQuery(nr, "租车", "经济型", "2020", "大众", "朗逸", plate, "C001", "张", "三", #1/1/1990#, "13800000000", "地址", "L001", #1/1/2030#,
