@@ -82,19 +82,18 @@ Public Class RentalTests
             f.Button3.PerformClick()
             ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash. Each closes
             ' with its own button.
-            d.OnDialog = Sub(dialog) dialog.BeginInvoke(New Action(
-                Sub()
-                    If TypeOf dialog Is eCar2011.frmInvoice1 Then
-                        CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
-                        CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
-                    ElseIf TypeOf dialog Is eCar2011.frmPayment3 Then
-                        Dim pay = CType(dialog, eCar2011.frmPayment3)
-                        pay.ComboBox4.Text = "现金"
-                        pay.TextBox1.Text = "200"
-                        pay.Button1.PerformClick()
-                        pay.Button4.PerformClick()
-                    End If
-                End Sub))
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmInvoice1 Then
+                                 CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
+                                 CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
+                             Else
+                                 Dim pay = CType(dialog, eCar2011.frmPayment3)
+                                 pay.ComboBox4.Text = "现金"
+                                 pay.TextBox1.Text = "200"
+                                 pay.Button1.PerformClick()
+                                 pay.Button4.PerformClick()
+                             End If
+                         End Sub
             f.Button9.PerformClick()
 
             Dim nr = f.TextBox2.Text
