@@ -353,7 +353,7 @@ Partial Public Class frmBooking
 
                     If ItemNameA = Nothing And ItemNameB = Nothing And Me.DataGridView1.Rows(irow).Cells(5).Value <> "-" Then
                         ItemName = "其它费用"
-                        If Me.DataGridView1.Rows(irow).Cells(2).Value = "按时计费" Then
+                        If Me.DataGridView1.Rows(irow).Cells(2).Value = "按天计费" Then
                             ' This charge is the rate times TextBox34 converted with CInt, which
                             ' rounds to the nearest whole number with halves going to the even
                             ' one.

@@ -160,9 +160,9 @@ Partial Public Class frmBooking
                         End If
                         Dim Nets As Decimal
 
-                        ' A "按时计费" fee is the unit price times the count in TextBox34, e.g. 15 × 3
+                        ' A "按天计费" fee is the unit price times the count in TextBox34, e.g. 15 × 3
                         ' = 45. Any other type keeps the unit price as the net amount.
-                        If DataGridView1.Rows(i).Cells(2).Value = "按时计费" Then
+                        If DataGridView1.Rows(i).Cells(2).Value = "按天计费" Then
 
                             Nets = (CSng(DataGridView1.Rows(i).Cells(4).Value) * CInt(TextBox34.Text))
                         Else

@@ -43,21 +43,21 @@ Public Class RentalTests
     End Sub
 
     <Fact>
-    Public Sub ThreeDayRentalWithOneChargeSavesAgreementBarcodeChargeAndVehicleOnRent()
-        Dim fee = Unique("儿童座椅"), plate As String = Nothing
-        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按次计费', '总额', 50, '+')", fee)
+    Public Sub ThreeDayRentalWithADailyChargeSavesAgreementBarcodeChargeAndVehicleOnRent()
+        Dim fee = Unique("GPS"), plate As String = Nothing
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按天计费', '总额', 20, '+')", fee)
         Using d As New Dialogs, f = OpenRental(plate)
             Click(f.DataGridView1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee))
-            Assert.Equal(650D, CDec(f.TextBox42.Text))
+            Assert.Equal(660D, CDec(f.TextBox42.Text))
             f.Button3.PerformClick()
 
             Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
             Dim nr = f.TextBox2.Text
             Assert.Equal("取车", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", nr))
-            Assert.Equal(650D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+            Assert.Equal(660D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
             Assert.Equal(f.ContractTextBox.Text, Exec(db, "SELECT FName FROM Agreement WHERE AgreementNr = @p0", nr))
             Assert.NotEmpty(CType(Exec(db, "SELECT TXM FROM Agreement WHERE AgreementNr = @p0", nr), Byte()))
-            Assert.Equal(50D, CDec(Exec(db, "SELECT Amount FROM ChargesTax WHERE AgreementNr = @p0 AND Descri = @p1 AND CTType = '其它费用'", nr, fee)))
+            Assert.Equal(60D, CDec(Exec(db, "SELECT Amount FROM ChargesTax WHERE AgreementNr = @p0 AND Descri = @p1 AND CTType = '其它费用'", nr, fee)))
             Assert.Equal("在租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
             f.Close()
         End Using
