@@ -7,7 +7,7 @@ Public Class frmChargesTaxAdd
 
     ''' <summary>
     ''' Adds each ticked charge to the agreement in frmReservationsAgreement's TextBox2, as frmBooking
-    ''' saves its charges: a name holding 税金 is a tax, anything else 其它费用, and a 按时计费 charge
+    ''' saves its charges: a name holding 税金 is a tax, anything else 其它费用, and a 按天计费 charge
     ''' counts once for each day of the agreement.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -23,7 +23,7 @@ Public Class frmChargesTaxAdd
                         taxFlag2 = "其它费用"
                     End If
                     Dim Nets As Decimal
-                    If DataGridView1.Rows(i).Cells(2).Value = "按时计费" Then
+                    If DataGridView1.Rows(i).Cells(2).Value = "按天计费" Then
                         Nets = CSng(DataGridView1.Rows(i).Cells(4).Value) * CInt(frmReservationsAgreement.TextBox34.Text)
                     Else
                         Nets = CSng(DataGridView1.Rows(i).Cells(4).Value)
