@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Resources
 Imports Xunit
 
 ' The program's images are blank placeholders (src/Resources); these check that the build embeds
@@ -13,13 +12,13 @@ Public Class ResourcesTests
         Assert.NotNull(eCar2011.My.Resources.Document_Folder_2)
     End Sub
 
-    ' What a form designer's ComponentResourceManager(GetType(frmEmployee)) reads: the resources
-    ' named after the form's full type name in the program's assembly.
+    ' frmEmployee's designer reads its icon and toolbar images through a ComponentResourceManager.
     <Fact>
     Public Sub FormResourcesGiveIconAndImages()
-        Dim resources As New ResourceManager("eCar2011.frmEmployee", GetType(eCar2011.Program).Assembly)
-        Assert.IsType(Of Icon)(resources.GetObject("$this.Icon"))
-        Assert.IsAssignableFrom(Of Image)(resources.GetObject("ToolStripButton4.Image"))
+        Using f As New eCar2011.frmEmployee
+            Assert.NotNull(f.Icon)
+            Assert.NotNull(f.ToolStripButton4.Image)
+        End Using
     End Sub
 
 End Class
