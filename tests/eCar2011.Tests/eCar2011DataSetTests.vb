@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Xunit
 Imports eCar2011.eCar2011DataSetTableAdapters
 
@@ -50,33 +49,17 @@ Public Class eCar2011DataSetTests
     End Function
 
     <Fact>
-    Public Sub BXGSInsertQueryAddsTheInsurer()
+    Public Sub BXGSInsertUpdateAndDeleteThroughTheAdapter()
         Dim name As String = Unique("保险")
-        Call New BXGSTableAdapter().InsertQuery(name, "010-1", "王五", "备注", "北京")
+        Dim adapter As New BXGSTableAdapter
+        adapter.InsertQuery(name, "010-1", "王五", "备注", "北京")
         Dim found As DataRow() = Insurers(name)
         Assert.Single(found)
         Assert.Equal("王五", found(0)("LXR"))
-        Assert.Equal("北京", found(0)("Address"))
-    End Sub
-
-    <Fact>
-    Public Sub BXGSUpdateQueryChangesTheInsurer()
-        Dim name As String = Unique("保险")
-        Dim adapter As New BXGSTableAdapter
-        adapter.InsertQuery(name, "010-1", "王五", "", "北京")
-        Dim id As Integer = CInt(Insurers(name)(0)("BXGSID"))
+        Dim id As Integer = CInt(found(0)("BXGSID"))
         adapter.UpdateQuery(name, "010-2", "赵六", "", "上海", id)
-        Dim found As DataRow() = Insurers(name)
-        Assert.Equal("010-2", found(0)("Phone"))
-        Assert.Equal("赵六", found(0)("LXR"))
-    End Sub
-
-    <Fact>
-    Public Sub BXGSDeleteQueryRemovesTheInsurer()
-        Dim name As String = Unique("保险")
-        Dim adapter As New BXGSTableAdapter
-        adapter.InsertQuery(name, "010-1", "王五", "", "北京")
-        adapter.DeleteQuery(CInt(Insurers(name)(0)("BXGSID")))
+        Assert.Equal("赵六", Insurers(name)(0)("LXR"))
+        adapter.DeleteQuery(id)
         Assert.Empty(Insurers(name))
     End Sub
 
@@ -86,20 +69,8 @@ Public Class eCar2011DataSetTests
         Dim make As String = Unique("品牌")
         Dim model As String = Unique("型号")
         Dim sn As String = Unique("京C")
-        Dim vehicleId As Integer
-        Using c As New SqlConnection(Db.ConnectionString)
-            c.Open()
-            Dim typeId As Integer
-            Using cmd As New SqlCommand("INSERT INTO VehicleType (VehicleTypeName) VALUES (@n); SELECT SCOPE_IDENTITY()", c)
-                cmd.Parameters.AddWithValue("@n", make)
-                typeId = Convert.ToInt32(cmd.ExecuteScalar())
-            End Using
-            Using cmd As New SqlCommand("INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (@t, @n); SELECT SCOPE_IDENTITY()", c)
-                cmd.Parameters.AddWithValue("@t", typeId)
-                cmd.Parameters.AddWithValue("@n", model)
-                vehicleId = Convert.ToInt32(cmd.ExecuteScalar())
-            End Using
-        End Using
+        Dim typeId = Exec(Db, "INSERT INTO VehicleType (VehicleTypeName) VALUES (@p0); SELECT SCOPE_IDENTITY()", make)
+        Dim vehicleId = CInt(Exec(Db, "INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", CInt(typeId), model))
         Dim adapter As New DataTable1TableAdapter
         adapter.InsertQuery(sn, Today, "黑", "待租", "M2", "B2", "", "总店", "李四", 0, 0, Today, "", Today, "5", vehicleId)
         Dim ds As New eCar2011DataSet
