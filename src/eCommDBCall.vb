@@ -53,46 +53,7 @@ Partial Public Class eCommDBCall
 
 
     Public Function ShowEmployee() As Collection
-        Dim MyReader As OleDbDataReader
-        Dim DBCmd1 As New OleDbCommand
-
-        On Error Resume Next
-
-        DBCmd1.CommandType = CommandType.Text
-        DBCmd1.CommandText = "Select * From Employee"
-        If Me.DB_Cn_Suss = True Then
-            DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
-            MyReader = DBCmd1.ExecuteReader
-
-            Dim NewCol As New Collection
-            Dim NewEmployee As Employee
-            Do While MyReader.Read
-                NewEmployee = New Employee
-                With NewEmployee
-                    .ID = CorrectStringSyntax(MyReader("EmployeeID").ToString, 401)
-                    .EmployeeName = CorrectStringSyntax(MyReader("EmployeeName").ToString, 400)
-                    .Address = CorrectStringSyntax(MyReader("Address").ToString, 421)
-                    .License = CorrectStringSyntax(MyReader("License").ToString, 399)
-                    .Card = CorrectStringSyntax(MyReader("Card").ToString, 405)
-                    .Phone = CorrectStringSyntax(MyReader("Phone").ToString, 408)
-                    .Sex = CorrectStringSyntax(MyReader("Sex").ToString, 438)
-                    .PyTime = CorrectStringSyntax(MyReader("PyTime").ToString, 437)
-                    .Age = CorrectStringSyntax(MyReader("Age").ToString, 397)
-                    .Degreen = CorrectStringSyntax(MyReader("Degreen").ToString, 339)
-                    .EType = CorrectStringSyntax(MyReader("EType").ToString, 337)
-                    .Descri = CorrectStringSyntax(MyReader("Descri").ToString, 386)
-                    .Posi = CorrectStringSyntax(MyReader("Posi").ToString, 333)
-                    .Status = CorrectStringSyntax(MyReader("Status").ToString, 426)
-                    .Logo = CorrectStringSyntax(MyReader("Logo").ToString, 340)
-                    .Password = CorrectStringSyntax(MyReader("Password").ToString, 410)
-                    NewCol.Add(Item:=NewEmployee)
-                End With
-            Loop
-            NewEmployee = Nothing
-
-            ShowEmployee = NewCol
-            NewCol = Nothing
-        End If
+        ShowEmployee = ShowEmployeeByWN("Select * From Employee")
     End Function
 
     Public Function ShowEmployeeByNM(ByVal sEmployeeName As String) As Collection
