@@ -186,67 +186,20 @@ Partial Public Class frmDashboard
     ''' Styles the shared ChartControl2 chart and fills it with revenue per class, over all classes.
     ''' </summary>
     Private Sub InitChart()
-        ' Fetch the designtime chart container
-        Dim Chart As ChartXy
-        Chart = ChartControl2.ChartPanel.ChartContainers("ChartXy1")
-
-        ' Change the definition of the x-axis grid lines
-        Chart.AxisX.GridSpacing = 100000
-        Chart.AxisX.MajorTickmarks.LabelVisualStyle.TextFormat = "###,###;###,###;0"
-        Chart.AxisX.MinorTickmarks.TickmarkCount = 3
-
-        ' Set an axis margin of 10% of total pixels
-        Chart.AxisY.AxisMargins = 10
-
-        ' Adjust the ChartAxis.LabelVisualStyle and ChartTickmark
-        ' properties for the y-axis
-        With Chart.AxisY
-            .MajorTickmarks.LabelVisualStyle.TextColor = Color.Navy
-            .MajorTickmarks.LabelVisualStyle.Font = New Font("Georgia", 9)
-            .MinorTickmarks.TickmarkCount = 0
-        End With
-
-        ' Position the legend at the bottom center of the chart
-        Chart.Legend.Alignment = Alignment.BottomCenter
-        Chart.Legend.Direction = Direction.LeftToRight
-
-        Chart.BarOverlayEnabled = True
-        ' Adjust the ChartCrosshair visual styles
-        Chart.ChartCrosshair.CrosshairLabelVisualStyle.Background = New Background(Color.Linen)
-
-        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LinePattern = LinePattern.Dash
-        Chart.ChartCrosshair.CrosshairVisualStyle.ValueXLineStyle.LineColor = Color.Indigo
-        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LinePattern = LinePattern.Dash
-        Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LineColor = Color.Indigo
-
-        Chart.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Class", SeriesType.HorizontalBar)
-        serie1.BarWidthRatio = 8
-        '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
-        conn.Open()
-        Dim cmd As New OleDbCommand
-        cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VeClass from Agreement group by VeClass"
-        Dim rdr As OleDbDataReader
-        rdr = cmd.ExecuteReader()
-        Dim Revenues As Single
-        Dim Site As String
-        While rdr.Read()
-            Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
-            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
-        End While
-        Chart.ChartSeries.AddRange(New ChartSeries() {serie1})
-        rdr.Close()
-        conn.Close()
-
+        InitChartRevenues("Revenue By Class", "select sum(InvoiceTotal),VeClass from Agreement group by VeClass")
     End Sub
 
     ''' <summary>
     ''' Styles the shared ChartControl2 chart and fills it with revenue per plate number, over all vehicles.
     ''' </summary>
     Private Sub InitChartPlate()
+        InitChartRevenues("Revenue By Plate", "select sum(InvoiceTotal),VePlateNr from Agreement group by VePlateNr")
+    End Sub
+
+    ''' <summary>
+    ''' Styles the shared ChartControl2 chart as InitChartMakeAll does, then fills it from one revenue query.
+    ''' </summary>
+    Private Sub InitChartRevenues(ByVal sTitle As String, ByVal sSQL As String)
         ' Fetch the designtime chart container
         Dim Chart As ChartXy
         Chart = ChartControl2.ChartPanel.ChartContainers("ChartXy1")
@@ -280,117 +233,43 @@ Partial Public Class frmDashboard
         Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LinePattern = LinePattern.Dash
         Chart.ChartCrosshair.CrosshairVisualStyle.ValueYLineStyle.LineColor = Color.Indigo
 
-        Chart.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Plate", SeriesType.HorizontalBar)
-        serie1.BarWidthRatio = 8
-        '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
-        conn.Open()
-        Dim cmd As New OleDbCommand
-        cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VePlateNr from Agreement group by VePlateNr"
-        Dim rdr As OleDbDataReader
-        rdr = cmd.ExecuteReader()
-        Dim Revenues As Single
-        Dim Site As String
-        While rdr.Read()
-            Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
-            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
-        End While
-        Chart.ChartSeries.AddRange(New ChartSeries() {serie1})
-        rdr.Close()
-        conn.Close()
-
+        AddSeriesRevenues(Chart, sTitle, sSQL)
     End Sub
 
     '*************************** Series for ChartControl2: one bar per make, model, plate
     Private Sub AddSeriesRevenuesMakeAll(ByVal chartXy As ChartXy)
-        chartXy.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Make", SeriesType.HorizontalBar)
-        serie1.BarWidthRatio = 8
-        '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
-        conn.Open()
-        Dim cmd As New OleDbCommand
-        cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VeBrand from Agreement group by VeBrand"
-        Dim rdr As OleDbDataReader
-        rdr = cmd.ExecuteReader()
-        Dim Revenues As Single
-        Dim Site As String
-        While rdr.Read()
-            Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
-            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
-        End While
-        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
-        rdr.Close()
-        conn.Close()
+        AddSeriesRevenues(chartXy, "Revenue By Make", "select sum(InvoiceTotal),VeBrand from Agreement group by VeBrand")
     End Sub
 
     Private Sub AddSeriesRevenuesMake(ByVal chartXy As ChartXy, ByVal sMake As String)
-        chartXy.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Model", SeriesType.HorizontalBar)
-        serie1.BarWidthRatio = 8
-        '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
-        conn.Open()
-        Dim cmd As New OleDbCommand
-        cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VeModel from Agreement where VeBrand=? group by VeModel"
-        cmd.Parameters.AddWithValue("@VeBrand", If(sMake, ""))
-        Dim rdr As OleDbDataReader
-        rdr = cmd.ExecuteReader()
-        Dim Revenues As Single
-        Dim Site As String
-        While rdr.Read()
-            Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
-            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
-        End While
-        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
-        rdr.Close()
-        conn.Close()
+        AddSeriesRevenues(chartXy, "Revenue By Model", "select sum(InvoiceTotal),VeModel from Agreement where VeBrand=? group by VeModel", sMake)
     End Sub
 
     Private Sub AddSeriesRevenuesPlateMakeModel(ByVal chartXy As ChartXy, ByVal sMake As String, ByVal sModel As String)
-        chartXy.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Plate", SeriesType.HorizontalBar)
-        serie1.BarWidthRatio = 8
-        '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
-        conn.Open()
-        Dim cmd As New OleDbCommand
-        cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VePlateNr from Agreement where VeBrand=? and VeModel=? group by VePlateNr"
-        cmd.Parameters.AddWithValue("@VeBrand", If(sMake, ""))
-        cmd.Parameters.AddWithValue("@VeModel", If(sModel, ""))
-        Dim rdr As OleDbDataReader
-        rdr = cmd.ExecuteReader()
-        Dim Revenues As Single
-        Dim Site As String
-        While rdr.Read()
-            Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
-            serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
-        End While
-        chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
-        rdr.Close()
-        conn.Close()
+        AddSeriesRevenues(chartXy, "Revenue By Plate", "select sum(InvoiceTotal),VePlateNr from Agreement where VeBrand=? and VeModel=? group by VePlateNr", sMake, sModel)
     End Sub
 
     Private Sub AddSeriesRevenuesByClass(ByVal chartXy As ChartXy, ByVal sClass As String)
+        AddSeriesRevenues(chartXy, "Revenue By Make", "select sum(InvoiceTotal),VeBrand from Agreement where VeClass=? group by VeBrand", sClass)
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the chart's series with one horizontal bar per row of sSQL (revenue, label); the
+    ''' values fill the ? of sSQL in order.
+    ''' </summary>
+    Private Sub AddSeriesRevenues(ByVal chartXy As ChartXy, ByVal sTitle As String, ByVal sSQL As String, ByVal ParamArray values() As String)
         chartXy.ChartSeries.Clear()
-        Dim serie1 As New ChartSeries("Revenue By Make", SeriesType.HorizontalBar)
+        Dim serie1 As New ChartSeries(sTitle, SeriesType.HorizontalBar)
         serie1.BarWidthRatio = 8
         '*************************** Query
         Dim conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
-        cmd.CommandText = "select sum(InvoiceTotal),VeBrand from Agreement where VeClass=? group by VeBrand"
-        cmd.Parameters.AddWithValue("@VeClass", If(sClass, ""))
+        cmd.CommandText = sSQL
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(values(i), ""))
+        Next
         Dim rdr As OleDbDataReader
         rdr = cmd.ExecuteReader()
         Dim Revenues As Single
