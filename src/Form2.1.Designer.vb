@@ -18,6 +18,8 @@ Partial Class Form2
 
     ' Part 1 of the designer code: it creates every control, lays out the side bar and the tab pages
     ' that Part2 and Part3 do not, then runs Part2 and Part3 for the rest of the properties.
+    ' Each picture button stands just above the caption that opens the same screen, and one with no
+    ' such caption is hidden; those that frmMain.DisableMenu switches on start disabled, as PictureBox131.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
@@ -843,70 +845,81 @@ Partial Class Form2
         '
         'PictureBox2
         '
-        Me.PictureBox2.Location = New System.Drawing.Point(20, 700)
+        Me.PictureBox2.Enabled = False
+        Me.PictureBox2.Location = New System.Drawing.Point(209, 51)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox3
         '
-        Me.PictureBox3.Location = New System.Drawing.Point(130, 700)
+        Me.PictureBox3.Enabled = False
+        Me.PictureBox3.Location = New System.Drawing.Point(64, 51)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox4
         '
-        Me.PictureBox4.Location = New System.Drawing.Point(240, 700)
+        Me.PictureBox4.Enabled = False
+        Me.PictureBox4.Location = New System.Drawing.Point(68, 156)
         Me.PictureBox4.Name = "PictureBox4"
         Me.PictureBox4.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox5
         '
-        Me.PictureBox5.Location = New System.Drawing.Point(350, 700)
+        Me.PictureBox5.Enabled = False
+        Me.PictureBox5.Location = New System.Drawing.Point(213, 156)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox6
         '
-        Me.PictureBox6.Location = New System.Drawing.Point(460, 700)
+        Me.PictureBox6.Enabled = False
+        Me.PictureBox6.Location = New System.Drawing.Point(376, 156)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox7
         '
-        Me.PictureBox7.Location = New System.Drawing.Point(570, 700)
+        Me.PictureBox7.Enabled = False
+        Me.PictureBox7.Location = New System.Drawing.Point(215, 263)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox8
         '
+        Me.PictureBox8.Enabled = False
         Me.PictureBox8.Location = New System.Drawing.Point(680, 700)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox8.Visible = False
         '
         'PictureBox9
         '
-        Me.PictureBox9.Location = New System.Drawing.Point(790, 700)
+        Me.PictureBox9.Enabled = False
+        Me.PictureBox9.Location = New System.Drawing.Point(373, 51)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox10
         '
-        Me.PictureBox10.Location = New System.Drawing.Point(20, 700)
+        Me.PictureBox10.Enabled = False
+        Me.PictureBox10.Location = New System.Drawing.Point(209, 46)
         Me.PictureBox10.Name = "PictureBox10"
         Me.PictureBox10.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox10.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox12
         '
-        Me.PictureBox12.Location = New System.Drawing.Point(130, 700)
+        Me.PictureBox12.Enabled = False
+        Me.PictureBox12.Location = New System.Drawing.Point(62, 46)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -917,6 +930,7 @@ Partial Class Form2
         Me.PictureBox36.Name = "PictureBox36"
         Me.PictureBox36.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox36.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox36.Visible = False
         '
         'PictureBox41
         '
@@ -924,6 +938,7 @@ Partial Class Form2
         Me.PictureBox41.Name = "PictureBox41"
         Me.PictureBox41.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox41.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox41.Visible = False
         '
         'PictureBox42
         '
@@ -931,6 +946,7 @@ Partial Class Form2
         Me.PictureBox42.Name = "PictureBox42"
         Me.PictureBox42.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox42.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox42.Visible = False
         '
         'PictureBox43
         '
@@ -938,13 +954,16 @@ Partial Class Form2
         Me.PictureBox43.Name = "PictureBox43"
         Me.PictureBox43.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox43.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox43.Visible = False
         '
         'PictureBox44
         '
+        Me.PictureBox44.Enabled = False
         Me.PictureBox44.Location = New System.Drawing.Point(20, 700)
         Me.PictureBox44.Name = "PictureBox44"
         Me.PictureBox44.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox44.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox44.Visible = False
         '
         'PictureBox45
         '
@@ -952,6 +971,7 @@ Partial Class Form2
         Me.PictureBox45.Name = "PictureBox45"
         Me.PictureBox45.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox45.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox45.Visible = False
         '
         'PictureBox46
         '
@@ -959,13 +979,16 @@ Partial Class Form2
         Me.PictureBox46.Name = "PictureBox46"
         Me.PictureBox46.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox46.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox46.Visible = False
         '
         'PictureBox47
         '
+        Me.PictureBox47.Enabled = False
         Me.PictureBox47.Location = New System.Drawing.Point(900, 700)
         Me.PictureBox47.Name = "PictureBox47"
         Me.PictureBox47.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox47.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox47.Visible = False
         '
         'PictureBox48
         '
@@ -973,6 +996,7 @@ Partial Class Form2
         Me.PictureBox48.Name = "PictureBox48"
         Me.PictureBox48.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox48.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox48.Visible = False
         '
         'PictureBox49
         '
@@ -980,6 +1004,7 @@ Partial Class Form2
         Me.PictureBox49.Name = "PictureBox49"
         Me.PictureBox49.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox49.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox49.Visible = False
         '
         'PictureBox50
         '
@@ -987,6 +1012,7 @@ Partial Class Form2
         Me.PictureBox50.Name = "PictureBox50"
         Me.PictureBox50.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox50.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox50.Visible = False
         '
         'PictureBox51
         '
@@ -994,6 +1020,7 @@ Partial Class Form2
         Me.PictureBox51.Name = "PictureBox51"
         Me.PictureBox51.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox51.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox51.Visible = False
         '
         'PictureBox52
         '
@@ -1001,6 +1028,7 @@ Partial Class Form2
         Me.PictureBox52.Name = "PictureBox52"
         Me.PictureBox52.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox52.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox52.Visible = False
         '
         'PictureBox53
         '
@@ -1008,6 +1036,7 @@ Partial Class Form2
         Me.PictureBox53.Name = "PictureBox53"
         Me.PictureBox53.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox53.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox53.Visible = False
         '
         'PictureBox54
         '
@@ -1015,6 +1044,7 @@ Partial Class Form2
         Me.PictureBox54.Name = "PictureBox54"
         Me.PictureBox54.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox54.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox54.Visible = False
         '
         'PictureBox55
         '
@@ -1022,6 +1052,7 @@ Partial Class Form2
         Me.PictureBox55.Name = "PictureBox55"
         Me.PictureBox55.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox55.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox55.Visible = False
         '
         'PictureBox56
         '
@@ -1029,6 +1060,7 @@ Partial Class Form2
         Me.PictureBox56.Name = "PictureBox56"
         Me.PictureBox56.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox56.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox56.Visible = False
         '
         'PictureBox57
         '
@@ -1036,6 +1068,7 @@ Partial Class Form2
         Me.PictureBox57.Name = "PictureBox57"
         Me.PictureBox57.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox57.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox57.Visible = False
         '
         'PictureBox59
         '
@@ -1043,6 +1076,7 @@ Partial Class Form2
         Me.PictureBox59.Name = "PictureBox59"
         Me.PictureBox59.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox59.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox59.Visible = False
         '
         'PictureBox67
         '
@@ -1050,6 +1084,7 @@ Partial Class Form2
         Me.PictureBox67.Name = "PictureBox67"
         Me.PictureBox67.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox67.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox67.Visible = False
         '
         'PictureBox69
         '
@@ -1057,13 +1092,16 @@ Partial Class Form2
         Me.PictureBox69.Name = "PictureBox69"
         Me.PictureBox69.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox69.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox69.Visible = False
         '
         'PictureBox70
         '
+        Me.PictureBox70.Enabled = False
         Me.PictureBox70.Location = New System.Drawing.Point(240, 700)
         Me.PictureBox70.Name = "PictureBox70"
         Me.PictureBox70.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox70.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox70.Visible = False
         '
         'PictureBox71
         '
@@ -1071,24 +1109,28 @@ Partial Class Form2
         Me.PictureBox71.Name = "PictureBox71"
         Me.PictureBox71.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox71.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox71.Visible = False
         '
         'PictureBox72
         '
-        Me.PictureBox72.Location = New System.Drawing.Point(20, 700)
+        Me.PictureBox72.Enabled = False
+        Me.PictureBox72.Location = New System.Drawing.Point(193, 70)
         Me.PictureBox72.Name = "PictureBox72"
         Me.PictureBox72.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox72.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox74
         '
-        Me.PictureBox74.Location = New System.Drawing.Point(130, 700)
+        Me.PictureBox74.Enabled = False
+        Me.PictureBox74.Location = New System.Drawing.Point(250, 198)
         Me.PictureBox74.Name = "PictureBox74"
         Me.PictureBox74.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox74.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox76
         '
-        Me.PictureBox76.Location = New System.Drawing.Point(240, 700)
+        Me.PictureBox76.Enabled = False
+        Me.PictureBox76.Location = New System.Drawing.Point(55, 70)
         Me.PictureBox76.Name = "PictureBox76"
         Me.PictureBox76.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox76.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1099,6 +1141,7 @@ Partial Class Form2
         Me.PictureBox77.Name = "PictureBox77"
         Me.PictureBox77.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox77.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox77.Visible = False
         '
         'PictureBox78
         '
@@ -1106,6 +1149,7 @@ Partial Class Form2
         Me.PictureBox78.Name = "PictureBox78"
         Me.PictureBox78.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox78.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox78.Visible = False
         '
         'PictureBox79
         '
@@ -1113,6 +1157,7 @@ Partial Class Form2
         Me.PictureBox79.Name = "PictureBox79"
         Me.PictureBox79.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox79.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox79.Visible = False
         '
         'PictureBox80
         '
@@ -1120,6 +1165,7 @@ Partial Class Form2
         Me.PictureBox80.Name = "PictureBox80"
         Me.PictureBox80.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox80.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox80.Visible = False
         '
         'PictureBox81
         '
@@ -1127,10 +1173,12 @@ Partial Class Form2
         Me.PictureBox81.Name = "PictureBox81"
         Me.PictureBox81.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox81.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox81.Visible = False
         '
         'PictureBox82
         '
-        Me.PictureBox82.Location = New System.Drawing.Point(570, 700)
+        Me.PictureBox82.Enabled = False
+        Me.PictureBox82.Location = New System.Drawing.Point(399, 198)
         Me.PictureBox82.Name = "PictureBox82"
         Me.PictureBox82.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox82.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1141,6 +1189,11 @@ Partial Class Form2
         Me.PictureBox83.Name = "PictureBox83"
         Me.PictureBox83.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox83.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox83.Visible = False
+        '
+        'PictureBox84
+        '
+        Me.PictureBox84.Visible = False
         '
         'PictureBox85
         '
@@ -1148,6 +1201,7 @@ Partial Class Form2
         Me.PictureBox85.Name = "PictureBox85"
         Me.PictureBox85.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox85.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox85.Visible = False
         '
         'PictureBox87
         '
@@ -1155,6 +1209,7 @@ Partial Class Form2
         Me.PictureBox87.Name = "PictureBox87"
         Me.PictureBox87.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox87.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox87.Visible = False
         '
         'PictureBox89
         '
@@ -1162,6 +1217,7 @@ Partial Class Form2
         Me.PictureBox89.Name = "PictureBox89"
         Me.PictureBox89.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox89.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox89.Visible = False
         '
         'PictureBox91
         '
@@ -1169,6 +1225,7 @@ Partial Class Form2
         Me.PictureBox91.Name = "PictureBox91"
         Me.PictureBox91.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox91.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox91.Visible = False
         '
         'PictureBox93
         '
@@ -1176,6 +1233,7 @@ Partial Class Form2
         Me.PictureBox93.Name = "PictureBox93"
         Me.PictureBox93.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox93.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox93.Visible = False
         '
         'PictureBox95
         '
@@ -1183,6 +1241,7 @@ Partial Class Form2
         Me.PictureBox95.Name = "PictureBox95"
         Me.PictureBox95.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox95.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox95.Visible = False
         '
         'PictureBox97
         '
@@ -1190,6 +1249,7 @@ Partial Class Form2
         Me.PictureBox97.Name = "PictureBox97"
         Me.PictureBox97.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox97.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox97.Visible = False
         '
         'PictureBox99
         '
@@ -1197,13 +1257,16 @@ Partial Class Form2
         Me.PictureBox99.Name = "PictureBox99"
         Me.PictureBox99.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox99.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox99.Visible = False
         '
         'PictureBox100
         '
+        Me.PictureBox100.Enabled = False
         Me.PictureBox100.Location = New System.Drawing.Point(460, 700)
         Me.PictureBox100.Name = "PictureBox100"
         Me.PictureBox100.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox100.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox100.Visible = False
         '
         'PictureBox101
         '
@@ -1211,17 +1274,20 @@ Partial Class Form2
         Me.PictureBox101.Name = "PictureBox101"
         Me.PictureBox101.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox101.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox101.Visible = False
         '
         'PictureBox102
         '
-        Me.PictureBox102.Location = New System.Drawing.Point(570, 700)
+        Me.PictureBox102.Enabled = False
+        Me.PictureBox102.Location = New System.Drawing.Point(331, 83)
         Me.PictureBox102.Name = "PictureBox102"
         Me.PictureBox102.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox102.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
         'PictureBox103
         '
-        Me.PictureBox103.Location = New System.Drawing.Point(20, 800)
+        Me.PictureBox103.Enabled = False
+        Me.PictureBox103.Location = New System.Drawing.Point(373, 263)
         Me.PictureBox103.Name = "PictureBox103"
         Me.PictureBox103.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox103.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1232,10 +1298,11 @@ Partial Class Form2
         Me.PictureBox105.Name = "PictureBox105"
         Me.PictureBox105.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox105.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox105.Visible = False
         '
         'PictureBox106
         '
-        Me.PictureBox106.Location = New System.Drawing.Point(680, 700)
+        Me.PictureBox106.Location = New System.Drawing.Point(557, 83)
         Me.PictureBox106.Name = "PictureBox106"
         Me.PictureBox106.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox106.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1246,6 +1313,7 @@ Partial Class Form2
         Me.PictureBox107.Name = "PictureBox107"
         Me.PictureBox107.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox107.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox107.Visible = False
         '
         'PictureBox110
         '
@@ -1253,13 +1321,16 @@ Partial Class Form2
         Me.PictureBox110.Name = "PictureBox110"
         Me.PictureBox110.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox110.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox110.Visible = False
         '
         'PictureBox111
         '
+        Me.PictureBox111.Enabled = False
         Me.PictureBox111.Location = New System.Drawing.Point(460, 800)
         Me.PictureBox111.Name = "PictureBox111"
         Me.PictureBox111.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox111.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox111.Visible = False
         '
         'PictureBox112
         '
@@ -1267,6 +1338,7 @@ Partial Class Form2
         Me.PictureBox112.Name = "PictureBox112"
         Me.PictureBox112.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox112.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox112.Visible = False
         '
         'PictureBox113
         '
@@ -1274,13 +1346,16 @@ Partial Class Form2
         Me.PictureBox113.Name = "PictureBox113"
         Me.PictureBox113.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox113.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox113.Visible = False
         '
         'PictureBox114
         '
+        Me.PictureBox114.Enabled = False
         Me.PictureBox114.Location = New System.Drawing.Point(790, 800)
         Me.PictureBox114.Name = "PictureBox114"
         Me.PictureBox114.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox114.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox114.Visible = False
         '
         'PictureBox115
         '
@@ -1288,6 +1363,7 @@ Partial Class Form2
         Me.PictureBox115.Name = "PictureBox115"
         Me.PictureBox115.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox115.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox115.Visible = False
         '
         'PictureBox122
         '
@@ -1295,13 +1371,16 @@ Partial Class Form2
         Me.PictureBox122.Name = "PictureBox122"
         Me.PictureBox122.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox122.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox122.Visible = False
         '
         'PictureBox136
         '
+        Me.PictureBox136.Enabled = False
         Me.PictureBox136.Location = New System.Drawing.Point(20, 800)
         Me.PictureBox136.Name = "PictureBox136"
         Me.PictureBox136.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox136.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox136.Visible = False
         '
         'PictureBox142
         '
@@ -1309,6 +1388,7 @@ Partial Class Form2
         Me.PictureBox142.Name = "PictureBox142"
         Me.PictureBox142.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox142.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox142.Visible = False
         '
         'PictureBox143
         '
@@ -1316,13 +1396,16 @@ Partial Class Form2
         Me.PictureBox143.Name = "PictureBox143"
         Me.PictureBox143.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox143.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox143.Visible = False
         '
         'PictureBox144
         '
+        Me.PictureBox144.Enabled = False
         Me.PictureBox144.Location = New System.Drawing.Point(20, 750)
         Me.PictureBox144.Name = "PictureBox144"
         Me.PictureBox144.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox144.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox144.Visible = False
         '
         'PictureBox145
         '
@@ -1330,6 +1413,7 @@ Partial Class Form2
         Me.PictureBox145.Name = "PictureBox145"
         Me.PictureBox145.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox145.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox145.Visible = False
         '
         'PictureBox146
         '
@@ -1337,20 +1421,25 @@ Partial Class Form2
         Me.PictureBox146.Name = "PictureBox146"
         Me.PictureBox146.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox146.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox146.Visible = False
         '
         'PictureBox148
         '
+        Me.PictureBox148.Enabled = False
         Me.PictureBox148.Location = New System.Drawing.Point(130, 800)
         Me.PictureBox148.Name = "PictureBox148"
         Me.PictureBox148.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox148.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox148.Visible = False
         '
         'PictureBox149
         '
+        Me.PictureBox149.Enabled = False
         Me.PictureBox149.Location = New System.Drawing.Point(240, 800)
         Me.PictureBox149.Name = "PictureBox149"
         Me.PictureBox149.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox149.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox149.Visible = False
         '
         'PictureBox150
         '
@@ -1358,13 +1447,16 @@ Partial Class Form2
         Me.PictureBox150.Name = "PictureBox150"
         Me.PictureBox150.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox150.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox150.Visible = False
         '
         'PictureBox154
         '
+        Me.PictureBox154.Enabled = False
         Me.PictureBox154.Location = New System.Drawing.Point(460, 800)
         Me.PictureBox154.Name = "PictureBox154"
         Me.PictureBox154.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox154.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox154.Visible = False
         '
         'PictureBox155
         '
@@ -1372,6 +1464,7 @@ Partial Class Form2
         Me.PictureBox155.Name = "PictureBox155"
         Me.PictureBox155.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox155.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox155.Visible = False
         '
         'PictureBox156
         '
@@ -1379,6 +1472,7 @@ Partial Class Form2
         Me.PictureBox156.Name = "PictureBox156"
         Me.PictureBox156.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox156.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox156.Visible = False
         '
         'PictureBox200
         '
@@ -1386,6 +1480,7 @@ Partial Class Form2
         Me.PictureBox200.Name = "PictureBox200"
         Me.PictureBox200.Size = New System.Drawing.Size(41, 44)
         Me.PictureBox200.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox200.Visible = False
         InitializeComponentPart2()
         InitializeComponentPart3()
         '

@@ -784,7 +784,8 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ButtonItem2_Click(sender As Object, e As EventArgs) Handles ButtonItem2.Click
-
+        frmReservationShow.MdiParent = frmMain
+        frmReservationShow.Show()
     End Sub
 
     Private Sub Label93_Click_1(sender As Object, e As EventArgs) Handles Label93.Click

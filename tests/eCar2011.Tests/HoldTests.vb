@@ -13,8 +13,13 @@ Public Class HoldTests
     <Fact>
     Public Sub AddingAHoldWritesAReservationRow()
         Dim make = Unique("MK"), plate = Unique("P")
-        AddVehicle(db, make, Unique("MD"), plate)
+        Dim nr = SaveHold(db, make, plate)
+        Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, nr))
+    End Sub
 
+    ''' <summary>Holds a new vehicle of the make, chosen on frmNewReservation's calendar, for days 10 to 12 from now; returns the reservation number.</summary>
+    Friend Shared Function SaveHold(db As StandIn, make As String, plate As String) As String
+        AddVehicle(db, make, Unique("MD"), plate)
         Using f As New eCar2011.frmNewReservation, d As New Dialogs
             f.Show()
             f.ComboBox3.Text = make
@@ -23,7 +28,7 @@ Public Class HoldTests
             f.DateTimePicker2.Value = Today.AddDays(12)
             f.Button4.PerformClick()
             Assert.Equal(New String() {"预留完成."}, d.Messages.ToArray())
-            Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, f.TextBox2.Text))
+            Return f.TextBox2.Text
         End Using
-    End Sub
+    End Function
 End Class

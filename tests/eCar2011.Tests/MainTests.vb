@@ -2,7 +2,8 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The start: frmLogin signs the user in and keeps the user's fields for the screens; then frmMain: it enables what the permission list grants, shows Form2, raises a desktop
+''' The start: frmLogin signs the user in and keeps the user's fields for the screens; then frmMain: it enables what the permission list grants, shows Form2 (its picture buttons
+''' inside their tab pages, its side bar's 预订信息 opening the holds list), raises a desktop
 ''' alert for each accepted online order, and records the logout when it closes.
 ''' </summary>
 <Collection("db")>
@@ -82,6 +83,35 @@ Public Class MainTests
         Assert.False(main.ToolStripButton2.Enabled)
         Assert.False(home.PictureBox75.Enabled)
         Assert.False(home.sideBarPanelItem2.SubItems.Item(2).Enabled)
+        Assert.False(home.PictureBox102.Enabled)
+        CloseMain(main)
+    End Sub
+
+    <Fact>
+    Public Sub AdminMayOpenPermissionsAndEachPictureButtonLiesInsideItsTabPage()
+        Dim main = OpenMain(AllPowers())
+        Dim home = eCar2011.My.MyProject.Forms.Form2
+        Assert.True(home.PictureBox102.Enabled)
+        For Each page As TabPage In home.TabControl1.TabPages
+            home.TabControl1.SelectedTab = page
+            For Each pb In page.Controls.OfType(Of PictureBox)().Where(Function(p) p.Visible)
+                Assert.True(page.ClientRectangle.Contains(pb.Bounds), pb.Name & " " & pb.Bounds.ToString())
+            Next
+        Next
+        CloseMain(main)
+    End Sub
+
+    <Fact>
+    Public Sub TheBookingSideBarItemListsASavedHold()
+        Dim plate = Fleet.Unique("P")
+        HoldTests.SaveHold(db, Fleet.Unique("MK"), plate)
+        Dim main = OpenMain(AllPowers())
+        Dim bar = eCar2011.My.MyProject.Forms.Form2.sideBar1
+        bar.Controls.OfType(Of Button)().Single(Function(b) b.Text = "预订与合同").PerformClick()
+        bar.Controls.OfType(Of Panel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "预订信息").PerformClick()
+        Dim list = eCar2011.My.MyProject.Forms.frmReservationShow
+        Assert.Same(main, list.MdiParent)
+        Assert.Contains(list.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) plate.Equals(r.Cells("PlateNumberDataGridViewTextBoxColumn").Value))
         CloseMain(main)
     End Sub
 
