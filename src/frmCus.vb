@@ -244,11 +244,12 @@ Public Class frmCus
 
 
     ''' <summary>
-    ''' Clears the number and returns focus to it when the number is already in use.
+    ''' Clears the number and returns focus to it when another customer has it; while editing (Button4
+    ''' shown), the edited customer's own stored number is not refused.
     ''' </summary>
     Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomerNumberTextBox.LostFocus
         Call NShowByMC(CustomerNumberTextBox.Text)
-        If TextBox1.Text <> "" Then
+        If TextBox1.Text <> "" And Not (Button4.Visible AndAlso CustomerNumberTextBox.Text = CustomerBindingSource.Current.Row("CustomerNumber", DataRowVersion.Original).ToString) Then
             MsgBox("客户编号不能重复!", vbExclamation + vbOK, "Message")
             CustomerNumberTextBox.Text = ""
             TextBox1.Text = ""

@@ -189,28 +189,28 @@ Public Class frmEmployee
             MySheet = Nothing
             MyBook = oXL.Workbooks.Add()
             MySheet = MyBook.Worksheets("sheet1")
-            ' List item i is written to sheet row i + 1, e.g. item 0 goes to row 1. Column a gets
-            ' the index, b the name, and c to m get sub-items 1 to 11.
+            ' List item i is written to sheet row i + 2, below the headings, e.g. item 0 goes to row 2.
+            ' Column a gets the index, b the name, and c to m get sub-items 1 to 11.
             For i = 0 To lstEmployee.Items.Count - 1
 
-                oXL.Range("a" + CStr(i + 1)).Value = i
-                oXL.Range("b" + CStr(i + 1)).Value = lstEmployee.Items(i).Text
-                oXL.Range("c" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(1).Text
+                oXL.Range("a" + CStr(i + 2)).Value = i
+                oXL.Range("b" + CStr(i + 2)).Value = lstEmployee.Items(i).Text
+                oXL.Range("c" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(1).Text
 
-                oXL.Range("d" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(2).Text
-                oXL.Range("e" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(3).Text
-                oXL.Range("f" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(4).Text
-                oXL.Range("g" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(5).Text
+                oXL.Range("d" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(2).Text
+                oXL.Range("e" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(3).Text
+                oXL.Range("f" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(4).Text
+                oXL.Range("g" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(5).Text
 
-                oXL.Range("h" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(6).Text
-                oXL.Range("i" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(7).Text
-                oXL.Range("j" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(8).Text
-                oXL.Range("k" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(9).Text
-                oXL.Range("l" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(10).Text
-                oXL.Range("m" + CStr(i + 1)).Value = lstEmployee.Items(i).SubItems(11).Text
+                oXL.Range("h" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(6).Text
+                oXL.Range("i" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(7).Text
+                oXL.Range("j" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(8).Text
+                oXL.Range("k" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(9).Text
+                oXL.Range("l" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(10).Text
+                oXL.Range("m" + CStr(i + 2)).Value = lstEmployee.Items(i).SubItems(11).Text
 
             Next
-            ' These labels are written after the data loop, so row 1 of the saved file holds them.
+            ' Row 1 holds the headings, each over the column its sub-item goes to.
             oXL.Range("a1").Value = "Employee#"
             oXL.Range("b1").Value = "Employee Name"
 
@@ -220,10 +220,10 @@ Public Class frmEmployee
             oXL.Range("e1").Value = "Location"
             oXL.Range("f1").Value = "Social insurance number"
             oXL.Range("g1").Value = "Address"
-            oXL.Range("h1").Value = "Cell Phone"
-            oXL.Range("i1").Value = "Email"
+            oXL.Range("h1").Value = "Date of hire"
+            oXL.Range("i1").Value = "Cell Phone"
 
-            oXL.Range("j1").Value = "Date of hire"
+            oXL.Range("j1").Value = "Email"
             oXL.Range("k1").Value = "Emergency Contact"
             oXL.Range("l1").Value = "Status"
             oXL.Range("m1").Value = "Notes"

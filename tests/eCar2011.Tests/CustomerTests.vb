@@ -47,6 +47,10 @@ Public Class CustomerTests
         Using d As New Dialogs
             Dim f = AddAndFind(New eCar2011.frmCus, name)
             f.ToolStripButton2.PerformClick()
+            ' Past 客户编号, as a user tabs through the fields: its own number is not a duplicate.
+            f.Activate()
+            f.CustomerNumberTextBox.Focus()
+            f.AddressTextBox.Focus()
             f.AddressTextBox.Text = "解放路2号"
             f.Button4.PerformClick()
             Assert.Contains("该项记录成功修改。", d.Messages)

@@ -58,4 +58,26 @@ Public Class EmployeeTests
         Assert.Single(found)
         Assert.Equal(sex, found(0).SubItems(1).Text)
     End Sub
+
+    <Fact>
+    Public Sub ExportWritesEveryListedEmployeeUnderItsHeading()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("E") & ".xls")
+        eCar2011.My.MyProject.Forms.frmLogin.Label3.Text = AllPowers()
+        Dim list = eCar2011.My.MyProject.Forms.frmEmployee
+        list.Show()
+        Using d As New Dialogs
+            ' Mono's save dialog: the file name box, then its Save button.
+            d.OnDialog = Sub(f)
+                             f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                             CType(f.AcceptButton, Button).PerformClick()
+                         End Sub
+            list.ToolStripButton3.PerformClick()
+        End Using
+        Dim items = list.lstEmployee.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)).ToList()
+        list.Close()
+        Dim rows = IO.File.ReadAllLines(path).Select(Function(l) l.Split(vbTab)).ToList()
+        ' Columns b to m hold the name and sub-items 1 to 11; h to j are 入职日期, 手机 and Email.
+        Assert.Equal({"Date of hire", "Cell Phone", "Email"}, rows(0).Skip(7).Take(3))
+        Assert.Equal(items, rows.Skip(1).Select(Function(r) r.Skip(1)))
+    End Sub
 End Class

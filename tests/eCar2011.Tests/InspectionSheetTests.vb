@@ -43,6 +43,7 @@ Public Class InspectionSheetTests
                     sheet.TextBox1.Text = "张三"
                     sheet.ComboBox1.Text = "N"
                     sheet.ComboBox42.Text = "×"
+                    sheet.ComboBox54.Text = "N"
                     sheet.Button8.PerformClick()
                     sheet.Button1.PerformClick()
                     sheet.Button2.PerformClick()
@@ -52,7 +53,7 @@ Public Class InspectionSheetTests
         End Using
         Assert.Contains(show.ECar2011DataSet1.YCD, Function(r) r("HTBH").Equals(contract))
         show = Search("合同编号", contract)
-        Assert.Equal({"京A-P1", "张三", "11", "N", "×"}, {show.SNComboBox.Text, show.TextBox1.Text, show.TextBox59.Text, show.ComboBox1.Text, show.ComboBox42.Text})
+        Assert.Equal({"京A-P1", "张三", "11", "N", "×", "N"}, {show.SNComboBox.Text, show.TextBox1.Text, show.TextBox59.Text, show.ComboBox1.Text, show.ComboBox42.Text, show.ComboBox26.Text})
         show.Close()
     End Sub
 
