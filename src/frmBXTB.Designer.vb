@@ -266,6 +266,7 @@ Partial Class frmBXTB
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(169, 46)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(169, 0)
         '
         'ToolStripButton5
         '

@@ -268,6 +268,7 @@ Partial Class frmOtherFee
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(79, 48)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(79, 0)
         '
         'ToolStripButton5
         '

@@ -225,6 +225,7 @@ Partial Class frmPaymentsList
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(129, 46)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(129, 0)
         '
         'ToolStripSeparator2
         '

@@ -469,6 +469,7 @@ Partial Class frmPowers
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(120, 25)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripButton5
         '
@@ -491,6 +492,7 @@ Partial Class frmPowers
         '
         Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
         Me.ToolStripTextBox2.Size = New System.Drawing.Size(120, 25)
+        Me.ToolStripTextBox2.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripLabel3
         '
@@ -502,6 +504,7 @@ Partial Class frmPowers
         '
         Me.ToolStripTextBox3.Name = "ToolStripTextBox3"
         Me.ToolStripTextBox3.Size = New System.Drawing.Size(120, 25)
+        Me.ToolStripTextBox3.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripButton2
         '
@@ -3681,6 +3684,7 @@ Partial Class frmPowers
         '
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.Size = New System.Drawing.Size(120, 25)
+        Me.ToolStripTextBox4.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripButton1
         '

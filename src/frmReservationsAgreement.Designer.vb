@@ -477,6 +477,7 @@ Partial Class frmReservationsAgreement
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(150, 25)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         '
         'ToolStripButton5
         '

@@ -1008,6 +1008,7 @@ Partial Class frmVehicle
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(119, 48)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(119, 0)
         '
         'ToolStripButton5
         '

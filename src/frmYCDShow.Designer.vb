@@ -1027,6 +1027,7 @@ Partial Class frmYCDShow
         Me.ToolStripTextBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(120, 48)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(120, 0)
         '
         'ToolStripButton5
         '

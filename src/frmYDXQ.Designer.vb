@@ -574,6 +574,7 @@ Partial Class frmYDXQ
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(79, 46)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(79, 0)
         '
         'ToolStripButton5
         '

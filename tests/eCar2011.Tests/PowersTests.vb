@@ -49,4 +49,14 @@ Public Class PowersTests
         f.Close()
         Assert.Equal(New Object() {True, True, False, name}, saved)
     End Sub
+
+    <Fact>
+    Public Sub LoginNameBoxHasItsWidth()
+        eCar2011.My.MyProject.Forms.frmLogin.Label3.Text = AllPowers()
+        Dim f = eCar2011.My.MyProject.Forms.frmPowers
+        f.Show()
+        Dim width = f.ToolStripTextBox2.Width
+        f.Close()
+        Assert.True(width > 0)
+    End Sub
 End Class
