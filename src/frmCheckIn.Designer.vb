@@ -723,7 +723,7 @@ Partial Class frmCheckIn
         '
         'TextBox33
         '
-        Me.TextBox33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox33.Location = New System.Drawing.Point(792, 134)
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.ReadOnly = True
@@ -740,7 +740,7 @@ Partial Class frmCheckIn
         '
         'TextBox34
         '
-        Me.TextBox34.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox34.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox34.Location = New System.Drawing.Point(792, 162)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.ReadOnly = True
@@ -757,7 +757,7 @@ Partial Class frmCheckIn
         '
         'TextBox48
         '
-        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox48.Location = New System.Drawing.Point(792, 190)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.ReadOnly = True
@@ -774,7 +774,7 @@ Partial Class frmCheckIn
         '
         'TextBox30
         '
-        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox30.Location = New System.Drawing.Point(792, 218)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.ReadOnly = True
@@ -791,7 +791,7 @@ Partial Class frmCheckIn
         '
         'TextBox9
         '
-        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox9.Location = New System.Drawing.Point(792, 246)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.ReadOnly = True
@@ -824,7 +824,7 @@ Partial Class frmCheckIn
         '
         'TextBox35
         '
-        Me.TextBox35.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox35.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox35.Location = New System.Drawing.Point(792, 302)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.ReadOnly = True
@@ -841,7 +841,7 @@ Partial Class frmCheckIn
         '
         'TextBox41
         '
-        Me.TextBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox41.Location = New System.Drawing.Point(792, 330)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.ReadOnly = True

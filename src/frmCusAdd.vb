@@ -78,6 +78,6 @@ Public Class frmCusAdd
     End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dispose()
+        Close()
     End Sub
 End Class

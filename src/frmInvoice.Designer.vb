@@ -475,7 +475,7 @@ Partial Class frmInvoice
         '
         'TextBox10
         '
-        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox10.Location = New System.Drawing.Point(600, 385)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True
@@ -492,7 +492,7 @@ Partial Class frmInvoice
         '
         'TextBox52
         '
-        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox52.Location = New System.Drawing.Point(600, 415)
         Me.TextBox52.Name = "TextBox52"
         Me.TextBox52.ReadOnly = True
@@ -509,7 +509,7 @@ Partial Class frmInvoice
         '
         'TextBox54
         '
-        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox54.Location = New System.Drawing.Point(600, 445)
         Me.TextBox54.Name = "TextBox54"
         Me.TextBox54.ReadOnly = True
@@ -526,7 +526,7 @@ Partial Class frmInvoice
         '
         'TextBox56
         '
-        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox56.Location = New System.Drawing.Point(600, 475)
         Me.TextBox56.Name = "TextBox56"
         Me.TextBox56.ReadOnly = True
@@ -543,7 +543,7 @@ Partial Class frmInvoice
         '
         'TextBox11
         '
-        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox11.Location = New System.Drawing.Point(600, 505)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.ReadOnly = True
@@ -560,7 +560,7 @@ Partial Class frmInvoice
         '
         'TextBox48
         '
-        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox48.Location = New System.Drawing.Point(600, 535)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.ReadOnly = True
@@ -577,7 +577,7 @@ Partial Class frmInvoice
         '
         'TextBox12
         '
-        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox12.Location = New System.Drawing.Point(600, 565)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.ReadOnly = True
@@ -594,7 +594,7 @@ Partial Class frmInvoice
         '
         'TextBox6
         '
-        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox6.Location = New System.Drawing.Point(600, 595)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.ReadOnly = True
@@ -611,7 +611,7 @@ Partial Class frmInvoice
         '
         'TextBox14
         '
-        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox14.Location = New System.Drawing.Point(600, 625)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.ReadOnly = True
@@ -628,7 +628,7 @@ Partial Class frmInvoice
         '
         'TextBox15
         '
-        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox15.Location = New System.Drawing.Point(600, 655)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.ReadOnly = True
@@ -645,7 +645,7 @@ Partial Class frmInvoice
         '
         'TextBox13
         '
-        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox13.Location = New System.Drawing.Point(600, 685)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.ReadOnly = True

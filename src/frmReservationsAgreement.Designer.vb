@@ -1219,7 +1219,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox16
         '
-        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True))
+        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DepositAmount", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox16.Location = New System.Drawing.Point(406, 651)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
@@ -1268,7 +1268,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox19
         '
-        Me.TextBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DayR", True))
+        Me.TextBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DayR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox19.Location = New System.Drawing.Point(714, 300)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
@@ -1285,7 +1285,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox20
         '
-        Me.TextBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "HourlyR", True))
+        Me.TextBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "HourlyR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox20.Location = New System.Drawing.Point(714, 327)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.ReadOnly = True
@@ -1302,7 +1302,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox21
         '
-        Me.TextBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "WeeklyR", True))
+        Me.TextBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "WeeklyR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox21.Location = New System.Drawing.Point(714, 354)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.ReadOnly = True
@@ -1319,7 +1319,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox22
         '
-        Me.TextBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "MonthlyR", True))
+        Me.TextBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "MonthlyR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox22.Location = New System.Drawing.Point(714, 381)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.ReadOnly = True
@@ -1353,7 +1353,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox26
         '
-        Me.TextBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ExMiR", True))
+        Me.TextBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ExMiR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox26.Location = New System.Drawing.Point(714, 435)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.ReadOnly = True
@@ -1370,7 +1370,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox27
         '
-        Me.TextBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ExTiR", True))
+        Me.TextBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ExTiR", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox27.Location = New System.Drawing.Point(714, 462)
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.ReadOnly = True
@@ -1538,7 +1538,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox61
         '
-        Me.TextBox61.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True))
+        Me.TextBox61.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "GasPrice", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox61.Location = New System.Drawing.Point(714, 732)
         Me.TextBox61.Name = "TextBox61"
         Me.TextBox61.ReadOnly = True
@@ -1547,7 +1547,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox60
         '
-        Me.TextBox60.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True))
+        Me.TextBox60.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RefulOptionBindingSource, "Diesel", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox60.Location = New System.Drawing.Point(819, 732)
         Me.TextBox60.Name = "TextBox60"
         Me.TextBox60.ReadOnly = True
@@ -1572,7 +1572,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox47
         '
-        Me.TextBox47.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox47.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F2", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox47.Location = New System.Drawing.Point(1127, 300)
         Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New System.Drawing.Size(105, 23)
@@ -1596,7 +1596,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox43
         '
-        Me.TextBox43.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox43.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F3", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox43.Location = New System.Drawing.Point(1127, 327)
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(105, 23)
@@ -1620,7 +1620,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox45
         '
-        Me.TextBox45.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox45.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F4", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox45.Location = New System.Drawing.Point(1127, 354)
         Me.TextBox45.Name = "TextBox45"
         Me.TextBox45.Size = New System.Drawing.Size(105, 23)
@@ -1644,7 +1644,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox44
         '
-        Me.TextBox44.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox44.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F5", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox44.Location = New System.Drawing.Point(1127, 381)
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox44.Size = New System.Drawing.Size(105, 23)
@@ -1660,7 +1660,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox46
         '
-        Me.TextBox46.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox46.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "F1", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox46.Location = New System.Drawing.Point(1022, 408)
         Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.Size = New System.Drawing.Size(210, 23)
@@ -1685,7 +1685,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox52
         '
-        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox52.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ETHCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox52.Location = New System.Drawing.Point(1127, 435)
         Me.TextBox52.Name = "TextBox52"
         Me.TextBox52.Size = New System.Drawing.Size(105, 23)
@@ -1710,7 +1710,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox54
         '
-        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox54.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EFuelCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox54.Location = New System.Drawing.Point(1127, 462)
         Me.TextBox54.Name = "TextBox54"
         Me.TextBox54.Size = New System.Drawing.Size(105, 23)
@@ -1735,7 +1735,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox56
         '
-        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox56.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "EMCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox56.Location = New System.Drawing.Point(1127, 489)
         Me.TextBox56.Name = "TextBox56"
         Me.TextBox56.Size = New System.Drawing.Size(105, 23)
@@ -1751,7 +1751,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox58
         '
-        Me.TextBox58.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox58.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "OtherCharges", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox58.Location = New System.Drawing.Point(1022, 516)
         Me.TextBox58.Name = "TextBox58"
         Me.TextBox58.Size = New System.Drawing.Size(210, 23)
@@ -1767,7 +1767,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox28
         '
-        Me.TextBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "ChangesTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox28.Location = New System.Drawing.Point(1022, 543)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(210, 23)
@@ -1783,7 +1783,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox48
         '
-        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox48.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "DiscountTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox48.Location = New System.Drawing.Point(1022, 570)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.Size = New System.Drawing.Size(210, 23)
@@ -1799,7 +1799,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox30
         '
-        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "TaxTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox30.Location = New System.Drawing.Point(1022, 597)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New System.Drawing.Size(210, 23)
@@ -1815,7 +1815,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox42
         '
-        Me.TextBox42.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox42.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "InvoiceTotal", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox42.Location = New System.Drawing.Point(1022, 624)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(210, 23)
@@ -1831,7 +1831,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox41
         '
-        Me.TextBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox41.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountPaid", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox41.Location = New System.Drawing.Point(1022, 651)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.ReadOnly = True
@@ -1848,7 +1848,7 @@ Partial Class frmReservationsAgreement
         '
         'TextBox40
         '
-        Me.TextBox40.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0"))
+        Me.TextBox40.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgreementBindingSource, "AmountDue", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0"))
         Me.TextBox40.Location = New System.Drawing.Point(1022, 678)
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.ReadOnly = True

@@ -111,11 +111,13 @@ Public Class AgreementTests
                                  checkIn.TextBox10.Text = "6"
                                  checkIn.Button2.PerformClick()
                                  checkIn.Button3.PerformClick()
+                                 checkIn.Button4.PerformClick()
                              End If
                              If Not dialog.IsDisposed Then dialog.Close()
                          End Sub
             f.ToolStripButton13.PerformClick()
             Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
+            Assert.True(f.Enabled)
         End Using
         Assert.Equal("完成", Exec(db, "SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
         Assert.Equal(240D, CDec(Exec(db, "SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
@@ -179,11 +181,12 @@ Public Class AgreementTests
                                  Dim invoice = CType(dialog, eCar2011.frmInvoice)
                                  invoice.ComboBox4.Text = "现金"
                                  invoice.Button1.PerformClick()
+                                 invoice.Button4.PerformClick()
                              End If
-                             If Not dialog.IsDisposed Then dialog.Close()
                          End Sub
             f.ToolStripButton11.PerformClick()
             Assert.Equal(New String() {"付款成功"}, d.Messages.ToArray())
+            Assert.True(f.Enabled)
         End Using
         Assert.Equal(600D, CDec(Exec(db, "SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
         Assert.Equal(600D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))

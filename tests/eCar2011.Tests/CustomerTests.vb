@@ -206,6 +206,7 @@ Public Class CustomerTests
                          End Sub
             f.Button3.PerformClick()
             Assert.Contains("添加成功。", d.Messages)
+            Assert.True(f.Enabled)
         End Using
         f.Close()
         Assert.Equal("丙" & tag, Exec(Db, "SELECT Contract FROM Customer WHERE CustomerNumber = @p0", "K" & tag))
