@@ -36,6 +36,7 @@ Public Class frmBXTB
         Me.DescriTextBox.Text = ""
         Me.EmployeeComboBox.Text = ""
         Me.ZRRComboBox.Text = ""
+        Me.ZRRComboBox.SelectedIndex = -1
     End Sub
 #End Region
 

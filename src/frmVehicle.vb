@@ -96,6 +96,7 @@ Public Class frmVehicle
         VehicleTypeNameComboBox.Text = ""
         VehicleNameComboBox.Text = ""
         RShopNameComboBox.Text = ""
+        RShopNameComboBox.SelectedIndex = -1
         EmployeeNameComboBox.Text = ""
         StatusComboBox.Text = "待租"
 

@@ -43,6 +43,20 @@ Public Class VehicleTests
         End Using
     End Sub
 
+    ''' <summary>After 新增, the outlet (frmVehicle) and the insurer (frmBXTB) that were shown can be picked again.</summary>
+    <Fact>
+    Public Sub TheItemShownBeforeAddCanBePickedAgain()
+        Exec(Db, "INSERT INTO RepairShop (RepairShopName) VALUES (@p0); INSERT INTO BXGS (MC) VALUES (@p0)", Unique("网点"))
+        Dim v = Forms.frmVehicle, p = Forms.frmBXTB
+        v.Show() : p.Show()
+        v.RShopNameComboBox.SelectedIndex = 0 : p.ZRRComboBox.SelectedIndex = 0
+        v.ToolStripButton1.PerformClick() : p.ToolStripButton1.PerformClick()
+        v.RShopNameComboBox.SelectedIndex = 0 : p.ZRRComboBox.SelectedIndex = 0
+        Dim shown = {v.RShopNameComboBox.Text, p.ZRRComboBox.Text}
+        v.Close() : p.Close()
+        Assert.DoesNotContain("", shown)
+    End Sub
+
     <Fact>
     Public Sub VehicleIdPrintShowsTheChosenVehicle()
         Dim plate As String = "沪B" & Guid.NewGuid().ToString("N").Substring(0, 5)
