@@ -113,8 +113,10 @@ Public Class frmYDD
 
     Private Sub TextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox3.TextChanged
         ' This runs on every keystroke and on every row change, since TextBox3 is bound. Customer3
-        ' refills for the current phone, which updates TextBox13 through its binding.
-        Customer3TableAdapter.FillXZC(DataSet11.Customer3, TextBox3.Text)
+        ' refills for the current phone, which updates TextBox13 through its binding. Adding a
+        ' customer is offered only while no customer has that phone: TextBox13 keeps its old ID
+        ' when nothing is found, so the count of rows found decides.
+        Button3.Enabled = Customer3TableAdapter.FillXZC(DataSet11.Customer3, TextBox3.Text) = 0
         Customer3TableAdapter.Connection.Close()
     End Sub
 
@@ -149,12 +151,6 @@ Public Class frmYDD
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
-        ' Adding a customer is offered only while no Customer3 row matched, so TextBox13 is empty.
-        If String.IsNullOrEmpty(TextBox13.Text) Then
-            Button3.Enabled = True
-        Else
-            Button3.Enabled = False
-        End If
 
     End Sub
 

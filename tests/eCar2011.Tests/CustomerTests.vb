@@ -214,6 +214,25 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub AnOrderFromAnUnknownPhoneAfterAKnownOneOffersToAddTheCustomer()
+        Dim tag As String = Unique("")
+        NewOrder("戊" & tag, "5" & tag, "接受")
+        NewOrder("己" & tag, "6" & tag, "接受")
+        Exec(Db, "INSERT INTO Customer (Contract, DPhone) VALUES (@p0, @p1)", "戊" & tag, "5" & tag)
+        Dim f As New eCar2011.frmYDD
+        f.Show()
+        f.ToolStripComboBox1.Text = "手机"
+        Dim offered As New List(Of Boolean)
+        For Each phone In {"5" & tag, "6" & tag}
+            f.ToolStripTextBox1.Text = phone
+            f.ToolStripButton5.PerformClick()
+            offered.Add(f.Button3.Enabled)
+        Next
+        f.Close()
+        Assert.Equal({False, True}, offered)
+    End Sub
+
+    <Fact>
     Public Sub AcceptingAGroupHireRequestSavesItsStatus()
         Dim name As String = Unique("团体")
         Exec(Db, "INSERT INTO YDXQ (MC, Phone, Status) VALUES (@p0, '13900000000', '未处理')", name)
