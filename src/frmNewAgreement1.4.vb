@@ -198,6 +198,18 @@ Partial Public Class frmNewAgreement1
 
     End Sub
 
+    ''' <summary>
+    ''' 车型年款 shows the year of the purchase date that its binding gives it (Mono's Binding
+    ''' ignores a format string); frmBooking saves that text as the agreement's VeYear.
+    ''' </summary>
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
+        Try
+            TextBox8.Text = Format(CDate(TextBox8.Text), "yyyy")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub frmBook_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
