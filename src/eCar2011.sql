@@ -526,20 +526,12 @@ CREATE TABLE WelraLio (
     Notes nvarchar(200)
 );
 
-CREATE TABLE CanIn (
-    CanInID int IDENTITY(1,1) PRIMARY KEY,
-    CompanyName nvarchar(100),
-    Address nvarchar(100),
-    Zip nvarchar(50),
-    City nvarchar(50),
-    State nvarchar(50),
-    Country nvarchar(50),
-    Phone nvarchar(50),
-    Fax nvarchar(50),
-    Email nvarchar(50),
-    WebPage nvarchar(100),
-    Notes nvarchar(200)
-);
+-- The prints' company details: the row frmCompanyInfor saves to WelraLio, under a second name.
+GO
+CREATE VIEW CanIn AS
+SELECT WelraLioID AS CanInID, CompanyName, Address, Zip, City, State, Country, Phone, Fax, Email, WebPage, Notes
+FROM WelraLio;
+GO
 
 CREATE TABLE Reservation (
     ReservationNr nvarchar(50),
@@ -797,3 +789,6 @@ VALUES (N'admin', N'admin', N'管理员', N'总店', N',0,,1,,2,,3,,4,,5,,6,,7,,
 INSERT INTO WelraLio (CompanyName) VALUES (NULL);
 
 INSERT INTO GeneralOptions (Currencystring) VALUES (NULL);
+
+-- The check-in prints find the fuel level by FuelValue, in twelfths of a tank; the art is missing, so no image.
+INSERT INTO FuelLevel (FuelValue) VALUES (0), (1), (2), (3), (4), (5), (6), (7), (8), (9), (10), (11), (12);

@@ -1,7 +1,10 @@
 ' Stand-in for SQL Server: the T-SQL functions eCar2011's statements call, registered in SQLite:
-' GETDATE(), FORMAT(d, fmt), DATEPART(part, d), DATENAME(part, d), YEAR(d), MONTH(d), DAY(d).
+' GETDATE(), FORMAT(d, fmt), DATEPART(part, d), DATENAME(part, d), YEAR(d), MONTH(d), DAY(d),
+' SCOPE_IDENTITY().
 ' TSql.Translate quotes the part name and wraps the numeric ones in CAST(... AS INTEGER).
 ' STANDIN_DATE(v) is the stand-in's own: the schema's triggers keep dates in the sortable text form.
+' So are STANDIN_NUMBER(v, type), text converted for a number column, and STANDIN_IDENTITY(n), which
+' keeps the IDENTITY number a trigger hands out for SCOPE_IDENTITY().
 Imports System.Globalization
 Imports Mono.Data.Sqlite
 
@@ -17,7 +20,13 @@ Friend Module Functions
         SqliteFunction.RegisterFunction(GetType(MonthFunction))
         SqliteFunction.RegisterFunction(GetType(DayFunction))
         SqliteFunction.RegisterFunction(GetType(DateTextFunction))
+        SqliteFunction.RegisterFunction(GetType(NumberTextFunction))
+        SqliteFunction.RegisterFunction(GetType(IdentityFunction))
+        SqliteFunction.RegisterFunction(GetType(ScopeIdentityFunction))
     End Sub
+
+    ''' <summary>The IDENTITY number last handed out (one SQLite connection serves every client).</summary>
+    Public LastIdentity As Object = DBNull.Value
 
     Public Function Part(name As Object, v As Object) As Object
         Dim d As Object = TypeMap.ToDate(v)
@@ -121,5 +130,31 @@ Public Class DateTextFunction
         If Not TypeOf args(0) Is String Then Return args(0)
         Dim d As Object = TypeMap.ToDate(args(0))
         Return If(d Is DBNull.Value, args(0), TypeMap.DateText(CDate(d)))
+    End Function
+End Class
+
+<SqliteFunction(Name:="STANDIN_NUMBER", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Public Class NumberTextFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args() As Object) As Object
+        If Not TypeOf args(0) Is String Then Return args(0)
+        Return If(TypeMap.TextToNumber(CStr(args(1)), CStr(args(0))), DBNull.Value)
+    End Function
+End Class
+
+<SqliteFunction(Name:="STANDIN_IDENTITY", Arguments:=1, FuncType:=FunctionType.Scalar)>
+Public Class IdentityFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args() As Object) As Object
+        Functions.LastIdentity = args(0)
+        Return args(0)
+    End Function
+End Class
+
+<SqliteFunction(Name:="SCOPE_IDENTITY", Arguments:=0, FuncType:=FunctionType.Scalar)>
+Public Class ScopeIdentityFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args() As Object) As Object
+        Return Functions.LastIdentity
     End Function
 End Class

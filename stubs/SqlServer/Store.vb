@@ -110,8 +110,9 @@ Friend Class Store
                     End Using
                 End If
             Catch ex As SqliteException
-                ' Mono words it "SQLite error" & newline & SQLite's own message.
-                o.Error = ex.Message.Replace("SQLite error" & vbCrLf, "").Replace("SQLite error" & vbLf, "")
+                ' Mono words it as the error code's text ("SQLite error", or "Abort due to constraint
+                ' violation" for a trigger's RAISE) & newline & SQLite's own message.
+                o.Error = ex.Message.Substring(ex.Message.IndexOf(vbLf) + 1)
             End Try
             outs.Add(o)
             If o.Error IsNot Nothing Then Exit For

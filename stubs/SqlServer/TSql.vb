@@ -1,8 +1,8 @@
 ' Stand-in for SQL Server: turns the T-SQL that eCar2011 sends into SQLite's dialect.
 ' Only what the program sends is handled: [brackets] (SQLite reads them), dbo. names, N'' literals,
-' DELETE without FROM, the column name Limit, SCOPE_IDENTITY(), DATEPART/DATENAME(part, d),
-' YEAR/MONTH/DAY(d), + between strings, and in the schema script CREATE TABLE with T-SQL types and
-' IDENTITY columns.
+' DELETE without FROM, the column name Limit, DATEPART/DATENAME(part, d), YEAR/MONTH/DAY(d), + between
+' strings, and in the schema script CREATE TABLE with T-SQL types and IDENTITY columns. CREATE VIEW
+' goes to SQLite as it is; a view's columns carry the declared types of the columns they name.
 Imports System.Text
 
 Friend Enum TokKind
@@ -196,8 +196,6 @@ Friend Module TSql
                 Dim open As Integer = NextSig(st, i)
                 If open < 0 OrElse Not st(open).Is_("(") Then Continue For
                 Select Case t.Up
-                    Case "SCOPE_IDENTITY"
-                        t.Text = "last_insert_rowid"
                     Case "DATEPART", "DATENAME"
                         Dim part As Integer = NextSig(st, open)
                         If part > 0 AndAlso st(part).Kind = TokKind.Word Then st(part).Text = "'" & st(part).Text & "'"
@@ -248,10 +246,13 @@ Friend Module TSql
 
     ''' <summary>
     ''' CREATE TABLE of the schema script. T-SQL types are kept as SQLite's declared types, so results
-    ''' carry them. An IDENTITY column keeps its type and gets its number from the row id through a
-    ''' trigger (the second statement returned); its key constraint goes, since the trigger fills it in.
-    ''' Dates written as text in any form are turned into the sortable form by triggers, as SQL Server
-    ''' converts them on the way in. Text columns compare without case, as under Chinese_PRC_CI_AS.
+    ''' carry them. An IDENTITY column keeps its type and gets the next number of its table's count in
+    ''' standin_identity through a trigger, so that, as in SQL Server, no number is handed out twice,
+    ''' even after the highest row is deleted; SCOPE_IDENTITY() gives the last one. Its key constraint
+    ''' goes, since the trigger fills it in. Dates written as text in any form are turned into the
+    ''' sortable form by triggers, as SQL Server converts them on the way in; so is text written to a
+    ''' number column (TypeMap.TextToNumber), and text SQL Server refuses there is an error. Text
+    ''' columns compare without case, as under Chinese_PRC_CI_AS.
     ''' </summary>
     Public Function CreateTable(st As List(Of Tok)) As List(Of String)
         Dim open As Integer = st.FindIndex(Function(x) x.Is_("("))
@@ -277,6 +278,7 @@ Friend Module TSql
 
         Dim identity As String = Nothing
         Dim dates As New List(Of String)
+        Dim numbers As New List(Of String), numberTexts As New List(Of String)
         Dim cols As New List(Of String)
         Dim constraints As New List(Of List(Of Tok))
         For Each el In elements
@@ -324,6 +326,11 @@ Friend Module TSql
                 restText = ""
             End If
             If TypeMap.KindOf(typeName) = ColKind.DateTime Then dates.Add("[" & colName & "] = STANDIN_DATE([" & colName & "])")
+            If {ColKind.Int, ColKind.BigInt, ColKind.SmallInt, ColKind.TinyInt, ColKind.Float, ColKind.Decimal}.Contains(TypeMap.KindOf(typeName)) Then
+                numberTexts.Add("typeof(NEW.[" & colName & "]) = 'text'")
+                numbers.Add("[" & colName & "] = CASE WHEN typeof([" & colName & "]) = 'text' THEN coalesce(STANDIN_NUMBER([" & colName & "], '" & typeName &
+                            "'), RAISE(ABORT, 'Error converting data type nvarchar to " & typeName & ".')) ELSE [" & colName & "] END")
+            End If
             Dim isTextType As Boolean = TypeMap.KindOf(typeName) = ColKind.Text
             cols.Add("[" & colName & "] " & typeName & If(restText = "", "", " " & restText) & If(isTextType, " COLLATE NOCASE", ""))
         Next
@@ -347,13 +354,22 @@ Friend Module TSql
         Dim result As New List(Of String)
         result.Add("CREATE TABLE [" & tableName & "] (" & String.Join(", ", cols) & ")")
         If identity IsNot Nothing Then
+            result.Add("CREATE TABLE IF NOT EXISTS standin_identity (standin_table PRIMARY KEY, standin_last)")
             result.Add("CREATE TRIGGER [" & tableName & "_identity] AFTER INSERT ON [" & tableName & "] FOR EACH ROW WHEN NEW.[" & identity &
-                       "] IS NULL BEGIN UPDATE [" & tableName & "] SET [" & identity & "] = NEW.rowid WHERE rowid = NEW.rowid; END")
+                       "] IS NULL BEGIN INSERT INTO standin_identity VALUES ('" & tableName & "', 1) ON CONFLICT (standin_table) DO UPDATE SET standin_last = standin_last + 1; " &
+                       "UPDATE [" & tableName & "] SET [" & identity & "] = STANDIN_IDENTITY((SELECT standin_last FROM standin_identity WHERE standin_table = '" & tableName &
+                       "')) WHERE rowid = NEW.rowid; END")
         End If
         If dates.Count > 0 Then
             For Each e In {"INSERT", "UPDATE"}
                 result.Add("CREATE TRIGGER [" & tableName & "_dates_" & e.ToLowerInvariant() & "] AFTER " & e & " ON [" & tableName & "] FOR EACH ROW BEGIN UPDATE [" &
                            tableName & "] SET " & String.Join(", ", dates) & " WHERE rowid = NEW.rowid; END")
+            Next
+        End If
+        If numbers.Count > 0 Then
+            For Each e In {"INSERT", "UPDATE"}
+                result.Add("CREATE TRIGGER [" & tableName & "_numbers_" & e.ToLowerInvariant() & "] AFTER " & e & " ON [" & tableName & "] FOR EACH ROW WHEN " &
+                           String.Join(" OR ", numberTexts) & " BEGIN UPDATE [" & tableName & "] SET " & String.Join(", ", numbers) & " WHERE rowid = NEW.rowid; END")
             Next
         End If
         Return result

@@ -66,6 +66,28 @@ Friend Module TypeMap
         Return t
     End Function
 
+    ''' <summary>
+    ''' Text written to a number column, converted as SQL Server converts it: money takes thousands
+    ''' separators ("2,915.00" is 2915), and empty text is 0 but for decimal. Nothing where SQL Server
+    ''' refuses the text ("abc", or "2,915.00" for a decimal).
+    ''' </summary>
+    Public Function TextToNumber(decl As String, s As String) As Object
+        Dim kind As ColKind = KindOf(decl)
+        Dim isMoney As Boolean = decl.ToLowerInvariant().EndsWith("money")
+        s = s.Trim()
+        If s = "" Then Return If(kind = ColKind.Decimal AndAlso Not isMoney, Nothing, CObj(0L))
+        Dim n As Long, d As Double, m As Decimal
+        Select Case kind
+            Case ColKind.Float
+                If Double.TryParse(s, NumberStyles.Float, Inv, d) Then Return d
+            Case ColKind.Decimal
+                If Decimal.TryParse(s, If(isMoney, NumberStyles.Number, NumberStyles.AllowLeadingSign Or NumberStyles.AllowDecimalPoint), Inv, m) Then Return CDbl(m)
+            Case Else
+                If Long.TryParse(s, NumberStyles.AllowLeadingSign, Inv, n) Then Return n
+        End Select
+        Return Nothing
+    End Function
+
     ''' <summary>The type of an expression column (no declared type), from the values it holds.</summary>
     Public Function Infer(rows As List(Of Object()), col As Integer) As ColType
         Dim t As New ColType With {.Kind = ColKind.Text}

@@ -150,6 +150,24 @@ Public Class AgreementTests
     End Sub
 
     <Fact>
+    Public Sub CheckInPrintListsTheFuelLevels()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Dim levels As Object() = Nothing
+        Using f = eCar2011.My.MyProject.Forms.frmCheckIn1, d As New Dialogs
+            f.Show()
+            f.TextBox1.Text = nr
+            f.Button1.PerformClick()
+            d.OnDialog = Sub(dialog)
+                             Dim print = TryCast(dialog, eCar2011.frmAgreementCheckIn1Print)
+                             If print IsNot Nothing Then levels = print.DataSet1.FueLevel.Rows.Cast(Of DataRow).Concat(print.DataSet1.FueLevel1.Rows.Cast(Of DataRow)).Select(Function(r) r("FuelValue")).ToArray()
+                             dialog.Close()
+                         End Sub
+            f.Button3.PerformClick()
+        End Using
+        Assert.Equal(New Object() {12, 12}, levels)
+    End Sub
+
+    <Fact>
     Public Sub ChargeAddedInFrmChargesTaxAddShowsInTheAgreementsCharges()
         Dim charge = Unique("C")
         Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '固定', '金额', 50, '+')", charge)

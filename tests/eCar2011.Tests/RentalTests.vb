@@ -80,8 +80,8 @@ Public Class RentalTests
         Dim plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
             f.Button3.PerformClick()
-            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash. Each closes
-            ' with its own button.
+            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 2915 in cash, which reaches
+            ' the invoice's money column as the text "2,915.00". Each closes with its own button.
             d.OnDialog = Sub(dialog)
                              If TypeOf dialog Is eCar2011.frmInvoice1 Then
                                  CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
@@ -89,7 +89,7 @@ Public Class RentalTests
                              Else
                                  Dim pay = CType(dialog, eCar2011.frmPayment3)
                                  pay.ComboBox4.Text = "现金"
-                                 pay.TextBox1.Text = "200"
+                                 pay.TextBox1.Text = "2915"
                                  pay.Button1.PerformClick()
                                  pay.Button4.PerformClick()
                              End If
@@ -99,8 +99,9 @@ Public Class RentalTests
             Dim nr = f.TextBox2.Text
             Assert.Equal(New String() {"操作成功.", "付款成功"}, d.Messages.ToArray())
             Assert.True(f.Enabled)
-            Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '现金'", nr)))
-            Assert.Equal(400D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
+            Assert.Equal(2915D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '现金'", nr)))
+            Assert.Equal(2915D, CDec(Exec(db, "SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
+            Assert.Equal(-2315D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
             f.Close()
         End Using
     End Sub

@@ -4,6 +4,11 @@ Imports Xunit
 ''' <summary>Vehicle classes (frmGYSDJ) and makes and models with their rates (frmCLSZ).</summary>
 <Collection("db")>
 Public Class VehicleSettingsTests
+    Private ReadOnly db As StandIn
+
+    Public Sub New(db As StandIn)
+        Me.db = db
+    End Sub
 
     <Fact>
     Public Sub AddThenDeleteAVehicleClass()
@@ -20,9 +25,14 @@ Public Class VehicleSettingsTests
             f.Command1.PerformClick()
             Assert.Contains(name, f.Combo1.Items.Cast(Of String))
 
+            Dim id = Exec(db, "SELECT gysdjID FROM gysdj WHERE mc = @p0", name)
             f.Combo1.Text = name
             f.Button1.PerformClick()
             Assert.DoesNotContain(name, f.Combo1.Items.Cast(Of String))
+            ' The deleted class had the highest key; the next class gets a new one.
+            name = Unique("C")
+            f.Command1.PerformClick()
+            Assert.True(CInt(Exec(db, "SELECT gysdjID FROM gysdj WHERE mc = @p0", name)) > CInt(id))
         End Using
         f.Close()
     End Sub
