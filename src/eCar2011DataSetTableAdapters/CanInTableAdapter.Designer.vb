@@ -125,7 +125,7 @@ Namespace eCar2011DataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT CompanyName, Address, Zip, City, State, Country, Phone, Fax, Email, WebPa"& _ 
-                "ge, Notes FROM WelraLio"
+                "ge, Notes FROM CanIn"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
