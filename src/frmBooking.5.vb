@@ -103,20 +103,19 @@ Partial Public Class frmBooking
             Dim time2 As Date = CType(EndDate & " " & Rtime, Date)
 
 
-            ' The existing agreement row is marked "取车" and the vehicle set to "在租" before the new
-            ' agreement row is inserted. A failure in the insert leaves those two updates in
-            ' place.
-            AgreementTableAdapter.UpdateQueryCheckOut("取车", Now, TextBox2.Text)
-            AgreementTableAdapter.Connection.Close()
-
+            ' The vehicle is set to "在租" before the agreement row is inserted. A failure in the
+            ' insert leaves that update in place.
             DataTable1TableAdapter.UpdateQueryVeStatus("在租", TextBox7.Text)
             DataTable1TableAdapter.Connection.Close()
 
 
             ' Each Remove(0, 1) drops the first character, which is the currency symbol
             ' FormatCurrency put in front. Every such field must hold formatted text, because an
-            ' empty one throws here, outside any Try, after the status updates have already run.
+            ' empty one throws here, outside any Try, after the vehicle status update has run.
             AgreementTableAdapter.InsertQuery(agreement, Fuction, TextBox3.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox66.Text, ContractTextBox.Text, CustomerNameTextBox.Text, AgeDateTimePicker.Value, DPhoneTextBox.Text, AddressTextBox.Text, LicenceTextBox.Text, MDateDateTimePicker.Value, TextBox14.Text, TextBox15.Text, DateTimePicker4.Value, TextBox13.Text, TextBox12.Text, DateTimePicker3.Value, time1, time2, ComboBox2.Text, ComboBox1.Text, ComboBox3.Text, TextBox16.Text.Remove(0, 1), ComboBox4.Text, TextBox17.Text, TextBox31.Text.Remove(0, 1), TextBox54.Text.Remove(0, 1), TextBox30.Text.Remove(0, 1), TextBox29.Text.Remove(0, 1), TextBox23.Text, TextBox24.Text, TextBox55.Text, TextBox56.Text.Remove(0, 1), TextBox57.Text.Remove(0, 1), TextBox34.Text, TextBox46.Text.Remove(0, 1), TextBox35.Text, TextBox47.Text.Remove(0, 1), TextBox36.Text, TextBox43.Text.Remove(0, 1), TextBox33.Text, TextBox45.Text.Remove(0, 1), TextBox32.Text, TextBox44.Text.Remove(0, 1), TextBox42.Text.Remove(0, 1), TextBox41.Text.Remove(0, 1), TextBox40.Text.Remove(0, 1), TextBox48.Text.Remove(0, 1), TextBox50.Text.Remove(0, 1), TextBox52.Text.Remove(0, 1), ComboBox6.Text, TextBox23.Text, TextBox63.Text.Remove(0, 1))
+            ' The new row is marked "取车" once it exists.
+            AgreementTableAdapter.UpdateQueryCheckOut("取车", Now, agreement)
+            AgreementTableAdapter.Connection.Close()
 
             ' The barcode is written to one fixed file in the startup folder, overwritten on each
             ' save, then loaded back to get the image bytes.

@@ -99,13 +99,12 @@ Partial Public Class frmBookingNew
                 CustomerNameTextBox.Text = " "
             End If
             ' Checkout uses TextBox2 as the agreement number and marks the vehicle as rented. The
-            ' two booking modes use TextBox1, and only "预留" also changes the vehicle status. All
-            ' three status updates are keyed on TextBox2.
+            ' two booking modes use TextBox1, and only "预留" also changes the vehicle status.
+            ' "取车" and "预订" are set on the new row after the insert; "预留" is keyed on TextBox2,
+            ' so the hold keeps Status NULL, as frmBook reads holds.
             If RadioButton3.Checked = True Then
                 agreement = TextBox2.Text
                 state = "取车"
-                AgreementTableAdapter.UpdateQueryCheckOut("取车", Now, TextBox2.Text)
-
                 DataTable1TableAdapter.UpdateQueryVeStatus("在租", TextBox7.Text)
             Else
                 ' Default for the booking modes; the two checks below overwrite it and set the
@@ -121,7 +120,6 @@ Partial Public Class frmBookingNew
             If RadioButton2.Checked = True Then
                 state = "预订"
                 agreement = TextBox1.Text
-                AgreementTableAdapter.UpdateQueryCheckOut("预订", Now, TextBox2.Text)
             End If
 
             Dim longTime As String
@@ -159,6 +157,9 @@ Partial Public Class frmBookingNew
               TextBox33.Text, CDec(TextBox45.Text.Remove(0, 1)), TextBox32.Text,
               CDec(TextBox44.Text.Remove(0, 1)), CDec(TextBox42.Text.Remove(0, 1)), CDec(TextBox41.Text.Remove(0, 1)),
                CDec(TextBox40.Text.Remove(0, 1)), CDec(TextBox48.Text.Remove(0, 1)), CDec(TextBox50.Text.Remove(0, 1)), CDec(TextBox52.Text.Remove(0, 1)), ComboBox6.Text, TextBox23.Text, CDec(TextBox63.Text.Remove(0, 1)))
+            If RadioButton3.Checked = True Or RadioButton2.Checked = True Then
+                AgreementTableAdapter.UpdateQueryCheckOut(state, Now, agreement)
+            End If
 
             DataTable2TableAdapter.UpdateQueryJH("已计划", frmBook.Label18.Text)
             '条形码

@@ -296,8 +296,9 @@ Partial Public Class frmReservationsAgreement
     End Sub
 
     Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
-        ' Checkout opens only for an empty status or an Accept status, in English or Chinese.
-        If TextBox50.Text = "" Or TextBox50.Text = "Accept" Or TextBox50.Text = "accept" Or TextBox50.Text = "接受" Then
+        ' Checkout opens only for an empty status, an Accept status in English or Chinese, or a
+        ' booking's "预订".
+        If TextBox50.Text = "" Or TextBox50.Text = "Accept" Or TextBox50.Text = "accept" Or TextBox50.Text = "接受" Or TextBox50.Text = "预订" Then
             frmCheckOut.ShowDialog()
         Else
             MsgBox("该合同已经取车!", MsgBoxStyle.Exclamation, "Message")

@@ -63,7 +63,7 @@ Public Class AgreementTests
     Public Sub CheckOutOfAnInvoicedBookingPicksItUpAndPutsTheVehicleOnRent()
         Dim plate = Unique("P")
         AddVehicle(db, Unique("MK"), Unique("MD"), plate)
-        Dim nr = AddAgreement(plate, Nothing)
+        Dim nr = AddAgreement(plate, "预订")
         Exec(db, "INSERT INTO Invoice (AgreementNr, InvoiceNr, DateOn) VALUES (@p0, @p1, @p2)", nr, Unique("I"), Today)
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)

@@ -59,6 +59,13 @@ Public Class RentalTests
             Assert.NotEmpty(CType(Exec(db, "SELECT TXM FROM Agreement WHERE AgreementNr = @p0", nr), Byte()))
             Assert.Equal(60D, CDec(Exec(db, "SELECT Amount FROM ChargesTax WHERE AgreementNr = @p0 AND Descri = @p1 AND CTType = '其它费用'", nr, fee)))
             Assert.Equal("在租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+            Using list = eCar2011.My.MyProject.Forms.frmReservationsAgreement, book As New eCar2011.frmBook
+                list.Show()
+                Assert.Contains(nr, list.WZDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("AgreementNrDataGridViewTextBoxColumn").Value)))
+                book.Show()
+                book.Button1.PerformClick()
+                Assert.Contains(book.CalendarView1.CalendarModel.Appointments, Function(a) a.Subject.Contains(nr))
+            End Using
             f.Close()
         End Using
     End Sub
@@ -150,6 +157,11 @@ Public Class RentalTests
             Assert.Equal("已计划", Exec(db, "SELECT Status FROM Orders WHERE order_id = @p0", orderId))
             Assert.Equal(nr, f.AxBarCodeWiz3.Barcode)
             f.Close()
+            book.Button1.PerformClick()
+            Assert.Contains(book.CalendarView1.CalendarModel.Appointments, Function(a) a.Subject.Contains(nr))
+            Using dash = DashboardTests.OpenDashboard(db)
+                Assert.Contains(contact, dash.MetroTileItem2.Frames(1).Text)
+            End Using
             book.Close()
         End Using
     End Sub
