@@ -79,6 +79,11 @@ Partial Public Class frmBookingNew
 
     End Sub
 
+    Private Sub frmBookingNew_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+
+        Me.Dispose()
+    End Sub
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim agreement As String

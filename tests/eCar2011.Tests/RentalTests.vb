@@ -37,6 +37,16 @@ Public Class RentalTests
         Return f
     End Function
 
+    ''' <summary>frmBook with the given vehicle picked for two days from the day after tomorrow.</summary>
+    Private Function OpenPlanner(owner As String) As eCar2011.frmBook
+        Dim book = eCar2011.My.MyProject.Forms.frmBook
+        book.Show()
+        book.DateTimePicker1.Value = Today.AddDays(2)
+        book.DateTimePicker2.Value = Today.AddDays(4)
+        book.Label8.Text = owner
+        Return book
+    End Function
+
     Private Shared Sub Click(grid As DataGridView, row As DataGridViewRow)
         grid.CurrentCell = row.Cells(1)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
@@ -167,15 +177,45 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub TwoBookingsInARowFromFrmBookKeepTheirOwnTotalsAndCustomers()
+        Dim fee = Unique("GPS"), phone = Unique("139"), saved As New List(Of String), shown As Form = Nothing
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按天计费', '总额', 20, '+')", fee)
+        Exec(db, "INSERT INTO Customer (Contract, DPhone, Address) VALUES (@p0, @p1, '北京路1号')", Unique("客户"), phone)
+        Dim owner = AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P"))
+        Using d As New Dialogs
+            Dim book = OpenPlanner(owner)
+            ' The first books a found customer with a charge ticked, the second a new customer with none.
+            d.OnDialog = Sub(dialog)
+                             Dim f = CType(dialog, eCar2011.frmBookingNew)
+                             shown = f
+                             If saved.Count = 0 Then
+                                 f.ComboBox5.Text = "手机号" : f.TextBox18.Text = phone : f.Button1.PerformClick()
+                                 Click(f.DataGridView1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee))
+                             Else
+                                 f.ContractTextBox.Text = Unique("客户")
+                             End If
+                             f.RadioButton2.Checked = True
+                             f.Button3.PerformClick()
+                             saved.Add(f.TextBox1.Text)
+                             f.Button4.PerformClick()
+                         End Sub
+            book.Button4.PerformClick()
+            ' The second booking opens a new form (a kept one would also go unanswered here).
+            Assert.True(shown.IsDisposed)
+            book.Button4.PerformClick()
+            book.Close()
+        End Using
+        Dim totals = saved.Select(Function(nr) CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(New Decimal() {440D, 400D}, totals.ToArray())
+        Assert.Equal("", Exec(db, "SELECT Cell FROM Agreement WHERE AgreementNr = @p0", saved(1)))
+    End Sub
+
+    <Fact>
     Public Sub WalkInHoldFromFrmBookIsSavedAndHoldsTheVehicle()
         Dim plate = Unique("P")
         Dim owner = AddVehicle(db, Unique("MK"), Unique("MD"), plate)
         Using d As New Dialogs
-            Dim book = eCar2011.My.MyProject.Forms.frmBook
-            book.Show()
-            book.DateTimePicker1.Value = Today.AddDays(2)
-            book.DateTimePicker2.Value = Today.AddDays(4)
-            book.Label8.Text = owner
+            Dim book = OpenPlanner(owner)
 
             Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
             f.Show()
