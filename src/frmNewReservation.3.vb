@@ -457,6 +457,7 @@ Partial Public Class frmNewReservation
         ' any branch below matches.
         ReservationTableAdapter.InsertQuery(TextBox2.Text, TextBox9.Text, TextBox8.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, hsdh, heeh)
         MsgBox("预留完成.", MsgBoxStyle.Exclamation, "Message")
+        TextBox2.Text = Math.Abs(GetRandomSeed()).ToString
         ReservationTableAdapter.Connection.Close()
 
 
@@ -592,6 +593,7 @@ Partial Public Class frmNewReservation
         Dim heeh As Date = heedate & " " & heeats
         ReservationTableAdapter.InsertQuery(TextBox2.Text, TextBox9.Text, TextBox8.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, hsdh, heeh)
         MsgBox("预留完成.", MsgBoxStyle.Exclamation, "Message")
+        TextBox2.Text = Math.Abs(GetRandomSeed()).ToString
 
 
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" Then

@@ -11,7 +11,7 @@ Public Class HoldTests
     End Sub
 
     <Fact>
-    Public Sub AddingAHoldWritesAReservationRow()
+    Public Sub TwoHoldsInOneOpeningWriteReservationRowsWithTheirOwnNumbers()
         Dim make = Unique("MK"), plate = Unique("P")
         AddVehicle(db, make, Unique("MD"), plate)
 
@@ -21,9 +21,12 @@ Public Class HoldTests
             ClickAt(f.CalendarView1, New Drawing.Point(f.CalendarView1.Width - 40, 30), MouseButtons.Left)
             f.DateTimePicker1.Value = Today.AddDays(10)
             f.DateTimePicker2.Value = Today.AddDays(12)
+            Dim first = f.TextBox2.Text
             f.Button4.PerformClick()
-            Assert.Equal(New String() {"预留完成."}, d.Messages.ToArray())
-            Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, f.TextBox2.Text))
+            f.Button4.PerformClick()
+            Assert.Equal(New String() {"预留完成.", "预留完成."}, d.Messages.ToArray())
+            Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, first))
+            Assert.Equal(2, CInt(Exec(db, "SELECT COUNT(DISTINCT ReservationNr) FROM Reservation WHERE PlateNumber = @p0", plate)))
         End Using
     End Sub
 End Class
