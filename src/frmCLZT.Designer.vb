@@ -362,7 +362,7 @@ Partial Class frmCLZT
         'ZRRComboBox
         '
         Me.ZRRComboBox.FormattingEnabled = True
-        Me.ZRRComboBox.Items.AddRange(New Object() {"Available", "On Rent", "Accident", "In Service", "In Repair", "Grounded", "For Sale"})
+        Me.ZRRComboBox.Items.AddRange(New Object() {"待租", "在租", "事故", "维护", "维修", "售出"})
         Me.ZRRComboBox.Location = New System.Drawing.Point(476, 112)
         Me.ZRRComboBox.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.ZRRComboBox.Name = "ZRRComboBox"

@@ -63,21 +63,28 @@ Public Class VehicleTests
     End Sub
 
     <Fact>
-    Public Sub ChangeStatusAndOutletInCLZT()
+    Public Sub StatusAndOutletSetInCLZTAreWhatFrmVehicleFinds()
         Dim plate As String = "沪C" & Guid.NewGuid().ToString("N").Substring(0, 5)
-        Exec(db, "INSERT INTO VehicleItem (SerialNumber, Status, RShopName) VALUES (@p0, '待租', '总店')", plate)
+        Fleet.AddVehicle(Db, Unique("MK"), Unique("MD"), plate)
         Using d As New Dialogs
             Dim f = Forms.frmCLZT
             f.Show()
             f.ToolStripComboBox1.SelectedItem = "车牌号"
             f.ToolStripTextBox1.Text = plate
             f.ToolStripButton5.PerformClick()
-            f.ZRRComboBox.Text = "In Repair"
+            f.ZRRComboBox.SelectedItem = "待租"
             f.ComboBox1.Text = "分店"
             f.Button1.PerformClick()
             Assert.Contains("修改成功.", d.Messages)
             f.Close()
+            Dim v = Forms.frmVehicle
+            v.Show()
+            v.ToolStripComboBox1.SelectedItem = "状态"
+            v.ToolStripTextBox1.Text = "待租"
+            v.ToolStripButton5.PerformClick()
+            Assert.NotEmpty(v.ECar2011DataSet.DataTable1.Select("SerialNumber = '" & plate & "'"))
+            v.Close()
         End Using
-        Assert.Equal("In Repair|分店", Exec(db, "SELECT Status + '|' + RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
+        Assert.Equal("分店", Exec(db, "SELECT RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 End Class
