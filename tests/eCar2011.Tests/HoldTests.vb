@@ -11,14 +11,15 @@ Public Class HoldTests
     End Sub
 
     <Fact>
-    Public Sub AddingAHoldWritesAReservationRow()
+    Public Sub TwoHoldsInOneOpeningWriteReservationRowsWithTheirOwnNumbers()
         Dim make = Unique("MK"), plate = Unique("P")
-        Dim nr = SaveHold(db, make, plate)
-        Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, nr))
+        Dim first = SaveHold(db, make, plate, 2)
+        Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, first))
+        Assert.Equal(2, CInt(Exec(db, "SELECT COUNT(DISTINCT ReservationNr) FROM Reservation WHERE PlateNumber = @p0", plate)))
     End Sub
 
-    ''' <summary>Holds a new vehicle of the make, chosen on frmNewReservation's calendar, for days 10 to 12 from now; returns the reservation number.</summary>
-    Friend Shared Function SaveHold(db As StandIn, make As String, plate As String) As String
+    ''' <summary>Holds a new vehicle of the make, chosen on frmNewReservation's calendar, for days 10 to 12 from now, the given number of times in one opening; returns the first reservation number.</summary>
+    Friend Shared Function SaveHold(db As StandIn, make As String, plate As String, Optional holds As Integer = 1) As String
         AddVehicle(db, make, Unique("MD"), plate)
         Using f As New eCar2011.frmNewReservation, d As New Dialogs
             f.Show()
@@ -26,9 +27,12 @@ Public Class HoldTests
             ClickAt(f.CalendarView1, New Drawing.Point(f.CalendarView1.Width - 40, 30), MouseButtons.Left)
             f.DateTimePicker1.Value = Today.AddDays(10)
             f.DateTimePicker2.Value = Today.AddDays(12)
-            f.Button4.PerformClick()
-            Assert.Equal(New String() {"预留完成."}, d.Messages.ToArray())
-            Return f.TextBox2.Text
+            Dim first = f.TextBox2.Text
+            For i As Integer = 1 To holds
+                f.Button4.PerformClick()
+            Next
+            Assert.Equal(Enumerable.Repeat("预留完成.", holds).ToArray(), d.Messages.ToArray())
+            Return first
         End Using
     End Function
 End Class
