@@ -10,8 +10,8 @@ Partial Public Class frmBooking
 
 
     ''' <summary>
-    ''' Works out the percent discount from a ticked row whose cell 1 reads "Discount" or
-    ''' "discount", then rebuilds the totals.
+    ''' Works out the percent discount from a ticked row whose cell 1 reads "折扣", then rebuilds
+    ''' the totals.
     ''' </summary>
     Private Sub Discount()
         '--------------------------countIncoStotalandcustomer-------------------------------------------------------------------------------------
@@ -30,9 +30,9 @@ Partial Public Class frmBooking
 
             While rowcr < Me.DataGridView1.RowCount
                 If Me.DataGridView1.Rows(rowcr).Cells(0).Value = True Then
-                    ' Only these two spellings match. Any other casing is skipped, and TextBox48
-                    ' keeps its old value.
-                    If (Me.DataGridView1.Rows(rowcr).Cells(1).Value = "Discount") Or (Me.DataGridView1.Rows(rowcr).Cells(1).Value = "discount") Then
+                    ' Only "折扣" matches. Any other text is skipped, and TextBox48 keeps its old
+                    ' value.
+                    If (Me.DataGridView1.Rows(rowcr).Cells(1).Value = "折扣") Or (Me.DataGridView1.Rows(rowcr).Cells(1).Value = "折扣") Then
                         ' If more than one row matches, the last one wins, because each match
                         ' overwrites TextBox48.
                         TextBox48.Text = CSng(Me.DataGridView1.Rows(rowcr).Cells(4).Value) / 100 * (CSng(total) + CSng(TextBox52.Text.Remove(0, 1)))

@@ -137,21 +137,21 @@ Partial Public Class frmBooking
                     Dim taxsearched As VariantType
                     Dim taxsearched1 As VariantType
 
-                    taxsearched = InStr(workstring, "Tax")
-                    taxsearched1 = InStr(workstring, "tax")
+                    taxsearched = InStr(workstring, "税金")
+                    taxsearched1 = InStr(workstring, "税金")
 
 
-                    ' A row counts as a charge only if its type in cell 2 does not contain "Tax"
-                    ' or "tax" and cell 5 is not "-". Types other than "Per Day" and "Fixed" add
+                    ' A row counts as a charge only if its type in cell 2 does not contain "税金"
+                    ' and cell 5 is not "-". Types other than "按天计费" and "按次计费" add
                     ' nothing.
                     If (taxsearched = 0 And taxsearched1 = 0 And DataGridView1.Rows(totaladd).Cells(5).Value <> "-") Then
                         DateDiff = "Charges"
-                        If DataGridView1.Rows(totaladd).Cells(2).Value = "Per Day" Then
-                            ' A "Per Day" rate is multiplied by the whole number in TextBox34,
-                            ' e.g. 15 × 3 = 45. A "Fixed" amount is added once.
+                        If DataGridView1.Rows(totaladd).Cells(2).Value = "按天计费" Then
+                            ' A "按天计费" rate is multiplied by the whole number in TextBox34,
+                            ' e.g. 15 × 3 = 45. A "按次计费" amount is added once.
                             sngCharges = sngCharges + CSng(DataGridView1.Rows(totaladd).Cells(4).Value) * CInt(TextBox34.Text)
                         End If
-                        If DataGridView1.Rows(totaladd).Cells(2).Value = "Fixed" Then
+                        If DataGridView1.Rows(totaladd).Cells(2).Value = "按次计费" Then
                             sngCharges = sngCharges + CSng(DataGridView1.Rows(totaladd).Cells(4).Value)
                         End If
 
@@ -167,7 +167,7 @@ Partial Public Class frmBooking
             End While
             While (totaladd1 < DataGridView1.RowCount)
                 If DataGridView1.Rows(totaladd1).Cells(0).Value = True Then
-                    If (DataGridView1.Rows(totaladd1).Cells(2).Value = "Discount" Or DataGridView1.Rows(totaladd1).Cells(2).Value = "discount") Then
+                    If (DataGridView1.Rows(totaladd1).Cells(2).Value = "折扣" Or DataGridView1.Rows(totaladd1).Cells(2).Value = "折扣") Then
                         ' Cell 4 is a percentage of the base plus charges, e.g. 10 / 100 × 200 =
                         ' 20. If several discount rows are checked, the last one wins. If none is
                         ' checked, TextBox48 keeps its previous value.
@@ -182,8 +182,8 @@ Partial Public Class frmBooking
                     Dim taxsearched2 As VariantType
                     Dim taxsearched3 As VariantType
 
-                    taxsearched2 = InStr(workstring1, "Tax")
-                    taxsearched3 = InStr(workstring1, "tax")
+                    taxsearched2 = InStr(workstring1, "税金")
+                    taxsearched3 = InStr(workstring1, "税金")
                     ' This is the discounted amount, e.g. 200 − 20 = 180. It is only computed when
                     ' some row is checked; otherwise it stays 0.
                     sngDiscount = sngCommand + CSng(TextBox28.Text) - CSng(TextBox48.Text)

@@ -35,14 +35,15 @@ Public Class frmCheckIn
 
     ''' <summary>
     ''' Works out the return's charges the way frmBooking works out its own: every hour begun after
-    ''' the agreed return time at the over-time rate; the twelfths of the tank missing at the petrol
-    ''' or diesel price (none when the fuel was prepaid, 预付); the kilometres beyond the free ones per
-    ''' day at the over-mileage rate. They are added to the agreement's total, and what is unpaid is
+    ''' the agreed return time, counted from the whole minutes the picker shows (30 minutes late is
+    ''' one hour), at the over-time rate; the twelfths of the tank missing at the petrol or diesel
+    ''' price (none when the fuel was prepaid, 预付); the kilometres beyond the free ones per day at
+    ''' the over-mileage rate. They are added to the agreement's total, and what is unpaid is
     ''' that total less the amount already paid.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
-            Dim hours As Long = DateDiff(DateInterval.Hour, CDate(TextBox12.Text), DateTimePicker3.Value)
+            Dim hours As Long = Math.Ceiling(DateDiff(DateInterval.Minute, CDate(TextBox12.Text), DateTimePicker3.Value) / 60)
             If hours < 0 Then hours = 0
             TextBox43.Text = hours
             TextBox15.Text = hours * CSng(TextBox21.Text)

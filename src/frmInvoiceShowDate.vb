@@ -5,10 +5,12 @@ Public Class frmInvoiceShowDate
     End Sub
 
     ''' <summary>
-    ''' Fills frmInvoiceShow's invoice list (its default instance) with the invoices dated in the range.
+    ''' Fills frmInvoiceShow's invoice list (its default instance) with the invoices dated in the range,
+    ''' from the start date's first minute to the end date's last: the query's dates are smalldatetime,
+    ''' whole minutes, so 23:59:59 would round up to the next day.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        frmInvoiceShow.InvoiceTableAdapter.FillByDate(frmInvoiceShow.ECar2011DataSet.Invoice, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        frmInvoiceShow.InvoiceTableAdapter.FillByDate(frmInvoiceShow.ECar2011DataSet.Invoice, Me.DateTimePicker1.Value.Date, Me.DateTimePicker2.Value.Date.AddDays(1).AddMinutes(-1))
         frmInvoiceShow.InvoiceTableAdapter.Connection.Close()
     End Sub
 

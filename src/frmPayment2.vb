@@ -6,7 +6,6 @@ Public Class frmPayment2
     ''' match, the last one wins.
     ''' </summary>
     Private Sub CreditCardByCell(ByVal sCell As String)
-        ComboBox4.Text = ""
         ComboBox1.Text = ""
         TextBox17.Text = ""
         TextBox3.Text = ""

@@ -102,7 +102,6 @@ Public Class frmPayment3
     End Sub
     Private Sub CreditCardByCell(ByVal sCell As String)
 
-        ComboBox4.Text = ""
         ComboBox1.Text = ""
         TextBox17.Text = ""
         TextBox3.Text = ""

@@ -24,7 +24,6 @@ Public Class frmPaymentCheckinQuick
 
     Private Sub CreditCardByCell(ByVal sCell As String)
         ' Clearing first leaves the card fields blank when no customer matches the phone number.
-        ComboBox4.Text = ""
         ComboBox1.Text = ""
         TextBox17.Text = ""
         TextBox3.Text = ""

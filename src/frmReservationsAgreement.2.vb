@@ -86,22 +86,21 @@ Partial Public Class frmReservationsAgreement
                 Dim pos1, pos2 As VariantType
                 Dim txt1, tax1, tax2 As String
                 txt1 = DataGridView1.Rows(i).Cells(1).Value
-                tax1 = "Tax"
-                tax2 = "tax"
+                tax1 = "税金"
+                tax2 = "税金"
                 pos1 = InStr(txt1, tax1)
                 pos2 = InStr(txt1, tax2)
                 ' InStr returns 0 when the text is not found, and VariantType.Empty is also 0. So
-                ' this keeps rows whose column 1 has no "Tax" or "tax" and whose column 4 is not
-                ' "-".
+                ' this keeps rows whose column 1 has no "税金" and whose column 4 is not "-".
                 If (pos1 = VariantType.Empty And pos2 = VariantType.Empty And DataGridView1.Rows(i).Cells(4).Value <> "-") Then
                     txt = "Charges"
-                    ' A "Per Day" row counts its rate times the days in TextBox34, and a "Fixed"
-                    ' row counts once. Per Day 30 for 3 days plus Fixed 15 gives 105. Rows of any
-                    ' other type add nothing.
-                    If DataGridView1.Rows(i).Cells(1).Value = "Per Day" Then
+                    ' A "按天计费" row counts its rate times the days in TextBox34, and a "按次计费"
+                    ' row counts once. 按天计费 30 for 3 days plus 按次计费 15 gives 105. Rows of
+                    ' any other type add nothing.
+                    If DataGridView1.Rows(i).Cells(1).Value = "按天计费" Then
                         a = a + CSng(DataGridView1.Rows(i).Cells(3).Value) * CInt(TextBox34.Text)
                     End If
-                    If DataGridView1.Rows(i).Cells(1).Value = "Fixed" Then
+                    If DataGridView1.Rows(i).Cells(1).Value = "按次计费" Then
                         a = a + CSng(DataGridView1.Rows(i).Cells(3).Value)
                     End If
                 End If
@@ -113,7 +112,7 @@ Partial Public Class frmReservationsAgreement
 
                 ' Column 3 is a percent of fees plus charges: 10 on 200 gives 20. Each matching
                 ' row overwrites the last, and with no match TextBox48 keeps its old value.
-                If DataGridView1.Rows(a1).Cells(0).Value = "Discount" Or DataGridView1.Rows(a1).Cells(0).Value = "discount" Then
+                If DataGridView1.Rows(a1).Cells(0).Value = "折扣" Or DataGridView1.Rows(a1).Cells(0).Value = "折扣" Then
                     TextBox48.Text = CSng(DataGridView1.Rows(a1).Cells(3).Value) / 100 * (rateM + CSng(TextBox28.Text))
                 End If
 
@@ -125,8 +124,8 @@ Partial Public Class frmReservationsAgreement
                 Dim pos1, pos2 As VariantType
                 Dim ta1, ta2, y1 As String
                 y1 = DataGridView1.Rows(b1).Cells(0).Value
-                ta1 = "Tax"
-                ta2 = "tax"
+                ta1 = "税金"
+                ta2 = "税金"
                 pos1 = InStr(y1, ta1)
                 pos2 = InStr(y1, ta2)
                 ' The taxable base is fees plus charges minus discount. It is set only inside the

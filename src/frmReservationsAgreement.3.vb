@@ -58,7 +58,7 @@ Partial Public Class frmReservationsAgreement
     ''' Works out the totals in a fixed order. It sums the fee fields, then applies the grid charges
     ''' to TextBox28. The discount is a percent of fees plus charges, and tax is a percent of what
     ''' is left after the discount. The balance is the total minus TextBox41. Example: fees 100, one
-    ''' "+" Fixed charge of 20, Discount 10 gives 12.00, taxable 108, Tax 5 gives 5.40, total
+    ''' "+" 按次计费 charge of 20, 折扣 10 gives 12.00, taxable 108, 税金 5 gives 5.40, total
     ''' 113.40; with 13.40 in TextBox41 the balance is 100.00.
     ''' </summary>
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -83,8 +83,8 @@ Partial Public Class frmReservationsAgreement
         For t = 1 To DataGridView1.RowCount - 1 Step +1
 
             ' The grid columns are read as: 1 = row type, 3 = amount or percent, 4 = sign. Any row
-            ' that is not Tax or Discount counts as a charge.
-            If (DataGridView1.Rows(t).Cells(1).Value) <> "Tax" And (DataGridView1.Rows(t).Cells(1).Value) <> "Discount" Then
+            ' that is not 税金 or 折扣 counts as a charge.
+            If (DataGridView1.Rows(t).Cells(1).Value) <> "税金" And (DataGridView1.Rows(t).Cells(1).Value) <> "折扣" Then
 
                 If (DataGridView1.Rows(t).Cells(4).Value) = "-" Then
                     Dim tgc As Decimal
@@ -92,15 +92,15 @@ Partial Public Class frmReservationsAgreement
                     tgc = 0.0
                     pr = "Charges"
 
-                    ' A Per Day amount is multiplied by the day count in TextBox34. For example,
-                    ' 15 a day for 3 days gives 45 (or -45 under "-"). A type other than Per Day
-                    ' or Fixed gives 0.
-                    If (DataGridView1.Rows(t).Cells(1).Value) = "Per Day" Then
+                    ' A 按天计费 amount is multiplied by the day count in TextBox34. For example,
+                    ' 15 a day for 3 days gives 45 (or -45 under "-"). A type other than 按天计费
+                    ' or 按次计费 gives 0.
+                    If (DataGridView1.Rows(t).Cells(1).Value) = "按天计费" Then
                         tgc = System.Convert.ToSingle(tgc) - CSng(DataGridView1.Rows(t).Cells(3).Value) * CInt(TextBox34.Text)
                         Debug.Print(tgc)
                     End If
 
-                    If (DataGridView1.Rows(t).Cells(1).Value) = "Fixed" Then
+                    If (DataGridView1.Rows(t).Cells(1).Value) = "按次计费" Then
                         tgc = System.Convert.ToSingle(tgc) - CSng(DataGridView1.Rows(t).Cells(3).Value)
                         Debug.Print(tgc)
                     End If
@@ -116,12 +116,12 @@ Partial Public Class frmReservationsAgreement
                     pr = "Charges"
 
 
-                    If (DataGridView1.Rows(t).Cells(1).Value) = "Per Day" Then
+                    If (DataGridView1.Rows(t).Cells(1).Value) = "按天计费" Then
                         tgc = System.Convert.ToSingle(tgc) + CSng(DataGridView1.Rows(t).Cells(3).Value) * CInt(TextBox34.Text)
                         Debug.Print(tgc)
                     End If
                     TextBox28.Text = tgc
-                    If (DataGridView1.Rows(t).Cells(1).Value) = "Fixed" Then
+                    If (DataGridView1.Rows(t).Cells(1).Value) = "按次计费" Then
                         tgc = System.Convert.ToSingle(tgc) + CSng(DataGridView1.Rows(t).Cells(3).Value)
                         Debug.Print(tgc)
                     End If
@@ -133,16 +133,16 @@ Partial Public Class frmReservationsAgreement
 
             End If
 
-            If (DataGridView1.Rows(t).Cells(1).Value) = "Discount" Or (DataGridView1.Rows(t).Cells(1).Value) = "discount" Then
+            If (DataGridView1.Rows(t).Cells(1).Value) = "折扣" Or (DataGridView1.Rows(t).Cells(1).Value) = "折扣" Then
 
                 ' Column 3 is a percent, so 10 means 10% of fees plus charges.
                 TextBox48.Text = (CSng(DataGridView1.Rows(t).Cells(3).Value) / 100) * (System.Convert.ToSingle(tbr) + CSng(TextBox28.Text))
 
             End If
 
-            ' A Tax row uses whatever TextBox28 and TextBox48 hold when it is reached. So the row
+            ' A 税金 row uses whatever TextBox28 and TextBox48 hold when it is reached. So the row
             ' order in the grid decides whether the discount and charges are taxed.
-            If (DataGridView1.Rows(t).Cells(1).Value) = "Tax" Then
+            If (DataGridView1.Rows(t).Cells(1).Value) = "税金" Then
                 ' The tax base is after the discount: fees + charges - discount.
                 dect = System.Convert.ToSingle(tbr) + CSng(TextBox28.Text) - CSng(TextBox48.Text)
                 TextBox30.Text = (CSng(DataGridView1.Rows(t).Cells(3).Value) / 100) * (System.Convert.ToSingle(dect))

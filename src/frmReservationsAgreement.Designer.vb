@@ -989,6 +989,7 @@ Partial Class frmReservationsAgreement
         '
         'DateTimePicker8
         '
+        Me.DateTimePicker8.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AgreementBindingSource, "PickupDate", True))
         Me.DateTimePicker8.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePicker8.Location = New System.Drawing.Point(521, 300)
         Me.DateTimePicker8.Name = "DateTimePicker8"
@@ -1014,6 +1015,7 @@ Partial Class frmReservationsAgreement
         '
         'DateTimePicker7
         '
+        Me.DateTimePicker7.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AgreementBindingSource, "ReturnDate", True))
         Me.DateTimePicker7.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePicker7.Location = New System.Drawing.Point(521, 327)
         Me.DateTimePicker7.Name = "DateTimePicker7"

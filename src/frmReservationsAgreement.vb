@@ -173,6 +173,9 @@ Partial Public Class frmReservationsAgreement
             DateTimePicker7.Value = DateTimePicker7.Value.AddMinutes(15 - min1).AddSeconds(-dv3.Second)
 
         End If
+        ' DateTimePicker8 and 7 are bound to PickupDate and ReturnDate: the agreement shown takes back
+        ' its own times from the opening time set above.
+        AgreementBindingSource.ResetCurrentItem()
 
         If TextBox59.Text = 0 Then
         End If

@@ -41,7 +41,7 @@ Partial Class frmTaxandCharges
         Me.RateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ApplicableDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DescriTextBox = New System.Windows.Forms.TextBox()
-        Me.CalculationTextBox = New System.Windows.Forms.TextBox()
+        Me.CalculationComboBox = New System.Windows.Forms.ComboBox()
         Me.ValuesInTextBox = New System.Windows.Forms.TextBox()
         Me.RateTextBox = New System.Windows.Forms.TextBox()
         Me.ApplicableTextBox = New System.Windows.Forms.TextBox()
@@ -167,13 +167,15 @@ Partial Class frmTaxandCharges
         Me.DescriTextBox.Size = New System.Drawing.Size(120, 23)
         Me.DescriTextBox.TabIndex = 1
         '
-        'CalculationTextBox
+        'CalculationComboBox
         '
-        Me.CalculationTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.CalculationTextBox.Location = New System.Drawing.Point(144, 302)
-        Me.CalculationTextBox.Name = "CalculationTextBox"
-        Me.CalculationTextBox.Size = New System.Drawing.Size(120, 23)
-        Me.CalculationTextBox.TabIndex = 2
+        Me.CalculationComboBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.CalculationComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CalculationComboBox.Items.AddRange(New Object() {"按天计费", "按次计费", "税金", "折扣"})
+        Me.CalculationComboBox.Location = New System.Drawing.Point(144, 302)
+        Me.CalculationComboBox.Name = "CalculationComboBox"
+        Me.CalculationComboBox.Size = New System.Drawing.Size(120, 23)
+        Me.CalculationComboBox.TabIndex = 2
         '
         'ValuesInTextBox
         '
@@ -257,7 +259,7 @@ Partial Class frmTaxandCharges
         Me.Controls.Add(Me.ApplicableTextBox)
         Me.Controls.Add(Me.RateTextBox)
         Me.Controls.Add(Me.ValuesInTextBox)
-        Me.Controls.Add(Me.CalculationTextBox)
+        Me.Controls.Add(Me.CalculationComboBox)
         Me.Controls.Add(Me.DescriTextBox)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(ApplicableLabel)
@@ -281,7 +283,7 @@ Partial Class frmTaxandCharges
     Friend WithEvents RateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ApplicableDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents CalculationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CalculationComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents ValuesInTextBox As System.Windows.Forms.TextBox
     Friend WithEvents RateTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ApplicableTextBox As System.Windows.Forms.TextBox

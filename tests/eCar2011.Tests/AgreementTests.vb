@@ -11,14 +11,21 @@ Public Class AgreementTests
         Me.db = db
     End Sub
 
-    ''' <summary>An agreement on the given vehicle, picked up yesterday for three days (600, unpaid), its number.</summary>
+    ''' <summary>An agreement on the given vehicle, picked up yesterday at 09:00 for three days (600, unpaid), its number.</summary>
     Private Function AddAgreement(plate As String, status As Object) As String
         Dim nr = Unique("A")
         Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, Address, Cell, PickupDate, ReturnDate, " &
                  "Totaldays, F1, F2, F3, F4, F5, ChangesTotal, TaxTotal, DiscountTotal, OtherCharges, InvoiceTotal, AmountPaid, AmountDue, DepositAmount, " &
                  "CheckoutFuel, Odometer, FreeKperDay, ExMiR, ExTiR) " &
                  "VALUES (@p0, '预订', @p1, '大众', '捷达', @p2, '张', '三', '北京', '13800000000', @p3, @p4, 3, 0, 0, 0, 600, 0, 0, 0, 0, 0, 600, 0, 600, 500, " &
-                 "'12', '1000', '100', '1', '10')", nr, If(status, DBNull.Value), plate, Today.AddDays(-1), Today.AddDays(2))
+                 "'12', '1000', '100', '1', '10')", nr, If(status, DBNull.Value), plate, Today.AddDays(-1).AddHours(9), Today.AddDays(2).AddHours(9))
+        Return nr
+    End Function
+
+    ''' <summary>A picked-up agreement (as AddAgreement) with one charge of 30, its number.</summary>
+    Private Function AddAgreementWithCharge() As String
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Exec(db, "INSERT INTO ChargesTax (AgreementNr, Descri, Calculation, ValuesIn, Rate, Applicable, Amount, CTType) VALUES (@p0, '保险', '按次计费', '金额', 30, '+', 30, '其它费用')", nr)
         Return nr
     End Function
 
@@ -96,13 +103,13 @@ Public Class AgreementTests
     End Sub
 
     <Fact>
-    Public Sub CheckInADayLateWithHalfATankAddsTheLateAndFuelChargesAndFreesTheVehicle()
+    Public Sub CheckInHalfAnHourLateWithHalfATankAddsAnHoursLateChargeAndTheFuelAndFreesTheVehicle()
         Dim plate = Unique("P"), refuel = Unique("RO")
         AddVehicle(db, Unique("MK"), Unique("MD"), plate)
         Exec(db, "UPDATE Vehicle SET TankVol = '50', TypeEn = '汽油' WHERE VehicleID = (SELECT VehicleID FROM VehicleItem WHERE SerialNumber = @p0)", plate)
         Exec(db, "INSERT INTO RefulOption (MC, GasPrice, Diesel) VALUES (@p0, 8, 7)", refuel)
         Dim nr = AddAgreement(plate, "取车")
-        Exec(db, "UPDATE Agreement SET RefuelOption = @p1, ReturnDate = @p2 WHERE AgreementNr = @p0", nr, refuel, Today.AddDays(-1).AddHours(Now.Hour))
+        Exec(db, "UPDATE Agreement SET RefuelOption = @p1, ReturnDate = @p2 WHERE AgreementNr = @p0", nr, refuel, Now.AddMinutes(-30))
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
             d.OnDialog = Sub(dialog)
@@ -118,9 +125,9 @@ Public Class AgreementTests
             Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
         End Using
         Assert.Equal("完成", Exec(db, "SELECT Status FROM Agreement WHERE AgreementNr = @p0", nr))
-        Assert.Equal(240D, CDec(Exec(db, "SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(10D, CDec(Exec(db, "SELECT ETHCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
         Assert.Equal(200D, CDec(Exec(db, "SELECT EFuelCharges FROM Agreement WHERE AgreementNr = @p0", nr)))
-        Assert.Equal(1040D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(810D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
         Assert.Equal("待租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
 
@@ -150,9 +157,9 @@ Public Class AgreementTests
     End Sub
 
     <Fact>
-    Public Sub ChargeAddedInFrmChargesTaxAddShowsInTheAgreementsCharges()
+    Public Sub DailyChargeAddedInFrmChargesTaxAddShowsInTheAgreementsChargesAndCounts()
         Dim charge = Unique("C")
-        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '固定', '金额', 50, '+')", charge)
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按天计费', '金额', 50, '+')", charge)
         Dim nr = AddAgreement(Unique("P"), "取车")
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
@@ -165,6 +172,9 @@ Public Class AgreementTests
             ' The list comes back active once the dialog closes (no window manager here to say so).
             GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
             Assert.Contains(charge, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+            ' 计算费用: 50 a day for the agreement's 3 days.
+            f.Button6.PerformClick()
+            Assert.Equal(150D, CDec(f.TextBox28.Text))
         End Using
         Assert.Equal("其它费用", Exec(db, "SELECT CTType FROM ChargesTax WHERE AgreementNr = @p0", nr))
     End Sub
@@ -185,9 +195,24 @@ Public Class AgreementTests
             f.ToolStripButton11.PerformClick()
             Assert.Equal(New String() {"付款成功"}, d.Messages.ToArray())
         End Using
+        Assert.Contains("租期从" & CStr(Today.AddDays(-1).AddHours(9)) & "至", CStr(Exec(db, "SELECT Descri FROM Invoice WHERE AgreementNr = @p0", nr)))
         Assert.Equal(600D, CDec(Exec(db, "SELECT Payments FROM Invoice WHERE AgreementNr = @p0", nr)))
         Assert.Equal(600D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0", nr)))
         Assert.Equal(0D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
+    End Sub
+
+    <Fact>
+    Public Sub SavingAnEditOfTheAgreementShownOnOpeningKeepsItsTimes()
+        ' The screen opens on the latest pickup not yet complete.
+        Dim nr = AddAgreementWithCharge(), pickup = New Date(2070, 1, 1, 9, 0, 0)
+        Exec(db, "UPDATE Agreement SET PickupDate = @p1, ReturnDate = @p2 WHERE AgreementNr = @p0", nr, pickup, pickup.AddDays(3))
+        Using f = ShowAgreements(), d As New Dialogs
+            Assert.Equal(nr, f.TextBox2.Text)
+            f.ToolStripButton2.PerformClick()
+            Assert.Equal(New String() {"您确定要修改该项记录?"}, d.Messages.ToArray())
+        End Using
+        Assert.Equal(pickup, CDate(Exec(db, "SELECT PickupDate FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(pickup.AddDays(3), CDate(Exec(db, "SELECT ReturnDate FROM Agreement WHERE AgreementNr = @p0", nr)))
     End Sub
 
     <Fact>
@@ -228,8 +253,7 @@ Public Class AgreementTests
 
     <Fact>
     Public Sub DeletingAChargeRemovesItFromTheAgreement()
-        Dim nr = AddAgreement(Unique("P"), "取车")
-        Exec(db, "INSERT INTO ChargesTax (AgreementNr, Descri, Calculation, ValuesIn, Rate, Applicable, Amount, CTType) VALUES (@p0, '保险', '固定', '金额', 30, '+', 30, '其它费用')", nr)
+        Dim nr = AddAgreementWithCharge()
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
             f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)

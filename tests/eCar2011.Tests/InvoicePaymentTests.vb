@@ -82,7 +82,7 @@ Public Class InvoicePaymentTests
 
     <Fact>
     Public Sub InvoiceDateFilterShowsOnlyInvoicesInTheRange()
-        Dim inside As String = AddInvoice(New Date(1991, 5, 10))
+        Dim inside As String = AddInvoice(New Date(1991, 5, 31, 10, 0, 0))
         Dim outside As String = AddInvoice(Date.Now)
         Using d As New Dialogs
             Dim f = Forms.frmInvoiceShow
@@ -101,7 +101,7 @@ Public Class InvoicePaymentTests
             f.Close()
             Assert.Contains(inside, numbers)
             Assert.DoesNotContain(outside, numbers)
-            Assert.All(dates, Sub(x) Assert.InRange(CDate(x), New Date(1991, 5, 1), New Date(1991, 5, 31)))
+            Assert.All(dates, Sub(x) Assert.InRange(CDate(x), New Date(1991, 5, 1), New Date(1991, 6, 1)))
         End Using
     End Sub
 
@@ -109,13 +109,19 @@ Public Class InvoicePaymentTests
     Public Sub PaymentDateFilterShowsOnlyPaymentsInTheRange()
         Dim inside As String = Guid.NewGuid().ToString("N").Substring(0, 10)
         Dim outside As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        Dim today As String = Guid.NewGuid().ToString("N").Substring(0, 10)
         AddPayment(inside, New Date(1992, 3, 15))
         AddPayment(outside, New Date(1992, 4, 15))
+        AddPayment(today, Date.Now)
+        Dim asOpened As List(Of Object) = Nothing
         Using d As New Dialogs
             Dim f = Forms.frmPaymentsList
             f.Show()
             d.OnDialog = Sub(p)
                              Dim range = CType(p, eCar2011.frmPaymentsListDate)
+                             ' As it opens, both pickers are at now.
+                             range.Button4.PerformClick()
+                             asOpened = Column(f.DataGridView2, "InvoiceNr")
                              range.DateTimePicker1.Value = New Date(1992, 3, 1)
                              range.DateTimePicker2.Value = New Date(1992, 3, 31)
                              range.Button4.PerformClick()
@@ -129,6 +135,7 @@ Public Class InvoicePaymentTests
             Assert.Contains(inside, numbers)
             Assert.DoesNotContain(outside, numbers)
             Assert.All(dates, Sub(x) Assert.InRange(CDate(x), New Date(1992, 3, 1), New Date(1992, 3, 31)))
+            Assert.Contains(today, asOpened)
         End Using
     End Sub
 

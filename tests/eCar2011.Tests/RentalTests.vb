@@ -22,7 +22,7 @@ Public Class RentalTests
         Dim make = Unique("MK"), model = Unique("MD"), phone = Unique("139")
         plate = Unique("P")
         AddVehicle(db, make, model, plate)
-        Exec(db, "INSERT INTO Customer (Contract, CustomerName, DPhone, Address, Licence, CustomerNumber, Age, MDate) VALUES (@p0, '李四', @p1, '北京路1号', 'L1', 'K1', @p2, @p3)",
+        Exec(db, "INSERT INTO Customer (Contract, CustomerName, DPhone, Address, Licence, CustomerNumber, Age, MDate, Sex, LJGLS) VALUES (@p0, '李四', @p1, '北京路1号', 'L1', 'K1', @p2, @p3, '男', '0')",
              Unique("客户"), phone, New Date(1990, 1, 2), Today.AddYears(3))
         Dim picked = eCar2011.My.MyProject.Forms.frmNewAgreement1
         picked.DateTimePicker1.Value = Today.AddDays(1)
@@ -59,6 +59,9 @@ Public Class RentalTests
             Assert.NotEmpty(CType(Exec(db, "SELECT TXM FROM Agreement WHERE AgreementNr = @p0", nr), Byte()))
             Assert.Equal(60D, CDec(Exec(db, "SELECT Amount FROM ChargesTax WHERE AgreementNr = @p0 AND Descri = @p1 AND CTType = '其它费用'", nr, fee)))
             Assert.Equal("在租", Exec(db, "SELECT Status FROM VehicleItem WHERE SerialNumber = @p0", plate))
+            ' 计算税费 counts the ticked 按天计费 charge too: 20 × 3 days.
+            f.Button5.PerformClick()
+            Assert.Equal(60D, CDec(f.TextBox28.Text))
             f.Close()
         End Using
     End Sub
@@ -76,11 +79,11 @@ Public Class RentalTests
     End Sub
 
     <Fact>
-    Public Sub PayingTheInvoiceWritesAPaymentAndLowersTheAmountDue()
+    Public Sub PayingTheInvoiceByCardWritesAPaymentAndLowersTheAmountDue()
         Dim plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
             f.Button3.PerformClick()
-            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 in cash. Each closes
+            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 200 by card. Each closes
             ' with its own button.
             d.OnDialog = Sub(dialog)
                              If TypeOf dialog Is eCar2011.frmInvoice1 Then
@@ -88,7 +91,7 @@ Public Class RentalTests
                                  CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
                              Else
                                  Dim pay = CType(dialog, eCar2011.frmPayment3)
-                                 pay.ComboBox4.Text = "现金"
+                                 pay.ComboBox4.Text = "信用卡"
                                  pay.TextBox1.Text = "200"
                                  pay.Button1.PerformClick()
                                  pay.Button4.PerformClick()
@@ -99,7 +102,7 @@ Public Class RentalTests
             Dim nr = f.TextBox2.Text
             Assert.Equal(New String() {"操作成功.", "付款成功"}, d.Messages.ToArray())
             Assert.True(f.Enabled)
-            Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '现金'", nr)))
+            Assert.Equal(200D, CDec(Exec(db, "SELECT PaymentAmount FROM Payment WHERE AgreementNr = @p0 AND PaymentType = '信用卡'", nr)))
             Assert.Equal(400D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
             f.Close()
         End Using
