@@ -35,6 +35,10 @@ Partial Public Class frmBook
         CLLXShow()
         GYSDJShow()
         BMShow()
+        ' Fills allUsers with every vehicle for the owner-name menu; the calendar stays empty
+        ' until a filter or Button1 loads it.
+        AddAppointmentByAll()
+        CalendarView1.DisplayedOwners.Clear()
 
     End Sub
     ''' <summary>

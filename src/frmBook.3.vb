@@ -334,6 +334,7 @@ Partial Public Class frmBook
         End While
         dataRead.Close()
         strCon.Close()
+        allUsers = CalendarView1.DisplayedOwners.ToArray()
 
 
         Return oAppointment

@@ -932,8 +932,8 @@ Partial Public Class frmBook
     Friend WithEvents Status1DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' Dim at class level makes this a Private field. It holds Nothing until an array is assigned,
-    ''' so reading its Length or indexing it before then throws a NullReferenceException.
+    ''' Every vehicle, named as the calendar owners; AddAppointmentByAll fills it, and the
+    ''' owner-name menu offers those not displayed.
     ''' </summary>
     Dim allUsers As String()
 End Class

@@ -142,6 +142,7 @@ Partial Public Class frmChangeVehicle1
             Dim sMCModel() As String = {sMC.ToString()}
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
+        allUsers = Me.CalendarView1.DisplayedOwners.ToArray()
 
         myReader.Close()
         cnADO.Close()

@@ -1094,9 +1094,8 @@ Partial Public Class frmChangeVehicle1
     Friend WithEvents Label14 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Dim at class level makes this array Private to the form. It stays Nothing until something
-    ''' assigns it, so reading Length or looping over it before then throws a
-    ''' NullReferenceException.
+    ''' Every vehicle, named as the calendar owners; AddAppointmentByAll fills it, and the
+    ''' owner-name menu offers those not displayed.
     ''' </summary>
     Dim allUsers() As String
 

@@ -32,6 +32,10 @@ Partial Public Class frmNewReservation
         CLLXShow()
         GYSDJShow()
         BMShow()
+        ' Fills allUsers with every vehicle for the owner-name menu; the calendar stays empty
+        ' until a filter loads it.
+        AddAppointmentByAll()
+        CalendarView1.DisplayedOwners.Clear()
     End Sub
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes As Byte() = New Byte(3) {}
@@ -430,6 +434,7 @@ ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.V
 
             CalendarView1.DisplayedOwners.AddRange(OwnersResources2)
         End While
+        allUsers = CalendarView1.DisplayedOwners.ToArray()
         myReader.Close()
         myConn.Close()
     End Function

@@ -36,4 +36,17 @@ Public Class ChangeVehicleTests
         Assert.Equal(200D, CDec(Exec(db, "SELECT DayR FROM Agreement WHERE AgreementNr = @p0", nr)))
         Assert.Equal(oldPlate, Exec(db, "SELECT OldVePlateNr FROM ReplaceVe WHERE AgreementNr = @p0 AND NewVePlateNr = @p1", nr, newPlate))
     End Sub
+
+    <Fact>
+    Public Sub RightClickOnAVehicleNameOffersTheVehicleAFilterHid()
+        Dim make = Unique("MK")
+        AddVehicle(db, make, Unique("MD"), Unique("P"))
+        Dim hidden = AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P"))
+        Using f As New eCar2011.frmChangeVehicle1
+            f.Show()
+            f.ComboBox3.Text = make
+            f.Button2.PerformClick()
+            Assert.Contains(hidden, FleetPlannerTests.OwnerMenu(f, f.CalendarView1))
+        End Using
+    End Sub
 End Class

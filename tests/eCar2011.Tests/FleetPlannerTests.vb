@@ -1,5 +1,7 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports DevComponents.DotNetBar
+Imports DevComponents.DotNetBar.Schedule
 Imports DevComponents.Schedule.Model
 Imports Xunit
 
@@ -49,6 +51,26 @@ Public Class FleetPlannerTests
             Assert.Equal(New String() {mine}, f.CalendarView1.DisplayedOwners.ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RightClickOnAVehicleNameOffersTheVehicleAFilterHid()
+        Dim make = Unique("MK")
+        AddVehicle(db, make, Unique("MD"), Unique("P"))
+        Dim hidden = AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P"))
+
+        Using f As New eCar2011.frmBook
+            f.Show()
+            f.ComboBox3.Text = make
+            Assert.Contains(hidden, OwnerMenu(f, f.CalendarView1))
+        End Using
+    End Sub
+
+    ''' <summary>Right-clicks the first vehicle's name on the form's calendar; returns the texts of the menu that opens.</summary>
+    Friend Shared Function OwnerMenu(f As Form, cv As CalendarView) As String()
+        ClickAt(cv, New Drawing.Point(40, 30), MouseButtons.Right)
+        Dim menu = DirectCast(f.GetType().GetProperty("InTabContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ButtonItem)
+        Return menu.SubItems.Cast(Of BaseItem).Select(Function(i) i.Text).ToArray()
+    End Function
 
     <Fact>
     Public Sub BookingWithoutPlateIsRefused()

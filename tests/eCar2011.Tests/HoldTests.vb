@@ -18,6 +18,18 @@ Public Class HoldTests
         Assert.Equal(2, CInt(Exec(db, "SELECT COUNT(DISTINCT ReservationNr) FROM Reservation WHERE PlateNumber = @p0", plate)))
     End Sub
 
+    <Fact>
+    Public Sub RightClickOnAVehicleNameOffersTheVehicleAFilterHid()
+        Dim make = Unique("MK")
+        AddVehicle(db, make, Unique("MD"), Unique("P"))
+        Dim hidden = AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P"))
+        Using f As New eCar2011.frmNewReservation
+            f.Show()
+            f.ComboBox3.Text = make
+            Assert.Contains(hidden, FleetPlannerTests.OwnerMenu(f, f.CalendarView1))
+        End Using
+    End Sub
+
     ''' <summary>Holds a new vehicle of the make, chosen on frmNewReservation's calendar, for days 10 to 12 from now, the given number of times in one opening; returns the first reservation number.</summary>
     Friend Shared Function SaveHold(db As StandIn, make As String, plate As String, Optional holds As Integer = 1) As String
         AddVehicle(db, make, Unique("MD"), plate)
