@@ -80,4 +80,9 @@ Public Class frmCusAdd
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Close()
     End Sub
+
+    Private Sub frmCusAdd_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+
+        Me.Dispose()
+    End Sub
 End Class

@@ -262,6 +262,7 @@ Partial Public Class frmReservationsAgreement
             Exit Sub
         End If
         frmChargesTaxAdd.ShowDialog()
+        frmReservationsAgreement_Activated(sender, e)
     End Sub
     Private Sub frmReservationsAgreement_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
 
@@ -272,9 +273,9 @@ Partial Public Class frmReservationsAgreement
     End Sub
 
     ''' <summary>
-    ''' Runs each time this form becomes active again, including after the frmChargesTaxAdd dialog
-    ''' closes. The charges list is reloaded for the current contract number, so added rows appear
-    ''' without a manual refresh.
+    ''' Runs each time this form becomes active again, and from ToolStripButton6 after the
+    ''' frmChargesTaxAdd dialog closes. The charges list is reloaded for the current contract number,
+    ''' so added rows appear without a manual refresh.
     ''' </summary>
     Private Sub frmReservationsAgreement_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
@@ -189,8 +188,6 @@ Public Class AgreementTests
                              add.Button1.PerformClick()
                          End Sub
             f.ToolStripButton6.PerformClick()
-            ' The list comes back active once the dialog closes (no window manager here to say so).
-            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
             Assert.Contains(charge, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
             ' 计算费用: 50 a day for the agreement's 3 days.
             f.Button6.PerformClick()

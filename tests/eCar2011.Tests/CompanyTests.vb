@@ -29,19 +29,22 @@ Public Class CompanyTests
     <Fact>
     Public Sub SavedCompanyShowsOnItsPrint()
         Dim name As String = Unique("C") & New String("公"c, 50)
+        Dim site As String = "http://" & New String("w"c, 58)
         Dim f = eCar2011.My.MyProject.Forms.frmCompanyInfor
         f.Show()
         Dim shown As Object = Nothing
         Using d As New Dialogs
             d.OnDialog = Sub(p)
-                             shown = CType(CType(p, eCar2011.frmCompanyPrint).ReportViewer1.LocalReport.DataSources(0).Value, BindingSource).Cast(Of DataRowView).Single()("CompanyName")
+                             shown = CType(CType(p, eCar2011.frmCompanyPrint).ReportViewer1.LocalReport.DataSources(0).Value, BindingSource).Cast(Of DataRowView).Single()
                              p.Close()
                          End Sub
             f.DescriTextBox.Text = name
+            f.TextBox8.Text = site
             f.Button1.PerformClick()
             f.ToolStripButton3.PerformClick()
         End Using
         f.Close()
-        Assert.Equal(name, shown)
+        Assert.Equal(name, shown("CompanyName"))
+        Assert.Equal(site, shown("WebPage"))
     End Sub
 End Class

@@ -189,32 +189,36 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub CustomerFromOnlineOrderCarriesItsNameAndPhone()
+    Public Sub CustomersFromTwoOnlineOrdersInOneOpeningCarryTheirNamesAndPhones()
         Dim tag As String = Unique("")
         NewOrder("丙" & tag, "3" & tag, "接受")
+        NewOrder("庚" & tag, "7" & tag, "接受")
         Dim f = Forms.frmYDD
         f.Show()
         f.ToolStripComboBox1.Text = "手机"
-        f.ToolStripTextBox1.Text = "3" & tag
-        f.ToolStripButton5.PerformClick()
         Using d As New Dialogs
             d.OnDialog = Sub(form)
                              Dim add = CType(form, eCar2011.frmCusAdd)
-                             add.CustomerNumberTextBox.Text = "K" & tag
+                             add.CustomerNumberTextBox.Text = "K" & add.DPhoneTextBox.Text
                              add.AddressTextBox.Text = "人民路1号"
-                             add.LicenceTextBox.Text = "J" & tag
+                             add.LicenceTextBox.Text = "J" & add.DPhoneTextBox.Text
                              add.BeginInvoke(Sub()
                                                  add.Button1.PerformClick()
                                                  add.Button2.PerformClick()
                                              End Sub)
                          End Sub
-            f.Button3.PerformClick()
-            Assert.Contains("添加成功。", d.Messages)
+            For Each phone In {"3" & tag, "7" & tag}
+                f.ToolStripTextBox1.Text = phone
+                f.ToolStripButton5.PerformClick()
+                f.Button3.PerformClick()
+            Next
+            Assert.Equal({"添加成功。", "添加成功。"}, d.Messages)
             Assert.True(f.Enabled)
         End Using
         f.Close()
-        Assert.Equal("丙" & tag, Exec(Db, "SELECT Contract FROM Customer WHERE CustomerNumber = @p0", "K" & tag))
-        Assert.Equal("3" & tag, Exec(Db, "SELECT DPhone FROM Customer WHERE CustomerNumber = @p0", "K" & tag))
+        Assert.Equal("丙" & tag, Exec(Db, "SELECT Contract FROM Customer WHERE CustomerNumber = @p0", "K3" & tag))
+        Assert.Equal("庚" & tag, Exec(Db, "SELECT Contract FROM Customer WHERE CustomerNumber = @p0", "K7" & tag))
+        Assert.Equal("7" & tag, Exec(Db, "SELECT DPhone FROM Customer WHERE CustomerNumber = @p0", "K7" & tag))
     End Sub
 
     <Fact>
