@@ -42,9 +42,9 @@ Partial Class frmTaxandCharges
         Me.ApplicableDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DescriTextBox = New System.Windows.Forms.TextBox()
         Me.CalculationComboBox = New System.Windows.Forms.ComboBox()
-        Me.ValuesInTextBox = New System.Windows.Forms.TextBox()
+        Me.ValuesInComboBox = New System.Windows.Forms.ComboBox()
         Me.RateTextBox = New System.Windows.Forms.TextBox()
-        Me.ApplicableTextBox = New System.Windows.Forms.TextBox()
+        Me.ApplicableComboBox = New System.Windows.Forms.ComboBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -64,7 +64,7 @@ Partial Class frmTaxandCharges
         DescriLabel.Name = "DescriLabel"
         DescriLabel.Size = New System.Drawing.Size(60, 17)
         DescriLabel.TabIndex = 100
-        DescriLabel.Text = "Descri"
+        DescriLabel.Text = "名称"
         '
         'CalculationLabel
         '
@@ -74,7 +74,7 @@ Partial Class frmTaxandCharges
         CalculationLabel.Name = "CalculationLabel"
         CalculationLabel.Size = New System.Drawing.Size(60, 17)
         CalculationLabel.TabIndex = 101
-        CalculationLabel.Text = "Calculation"
+        CalculationLabel.Text = "计费方式"
         '
         'ValuesInLabel
         '
@@ -84,7 +84,7 @@ Partial Class frmTaxandCharges
         ValuesInLabel.Name = "ValuesInLabel"
         ValuesInLabel.Size = New System.Drawing.Size(60, 17)
         ValuesInLabel.TabIndex = 102
-        ValuesInLabel.Text = "ValuesIn"
+        ValuesInLabel.Text = "计费基数"
         '
         'RateLabel
         '
@@ -94,7 +94,7 @@ Partial Class frmTaxandCharges
         RateLabel.Name = "RateLabel"
         RateLabel.Size = New System.Drawing.Size(60, 17)
         RateLabel.TabIndex = 103
-        RateLabel.Text = "Rate"
+        RateLabel.Text = "金额/比例"
         '
         'ApplicableLabel
         '
@@ -104,7 +104,7 @@ Partial Class frmTaxandCharges
         ApplicableLabel.Name = "ApplicableLabel"
         ApplicableLabel.Size = New System.Drawing.Size(60, 17)
         ApplicableLabel.TabIndex = 104
-        ApplicableLabel.Text = "Applicable"
+        ApplicableLabel.Text = "加减"
         '
         'DataGridView1
         '
@@ -132,31 +132,31 @@ Partial Class frmTaxandCharges
         'DescriDataGridViewTextBoxColumn
         '
         Me.DescriDataGridViewTextBoxColumn.DataPropertyName = "Descri"
-        Me.DescriDataGridViewTextBoxColumn.HeaderText = "Descri"
+        Me.DescriDataGridViewTextBoxColumn.HeaderText = "名称"
         Me.DescriDataGridViewTextBoxColumn.Name = "DescriDataGridViewTextBoxColumn"
         '
         'CalculationDataGridViewTextBoxColumn
         '
         Me.CalculationDataGridViewTextBoxColumn.DataPropertyName = "Calculation"
-        Me.CalculationDataGridViewTextBoxColumn.HeaderText = "Calculation"
+        Me.CalculationDataGridViewTextBoxColumn.HeaderText = "计费方式"
         Me.CalculationDataGridViewTextBoxColumn.Name = "CalculationDataGridViewTextBoxColumn"
         '
         'ValuesInDataGridViewTextBoxColumn
         '
         Me.ValuesInDataGridViewTextBoxColumn.DataPropertyName = "ValuesIn"
-        Me.ValuesInDataGridViewTextBoxColumn.HeaderText = "ValuesIn"
+        Me.ValuesInDataGridViewTextBoxColumn.HeaderText = "计费基数"
         Me.ValuesInDataGridViewTextBoxColumn.Name = "ValuesInDataGridViewTextBoxColumn"
         '
         'RateDataGridViewTextBoxColumn
         '
         Me.RateDataGridViewTextBoxColumn.DataPropertyName = "Rate"
-        Me.RateDataGridViewTextBoxColumn.HeaderText = "Rate"
+        Me.RateDataGridViewTextBoxColumn.HeaderText = "金额/比例"
         Me.RateDataGridViewTextBoxColumn.Name = "RateDataGridViewTextBoxColumn"
         '
         'ApplicableDataGridViewTextBoxColumn
         '
         Me.ApplicableDataGridViewTextBoxColumn.DataPropertyName = "Applicable"
-        Me.ApplicableDataGridViewTextBoxColumn.HeaderText = "Applicable"
+        Me.ApplicableDataGridViewTextBoxColumn.HeaderText = "加减"
         Me.ApplicableDataGridViewTextBoxColumn.Name = "ApplicableDataGridViewTextBoxColumn"
         '
         'DescriTextBox
@@ -177,13 +177,15 @@ Partial Class frmTaxandCharges
         Me.CalculationComboBox.Size = New System.Drawing.Size(120, 23)
         Me.CalculationComboBox.TabIndex = 2
         '
-        'ValuesInTextBox
+        'ValuesInComboBox
         '
-        Me.ValuesInTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ValuesInTextBox.Location = New System.Drawing.Point(276, 302)
-        Me.ValuesInTextBox.Name = "ValuesInTextBox"
-        Me.ValuesInTextBox.Size = New System.Drawing.Size(120, 23)
-        Me.ValuesInTextBox.TabIndex = 3
+        Me.ValuesInComboBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ValuesInComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ValuesInComboBox.Items.AddRange(New Object() {"总额"})
+        Me.ValuesInComboBox.Location = New System.Drawing.Point(276, 302)
+        Me.ValuesInComboBox.Name = "ValuesInComboBox"
+        Me.ValuesInComboBox.Size = New System.Drawing.Size(120, 23)
+        Me.ValuesInComboBox.TabIndex = 3
         '
         'RateTextBox
         '
@@ -193,13 +195,15 @@ Partial Class frmTaxandCharges
         Me.RateTextBox.Size = New System.Drawing.Size(120, 23)
         Me.RateTextBox.TabIndex = 4
         '
-        'ApplicableTextBox
+        'ApplicableComboBox
         '
-        Me.ApplicableTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ApplicableTextBox.Location = New System.Drawing.Point(540, 302)
-        Me.ApplicableTextBox.Name = "ApplicableTextBox"
-        Me.ApplicableTextBox.Size = New System.Drawing.Size(120, 23)
-        Me.ApplicableTextBox.TabIndex = 5
+        Me.ApplicableComboBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ApplicableComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ApplicableComboBox.Items.AddRange(New Object() {"+", "-"})
+        Me.ApplicableComboBox.Location = New System.Drawing.Point(540, 302)
+        Me.ApplicableComboBox.Name = "ApplicableComboBox"
+        Me.ApplicableComboBox.Size = New System.Drawing.Size(120, 23)
+        Me.ApplicableComboBox.TabIndex = 5
         '
         'Button1
         '
@@ -256,9 +260,9 @@ Partial Class frmTaxandCharges
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.ApplicableTextBox)
+        Me.Controls.Add(Me.ApplicableComboBox)
         Me.Controls.Add(Me.RateTextBox)
-        Me.Controls.Add(Me.ValuesInTextBox)
+        Me.Controls.Add(Me.ValuesInComboBox)
         Me.Controls.Add(Me.CalculationComboBox)
         Me.Controls.Add(Me.DescriTextBox)
         Me.Controls.Add(Me.DataGridView1)
@@ -284,9 +288,9 @@ Partial Class frmTaxandCharges
     Friend WithEvents ApplicableDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CalculationComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents ValuesInTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ValuesInComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents RateTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ApplicableTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ApplicableComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button

@@ -11,7 +11,7 @@ Public Class frmTaxandCharges
             Exit Sub
         End If
         Try
-            Me.TaxAndChargesTableAdapter.InsertQuery(DescriTextBox.Text, CalculationComboBox.Text, ValuesInTextBox.Text, Val(RateTextBox.Text), ApplicableTextBox.Text)
+            Me.TaxAndChargesTableAdapter.InsertQuery(DescriTextBox.Text, CalculationComboBox.Text, ValuesInComboBox.Text, Val(RateTextBox.Text), ApplicableComboBox.Text)
             Me.TaxAndChargesTableAdapter.Fill(Me.ECar2011DataSet.TaxAndCharges)
             Me.TaxAndChargesTableAdapter.Connection.Close()
         Catch ex As Exception

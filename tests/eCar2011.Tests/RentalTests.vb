@@ -55,7 +55,14 @@ Public Class RentalTests
     <Fact>
     Public Sub ThreeDayRentalWithADailyChargeSavesAgreementBarcodeChargeAndVehicleOnRent()
         Dim fee = Unique("GPS"), plate As String = Nothing
-        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, '按天计费', '总额', 20, '+')", fee)
+        ' The charge is set up in frmTaxandCharges, whose drop-downs offer only what the rental code reads.
+        Using d As New Dialogs, t As New eCar2011.frmTaxandCharges
+            t.Show()
+            Assert.Equal({"按天计费", "按次计费", "税金", "折扣", "总额", "+", "-"}, t.CalculationComboBox.Items.Cast(Of String).Concat(t.ValuesInComboBox.Items.Cast(Of String)).Concat(t.ApplicableComboBox.Items.Cast(Of String)))
+            Assert.All({t.CalculationComboBox, t.ValuesInComboBox, t.ApplicableComboBox}, Sub(c) Assert.Equal(ComboBoxStyle.DropDownList, c.DropDownStyle))
+            t.DescriTextBox.Text = fee : t.CalculationComboBox.SelectedIndex = 0 : t.ValuesInComboBox.SelectedIndex = 0 : t.RateTextBox.Text = "20" : t.ApplicableComboBox.SelectedIndex = 0
+            t.Button1.PerformClick()
+        End Using
         Using d As New Dialogs, f = OpenRental(plate)
             Click(f.DataGridView1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee))
             Assert.Equal(660D, CDec(f.TextBox42.Text))
