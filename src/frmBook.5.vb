@@ -818,6 +818,15 @@ Partial Public Class frmBook
 
     End Sub
 
+    ''' <summary>车型年款 shows the year of the purchase date its binding gives it (Mono's Binding ignores a format string).</summary>
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
+        Try
+            TextBox8.Text = Format(CDate(TextBox8.Text), "yyyy")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The clicked online order goes to the labels and dates that frmBookingNew reads: order id,
     ''' contact and phone, pickup at the order's start, return Days later, and the order's outlet

@@ -341,7 +341,7 @@ Partial Public Class frmBook
         '
         'TextBox8
         '
-        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy"))
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox8.Location = New System.Drawing.Point(80, 501)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.ReadOnly = True

@@ -428,6 +428,15 @@ Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As System.EventArg
 
     End Sub
 
+    ''' <summary>车型年款 shows the year of the purchase date its binding gives it (Mono's Binding ignores a format string).</summary>
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
+        Try
+            TextBox8.Text = Format(CDate(TextBox8.Text), "yyyy")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     ''' <summary>
     ''' By the parameter names of the calls below, ComboBox1 is class, ComboBox2 location, ComboBox3
     ''' make and ComboBox4 model. The conditions exclude each other, so at most one branch runs.

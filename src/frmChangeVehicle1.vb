@@ -424,7 +424,7 @@ Partial Public Class frmChangeVehicle1
         '
         'TextBox8
         '
-        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy"))
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "DatePurchased", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox8.Location = New System.Drawing.Point(80, 612)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.ReadOnly = True

@@ -725,4 +725,13 @@ Partial Public Class frmNewReservation
         End Try
 
     End Sub
+
+    ''' <summary>年款 shows the year of the purchase date its binding gives it (Mono's Binding ignores a format string).</summary>
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
+        Try
+            TextBox8.Text = Format(CDate(TextBox8.Text), "yyyy")
+        Catch ex As Exception
+
+        End Try
+    End Sub
 End Class

@@ -400,10 +400,10 @@ Namespace eCar2011DataSetTableAdapters
             Me._commandCollection(22).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@agreementid", Global.System.Data.SqlDbType.[Decimal], 9, Global.System.Data.ParameterDirection.Input, 18, 0, "AgreementID", Global.System.Data.DataRowVersion.Original, False, Nothing, "", "", ""))
             Me._commandCollection(23) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(23).Connection = Me.Connection
-            ' @HourlyR carries the new vehicle's daily rate (frmChangeVehicle1's TextBox31), so it is written to DayR.
+            ' @HourlyR carries the new vehicle's daily rate (frmChangeVehicle1's TextBox31), so it is written to DayR; @ExTiR its hourly rate (TextBox27), written to HourlyR too.
             Me._commandCollection(23).CommandText = "UPDATE  Agreement" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SET           VeClass = @VeClass, VeYear = @VeYear, VeBran" &
                 "d = @VeBrand, VeModel = @VeModel, VePlateNr = @VePlateNr, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                   DepositAmount = @" &
-                "DepositAmount, DayR = @HourlyR, WeeklyR = @WeeklyR, MonthlyR = @M" &
+                "DepositAmount, DayR = @HourlyR, HourlyR = @ExTiR, WeeklyR = @WeeklyR, MonthlyR = @M" &
                 "onthlyR, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                   FreeKperDay = @FreeKperDay, ExMiR = @ExMiR, ExTiR " &
                 "= @ExTiR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE   (AgreementID = @agreementid)"
             Me._commandCollection(23).CommandType = Global.System.Data.CommandType.Text

@@ -11,13 +11,13 @@ Public Class ChangeVehicleTests
     End Sub
 
     <Fact>
-    Public Sub ChangingTheVehicleUpdatesTheAgreementAndItsDailyRateAndLogsTheSwap()
+    Public Sub ChangingTheVehicleUpdatesTheAgreementAndItsRatesAndLogsTheSwap()
         Dim oldPlate = Unique("P"), newMake = Unique("MK"), newPlate = Unique("P"), nr = Unique("A")
         Dim oldMake = Unique("MK"), oldModel = Unique("MD")
         AddVehicle(db, oldMake, oldModel, oldPlate)
         AddVehicle(db, newMake, Unique("MD"), newPlate)
-        Dim id = Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, DayR) " &
-                          "VALUES (@p0, '取车', '取车', @p1, @p2, @p3, '张', '三', @p4, @p5, 600, 150); SELECT SCOPE_IDENTITY()", nr, oldMake, oldModel, oldPlate, Today, Today.AddDays(3))
+        Dim id = Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, DayR, HourlyR) " &
+                          "VALUES (@p0, '取车', '取车', @p1, @p2, @p3, '张', '三', @p4, @p5, 600, 150, 40); SELECT SCOPE_IDENTITY()", nr, oldMake, oldModel, oldPlate, Today, Today.AddDays(3))
         Dim agreements = eCar2011.My.MyProject.Forms.frmReservationsAgreement
         agreements.TextBox1.Text = nr
         agreements.TextBox2.Text = nr
@@ -34,6 +34,8 @@ Public Class ChangeVehicleTests
         End Using
         Assert.Equal(newPlate, Exec(db, "SELECT VePlateNr FROM Agreement WHERE AgreementNr = @p0", nr))
         Assert.Equal(200D, CDec(Exec(db, "SELECT DayR FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal(30D, CDec(Exec(db, "SELECT HourlyR FROM Agreement WHERE AgreementNr = @p0", nr)))
+        Assert.Equal("2020", Exec(db, "SELECT VeYear FROM Agreement WHERE AgreementNr = @p0", nr))
         Assert.Equal(oldPlate, Exec(db, "SELECT OldVePlateNr FROM ReplaceVe WHERE AgreementNr = @p0 AND NewVePlateNr = @p1", nr, newPlate))
     End Sub
 End Class

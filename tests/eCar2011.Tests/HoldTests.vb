@@ -15,6 +15,7 @@ Public Class HoldTests
         Dim make = Unique("MK"), plate = Unique("P")
         Dim first = SaveHold(db, make, plate, 2)
         Assert.Equal(make, Exec(db, "SELECT Make FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, first))
+        Assert.Equal("2020", Exec(db, "SELECT Year FROM Reservation WHERE PlateNumber = @p0 AND ReservationNr = @p1", plate, first))
         Assert.Equal(2, CInt(Exec(db, "SELECT COUNT(DISTINCT ReservationNr) FROM Reservation WHERE PlateNumber = @p0", plate)))
     End Sub
 

@@ -168,6 +168,7 @@ Public Class RentalTests
             Assert.Equal("预订", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", nr))
             Assert.Equal(contact, Exec(db, "SELECT FName FROM Agreement WHERE AgreementNr = @p0", nr))
             Assert.Equal(600D, CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", nr)))
+            Assert.Equal("2020", Exec(db, "SELECT VeYear FROM Agreement WHERE AgreementNr = @p0", nr))
             Assert.Equal("已计划", Exec(db, "SELECT Status FROM Orders WHERE order_id = @p0", orderId))
             Assert.Equal(nr, f.AxBarCodeWiz3.Barcode)
             f.Close()
