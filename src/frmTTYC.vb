@@ -7,6 +7,12 @@ Public Class frmTTYC
         Me.YDXQTableAdapter.Fill(Me.DataSet1.YDXQ)
         Me.YDXQTableAdapter.Connection.Close()
     End Sub
+    Private Sub YDXQBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles YDXQBindingSource.CurrentChanged
+        ' Mono raises this before the bindings show the record, and keeps a selection under an emptied
+        ' text, so picking that item again changed nothing.
+        ZRRComboBox.DataBindings("Text").ReadValue()
+        If ZRRComboBox.Text = "" Then ZRRComboBox.SelectedIndex = -1
+    End Sub
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
         Try
             Dim mySaveFileDialog As SaveFileDialog = New SaveFileDialog()

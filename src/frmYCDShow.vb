@@ -22,6 +22,15 @@ Partial Public Class frmYCDShow
         ToolStripButton8.Enabled = True
     End Sub
 
+    Private Sub YCDBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YCDBindingSource.CurrentChanged
+        ' Mono raises this before the bindings show the record, and keeps a selection under an emptied
+        ' text, so picking that item again changed nothing.
+        For Each b As Binding In BindingContext(YCDBindingSource).Bindings
+            b.ReadValue()
+            If TypeOf b.Control Is ComboBox AndAlso b.Control.Text = "" Then CType(b.Control, ComboBox).SelectedIndex = -1
+        Next
+    End Sub
+
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         frmYanCheDan.ShowDialog()
         ' Disposed once closed, so the next pickup opens a blank sheet.

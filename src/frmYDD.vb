@@ -6,6 +6,13 @@ Public Class frmYDD
         DataTable2TableAdapter.Connection.Close()
     End Sub
 
+    Private Sub DataTable2BindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles DataTable2BindingSource.CurrentChanged
+        ' Mono raises this before the bindings show the record, and keeps a selection under an emptied
+        ' text, so picking that item again changed nothing.
+        ZRRComboBox.DataBindings("Text").ReadValue()
+        If ZRRComboBox.Text = "" Then ZRRComboBox.SelectedIndex = -1
+    End Sub
+
     Private Sub ToolStripButton9_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton9.Click
         ' Dispose closes and releases the form at once.
         Dispose()
@@ -128,8 +135,9 @@ Public Class frmYDD
 
     End Sub
 
-    Private Sub ZRRComboBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles ZRRComboBox.TextChanged
-        ' Only the exact text "接受" enables Button4. Any other or typed value disables it.
+    Private Sub ZRRComboBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles ZRRComboBox.TextChanged, ZRRComboBox.SelectedIndexChanged
+        ' Only the exact text "接受" enables Button4. Any other or typed value disables it. Mono raises
+        ' no TextChanged when the text comes back to the item it last matched, hence SelectedIndexChanged.
         If ZRRComboBox.Text = "接受" Then
             Button4.Enabled = True
         Else

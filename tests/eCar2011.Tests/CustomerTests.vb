@@ -236,6 +236,32 @@ Public Class CustomerTests
         Assert.Equal({False, True}, offered)
     End Sub
 
+    ''' <summary>From an accepted order to one without 状态, back, and again, 加入租车计划 follows the 状态 shown; 接受 picked on the second saves.</summary>
+    <Fact>
+    Public Sub AcceptPickedAfterAnAcceptedOrderSaves()
+        Dim tag As String = Unique("")
+        NewOrder("庚" & tag, "7" & tag, "接受")
+        NewOrder("庚" & tag, "8" & tag, Nothing)
+        Using d As New Dialogs
+            Dim f As New eCar2011.frmYDD
+            f.Show()
+            f.ToolStripComboBox1.Text = "客户名称"
+            f.ToolStripTextBox1.Text = "庚" & tag
+            f.ToolStripButton5.PerformClick()
+            Dim enabled As New List(Of Boolean) From {f.Button4.Enabled}
+            f.BindingNavigatorMoveNextItem.PerformClick() : enabled.Add(f.Button4.Enabled)
+            f.BindingNavigatorMovePreviousItem.PerformClick() : enabled.Add(f.Button4.Enabled)
+            f.BindingNavigatorMoveNextItem.PerformClick()
+            f.ToolStripButton2.PerformClick()
+            f.ZRRComboBox.SelectedIndex = 0 : enabled.Add(f.Button4.Enabled)
+            f.Button1.PerformClick()
+            f.Close()
+            Assert.Equal({True, False, True, True}, enabled)
+            Assert.Contains("修改成功.", d.Messages)
+        End Using
+        Assert.Equal("接受", Exec(Db, "SELECT Status1 FROM Orders WHERE Phone = @p0", "8" & tag))
+    End Sub
+
     <Fact>
     Public Sub AcceptingAGroupHireRequestSavesItsStatus()
         Dim name As String = Unique("团体")
@@ -253,5 +279,25 @@ Public Class CustomerTests
             f.Close()
         End Using
         Assert.Equal("接受", Exec(Db, "SELECT Status FROM YDXQ WHERE MC = @p0", name))
+    End Sub
+
+    <Fact>
+    Public Sub AcceptPickedAfterAnAcceptedGroupHireRequestSaves()
+        Dim name As String = Unique("团体")
+        Exec(Db, "INSERT INTO YDXQ (MC, Phone, Status) VALUES (@p0, '1', '接受'); INSERT INTO YDXQ (MC, Phone) VALUES (@p0, '2')", name)
+        Using d As New Dialogs
+            Dim f As New eCar2011.frmTTYC
+            f.Show()
+            f.ToolStripComboBox1.Text = "客户名称"
+            f.ToolStripTextBox1.Text = name
+            f.ToolStripButton5.PerformClick()
+            f.BindingNavigatorMoveNextItem.PerformClick()
+            f.ToolStripButton2.PerformClick()
+            f.ZRRComboBox.SelectedIndex = 0
+            f.Button1.PerformClick()
+            Assert.Contains("修改成功.", d.Messages)
+            f.Close()
+        End Using
+        Assert.Equal("接受", Exec(Db, "SELECT Status FROM YDXQ WHERE MC = @p0 AND Phone = '2'", name))
     End Sub
 End Class

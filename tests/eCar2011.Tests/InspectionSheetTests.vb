@@ -79,6 +79,27 @@ Public Class InspectionSheetTests
         show.Close()
     End Sub
 
+    ''' <summary>备胎 N and 喇叭 × picked on a return after a sheet returned with them are saved.</summary>
+    <Fact>
+    Public Sub ReturnMarksEqualToThePreviousSheetsSave()
+        Dim plate As String = Unique("P"), contract As String = Unique("HT")
+        Pickup(Unique("HT"), plate)
+        Pickup(contract, plate)
+        For Each sheet In {0, 1}
+            Dim show As frmYCDShow = Search("车牌号", plate)
+            If sheet = 1 Then show.BindingNavigatorMoveNextItem.PerformClick()
+            show.ToolStripButton2.PerformClick()
+            show.ComboBox25.SelectedIndex = 1
+            show.ComboBox63.SelectedIndex = 3
+            Using d As New Dialogs
+                show.Button1.PerformClick()
+            End Using
+        Next
+        eCar2011.My.MyProject.Forms.frmYCDShow.Close()
+        Dim row As DataRow = New eCar2011DataSetTableAdapters.YCDTableAdapter().GetDataBy3(contract).Single()
+        Assert.Equal({"N", "×"}, {CStr(row("HBT")), CStr(row("HLB"))})
+    End Sub
+
     <Fact>
     Public Sub SearchByPlateFindsOnlyThatVehiclesSheets()
         Dim plate As String = Unique("P")
