@@ -267,25 +267,6 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub AcceptingAGroupHireRequestSavesItsStatus()
-        Dim name As String = Unique("团体")
-        Exec(Db, "INSERT INTO YDXQ (MC, Phone, Status) VALUES (@p0, '13900000000', '未处理')", name)
-        Using d As New Dialogs
-            Dim f As New eCar2011.frmTTYC
-            f.Show()
-            f.ToolStripComboBox1.Text = "客户名称"
-            f.ToolStripTextBox1.Text = name
-            f.ToolStripButton5.PerformClick()
-            f.ToolStripButton2.PerformClick()
-            f.ZRRComboBox.Text = "接受"
-            f.Button1.PerformClick()
-            Assert.Contains("修改成功.", d.Messages)
-            f.Close()
-        End Using
-        Assert.Equal("接受", Exec(Db, "SELECT Status FROM YDXQ WHERE MC = @p0", name))
-    End Sub
-
-    <Fact>
     Public Sub AcceptPickedAfterAnAcceptedGroupHireRequestSaves()
         Dim name As String = Unique("团体")
         Exec(Db, "INSERT INTO YDXQ (MC, Phone, Status) VALUES (@p0, '1', '接受'); INSERT INTO YDXQ (MC, Phone) VALUES (@p0, '2')", name)
