@@ -119,6 +119,8 @@ Partial Public Class frmReservationsAgreement
                 a1 = a1 + 1
 
             Loop
+            ' The taxable base is fees plus charges minus discount, with or without charge rows.
+            b = rateM + CSng(TextBox28.Text) - CSng(TextBox48.Text)
             Do While (b1 < DataGridView1.RowCount)
 
                 Dim pos1, pos2 As VariantType
@@ -128,9 +130,6 @@ Partial Public Class frmReservationsAgreement
                 ta2 = "税金"
                 pos1 = InStr(y1, ta1)
                 pos2 = InStr(y1, ta2)
-                ' The taxable base is fees plus charges minus discount. It is set only inside the
-                ' loop, so with an empty grid it stays 0.
-                b = rateM + CSng(TextBox28.Text) - CSng(TextBox48.Text)
                 If pos1 > 0 Or pos2 > 0 Then
                     txt = "Tax"
                     ' The last tax row wins: 6 on a base of 180 gives 10.8.

@@ -197,6 +197,20 @@ Public Class AgreementTests
     End Sub
 
     <Fact>
+    Public Sub CalculatingAnAgreementWithNoChargesTotalsItsFees()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        Exec(db, "UPDATE Agreement SET AmountPaid = 100 WHERE AgreementNr = @p0", nr)
+        Using f = ShowAgreements()
+            Search(f, "合同编号", nr)
+            Assert.Equal(0, f.DataGridView1.Rows.Count)
+            ' 计算费用: the 600 of fees is the total, and 100 of it is paid.
+            f.Button6.PerformClick()
+            Assert.Equal(600D, CDec(f.TextBox42.Text))
+            Assert.Equal(500D, CDec(f.TextBox40.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PayingTheAgreementsInvoiceWritesTheInvoiceAndThePayment()
         Dim nr = AddAgreement(Unique("P"), "取车")
         Using f = ShowAgreements(), d As New Dialogs
