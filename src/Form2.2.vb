@@ -835,7 +835,8 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ButtonItem13_Click(sender As Object, e As EventArgs) Handles ButtonItem13.Click
-        frmPowers.ShowDialog()
+        frmPowers.MdiParent = frmMain
+        frmPowers.Show()
     End Sub
 
     Private Sub ButtonItem7_Click(sender As Object, e As EventArgs) Handles ButtonItem7.Click
