@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=203.0.113.10,1433;Initial Catalog=eCar-Ch;uid=sa; pwd=YOUR_PASSWORD;")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=203.0.113.10,1433;Initial Catalog=eCar-Ch;")>  _
         Public ReadOnly Property eCar2011ConnectionString() As String
             Get
                 Return CType(Me("eCar2011ConnectionString"),String)
