@@ -52,6 +52,7 @@ Partial Public Class eCar2011DataSet
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            Me.AddTypedTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -124,6 +125,7 @@ Partial Public Class eCar2011DataSet
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
+            Me.AddTypedTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -145,6 +147,28 @@ Partial Public Class eCar2011DataSet
         stream.Position = 0
         Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
     End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub AddTypedTables(ByVal ds As Global.System.Data.DataSet)
+        If (Not (ds.Tables("Payment")) Is Nothing) Then
+            MyBase.Tables.Add(New PaymentDataTable(ds.Tables("Payment")))
+        End If
+        If (Not (ds.Tables("Agreement")) Is Nothing) Then
+            MyBase.Tables.Add(New AgreementDataTable(ds.Tables("Agreement")))
+        End If
+        If (Not (ds.Tables("Customer")) Is Nothing) Then
+            MyBase.Tables.Add(New CustomerDataTable(ds.Tables("Customer")))
+        End If
+        If (Not (ds.Tables("Car")) Is Nothing) Then
+            MyBase.Tables.Add(New CarDataTable(ds.Tables("Car")))
+        End If
+        If (Not (ds.Tables("Invoice")) Is Nothing) Then
+            MyBase.Tables.Add(New InvoiceDataTable(ds.Tables("Invoice")))
+        End If
+        If (Not (ds.Tables("Agreement_Insurance")) Is Nothing) Then
+            MyBase.Tables.Add(New Agreement_InsuranceDataTable(ds.Tables("Agreement_Insurance")))
+        End If
+    End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Overloads Sub InitVars()
