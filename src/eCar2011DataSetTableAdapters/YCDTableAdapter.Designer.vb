@@ -413,12 +413,12 @@ Namespace eCar2011DataSetTableAdapters
                 " "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FSM, FQL, FHL, FFDBL, FYSQ, FFGJ, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FCMBS,"& _
                 " FCCBL, FTC, FCD, FLB, FCDKG, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FYSQKG, FSS, FSC, FKT, FYX, FDYQ, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FZYB,"& _
                 " FTCKG, FZYKG, FNS, FJD, FTB,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" FGPS, FETZY, FCYS, FGJB,  FJSP, FBT, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FMHQ, FYBP,"& _
-                " FSND, FZXD, FFXP, FAQD,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" FHSJ, FCCSJ, FXSZ, FSCSC, FYHG, FCWH, FQJD,"& _
+                " FSND, FZXD, FFXP, FAQD,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" FHSJ, FCCSJ, FXSZ, FSCSC, FYHG, FCWH, FQJD)"& _
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES   (@SN,@HTBH,@CName,@Phone,@FGLS,@FYL,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FSM"& _
                 ",@FQL,@FHL,@FFDBL,@FYSQ,@FFGJ,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FCMBS,@FCCBL,@FTC,@FCD,@FLB,@FCDKG,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FYSQKG,@FS"& _
                 "S,@FSC,@FKT,@FYX,@FDYQ,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FZYB,@FTCKG,@FZYKG,@FNS,@FJD,@FTB,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FGPS,@FETZY,@FCYS,@"& _
                 "FGJB,@FJSP,@FBT,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FMHQ,@FYBP,@FSND,@FZXD,@FFXP,@FAQD,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"@FHSJ,@FCCSJ,@FXSZ"& _
-                ",@FSCSC,@FYHG,@FCWH,@FQJD,)"
+                ",@FSCSC,@FYHG,@FCWH,@FQJD)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SN", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "SN", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@HTBH", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "HTBH", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
