@@ -40,7 +40,6 @@ Partial Public Class eCommDBCall
     Public Function ShowJLDW() As Collection
         Dim Selectcmd As New OleDbCommand
         Dim redr As OleDbDataReader
-        On Error Resume Next
         Dim col As New Collection
         Selectcmd.CommandText = "Select * from jldw"
         If DB_Cn_Suss Then
@@ -53,6 +52,7 @@ Partial Public Class eCommDBCall
                 oJLDW.MC = CorrectStringSyntax(redr("mc").ToString, 253)
                 col.Add(oJLDW)
             Loop
+            redr.Close()
             oJLDW = Nothing
             ShowJLDW = col
             col = Nothing
@@ -71,6 +71,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             Selectcmd = New OleDbCommand(Selectcmd.CommandText, DBConn.DBConnect)
             redr = Selectcmd.ExecuteReader()
+            If redr Is Nothing Then Exit Function
             Dim oCPLX As CPLX
             Do While redr.Read()
                 oCPLX = New CPLX
@@ -78,6 +79,7 @@ Partial Public Class eCommDBCall
                 oCPLX.MC = CorrectStringSyntax(redr("mc").ToString, 253)
                 col.Add(oCPLX)
             Loop
+            redr.Close()
             oCPLX = Nothing
             ShowCPLX = col
             col = Nothing
@@ -151,6 +153,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             Selectcmd = New OleDbCommand(Selectcmd.CommandText, DBConn.DBConnect)
             redr = Selectcmd.ExecuteReader()
+            If redr Is Nothing Then Exit Function
             Dim oCPMC As CPMC
             Do While redr.Read()
                 oCPMC = New CPMC
@@ -158,6 +161,7 @@ Partial Public Class eCommDBCall
                 oCPMC.MC = CorrectStringSyntax(redr("mc").ToString, 253)
                 col.Add(oCPMC)
             Loop
+            redr.Close()
             oCPMC = Nothing
             ShowCPMC = col
             col = Nothing
@@ -236,6 +240,7 @@ Partial Public Class eCommDBCall
             Selectcmd.Parameters.AddWithValue("mc", If(sMC, ""))
 
             redr = Selectcmd.ExecuteReader()
+            If redr Is Nothing Then Exit Function
             Dim col As New Collection
             Dim Scplx As CPLX
             Do While redr.Read()
@@ -244,6 +249,7 @@ Partial Public Class eCommDBCall
                 Scplx.MC = CorrectStringSyntax(redr("mc").ToString, 253)
                 col.Add(Scplx)
             Loop
+            redr.Close()
             Scplx = Nothing
             ShowCPLXByMC = col
             col = Nothing
@@ -265,6 +271,7 @@ Partial Public Class eCommDBCall
             Selectcmd.Parameters.Add("CPLXID", OleDbType.Char, 35, sCPLXID)
 
             redr = Selectcmd.ExecuteReader()
+            If redr Is Nothing Then Exit Function
             Dim col As New Collection
             Dim Scpmc As CPMC
             Do While redr.Read()
@@ -274,6 +281,7 @@ Partial Public Class eCommDBCall
                 Scpmc.MC = CorrectStringSyntax(redr("mc").ToString, 253)
                 col.Add(Scpmc)
             Loop
+            redr.Close()
             Scpmc = Nothing
             ShowCPMCByLX = col
             col = Nothing
@@ -343,7 +351,6 @@ Partial Public Class eCommDBCall
     Public Function ShowHWXX() As Collection
         Dim Selectcmd As New OleDbCommand
         Dim redr As OleDbDataReader
-        On Error Resume Next
         Dim col As New Collection
         Selectcmd.CommandText = "Select * from HWXX"
         If DB_Cn_Suss Then
@@ -371,6 +378,7 @@ Partial Public Class eCommDBCall
                 oHWXX.DKC = CorrectStringSyntax(redr("DKC").ToString, 4)
                 col.Add(oHWXX)
             Loop
+            redr.Close()
             oHWXX = Nothing
             ShowHWXX = col
             col = Nothing
@@ -382,7 +390,6 @@ Partial Public Class eCommDBCall
         Dim DBConnection As New OleDbConnection
         Dim Selectcmd As New OleDbCommand
         Dim redr As OleDbDataReader
-        On Error Resume Next
         Selectcmd.CommandType = CommandType.Text
         Selectcmd.CommandText = "Select * From HWXX WHERE [HWXXID] = " & sHWXXID
         If DB_Cn_Suss Then
@@ -413,6 +420,7 @@ Partial Public Class eCommDBCall
                 Shwxx.TXM = CorrectStringSyntax(redr("TXM").ToString, 34)
                 col.Add(Shwxx)
             Loop
+            redr.Close()
             Shwxx = Nothing
             ShowHWXXByID = col
             col = Nothing
@@ -434,6 +442,7 @@ Partial Public Class eCommDBCall
             redr = Selectcmd.ExecuteReader()
             Dim col As New Collection
             Dim Shwxx As HWXX
+            Try
             Do While redr.Read()
                 Shwxx = New HWXX
                 Shwxx.ID = CorrectStringSyntax(redr("HWXXID").ToString, 401)
@@ -455,6 +464,9 @@ Partial Public Class eCommDBCall
                 Shwxx.GKC = CorrectStringSyntax(redr("GKC").ToString, 5)
                 col.Add(Shwxx)
             Loop
+            Finally
+                redr.Close()
+            End Try
             Shwxx = Nothing
             ShowHWXXByWN = col
             col = Nothing
