@@ -187,6 +187,7 @@ Partial Public Class eCommDBCall
 			cmd1 = New OleDbCommand(cmd1.CommandText, DBConn.DBConnect)
 			
 			Reader = cmd1.ExecuteReader
+			If Reader Is Nothing Then Return retrievedGYS
 			
 			Do While Reader.Read
 				gysDetail = New GYS
@@ -222,6 +223,7 @@ Partial Public Class eCommDBCall
 			Loop 
 			gysDetail = Nothing
 			
+			Reader.Close()
 			ShowGYS = retrievedGYS
 			retrievedGYS = Nothing
 
@@ -245,6 +247,7 @@ Partial Public Class eCommDBCall
             cmd1 = New OleDbCommand(cmd1.CommandText, DBConn.DBConnect)
 
             Reader = cmd1.ExecuteReader
+            If Reader Is Nothing Then Return retrievedGYS
 
             Do While Reader.Read
                 gysDetail = New GYSXZ
@@ -254,6 +257,7 @@ Partial Public Class eCommDBCall
             Loop
             gysDetail = Nothing
 
+            Reader.Close()
             ShowGYSDis = retrievedGYS
             retrievedGYS = Nothing
 
@@ -282,6 +286,7 @@ Partial Public Class eCommDBCall
 			cmd.Parameters.Add("gysID", OleDbType.Char, 15, sGYSID)
 			
 			Reader = cmd.ExecuteReader
+			If Reader Is Nothing Then Return retrievedGYS
 			
 			Do While Reader.Read
 				
@@ -318,6 +323,7 @@ Partial Public Class eCommDBCall
             Loop 
 			gysDetail = Nothing
 			
+			Reader.Close()
 			ShowGYSByID = retrievedGYS
 			retrievedGYS = Nothing
 			
@@ -347,6 +353,7 @@ Partial Public Class eCommDBCall
 			cmd.Parameters.Add("sstr", OleDbType.Char, 215, sStr)
 			
 			Reader = cmd.ExecuteReader
+			If Reader Is Nothing Then Return retrievedGYS
 			
 			Do While Reader.Read
 				gysDetail = New GYS
@@ -382,6 +389,7 @@ Partial Public Class eCommDBCall
 			Loop 
 			gysDetail = Nothing
 			
+			Reader.Close()
 			ShowGYSByWN = retrievedGYS
 			retrievedGYS = Nothing
 			
