@@ -43,7 +43,6 @@ Partial Public Class eCommDBCall
         End If
     End Sub
     Public Function ShowCGSQ() As Collection
-        On Error Resume Next
         Dim varresult As New Collection
         Dim oCGSQ As CGSQ
         Dim cmd As New OleDbCommand '声明一个command对象
@@ -53,6 +52,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
 
             myreader = cmd.ExecuteReader
+            Try
             Do While myreader.Read() = True
                 oCGSQ = New CGSQ
                 oCGSQ.ID = CorrectStringSyntax(myreader.Item("cgsqID").ToString, BEfieldLenth.pkCGSQID)
@@ -66,6 +66,9 @@ Partial Public Class eCommDBCall
                 oCGSQ.Status = CorrectStringSyntax(myreader.Item("Status").ToString, BEfieldLenth.feStatus)
                 varresult.Add(oCGSQ)
             Loop
+            Finally
+                myreader.Close()
+            End Try
             oCGSQ = Nothing
             ShowCGSQ = varresult
             varresult = Nothing
@@ -83,6 +86,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
 
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
                 oCGSQ = New CGSQ
                 oCGSQ.ID = CorrectStringSyntax(myreader.Item("cgsqID").ToString, BEfieldLenth.pkCGSQID)
@@ -96,6 +100,7 @@ Partial Public Class eCommDBCall
                 oCGSQ.Status = CorrectStringSyntax(myreader.Item("Status").ToString, BEfieldLenth.feStatus)
                 varresult.Add(oCGSQ)
             Loop
+            myreader.Close()
             oCGSQ = Nothing
             ShowCGSQSH = varresult
             varresult = Nothing
@@ -114,6 +119,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             cmd.Parameters.Add("cgsqID", OleDbType.Char, 15).Value = sCGSQID
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
 
                 oCGSQ = New CGSQ
@@ -128,6 +134,7 @@ Partial Public Class eCommDBCall
                 oCGSQ.Status = CorrectStringSyntax(myreader.Item("Status").ToString, BEfieldLenth.feStatus)
                 varresult.Add(oCGSQ)
             Loop
+            myreader.Close()
             oCGSQ = Nothing
             ShowCGSQByID = varresult
             varresult = Nothing
@@ -146,6 +153,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             cmd.Parameters.Add("str", OleDbType.Char, 215).Value = sStr
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
                 oCGSQ = New CGSQ
                 oCGSQ.ID = CorrectStringSyntax(myreader.Item("cgsqID").ToString, BEfieldLenth.pkCGSQID)
@@ -159,6 +167,7 @@ Partial Public Class eCommDBCall
                 oCGSQ.Status = CorrectStringSyntax(myreader.Item("Status").ToString, BEfieldLenth.feStatus)
                 varresult.Add(oCGSQ)
             Loop
+            myreader.Close()
             oCGSQ = Nothing
             ShowCGSQByWN = varresult
             varresult = Nothing
@@ -265,7 +274,6 @@ Partial Public Class eCommDBCall
     End Sub
 
     Public Function ShowCGSQNR() As Collection
-        On Error Resume Next
         Dim varresult As New Collection
         Dim oCGSQNR As CGSQNR
         Dim cmd As New OleDbCommand '声明一个command对象
@@ -275,6 +283,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then '判断DBConn是否连接上数据库
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             myreader = cmd.ExecuteReader
+            Try
             Do While myreader.Read() = True
                 oCGSQNR = New CGSQNR
                 oCGSQNR.ID = CorrectStringSyntax(myreader.Item("cgsqnrID").ToString, BEfieldLenth.pkCGSQNRID)
@@ -287,6 +296,9 @@ Partial Public Class eCommDBCall
                 oCGSQNR.SL = CorrectStringSyntax(myreader.Item("sl").ToString, BEfieldLenth.feSL)
                 varresult.Add(oCGSQNR)
             Loop
+            Finally
+                myreader.Close()
+            End Try
             oCGSQNR = Nothing
             ShowCGSQNR = varresult
             varresult = Nothing
@@ -305,6 +317,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             cmd.Parameters.Add("cgsqnrID", OleDbType.Char, 15).Value = sCGSQNRID
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
 
                 oCGSQNR = New CGSQNR
@@ -318,6 +331,7 @@ Partial Public Class eCommDBCall
                 oCGSQNR.SL = CorrectStringSyntax(myreader.Item("sl").ToString, BEfieldLenth.feSL)
                 varresult.Add(oCGSQNR)
             Loop
+            myreader.Close()
             oCGSQNR = Nothing
             ShowCGSQNRByID = varresult
             varresult = Nothing
@@ -336,6 +350,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             cmd.Parameters.Add("bh", OleDbType.Char, 15).Value = sBH
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
 
                 oCGSQNR = New CGSQNR
@@ -348,6 +363,7 @@ Partial Public Class eCommDBCall
                 oCGSQNR.SL = CorrectStringSyntax(myreader.Item("sl").ToString, BEfieldLenth.feSL)
                 varresult.Add(oCGSQNR)
             Loop
+            myreader.Close()
             oCGSQNR = Nothing
             ShowCGSQNRByBH = varresult
             varresult = Nothing
@@ -366,6 +382,7 @@ Partial Public Class eCommDBCall
             cmd = New OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             cmd.Parameters.Add("str", OleDbType.Char, 215).Value = sStr
             myreader = cmd.ExecuteReader
+            If myreader Is Nothing Then Exit Function
             Do While myreader.Read() = True
                 oCGSQNR = New CGSQNR
                 oCGSQNR.ID = CorrectStringSyntax(myreader.Item("cgsqnrID").ToString, BEfieldLenth.pkCGSQNRID)
@@ -377,6 +394,7 @@ Partial Public Class eCommDBCall
                 oCGSQNR.SL = CorrectStringSyntax(myreader.Item("sl").ToString, BEfieldLenth.feSL)
                 varresult.Add(oCGSQNR)
             Loop
+            myreader.Close()
             oCGSQNR = Nothing
             ShowCGSQNRByWN = varresult
             varresult = Nothing
