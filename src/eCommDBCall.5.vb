@@ -241,6 +241,7 @@ Partial Public Class eCommDBCall
 
             DBCmd = New OleDbCommand(DBCmd.CommandText, DBConn.DBConnect)
             rs = DBCmd.ExecuteReader
+            If rs Is Nothing Then Exit Function
             Dim pObject As CGXJD = Nothing
 
             While rs.Read
@@ -262,6 +263,7 @@ Partial Public Class eCommDBCall
                 collData.Add(pObject)
 
             End While
+            rs.Close()
             pObject = Nothing
 
             ShowCGXJ = collData
@@ -284,6 +286,7 @@ Partial Public Class eCommDBCall
             command = New OleDbCommand(command.CommandText, DBConn.DBConnect)
             command.Parameters.AddWithValue("CGXJDID", CStr(sCGXJDID))
             dataReader = command.ExecuteReader
+            If dataReader Is Nothing Then Exit Function
 
             Dim validData As New Collection
             Dim pObject As CGXJD = Nothing
@@ -307,6 +310,7 @@ Partial Public Class eCommDBCall
                 validData.Add(pObject)
 
             End While
+            dataReader.Close()
             pObject = Nothing
 
             ShowCGXJByID = validData
@@ -330,6 +334,7 @@ Partial Public Class eCommDBCall
             command = New OleDbCommand(command.CommandText, DBConn.DBConnect)
             command.Parameters.Add("str", OleDbType.Char, 215, CStr(sStr))
             dataReader = command.ExecuteReader
+            If dataReader Is Nothing Then Exit Function
 
             Dim validData As New Collection
             Dim pObject As CGXJD = Nothing
@@ -353,6 +358,7 @@ Partial Public Class eCommDBCall
                 validData.Add(pObject)
 
             End While
+            dataReader.Close()
             pObject = Nothing
 
             ShowCGXJByWN = validData
@@ -376,13 +382,14 @@ Partial Public Class eCommDBCall
 
             DBCmd = New OleDbCommand(DBCmd.CommandText, DBConn.DBConnect)
             rs = DBCmd.ExecuteReader
+            If rs Is Nothing Then Exit Function
             Dim pObject As CGXJNR = Nothing
 
             While rs.Read
 
                 pObject = New CGXJNR()
 
-                pObject.ID = CorrectStringSyntax(rs("cgsnrID").ToString, 401)
+                pObject.ID = CorrectStringSyntax(rs("cgxjnrID").ToString, 401)
                 pObject.BH = CorrectStringSyntax(rs("bh").ToString, 207)
                 pObject.BM = CorrectStringSyntax(rs("BM").ToString, 10)
                 pObject.GuiG = CorrectStringSyntax(rs("GuiG").ToString, 29)
@@ -396,6 +403,7 @@ Partial Public Class eCommDBCall
                 collData.Add(pObject)
 
             End While
+            rs.Close()
             pObject = Nothing
 
             ShowCGXNR = collData
@@ -418,6 +426,7 @@ Partial Public Class eCommDBCall
             command = New OleDbCommand(command.CommandText, DBConn.DBConnect)
             command.Parameters.AddWithValue("CGXJnrID", CStr(sCGXJNRID))
             dataReader = command.ExecuteReader
+            If dataReader Is Nothing Then Exit Function
 
             Dim validData As New Collection
             Dim pObject As CGXJNR = Nothing
@@ -426,7 +435,7 @@ Partial Public Class eCommDBCall
 
                 pObject = New CGXJNR()
 
-                pObject.ID = CorrectStringSyntax(dataReader("cgsnrID").ToString, 401)
+                pObject.ID = CorrectStringSyntax(dataReader("cgxjnrID").ToString, 401)
                 pObject.BH = CorrectStringSyntax(dataReader("bh").ToString, 207)
                 pObject.BM = CorrectStringSyntax(dataReader("BM").ToString, 10)
                 pObject.GuiG = CorrectStringSyntax(dataReader("GuiG").ToString, 29)
@@ -440,6 +449,7 @@ Partial Public Class eCommDBCall
                 validData.Add(pObject)
 
             End While
+            dataReader.Close()
             pObject = Nothing
 
             ShowCGXJNRByID = validData
@@ -463,6 +473,7 @@ Partial Public Class eCommDBCall
             command = New OleDbCommand(command.CommandText, DBConn.DBConnect)
             command.Parameters.Add("str", OleDbType.Char, 215, CStr(sStr))
             dataReader = command.ExecuteReader
+            If dataReader Is Nothing Then Exit Function
 
             Dim validData As New Collection
             Dim pObject As CGXJNR = Nothing
@@ -485,6 +496,7 @@ Partial Public Class eCommDBCall
                 validData.Add(pObject)
 
             End While
+            dataReader.Close()
             pObject = Nothing
 
             ShowCGXJNRByWN = validData
@@ -507,6 +519,7 @@ Partial Public Class eCommDBCall
             command = New OleDbCommand(command.CommandText, DBConn.DBConnect)
             command.Parameters.AddWithValue("gldd", CStr(sGLDD))
             dataReader = command.ExecuteReader
+            If dataReader Is Nothing Then Exit Function
 
             Dim validData As New Collection
             Dim pObject As CGXJNR = Nothing
@@ -515,7 +528,7 @@ Partial Public Class eCommDBCall
 
                 pObject = New CGXJNR()
 
-                pObject.ID = CorrectStringSyntax(dataReader("cgsnrID").ToString, 401)
+                pObject.ID = CorrectStringSyntax(dataReader("cgxjnrID").ToString, 401)
                 pObject.BH = CorrectStringSyntax(dataReader("bh").ToString, 207)
                 pObject.BM = CorrectStringSyntax(dataReader("BM").ToString, 10)
                 pObject.GuiG = CorrectStringSyntax(dataReader("GuiG").ToString, 29)
@@ -529,6 +542,7 @@ Partial Public Class eCommDBCall
                 validData.Add(pObject)
 
             End While
+            dataReader.Close()
             pObject = Nothing
 
             ShowCGXJNRByBH = validData
