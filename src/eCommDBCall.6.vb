@@ -78,13 +78,14 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.AddWithValue("UserN", If(sUserN, ""))
             readers = cmdDBSelect.ExecuteReader()
             objEmployees = New Collection
-            Do While readers.Read()
+            Do While readers IsNot Nothing AndAlso readers.Read()
                 objEmployee = New Employee
                 With objEmployee
                     .Powers = CorrectStringSyntax(readers("Powers").ToString, 1)
                 End With
                 objEmployees.Add(objEmployee)
             Loop
+            readers.Close()
             objEmployee = Nothing
             GetPowerS = objEmployees
             objEmployees = Nothing
@@ -112,6 +113,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.AddWithValue("UserN", If(sUserN, ""))
             cmdDBSelect.Parameters.AddWithValue("Pwd", If(sPwd, ""))
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objEmployees = New Collection
             Do While readers.Read()
                 objEmployee = New Employee
@@ -121,6 +123,7 @@ Partial Public Class eCommDBCall
                 End With
                 objEmployees.Add(objEmployee)
             Loop
+            readers.Close()
             objEmployee = Nothing
             TestPwd = objEmployees
             objEmployees = Nothing
@@ -146,6 +149,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             cmdDBSelect.Parameters.AddWithValue("UserN", If(sUserN, ""))
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objEmployees = New Collection
             Do While readers.Read()
                 objEmployee = New Employee
@@ -154,6 +158,7 @@ Partial Public Class eCommDBCall
                 End With
                 objEmployees.Add(objEmployee)
             Loop
+            readers.Close()
             objEmployee = Nothing
             ShowPass = objEmployees
             objEmployees = Nothing
@@ -176,6 +181,7 @@ Partial Public Class eCommDBCall
 
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             Do While readers.Read()
                 objVeType = New VehicleType
                 With objVeType
@@ -184,6 +190,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowVeType = objVeTypes
             objVeTypes = Nothing
@@ -233,6 +240,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             cmdDBSelect.Parameters.AddWithValue("mc", If(sMC, ""))
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objVeTypes = New Collection
             Do While readers.Read()
                 objVeType = New VehicleType
@@ -241,6 +249,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowVeIDByMC = objVeTypes
             objVeTypes = Nothing
@@ -268,6 +277,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.AddWithValue("mc", If(sMC, ""))
 
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
 
             objVeTypes = New Collection
             Do While readers.Read()
@@ -278,6 +288,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowCLLXByMC = objVeTypes
             objVeTypes = Nothing
@@ -305,6 +316,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.Add("VehicleTypeID", OleDbType.Char, 35, sVehicleTypeID)
 
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
 
             objVeTypes = New Collection
             Do While readers.Read()
@@ -316,6 +328,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowCLMCByLX = objVeTypes
             objVeTypes = Nothing
@@ -341,6 +354,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             cmdDBSelect.Parameters.AddWithValue("VehicleName", If(sVehicleName, ""))
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objVeTypes = New Collection
             Do While readers.Read()
                 objVeType = New Vehicle
@@ -349,6 +363,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowVeIDByMC1 = objVeTypes
             objVeTypes = Nothing
@@ -377,6 +392,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             cmdDBSelect.Parameters.AddWithValue("VehicleName", If(sVehicleName, ""))
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objVeTypes = New Collection
             Do While readers.Read()
                 objVeType = New Vehicle
@@ -385,6 +401,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowVeMakeByMC = objVeTypes
             objVeTypes = Nothing
@@ -406,6 +423,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             objVeItems = New Collection
             Do While readers.Read()
                 objVeItem = New VehicleItem
@@ -414,6 +432,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeItems.Add(objVeItem)
             Loop
+            readers.Close()
             objVeItem = Nothing
             ShowSN = objVeItems
             objVeItems = Nothing
@@ -626,6 +645,7 @@ Partial Public Class eCommDBCall
 
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             Do While readers.Read()
                 objVeType = New LX
                 With objVeType
@@ -634,6 +654,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowFWLX = objVeTypes
             objVeTypes = Nothing
@@ -662,6 +683,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.AddWithValue("mc", If(sMC, ""))
 
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
 
             objVeTypes = New Collection
             Do While readers.Read()
@@ -672,6 +694,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowFWLXByMC = objVeTypes
             objVeTypes = Nothing
@@ -699,6 +722,7 @@ Partial Public Class eCommDBCall
             cmdDBSelect.Parameters.Add("LXID", OleDbType.Char, 35, sLXID)
 
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
 
             objVeTypes = New Collection
             Do While readers.Read()
@@ -710,6 +734,7 @@ Partial Public Class eCommDBCall
                 End With
                 objVeTypes.Add(objVeType)
             Loop
+            readers.Close()
             objVeType = Nothing
             ShowFWMCByLX = objVeTypes
             objVeTypes = Nothing
