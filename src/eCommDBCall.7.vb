@@ -90,7 +90,7 @@ Partial Public Class eCommDBCall
         sSQL = "Select * from HY"
         Dim myCmd As New System.Data.OleDb.OleDbCommand
         Dim objReader As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         Dim oc As New Collection
         Dim ea As HY
         myCmd.CommandText = sSQL
@@ -108,8 +108,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
-            DBConn.DBConnClose()
-            DBConn = Nothing
+            objReader.Close()
             ea = Nothing
             ShowHY = oc
             oc = Nothing
@@ -128,6 +127,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.AddWithValue("MC", If(sMC, ""))
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As HY
             While objReader.Read()
@@ -139,6 +139,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowHYByMC = oc
             oc = Nothing
@@ -160,6 +161,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
             While objReader.Read()
                 ea = New BXGS
                 With ea
@@ -168,6 +170,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowBXGS = oc
             oc = Nothing
@@ -189,6 +192,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
             While objReader.Read()
                 ea = New BXDLGS
                 With ea
@@ -197,6 +201,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowBXDLGS = oc
             oc = Nothing
@@ -217,6 +222,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As Cus
             While objReader.Read()
@@ -229,6 +235,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowCus = oc
             oc = Nothing
@@ -242,7 +249,7 @@ Partial Public Class eCommDBCall
         Dim myConn As New OleDbConnection
         Dim myCmd As New OleDbCommand
         Dim objReader As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         Dim oc As New Collection
         myCmd.CommandType = CommandType.Text
         myCmd.CommandText = "Select CustomerName,DPhone,CustomerNumber,mytype,rshop,status,licence From Customer WHERE [CustomerNumber] = ?"
@@ -265,6 +272,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowHYLXByKH = oc
             oc = Nothing
@@ -283,6 +291,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.AddWithValue("CustomerName", If(sCustomerName, ""))
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As Customer
             While objReader.Read()
@@ -298,6 +307,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowHYLXByMC = oc
             oc = Nothing
@@ -316,6 +326,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.AddWithValue("DPhone", If(sDPhone, ""))
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As Customer
             While objReader.Read()
@@ -331,6 +342,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowHYLXByPhone = oc
             oc = Nothing
@@ -352,6 +364,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.AddWithValue("BH", If(CStr(sBH), ""))
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As CGSQ
             While objReader.Read()
@@ -369,6 +382,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowCGSQByBH = oc
             oc = Nothing
@@ -390,6 +404,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.AddWithValue("kh", If(sKH, ""))
             objReader = myCmd.ExecuteReader()
+            If objReader Is Nothing Then Exit Function
 
             Dim ea As Hire
             While objReader.Read()
@@ -399,6 +414,7 @@ Partial Public Class eCommDBCall
                 End With
                 oc.Add(ea)
             End While
+            objReader.Close()
             ea = Nothing
             ShowPactIDByKH = oc
             oc = Nothing
