@@ -16,6 +16,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
             DBCmd1.Parameters.Add("sstr", OleDbType.Char, 215, sStr)
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewCol As New Collection
             Dim NewEmployee As Employee
@@ -42,6 +43,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewEmployee)
                 End With
             Loop
+            MyReader.Close()
             NewEmployee = Nothing
 
             ShowEmployeeByWN = NewCol
@@ -70,6 +72,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
             DBCmd1.Parameters.Add("EmployeeName", OleDbType.Char, 15, sEmployeeName)
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewCol As New Collection
             Dim NewEmployee As Employee
@@ -85,6 +88,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewEmployee)
                 End With
             Loop
+            MyReader.Close()
             NewEmployee = Nothing
 
             ShowEmployeeByNM = NewCol
@@ -214,6 +218,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             Do While readers.Read()
                 objBM = New BM
                 With objBM
@@ -225,6 +230,7 @@ Partial Public Class eCommDBCall
                 End With
                 objBMs.Add(objBM)
             Loop
+            readers.Close()
             objBM = Nothing
             ShowBM = objBMs
             objBMs = Nothing
@@ -244,6 +250,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             cmdDBSelect = New OleDbCommand(cmdDBSelect.CommandText, DBConn.DBConnect)
             readers = cmdDBSelect.ExecuteReader()
+            If readers Is Nothing Then Exit Function
             Do While readers.Read()
                 objRepairShop = New RepairShop
                 With objRepairShop
@@ -252,6 +259,7 @@ Partial Public Class eCommDBCall
                 End With
                 objRepairShops.Add(objRepairShop)
             Loop
+            readers.Close()
             objRepairShop = Nothing
             ShowRepairShop = objRepairShops
             objRepairShops = Nothing
@@ -352,6 +360,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
 
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewZHXX As ZHXX
             Do While MyReader.Read
@@ -368,6 +377,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewZHXX)
                 End With
             Loop
+            MyReader.Close()
             NewZHXX = Nothing
 
             ShowZHXX = NewCol
@@ -392,6 +402,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
             DBCmd1.Parameters.Add("zhxxID", OleDbType.Char, 15, sZHXXID)
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewCol As New Collection
             Dim NewZHXX As ZHXX
@@ -407,6 +418,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewZHXX)
                 End With
             Loop
+            MyReader.Close()
             NewZHXX = Nothing
 
             ShowZHXXByID = NewCol
@@ -431,6 +443,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
             DBCmd1.Parameters.Add("mc", OleDbType.Char, 35, sMC)
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewCol As New Collection
             Dim NewZHXX As ZHXX
@@ -446,6 +459,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewZHXX)
                 End With
             Loop
+            MyReader.Close()
             NewZHXX = Nothing
 
             ShowZHXXByMC = NewCol
@@ -599,6 +613,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
 
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewGYSLY As GYSLaiY
             Do While MyReader.Read
@@ -611,6 +626,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewGYSLY)
                 End With
             Loop
+            MyReader.Close()
             NewGYSLY = Nothing
 
             ShowGYSLY = NewCol
@@ -633,6 +649,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
 
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewGYSDJ As GYSDJ
             Do While MyReader.Read
@@ -645,6 +662,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewGYSDJ)
                 End With
             Loop
+            MyReader.Close()
             NewGYSDJ = Nothing
 
             ShowGYSDJ = NewCol
@@ -666,6 +684,7 @@ Partial Public Class eCommDBCall
             DBCmd1 = New System.Data.OleDb.OleDbCommand(DBCmd1.CommandText, Me.DBConn.DBConnect)
 
             MyReader = DBCmd1.ExecuteReader
+            If MyReader Is Nothing Then Exit Function
 
             Dim NewGYSLX As GYSLX
             Do While MyReader.Read
@@ -678,6 +697,7 @@ Partial Public Class eCommDBCall
                     NewCol.Add(Item:=NewGYSLX)
                 End With
             Loop
+            MyReader.Close()
             NewGYSLX = Nothing
 
             ShowGYSLX = NewCol
