@@ -25,9 +25,12 @@ Public Class frmAgreementPrint1
 
         Me.DataTable1TableAdapter.FillBySN(Me.eCar2011DataSet.DataTable1, frmBooking.TextBox7.Text)
         Me.DataTable1TableAdapter.Connection.Close()
-        ' Throws InvalidCastException when frmBooking.TextBox23 is empty or not a whole number, so
-        ' the form fails to load.
-        Me.FueLevelTableAdapter.FillBy(Me.DataSet1.FueLevel, CType(frmBooking.TextBox23.Text, Integer))
+        ' Skipped when frmBooking.TextBox23 is empty or not a number, so the form still
+        ' loads.
+        Try
+            Me.FueLevelTableAdapter.FillBy(Me.DataSet1.FueLevel, CType(frmBooking.TextBox23.Text, Integer))
+        Catch ex As InvalidCastException
+        End Try
         Me.FueLevelTableAdapter.Connection.Close()
         Me.FueLevel1TableAdapter.Fill(Me.DataSet1.FueLevel1, CType("0", Integer))
         Me.FueLevel1TableAdapter.Connection.Close()
