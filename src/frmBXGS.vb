@@ -111,8 +111,10 @@ Public Class frmBXGS
             Me.BxgsTableAdapter1.Connection.Close()
         Catch eD As System.Data.DBConcurrencyException
             MsgBox(eD.Message, vbExclamation, "Message")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "Message")
+            Exit Sub
         End Try
 
         MsgBox("该记录修改成功.", vbExclamation, "Message ")
@@ -148,8 +150,10 @@ Public Class frmBXGS
             Me.BxgsTableAdapter1.Connection.Close()
         Catch eD As System.Data.DBConcurrencyException
             MsgBox(eD.Message, vbExclamation, "Message")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "Message")
+            Exit Sub
         End Try
         MsgBox("添加成功.", vbExclamation, "Message ")
         Me.Button1.Visible = False
@@ -229,10 +233,11 @@ Public Class frmBXGS
             '输入内容(行数据) 
             For index = 0 To WZDataGridView.Rows.Count - 1
                 For index_col = 0 To WZDataGridView.Columns.Count - 1
-                    objExcel.Cells(index + 2, index_col + 1) = WZDataGridView.Item(index_col, index).Value.ToString
+                    objExcel.Cells(index + 2, index_col + 1) = Convert.ToString(WZDataGridView.Item(index_col, index).Value)
                 Next
             Next
             objExcel.Workbooks(1).SaveCopyAs(fileName)
+            objExcel.Quit()
         Catch eD As System.Data.DBConcurrencyException
             MsgBox(eD.Message, vbExclamation, "Message")
         Catch ex As Exception
