@@ -37,11 +37,12 @@ Partial Public Class frmBook
                    "                   Status FROM   Agreement where ReturnDate<GETDATE() AND (Status <> '完成')"
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
             strCust = dataRead.GetValue(5) & Space(1) & dataRead.GetValue(6)
             ' A NULL in a date or total column cannot convert to Date or Single and throws here.
-            ' That stops the load for all remaining rows, and the Close calls below are not
-            ' reached.
+            ' That stops the load for all remaining rows; the Close calls below still run in
+            ' Finally.
             mypickdate = dataRead.GetValue(7)
             myreturndate = dataRead.GetValue(8)
             myreturndate1 = dataRead.GetValue(9)
@@ -60,8 +61,10 @@ Partial Public Class frmBook
             AddNewOverDue(myreturndate, myreturndate1, tt1, tt2, tt, TextBox1.Text + CStr(mytotal))
         End While
         ' The reader is closed before its connection, which it still holds while open.
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
@@ -91,6 +94,7 @@ Partial Public Class frmBook
                    "                   Status FROM   Agreement where ActionType='取车'AND (Status <> '完成')"
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
             strCust = dataRead.GetValue(5) & Space(1) & dataRead.GetValue(6)
             mypickdate = dataRead.GetValue(7)
@@ -105,8 +109,10 @@ Partial Public Class frmBook
             ' Single.
             AddNewRental(mypickdate, myreturndate, tt1, tt2, tt, TextBox1.Text + CStr(mytotal))
         End While
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
@@ -135,6 +141,7 @@ Partial Public Class frmBook
                    "                   Status FROM   Agreement where status='取车'"
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
             strCust = dataRead.GetValue(5) & Space(1) & dataRead.GetValue(6)
             mypickdate = dataRead.GetValue(7)
@@ -147,8 +154,10 @@ Partial Public Class frmBook
             Dim tt2 As String = "合同编号:" & dataRead.GetValue(0) & " 客户名称:" + Space(1) + strCust + Space(1) + "取车时间:" + mypickdate + Space(1) + "还车时间:" + myreturndate
             AddNewRental(mypickdate, myreturndate, tt1, tt2, tt, TextBox1.Text + CStr(mytotal))
         End While
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
@@ -181,11 +190,13 @@ Partial Public Class frmBook
 
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
+            If dataRead.IsDBNull(3) Then Continue While
             strCust = dataRead.GetValue(3)
             mypickdate = dataRead.GetValue(3)
             ' Start and end take the same value, so each inspection is a zero-length entry rather
-            ' than a span. A NULL ejwh throws on conversion.
+            ' than a span.
             myreturndate = dataRead.GetValue(3)
             mytotal = 0.0
 
@@ -197,8 +208,10 @@ Partial Public Class frmBook
             ' "0".
             AddNewService(mypickdate, myreturndate, tt1, tt2, tt, TextBox1.Text + CStr(mytotal))
         End While
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
@@ -229,6 +242,7 @@ Partial Public Class frmBook
 
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
 
             ' PlateNumber, Model, Make follow the same order as the owner names.
@@ -243,8 +257,10 @@ Partial Public Class frmBook
             ' A literal "0" replaces the usual text-box prefix plus total.
             AddNewRes(mypickdate, myreturndate, tt1, tt2, tt, "0")
         End While
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
@@ -273,6 +289,7 @@ Partial Public Class frmBook
 
 
         Dim dataRead As OleDbDataReader = strCom.ExecuteReader
+        Try
         While dataRead.Read
             strCust = dataRead.GetValue(5) & Space(1) & dataRead.GetValue(6)
             tt1 = dataRead.GetValue(4) & Space(1) & dataRead.GetValue(3) & Space(1) & dataRead.GetValue(2)
@@ -283,8 +300,10 @@ Partial Public Class frmBook
             Dim tt2 As String = "预留编号:" & dataRead.GetValue(0)
             AddNewRes(mypickdate, myreturndate, tt1, tt2, tt, TextBox1.Text + CStr(mytotal))
         End While
+        Finally
         dataRead.Close()
         strCon.Close()
+        End Try
 
         Return oAppointment
 
