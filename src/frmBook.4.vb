@@ -25,6 +25,7 @@ Partial Public Class frmBook
         ' connection is held between filter changes.
         Dim thisConnectionV As OleDb.OleDbConnection = New OleDb.OleDbConnection(myConnection)
         thisConnectionV.Open()
+        Try
         Dim vMakeModelClassLocationCmd As New OleDb.OleDbCommand
         vMakeModelClassLocationCmd = thisConnectionV.CreateCommand
         ' The filters sit in the ON clause of an inner join, which keeps the same rows as putting
@@ -53,7 +54,9 @@ Partial Public Class frmBook
         ' The reader is closed before its connection.
         vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+        Finally
+            thisConnectionV.Close()
+        End Try
 
     End Function
 
@@ -73,6 +76,7 @@ Partial Public Class frmBook
 
         Dim thisConnectionV As OleDb.OleDbConnection = New OleDb.OleDbConnection(myConnection)
         thisConnectionV.Open()
+        Try
         Dim vMakeModelClassLocationCmd As New OleDb.OleDbCommand
         vMakeModelClassLocationCmd = thisConnectionV.CreateCommand
         vMakeModelClassLocationCmd.CommandText = "SELECT VehicleType.VehicleTypeName, Vehicle.VehicleName,  VehicleItem.SerialNumber FROM  VehicleItem INNER JOIN Vehicle " & vbCrLf & _
@@ -94,7 +98,9 @@ Partial Public Class frmBook
 
         vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+        Finally
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -114,6 +120,7 @@ Partial Public Class frmBook
 
         Dim thisConnectionV As OleDb.OleDbConnection = New OleDb.OleDbConnection(myConnection)
         thisConnectionV.Open()
+        Try
         Dim vMakeModelClassLocationCmd As New OleDb.OleDbCommand
         vMakeModelClassLocationCmd = thisConnectionV.CreateCommand
         vMakeModelClassLocationCmd.CommandText = "SELECT VehicleType.VehicleTypeName, Vehicle.VehicleName,  VehicleItem.SerialNumber FROM  VehicleItem INNER JOIN Vehicle " & vbCrLf & _
@@ -132,7 +139,9 @@ Partial Public Class frmBook
 
         vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+        Finally
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -160,15 +169,18 @@ Partial Public Class frmBook
         vMakeModelClassLocationCmd.Parameters.AddWithValue("@Location", sLocation)
 
         Dim vMakeModelClassLocationReader As OleDbDataReader = vMakeModelClassLocationCmd.ExecuteReader()
+        Try
         While vMakeModelClassLocationReader.Read()
             Owner = CStr(vMakeModelClassLocationReader.GetValue(2)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(1)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(0))
 
             CalendarView1.DisplayedOwners.AddRange(New String() {Owner.ToString})
         End While
 
-        vMakeModelClassLocationReader.Close()
+        Finally
+            vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -196,15 +208,18 @@ Partial Public Class frmBook
         vMakeModelClassLocationCmd.Parameters.AddWithValue("@Class", sClass)
 
         Dim vMakeModelClassLocationReader As OleDbDataReader = vMakeModelClassLocationCmd.ExecuteReader()
+        Try
         While vMakeModelClassLocationReader.Read()
             Owner = CStr(vMakeModelClassLocationReader.GetValue(2)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(1)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(0))
 
             CalendarView1.DisplayedOwners.AddRange(New String() {Owner.ToString})
         End While
 
-        vMakeModelClassLocationReader.Close()
+        Finally
+            vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -232,15 +247,18 @@ Partial Public Class frmBook
         vMakeModelClassLocationCmd.Parameters.AddWithValue("@Location", sLocation)
 
         Dim vMakeModelClassLocationReader As OleDbDataReader = vMakeModelClassLocationCmd.ExecuteReader()
+        Try
         While vMakeModelClassLocationReader.Read()
             Owner = CStr(vMakeModelClassLocationReader.GetValue(2)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(1)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(0))
 
             CalendarView1.DisplayedOwners.AddRange(New String() {Owner.ToString})
         End While
 
-        vMakeModelClassLocationReader.Close()
+        Finally
+            vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -268,15 +286,18 @@ Partial Public Class frmBook
         vMakeModelClassLocationCmd.Parameters.AddWithValue("@Model", sModel)
 
         Dim vMakeModelClassLocationReader As OleDbDataReader = vMakeModelClassLocationCmd.ExecuteReader()
+        Try
         While vMakeModelClassLocationReader.Read()
             Owner = CStr(vMakeModelClassLocationReader.GetValue(2)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(1)) & Space(1) & CStr(vMakeModelClassLocationReader.GetValue(0))
 
             CalendarView1.DisplayedOwners.AddRange(New String() {Owner.ToString})
         End While
 
-        vMakeModelClassLocationReader.Close()
+        Finally
+            vMakeModelClassLocationReader.Close()
 
-        thisConnectionV.Close()
+            thisConnectionV.Close()
+        End Try
 
     End Function
     ''' <summary>
