@@ -93,8 +93,8 @@ Partial Public Class frmBook
             ShowService()
             ShowOverDue()
         End If
-        If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+        If ComboBox2.Text = "" And ComboBox1.Text <> "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
+            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox1.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
@@ -192,8 +192,8 @@ Partial Public Class frmBook
             ShowService()
             ShowOverDue()
         End If
-        If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+        If ComboBox2.Text = "" And ComboBox1.Text <> "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
+            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox1.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
@@ -345,6 +345,8 @@ Partial Public Class frmBook
         ' With every user already displayed there is nothing to add, so the item is disabled.
         If count <= 0 Then
             InTabAddNewTab.Enabled = False
+        Else
+            InTabAddNewTab.Enabled = True
         End If
 
         InTabReplaceTab.Text = "Replace Tab '" & CalendarView1.SelectedOwner & "'"
@@ -354,6 +356,8 @@ Partial Public Class frmBook
         count = AddAltUsersToMenu(index + 1, AddressOf Me.miReplaceTab_Click)
         If count <= 0 Then
             InTabReplaceTab.Enabled = False
+        Else
+            InTabReplaceTab.Enabled = True
         End If
 
         ShowContextMenu(InTabContextMenu)
@@ -812,7 +816,7 @@ Partial Public Class frmBook
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
         End Try
 
