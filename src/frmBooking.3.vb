@@ -40,6 +40,7 @@ Partial Public Class frmBooking
                 End If
                 rowcr = rowcr + 1
             End While
+            CustomerCT = CDec(CSng(total) + CSng(TextBox52.Text.Remove(0, 1)) - CSng(TextBox48.Text.Remove(0, 1)))
             TextBox42.Text = CSng(CustomerCT) + CSng(TextBox50.Text.Remove(0, 1))
             TextBox40.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(TextBox41.Text.Remove(0, 1))
 
@@ -113,7 +114,8 @@ Partial Public Class frmBooking
                 If Me.DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                     If Me.DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If Me.DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) + CSng(IncoStotal)
+                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                            TextBox40.Text = TextBox42.Text
                             Exit Sub
                         End If
                     End If
@@ -139,6 +141,7 @@ Partial Public Class frmBooking
                         End If
                     End If
                 End If
+                Exit Sub
             End If
             '***done
             'subtracr fields
@@ -174,7 +177,7 @@ Partial Public Class frmBooking
                 If Me.DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                     If Me.DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If Me.DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - CSng(IncoStotal)
+                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
                             Exit Sub
                         End If
                     End If
@@ -199,6 +202,7 @@ Partial Public Class frmBooking
                         End If
                     End If
                 End If
+                Exit Sub
             End If
             '***
             I = I + 1
