@@ -107,7 +107,8 @@ Partial Public Class frmBooking
                                 Exit Sub
                                 'If it has -, e.g. FEE - 99.9%, then no need a reminder
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + total
+                                TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
+                                TextBox40.Text = TextBox42.Text
 
                                 Exit Sub
                             End If
@@ -149,6 +150,7 @@ Partial Public Class frmBooking
                         'total 1 still need. However, the total and total 1 is reversed
                         total1 = total + CSng(TextBox52.Text) - CSng(TextBox48.Text)
                         TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) / 100) * total1
+                        TextBox40.Text = TextBox42.Text
 
                         Exit Sub
 
@@ -158,6 +160,7 @@ Partial Public Class frmBooking
                         ' extras, worked out the same way as when it was taken off.
                         TextBox48.Text = 0
                         TextBox42.Text = CSng(TextBox42.Text) + ((CSng(DataGridView1.CurrentRow.Cells(4).Value) / 100) * (total + CSng(TextBox52.Text)))
+                        TextBox40.Text = TextBox42.Text
 
                         Exit Sub
 
@@ -172,7 +175,7 @@ Partial Public Class frmBooking
                                 TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - total
+                                TextBox42.Text = CSng(TextBox42.Text) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
 
                                 Exit Sub
                             End If
