@@ -67,8 +67,9 @@ Partial Public Class frmBooking
     ''' </summary>
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes(3) As Byte
-        Dim rng As New RNGCryptoServiceProvider()
-        rng.GetBytes(bytes)
+        Using rng As New RNGCryptoServiceProvider()
+            rng.GetBytes(bytes)
+        End Using
         Return BitConverter.ToInt32(bytes, 0)
     End Function
 
@@ -107,7 +108,7 @@ Partial Public Class frmBooking
         DateTimePicker7.Value = Now
         DateTimePicker7.ShowUpDown = True
         Dim mTime2 As DateTime = (DateTimePicker7.Value)
-        Dim reminder2 As Integer = mTime.Minute Mod 15
+        Dim reminder2 As Integer = mTime2.Minute Mod 15
         If reminder2 > 0 Then
             DateTimePicker7.Value = DateTimePicker7.Value.AddMinutes(15 - reminder2).AddSeconds(mTime2.Second * -1)
         End If
@@ -129,7 +130,7 @@ Partial Public Class frmBooking
         Dim seedRandom As Random = New Random(15)
         ' The barcode number is the absolute value of the random Int32, so the text has no minus
         ' sign.
-        TextBox2.Text = Math.Abs(GetRandomSeed())
+        TextBox2.Text = Math.Abs(CLng(GetRandomSeed()))
 
         TextBox3.Text = frmNewAgreement1.TextBox9.Text
         TextBox4.Text = frmNewAgreement1.TextBox8.Text
