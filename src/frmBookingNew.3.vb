@@ -56,7 +56,9 @@ Partial Public Class frmBookingNew
                             If DataGridView1.CurrentRow.Cells(3).Value = "Amount" Then
 
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                    TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) + CSng(_lineItemTotal)
+                                    TextBox52.Text = CSng(TextBox52.Text.Remove(0, 1)) - CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                                    TextBox42.Text = CSng(TextBox52.Text.Remove(0, 1)) + CSng(_lineItemTotal)
+                                    TextBox40.Text = TextBox42.Text
                                     Exit Sub
                                 End If
                             End If
@@ -100,6 +102,7 @@ Partial Public Class frmBookingNew
                     taxBase = CSng(_lineItemTotal) + CSng(TextBox52.Text.Remove(0, 1)) - CSng(TextBox48.Text.Remove(0, 1))
 
                     TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) / 100) * CSng(taxBase)
+                    TextBox40.Text = TextBox42.Text
                     Exit Sub
 
                 ElseIf DataGridView1.CurrentRow.Cells(2).Value = "Discount" Or DataGridView1.CurrentRow.Cells(2).Value = "discount" Then
@@ -123,7 +126,9 @@ Partial Public Class frmBookingNew
                         ElseIf DataGridView1.CurrentRow.Cells(2).Value = "Per Day" Then
                             If DataGridView1.CurrentRow.Cells(3).Value = "Amount" Then
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                    TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - CSng(_lineItemTotal)
+                                    TextBox52.Text = CSng(TextBox52.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                                    TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                                    TextBox40.Text = TextBox42.Text
                                     Exit Sub
                                 End If
                             End If
