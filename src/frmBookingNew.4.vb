@@ -69,7 +69,7 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
 
                         ' Cell 4 is a percentage for 折扣 and 税金. A value of 10 on a base of 500
                         ' gives a discount of 50 and a total of 450.
-                        If DataGridView1.CurrentRow.Cells(2).Value = "折扣" Then
+                        If DataGridView1.CurrentRow.Cells(2).Value = "折扣" Or DataGridView1.CurrentRow.Cells(2).Value = "discount" Then
                             TextBox48.Text = (CSng(DataGridView1.CurrentRow.Cells(4).Value) / 100) * (CSng(CarRate) + CSng(TextBox52.Text))
 
                             TextBox42.Text = CSng(CarRate) + CSng(TextBox52.Text) - CSng(TextBox48.Text)
@@ -108,7 +108,7 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                         If DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                             If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                    TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + CSng(CarRate)
+                                    TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
                                     Exit Sub
                                 End If
                             End If
@@ -152,8 +152,8 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                             Exit Sub
 
                         ElseIf DataGridView1.CurrentRow.Cells(2).Value = "折扣" Or DataGridView1.CurrentRow.Cells(2).Value = "discount" Then
-                            ' Switching off accepts the label "discount" as well as 折扣, while
-                            ' switching on matches only 折扣. Clearing TextBox48 means a tax
+                            ' Switching on and off both accept the label "discount" as well as
+                            ' 折扣. Clearing TextBox48 means a tax
                             ' switched on later is charged on the undiscounted base.
                             TextBox48.Text = 0
                             TextBox42.Text = CSng(TextBox42.Text) + (CSng(DataGridView1.CurrentRow.Cells(4).Value) / 100) * (CSng(CarRate) + CSng(TextBox52.Text))
@@ -175,7 +175,7 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                         If DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                             If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                    TextBox42.Text = CSng(TextBox42.Text) + (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) - CSng(CarRate)
+                                    TextBox42.Text = CSng(TextBox42.Text) + (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
                                     Exit Sub
                                 End If
                             End If
