@@ -169,9 +169,10 @@ Partial Public Class frmBookingNew
             DataTable2TableAdapter.UpdateQueryJH("已计划", frmBook.Label18.Text)
             '条形码
             Dim name As String = Application.StartupPath & "\agreementCode.bmp"
+            AxBarCodeWiz3.Barcode = agreement
             AxBarCodeWiz3.SaveAs(name)
             PictureBox3.Load(name)
-            AgreementTableAdapter.UpdateQuery1(GetByteArrayFromImage(PictureBox3.Image), TextBox1.Text)
+            AgreementTableAdapter.UpdateQuery1(GetByteArrayFromImage(PictureBox3.Image), agreement)
 
             ' Only the charge loop is guarded. The agreement is already inserted, so a failure
             ' part-way keeps the rows written so far and still shows the completion message.
