@@ -29,6 +29,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.CommandText = "SELECT  ReservationNr, class, year, Make, Model, PlateNumber,  PickupDate, ReturnDate, " & vbCrLf & _
                   "                   Location FROM   Reservation"
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
 
         ' Columns are read by position: 0 ReservationNr, 3 Make, 4 Model, 5 PlateNumber, 6
         ' PickupDate, 7 ReturnDate, 8 Location. Reordering the SELECT list breaks every index
@@ -53,8 +54,10 @@ Partial Public Class frmChangeVehicle1
 
             Call AddNewRes(dFromDateTime, dToDateTime, sMC, sTitle, sContent, "0")
         End While
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -78,6 +81,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, " & vbCrLf & _
                   "                   Status FROM   Agreement where actiontype='reservation' AND (Status IS NULL)"
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
 
         While myReader.Read()
             sTitle = "Reservation#:" & CStr(myReader.GetValue(0))
@@ -86,17 +90,19 @@ Partial Public Class frmChangeVehicle1
             sMC = CStr(myReader.GetValue(4)) & Space(1) & CStr(myReader.GetValue(3)) & Space(1) & CStr(myReader.GetValue(2))
             dFromDateTime = myReader.GetValue(7)
             dToDateTime = myReader.GetValue(8)
-            ' A NULL InvoiceTotal throws here, because DBNull does not convert to Single.
-            iAmount = myReader.GetValue(9)
+            ' A NULL InvoiceTotal is skipped here, because DBNull does not convert to Single.
+            If Not myReader.IsDBNull(9) Then iAmount = myReader.GetValue(9)
 
             sContent = "Customer:" & Space(1) & sName & Space(1) & "From:" & dFromDateTime & Space(1) & "To:" & dToDateTime
 
             ' The amount is appended to TextBox1's text as a string. Single keeps about 7
             ' significant digits, so 120.5 prints as "120.5" but 1234567.89 prints as "1234568".
-            Call AddNewRes(dFromDateTime, dToDateTime, sMC, sTitle, sContent, TextBox1.Text & iAmount)
+            Call AddNewRes(dFromDateTime, dToDateTime, sMC, sTitle, sContent, TextBox1.Text & If(myReader.IsDBNull(9), "", CStr(iAmount)))
         End While
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
 
@@ -128,6 +134,7 @@ Partial Public Class frmChangeVehicle1
                         "ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID"
 
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         ' Each result row becomes one calendar owner. No check is made for repeated names, so two
         ' rows with the same serial, name and type add the owner twice.
@@ -144,8 +151,10 @@ Partial Public Class frmChangeVehicle1
         End While
         allUsers = Me.CalendarView1.DisplayedOwners.ToArray()
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -176,6 +185,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
 
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -186,10 +196,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-
-
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -215,6 +225,7 @@ Partial Public Class frmChangeVehicle1
                         "ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID and Vehicle.VehicleName=?"
         cmdDb.Parameters.AddWithValue("@VehicleName", If(sModel, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -225,8 +236,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -254,6 +267,7 @@ Partial Public Class frmChangeVehicle1
                         "ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID and Employeename=?"
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -264,8 +278,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
 
@@ -305,6 +321,7 @@ Partial Public Class frmChangeVehicle1
                         "ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID and VehicleType.VehicleTypeName=?"
         cmdDb.Parameters.AddWithValue("@VehicleTypeName", If(sMake, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -315,8 +332,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -350,6 +369,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -360,8 +380,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -390,6 +412,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@VehicleName", If(sModel, ""))
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -400,8 +423,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -429,6 +454,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@VehicleName", If(sModel, ""))
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -439,8 +465,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -468,6 +496,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -478,8 +507,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -506,6 +537,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -516,8 +548,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -543,6 +577,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@VehicleTypeName", If(sMake, ""))
         cmdDb.Parameters.AddWithValue("@Employeename", If(sClass, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -553,8 +588,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -582,6 +619,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@RShopName", If(sLocation, ""))
 
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -592,8 +630,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     ''' <summary>
@@ -619,6 +659,7 @@ Partial Public Class frmChangeVehicle1
         cmdDb.Parameters.AddWithValue("@VehicleTypeName", If(sMake, ""))
         cmdDb.Parameters.AddWithValue("@VehicleName", If(sModel, ""))
         Dim myReader As OleDbDataReader = cmdDb.ExecuteReader()
+        Try
         Dim ss, ss1, ss2 As String
         While myReader.Read()
             ss = myReader.GetValue(2)
@@ -629,8 +670,10 @@ Partial Public Class frmChangeVehicle1
             Me.CalendarView1.DisplayedOwners.AddRange(sMCModel)
         End While
 
-        myReader.Close()
-        cnADO.Close()
+        Finally
+            myReader.Close()
+            cnADO.Close()
+        End Try
 
     End Function
     Sub BMShow()
