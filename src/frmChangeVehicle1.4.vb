@@ -68,12 +68,16 @@ Partial Public Class frmChangeVehicle1
         idx = InTabContextMenu.SubItems.IndexOf(Me.InTabAddNewTab)
         If AddAltUsersToMenu(idx + 1, AddressOf miAddOwnerTab_Click) <= 0 Then
             Me.InTabAddNewTab.Enabled = False
+        Else
+            Me.InTabAddNewTab.Enabled = True
         End If
  
         Me.InTabReplaceTab.Text = "Replace Tab '" & CalendarView1.SelectedOwner & "'"
         idx = InTabContextMenu.SubItems.IndexOf(Me.InTabReplaceTab)
         If AddAltUsersToMenu(idx + 1, AddressOf miReplaceTab_Click) <= 0 Then
             Me.InTabReplaceTab.Enabled = False
+        Else
+            Me.InTabReplaceTab.Enabled = True
         End If
         ShowContextMenu(Me.InTabContextMenu)
  
@@ -412,7 +416,7 @@ Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As System.EventArg
 
     ''' <summary>
     ''' Label8 holds the owner key of the right-clicked tab and is passed as the booking filter. Any
-    ''' exception other than a concurrency error is ignored without a message.
+    ''' exception is shown in a message box.
     ''' </summary>
     Private Sub Label8_TextChanged(sender As Object, e As EventArgs) Handles Label8.TextChanged
         Try
@@ -422,6 +426,7 @@ Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As System.EventArg
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
             
         End Try
