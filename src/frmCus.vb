@@ -106,6 +106,7 @@ Public Class frmCus
     Sub TPShow(ByVal sCN As String)
         Dim cntn As New OleDb.OleDbConnection(myConnection)
         cntn.Open()
+        Try
         ImageList2.Images.Clear()
         Dim cmd As New OleDb.OleDbCommand("SELECT CusCLID,CLMC From cuscl where cusnb=?", cntn)
         cmd.Parameters.AddWithValue("?", If(sCN, ""))
@@ -121,13 +122,16 @@ Public Class frmCus
             Dim cmdd As New OleDb.OleDbCommand("select zp from cuscl where cusclid=?", cntn)
             cmdd.Parameters.AddWithValue("?", CStr(xx))
             Dim n = cmdd.ExecuteScalar
+            If IsDBNull(n) Then n = Nothing
             Dim img As Image = LoadImage(n)
             If img IsNot Nothing Then
                 ImageList2.Images.Add(img)
                 index += 1
             End If
         End While
-        cntn.Close()
+        Finally
+            cntn.Close()
+        End Try
     End Sub
 
     Sub EMShow()
@@ -391,6 +395,10 @@ Public Class frmCus
                 x = pb.Width * (iHight / pb.Height)
             End If
             g.DrawImage(pb.Image, (iWidth - x) / 2, (iHight - y) / 2, x, y)
+            g.Dispose()
+            br.Dispose()
+            pb.Image.Dispose()
+            pb.Dispose()
 
             ms.Close()
 
@@ -419,6 +427,7 @@ Public Class frmCus
 
         Dim cntn As New OleDb.OleDbConnection(myConnection)
         cntn.Open()
+        Try
         ImageList2.Images.Clear()
         Dim cmd As New OleDb.OleDbCommand("SELECT * From cuscl where cusnb=?", cntn)
         cmd.Parameters.AddWithValue("?", CustomerNumberTextBox.Text)
@@ -433,6 +442,7 @@ Public Class frmCus
             Dim cmdd As New OleDb.OleDbCommand("select zp from cuscl where cusclid=?", cntn)
             cmdd.Parameters.AddWithValue("?", CStr(xx))
             Dim n = cmdd.ExecuteScalar
+            If IsDBNull(n) Then n = Nothing
             Dim img As Image = LoadImage(n)
 
             If img IsNot Nothing Then
@@ -440,6 +450,9 @@ Public Class frmCus
                 index += 1
             End If
         End While
+        Finally
+            cntn.Close()
+        End Try
 
 
     End Sub
@@ -462,6 +475,7 @@ Public Class frmCus
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
 
+        Dim myXls As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim saveflg As New SaveFileDialog
             saveflg.Filter = "Excel(.xls)|*.xls"
@@ -471,7 +485,7 @@ Public Class frmCus
 
             Dim myNewPath As String
             myNewPath = saveflg.FileName
-            Dim myXls As New Microsoft.Office.Interop.Excel.Application
+            myXls = New Microsoft.Office.Interop.Excel.Application
             ' Keeps Excel prompts from blocking the hidden instance.
             myXls.DisplayAlerts = False
             myXls.Workbooks.Add(True)
@@ -497,6 +511,10 @@ Public Class frmCus
             MsgBox(ex.Message, vbExclamation + vbOK, "Message")
         Catch ex As System.Exception
             MsgBox(ex.Message, vbExclamation + vbOK, "Message")
+        Finally
+            If myXls IsNot Nothing Then
+                myXls.Quit()
+            End If
         End Try
 
 
@@ -585,8 +603,10 @@ Public Class frmCus
             CustomerTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, vbExclamation + vbOK, "Error")
+            Exit Sub
         Catch ex As System.Exception
             MsgBox(ex.Message, vbExclamation + vbOK, "提示")
+            Exit Sub
 
         End Try
 
@@ -643,7 +663,10 @@ Public Class frmCus
             CustomerTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, vbExclamation + vbOK, "Error")
+            Exit Sub
         Catch ex As System.Exception
+            MsgBox(ex.Message, vbExclamation + vbOK, "Message")
+            Exit Sub
         End Try
         MsgBox("添加成功。", vbExclamation + vbOK, "Message")
 
