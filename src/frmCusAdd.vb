@@ -63,6 +63,7 @@ Public Class frmCusAdd
     End Sub
 
     Public Function GetByteArrayFromImage(ByVal img As Bitmap) As Byte()
+        If img Is Nothing Then Return Nothing
         Dim strm As New MemoryStream
         img.Save(strm, Imaging.ImageFormat.Bmp)
         ' VB array bounds are inclusive, so a 1078-byte stream gives bt(1077), which holds exactly
