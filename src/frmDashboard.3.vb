@@ -262,7 +262,7 @@ Partial Public Class frmDashboard
         Dim serie1 As New ChartSeries(sTitle, SeriesType.HorizontalBar)
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -276,12 +276,13 @@ Partial Public Class frmDashboard
         Dim Site As String
         While rdr.Read()
             Site = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             serie1.SeriesPoints.Add(New SeriesPoint(Site, Revenues))
         End While
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
     Public Sub New()
@@ -313,14 +314,16 @@ Partial Public Class frmDashboard
         ' e.Bounds, so the split lines up with the drawn bars.
         gridPt = Chart.GetLocalAdjustedPoint(gridPt)
         Dim rect As Rectangle = e.Bounds
-        ' The value 0 has to fall inside the visible range. If the zero line sits on or left of
+        ' The value 0 need not fall inside the visible range. If the zero line sits on or left of
         ' the left edge, the width is zero or negative, and LinearGradientBrush rejects a
-        ' rectangle with no width.
+        ' rectangle with no width, so that half is skipped.
         rect.Width = gridPt.X - rect.X
         ' Crear brush con el rectangulo rect utilizando tonos grises
-        Using brush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.WhiteSmoke, Color.FromArgb(60, Color.SteelBlue), 180.0F)
-            graphics.FillRectangle(brush, rect)
-        End Using
+        If rect.Width > 0 Then
+            Using brush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.WhiteSmoke, Color.FromArgb(60, Color.SteelBlue), 180.0F)
+                graphics.FillRectangle(brush, rect)
+            End Using
+        End If
         ' Crear brush con el rectangulo rect utilizando un degradado de WhiteSmoke a MistyRose
         rect.X = gridPt.X
         rect.Width = e.Bounds.Right - gridPt.X
@@ -376,7 +379,7 @@ Partial Public Class frmDashboard
         Dim barVisualStyle As ChartBarVisualStyle = serie1.ChartSeriesVisualStyle.BarVisualStyle
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -394,9 +397,8 @@ Partial Public Class frmDashboard
             year = rdr.GetValue(1)
             ' The sum is turned into text and back into a Single under the current culture. Single
             ' keeps about seven significant digits, so a total of 16,777,217.50 is stored as
-            ' 16,777,218. A group whose InvoiceTotal values are all NULL yields DBNull, which CStr
-            ' does not accept.
-            Revenues = CStr(rdr.GetValue(0))
+            ' 16,777,218. A group whose InvoiceTotal values are all NULL yields DBNull, shown as 0.
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             Values = {year.ToString}
             serie1.SeriesPoints.Add(New SeriesPoint(year, Revenues))
         End While
@@ -405,6 +407,7 @@ Partial Public Class frmDashboard
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -455,7 +458,7 @@ Partial Public Class frmDashboard
         Dim barVisualStyle As ChartBarVisualStyle = serie1.ChartSeriesVisualStyle.BarVisualStyle
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -469,13 +472,14 @@ Partial Public Class frmDashboard
         Dim Values() As String
         While rdr.Read()
             day = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             Values = {day.ToString}
             serie1.SeriesPoints.Add(New SeriesPoint(day, Revenues))
         End While
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
     Private Sub InitChartDay()
@@ -520,7 +524,7 @@ Partial Public Class frmDashboard
         Dim barVisualStyle As ChartBarVisualStyle = serie1.ChartSeriesVisualStyle.BarVisualStyle
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -534,13 +538,14 @@ Partial Public Class frmDashboard
         Dim Values() As String
         While rdr.Read()
             week = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             Values = {week.ToString}
             serie1.SeriesPoints.Add(New SeriesPoint(week, Revenues))
         End While
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
     Private Sub InitChartWeek()
@@ -586,7 +591,7 @@ Partial Public Class frmDashboard
         barVisualStyle = serie1.ChartSeriesVisualStyle.BarVisualStyle
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -600,13 +605,14 @@ Partial Public Class frmDashboard
         Dim Values() As String
         While rdr.Read()
             month = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             Values = {month.ToString}
             serie1.SeriesPoints.Add(New SeriesPoint(month, Revenues))
         End While
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
     Private Sub InitChartMonth()
@@ -651,7 +657,7 @@ Partial Public Class frmDashboard
         Dim barVisualStyle As ChartBarVisualStyle = serie1.ChartSeriesVisualStyle.BarVisualStyle
         serie1.BarWidthRatio = 8
         '*************************** Query
-        Dim conn As New OleDbConnection(myConnection)
+        Using conn As New OleDbConnection(myConnection)
         conn.Open()
         Dim cmd As New OleDbCommand
         cmd = conn.CreateCommand
@@ -664,13 +670,14 @@ Partial Public Class frmDashboard
         Dim Values() As String
         While rdr.Read()
             quarter = rdr.GetValue(1)
-            Revenues = CStr(rdr.GetValue(0))
+            Revenues = If(rdr.IsDBNull(0), 0, CSng(CStr(rdr.GetValue(0))))
             Values = {quarter.ToString}
             serie1.SeriesPoints.Add(New SeriesPoint(quarter, Revenues))
         End While
         chartXy.ChartSeries.AddRange(New ChartSeries() {serie1})
         rdr.Close()
         conn.Close()
+        End Using
     End Sub
 
 #End Region
