@@ -87,24 +87,27 @@ Partial Public Class frmDashboard
         cmd = myConn.CreateCommand
         ' Column order (total, FName, LName) must match the indexes read in the loop.
         cmd.CommandText = "select sum(InvoiceTotal),FName,LName from Agreement  group by FName,LName"
-        Dim reader As System.Data.OleDb.OleDbDataReader
+        Dim reader As System.Data.OleDb.OleDbDataReader = Nothing
+        Try
         reader = cmd.ExecuteReader
         While reader.Read
             ' The bar label is column 1 and column 2 joined by one space, so customers sharing
             ' both names fall into one group and one bar.
-            XDate = CStr(reader.GetValue(1)) & " " & CStr(reader.GetValue(2))
+            XDate = reader.GetValue(1).ToString() & " " & reader.GetValue(2).ToString()
             ' The sum passes through text before CSng, so it is parsed with the current culture's
             ' number format.
-            YDate = CSng(CStr(reader.GetValue(0)))
+            YDate = If(reader.IsDBNull(0), 0, CSng(CStr(reader.GetValue(0))))
             Dim str() As [String] = {XDate.ToString}
             series.SeriesPoints.Add(New SeriesPoint(XDate, YDate))
         End While
         ' The series is attached only after every row is read; a query with no rows still adds it,
         ' with no points.
         chartXy.ChartSeries.AddRange(New ChartSeries() {series})
+        Finally
         ' The reader is closed before the connection it reads from.
-        reader.Close()
+        If reader IsNot Nothing Then reader.Close()
         myConn.Close()
+        End Try
     End Sub
 
     Private Sub InitChartCus()
