@@ -111,18 +111,20 @@ Partial Public Class frmDashboard
         ' Each call opens its own connection from myConnection instead of reusing one across
         ' charts.
         D_Conn = New OleDbConnection(myConnection)
+        Using D_Conn
         D_Conn.Open()
         Dim cmd As New OleDbCommand
         cmd = D_Conn.CreateCommand
+        Using cmd
         ' Column 0 is the count and column 1 is the status, and the read loop depends on that
-        ' order. A NULL status forms its own group, and CStr on DBNull throws
-        ' InvalidCastException.
+        ' order. A NULL status forms its own group, which is shown with an empty label.
         cmd.CommandText = "SELECT   COUNT(VehicleItemID) AS Expr1, Status FROM  VehicleItem GROUP BY Status"
         Dim DRead As OleDbDataReader = cmd.ExecuteReader
+        Using DRead
 
         While DRead.Read
             Dim Point As DevComponents.DotNetBar.Charts.PieSeriesPoint = _
-                     New DevComponents.DotNetBar.Charts.PieSeriesPoint(CStr(DRead.GetValue(1)), CStr(DRead.GetValue(0)))
+                     New DevComponents.DotNetBar.Charts.PieSeriesPoint(Convert.ToString(DRead.GetValue(1)), CStr(DRead.GetValue(0)))
             'put legend Text
             Point.LegendText = LegendText
 
@@ -135,6 +137,9 @@ Partial Public Class frmDashboard
         ' connection is released.
         DRead.Close()
         D_Conn.Close()
+        End Using
+        End Using
+        End Using
 
 
         ' Next will will set the "other" slices. These are the slices where we can
