@@ -14,7 +14,7 @@ Public Class frmInvoice1
             Me.ChargesTaxTableAdapter.FillByNr(Me.ECar2011DataSet.ChargesTax, TextBox16.Text)
         End If
         ' Four cryptographic random bytes are read as a signed Int32 and the sign is dropped.
-        TextBox1.Text = System.Math.Abs(GetRandomSeed).ToString
+        TextBox1.Text = System.Math.Abs(CLng(GetRandomSeed)).ToString
 
         Me.PaymentTableAdapter.FillByAgreementNr(Me.ECar2011DataSet.Payment, TextBox16.Text)
         Me.PaymentTableAdapter.Connection.Close()
@@ -44,8 +44,9 @@ Public Class frmInvoice1
     End Sub
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes(3) As Byte
-        Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
-        rng.GetBytes(bytes)
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+            rng.GetBytes(bytes)
+        End Using
         Return BitConverter.ToInt32(bytes, 0)
     End Function
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
@@ -95,7 +96,7 @@ Public Class frmInvoice1
 
             ' CSng reads both formatted currency strings, so a due of 150.00 and a paid amount of
             ' 50.00 give 100. If TextBox15 cannot be parsed yet, the error is swallowed and
-            ' TextBox17 keeps its old value.
+            ' TextBox15_TextChanged works the balance out once it can.
             TextBox17.Text = CSng(TextBox13.Text) - CSng(TextBox15.Text)
         Catch ex As Exception
         End Try
@@ -162,6 +163,7 @@ Public Class frmInvoice1
     Private Sub TextBox15_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox15.TextChanged   ' AmountPaid
         Try
             TextBox15.Text = FormatCurrency(TextBox15.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox17.Text = CSng(TextBox13.Text) - CSng(TextBox15.Text)
         Catch ex As Exception
         End Try
 
