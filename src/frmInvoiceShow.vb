@@ -46,9 +46,9 @@ Public Class frmInvoiceShow
         InvoiceTableAdapter.Connection.Close()
         ' An empty grid has no CurrentRow, so the payment fill is skipped.
         If DataGridView1.Rows.Count > 0 Then
-            ' Cell 1 is AgreementNr. On load, payments are filtered by agreement, but a grid click
-            ' filters them by invoice number instead.
-            Me.PaymentTableAdapter.FillByAgreementNr(Me.ECar2011DataSet.Payment, DataGridView1.CurrentRow.Cells(1).Value)
+            ' Cell 2 is InvoiceNr. On load, payments are filtered by invoice number, the same as
+            ' on a grid click.
+            Me.PaymentTableAdapter.FillByNr(Me.ECar2011DataSet.Payment, DataGridView1.CurrentRow.Cells(2).Value)
             PaymentTableAdapter.Connection.Close()
         Else
 
@@ -122,11 +122,14 @@ Public Class frmInvoiceShow
             Catch ex As System.Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+                Exit Sub
             End Try
             MsgBox("删除成功", MsgBoxStyle.Exclamation, "Message")
+            Dim invoiceNr As Object = DataGridView1.CurrentRow.Cells(2).Value
             Me.InvoiceTableAdapter.Fill(Me.ECar2011DataSet.Invoice)
             InvoiceTableAdapter.Connection.Close()
-            Me.PaymentTableAdapter.FillByNr(Me.ECar2011DataSet.Payment, DataGridView1.CurrentRow.Cells(2).Value)
+            Me.PaymentTableAdapter.FillByNr(Me.ECar2011DataSet.Payment, invoiceNr)
             PaymentTableAdapter.Connection.Close()
         Else
             Exit Sub
@@ -191,6 +194,7 @@ Public Class frmInvoiceShow
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Dim ExcelApp As Excel.Application = Nothing
         Try
             Dim saveFileDialog As New SaveFileDialog()
             saveFileDialog.Filter = "Excel(.xls)|*.xls"
@@ -200,7 +204,7 @@ Public Class frmInvoiceShow
             End If
             Dim fileStr As String = saveFileDialog.FileName
 
-            Dim ExcelApp As New Excel.Application
+            ExcelApp = New Excel.Application
 
             ' Alerts are switched off so that no Excel prompt blocks the save on this hidden
             ' instance.
@@ -225,10 +229,15 @@ Public Class frmInvoiceShow
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If ExcelApp IsNot Nothing Then
+                ExcelApp.Quit()
+            End If
         End Try
     End Sub
 
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
+        Dim ExcelApp As Excel.Application = Nothing
         Try
             Dim saveFileDialog As New SaveFileDialog()
             saveFileDialog.Filter = "Excel(.xls)|*.xls"
@@ -237,7 +246,7 @@ Public Class frmInvoiceShow
             End If
             Dim fileStr As String = saveFileDialog.FileName
 
-            Dim ExcelApp As New Excel.Application
+            ExcelApp = New Excel.Application
 
             ExcelApp.DisplayAlerts = False
 
@@ -259,6 +268,10 @@ Public Class frmInvoiceShow
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If ExcelApp IsNot Nothing Then
+                ExcelApp.Quit()
+            End If
         End Try
     End Sub
 
