@@ -29,7 +29,7 @@ Partial Public Class frmNewAgreement1
         DateTimePicker3.Value = Now
         DateTimePicker3.ShowUpDown = True
         Dim nn As Date = DateTimePicker3.Value
-        Dim monu1 As Integer = mm.Minute Mod 15
+        Dim monu1 As Integer = nn.Minute Mod 15
         If monu1 > 0 Then
             DateTimePicker3.Value = DateTimePicker3.Value.AddMinutes(15 - monu1).AddSeconds(-nn.Second)
         End If
@@ -161,6 +161,7 @@ Partial Public Class frmNewAgreement1
                    "                   VehicleItem ON Vehicle.VehicleID = VehicleItem.VehicleID INNER JOIN" & vbCrLf & _
                    "                   BuySafety ON VehicleItem.SerialNumber = BuySafety.SN"
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate As Date
@@ -184,8 +185,10 @@ Partial Public Class frmNewAgreement1
             AddNewInstrunce(startDate, endDate, sCustomer, sSubject, sToodip, TextBox1.Text & suPrice)
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function ShowBook() As Appointment
@@ -201,8 +204,9 @@ Partial Public Class frmNewAgreement1
 
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, " & vbCrLf & _
                    "                   Status " & _
-                   "FROM   Agreement where actiontype='预订' AND (Status <> '完成')"
+                   "FROM   Agreement where actiontype='预订' AND (Status <> '完成' OR Status IS NULL)"
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate As Date
@@ -225,8 +229,10 @@ Partial Public Class frmNewAgreement1
             AddNewBooking(startDate, endDate, sVehicle, sSubject, sToodip, TextBox1.Text & suPrice)
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function ShowOverDue() As Appointment
@@ -246,6 +252,7 @@ Partial Public Class frmNewAgreement1
                    "FROM   Agreement where ReturnDate<GETDATE() AND ( Status <> '完成')"
 
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate, nowdate As Date
@@ -272,8 +279,10 @@ Partial Public Class frmNewAgreement1
 
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function ShowAgreenment() As Appointment
@@ -292,6 +301,7 @@ Partial Public Class frmNewAgreement1
                    "FROM   Agreement where ActionType='取车' AND ( Status <> '完成')"
 
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate As Date
@@ -312,8 +322,10 @@ Partial Public Class frmNewAgreement1
             AddNewRental(startDate, endDate, sVehicle, sSubject, sToodip, TextBox1.Text & suPrice)
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function ShowService() As Appointment
@@ -337,8 +349,9 @@ Partial Public Class frmNewAgreement1
 
             ' The owner key follows the owner-row format: serial number, vehicle name, type.
             sCustomer = myRead.GetValue(2) & Space(1) & myRead.GetValue(1) & Space(1) & myRead.GetValue(0)
-            ' The query covers every vehicle item, so any item without an ejwh date throws on
-            ' these assignments.
+            ' The query covers every vehicle item, so any item without an ejwh date is
+            ' skipped.
+            If myRead.IsDBNull(3) Then Continue While
             sPickupDate = myRead.GetValue(3)
             startDate = myRead.GetValue(3)
             endDate = myRead.GetValue(3)
@@ -367,6 +380,7 @@ Partial Public Class frmNewAgreement1
                    "                   Location " & _
                    "FROM   Reservation"
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate As Date
@@ -386,8 +400,10 @@ Partial Public Class frmNewAgreement1
             AddNewRes(startDate, endDate, sCustomer, sSubject, sDescription, "0")
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function ShowReservation1() As Appointment
@@ -405,6 +421,7 @@ Partial Public Class frmNewAgreement1
                    "                   Status " & _
                    "FROM   Agreement where actiontype='reservation' AND (Status IS NULL)"
         Dim myRead As OleDbDataReader = myCmd.ExecuteReader
+        Try
 
         Dim sVehicle, sCustomer, sSubject, sPickupDate, sReturnDate, sLocation As String
         Dim startDate, endDate As Date
@@ -424,8 +441,10 @@ Partial Public Class frmNewAgreement1
 
         End While
 
-        myRead.Close()
-        myConn.Close()
+        Finally
+            myRead.Close()
+            myConn.Close()
+        End Try
 
     End Function
     Private Function AddAppointmentByAll() As Appointment
