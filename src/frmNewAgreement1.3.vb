@@ -32,16 +32,19 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
-        While dbrs.Read
-            ' Owner text is serial, model, then make, joined by single spaces. For example, serial
-            ' "S100", model "M1" and type "T2" give "S100 M1 T2". A null in any of the three
-            ' columns makes CStr throw InvalidCastException, which ends the load with only the
-            ' earlier rows added.
-            sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
-            CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
-        End While
-        dbrs.Close()
-        dbConnection.Close()
+        Try
+            While dbrs.Read
+                ' Owner text is serial, model, then make, joined by single spaces. For example, serial
+                ' "S100", model "M1" and type "T2" give "S100 M1 T2". A null in any of the three
+                ' columns makes CStr throw InvalidCastException, which ends the load with only the
+                ' earlier rows added.
+                sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
+                CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
+            End While
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -73,12 +76,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -115,12 +121,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -155,13 +164,16 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
 
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -196,13 +208,16 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
 
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -236,12 +251,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -274,12 +292,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -312,12 +333,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -350,13 +374,16 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
 
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -390,12 +417,15 @@ Partial Public Class frmNewAgreement1
 
         dbrs = dbCommand.ExecuteReader()
 
+        Try
         While dbrs.Read
             sTemp = CStr(dbrs.GetValue(2)) & Space(1) & CStr(dbrs.GetValue(1)) & Space(1) & CStr(dbrs.GetValue(0))
             CalendarView1.DisplayedOwners.AddRange(New String() {sTemp.ToString})
         End While
-        dbrs.Close()
-        dbConnection.Close()
+        Finally
+            dbrs.Close()
+            dbConnection.Close()
+        End Try
 
         Return thisAppoinmentRecord
 
@@ -463,11 +493,12 @@ Partial Public Class frmNewAgreement1
             ' Label7 carries the type ID from this call to the next one, so this call must come
             ' first.
             CLLXShowByMC(Me.ComboBox3.Text)
-            If ComboBox3.Text <> "" Then
-                ' If the typed make has no match, Label7 is empty and CInt("") throws
-                ' InvalidCastException. The general handler below shows that as a message box, and
-                ' ComboBox4 keeps its previous models because CLMCShowByLX is never reached.
+            If ComboBox3.Text <> "" And Label7.Text <> "" Then
+                ' If the typed make has no match, Label7 is empty, so the branch below clears
+                ' ComboBox4 instead of loading models.
                 CLMCShowByLX(CInt(Label7.Text))
+            ElseIf ComboBox3.Text <> "" Then
+                Me.ComboBox4.Items.Clear()
             End If
 
         Catch exp As DBConcurrencyException
