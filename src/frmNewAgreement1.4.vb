@@ -188,12 +188,13 @@ Partial Public Class frmNewAgreement1
 
     Private Sub Label8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.TextChanged
         Try
-            ' Label8's text is the booking key. A concurrency error is shown; any other exception
-            ' is dropped without a message.
+            ' Label8's text is the booking key. A concurrency error is shown, and so is any other
+            ' exception.
             Me.DataTable1TableAdapter.FillByBooking(ECar2011DataSet2.DataTable1, Label8.Text)
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
 
     End Sub
