@@ -22,13 +22,12 @@ Partial Public Class frmNewReservation
         DateTimePicker3.Value = Now
         DateTimePicker3.ShowUpDown = True
         Dim dt1 = DateTimePicker3.Value
-        Dim rest1 = dt.Minute Mod 15
+        Dim rest1 = dt1.Minute Mod 15
         If rest1 > 0 Then
             DateTimePicker3.Value = DateTimePicker3.Value.AddMinutes(15 - rest1).AddSeconds(-dt1.Second)
         End If
-        ' Math.Abs throws OverflowException when the four bytes form Integer.MinValue, one chance
-        ' in 2^32; otherwise the number is 0 to 2147483647, at most ten digits.
-        TextBox2.Text = Math.Abs(GetRandomSeed()).ToString
+        ' The number is 0 to 2147483648, at most ten digits.
+        TextBox2.Text = Math.Abs(CLng(GetRandomSeed())).ToString
         CLLXShow()
         GYSDJShow()
         BMShow()
@@ -39,8 +38,9 @@ Partial Public Class frmNewReservation
     End Sub
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes As Byte() = New Byte(3) {}
-        Dim rng As New RNGCryptoServiceProvider()
-        rng.GetBytes(bytes)
+        Using rng As New RNGCryptoServiceProvider()
+            rng.GetBytes(bytes)
+        End Using
         ' Any 32-bit pattern can come out, so the result covers the whole Integer range, negatives
         ' included.
         Return BitConverter.ToInt32(bytes, 0)
@@ -159,8 +159,9 @@ Partial Public Class frmNewReservation
     Private Function ShowInsurance() As Appointment
         Dim myConn As OleDb.OleDbConnection
         Dim myCmd As OleDb.OleDbCommand
-        Dim myReader As OleDb.OleDbDataReader
+        Dim myReader As OleDb.OleDbDataReader = Nothing
         myConn = New OleDb.OleDbConnection(myConnection)
+        Try
         myConn.Open()
         myCmd = New OleDb.OleDbCommand
         myCmd = myConn.CreateCommand
@@ -191,21 +192,24 @@ Partial Public Class frmNewReservation
             sSubject = "保单号:" & CStr(myReader.GetValue(0)) & "   保险公司:" & Space(1) & sPlateNr & Space(1) & "到期时间:" & pickupDate
             AddNewInstrunce(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowBook() As Appointment
         Dim myConn As OleDb.OleDbConnection
         Dim myCmd As OleDb.OleDbCommand
-        Dim myReader As OleDb.OleDbDataReader
+        Dim myReader As OleDb.OleDbDataReader = Nothing
         myConn = New OleDb.OleDbConnection(myConnection)
+        Try
         myConn.Open()
         myCmd = New OleDb.OleDbCommand
         myCmd = myConn.CreateCommand
-        ' A row whose Status is NULL fails Status <> '完成' as well and is left out;
-        ' ShowReservation1 selects exactly such rows.
+        ' A row whose Status is NULL fails Status <> '完成' as well, so it is admitted by
+        ' its own test; ShowReservation1 selects only its own action type.
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
-                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成')"
+                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成' OR Status IS NULL)"
         myReader = myCmd.ExecuteReader()
         Dim sSubject As String
         Dim sPlateNr As String
@@ -229,8 +233,10 @@ Partial Public Class frmNewReservation
             sSubject = "预订编号:" & CStr(myReader.GetValue(0)) & "   客户名称:" & Space(1) & sPlateNr & Space(1) & "取车时间:" & pickupDate & Space(1) & "还车时间:" & returnDate
             AddNewBooking(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowOverDue() As Appointment
         Dim myConn As OleDb.OleDbConnection
@@ -245,6 +251,7 @@ Partial Public Class frmNewReservation
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName,PickupDate, ReturnDate, GETDATE(), InvoiceTotal, 
                    Status FROM   Agreement where ReturnDate<GETDATE() AND (Status <> '完成')"
         myReader = myCmd.ExecuteReader()
+        Try
         Dim sSubject As String
         Dim sPlateNr As String
         Dim sOwnerKey As String
@@ -268,8 +275,10 @@ Partial Public Class frmNewReservation
             sSubject = "逾期开始:" & returnDate & Space(1) & "至:" & timestrReturn & Space(1) & "大约:" & overdueHours & "小时"
             AddNewOverDue(returnDate, timestrReturn, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowAgreenment() As Appointment
         Dim myConn As OleDb.OleDbConnection
@@ -282,6 +291,7 @@ Partial Public Class frmNewReservation
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
                    Status FROM   Agreement where ActionType='取车'AND (Status <> '完成')"
         myReader = myCmd.ExecuteReader()
+        Try
         Dim sSubject As String
         Dim sPlateNr As String
         Dim sOwnerKey As String
@@ -299,8 +309,10 @@ Partial Public Class frmNewReservation
             sSubject = "合同编号:" & CStr(myReader.GetValue(0)) & "   " & sPlateNr & Space(1) & "取车时间:" & pickupDate & Space(1) & "还车时间:" & returnDate
             AddNewRental(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowService() As Appointment
         Dim myConn As OleDb.OleDbConnection
@@ -312,6 +324,7 @@ Partial Public Class frmNewReservation
         myCmd = myConn.CreateCommand
         myCmd.CommandText = "SELECT VehicleType.VehicleTypeName,Vehicle.VehicleName,VehicleItem.SerialNumber,ejwh FROM  VehicleItem INNER JOIN Vehicle ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID"
         myReader = myCmd.ExecuteReader()
+        Try
         Dim sSubject As String
         Dim sPlateNr As String
         Dim sOwnerKey As String
@@ -321,6 +334,7 @@ Partial Public Class frmNewReservation
         Dim sDescription As String
         While myReader.Read
             sOwnerKey = CStr(myReader.GetValue(2)) & Space(1) & CStr(myReader.GetValue(1)) & Space(1) & CStr(myReader.GetValue(0))
+            If myReader.IsDBNull(3) Then Continue While
             sPlateNr = myReader.GetValue(3)
             ' ejwh supplies the inspection date for both start and end; AddNewService adds the
             ' extra day to the end.
@@ -331,8 +345,10 @@ Partial Public Class frmNewReservation
             sSubject = "车牌号:" & CStr(myReader.GetValue(2)) & sDescription
             AddNewService(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowReservation() As Appointment
         Dim myConn As OleDb.OleDbConnection
@@ -345,6 +361,7 @@ Partial Public Class frmNewReservation
         myCmd.CommandText = "SELECT  ReservationNr, class, year, Make, Model, PlateNumber,  PickupDate, ReturnDate, 
                    Location FROM   Reservation"
         myReader = myCmd.ExecuteReader()
+        Try
         Dim sSubject As String
         Dim sPlateNr As String
         Dim sOwnerKey As String
@@ -365,8 +382,10 @@ Partial Public Class frmNewReservation
             ' The Reservation query reads no price, so the tooltip is fixed at "0".
             AddNewRes(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, "0")
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     Private Function ShowReservation1() As Appointment
         Dim myConn As OleDb.OleDbConnection
@@ -381,6 +400,7 @@ Partial Public Class frmNewReservation
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
                    Status FROM   Agreement where actiontype='reservation' AND (Status IS NULL)"
         myReader = myCmd.ExecuteReader()
+        Try
         Dim sSubject As String
         Dim sPlateNr As String
         Dim sOwnerKey As String
@@ -398,8 +418,10 @@ Partial Public Class frmNewReservation
             sDescription = "客户名称:" & Space(1) & sPlateNr & Space(1) & "取车时间:" & pickupDate & Space(1) & "还车时间:" & returnDate
             AddNewRes(pickupDate, returnDate, sOwnerKey, sSubject, sDescription, TextBox3.Text & price)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
     ''' <summary>
     ''' Nothing is assigned to the return value, so callers get Nothing back.
@@ -424,6 +446,7 @@ Partial Public Class frmNewReservation
         myCmd.CommandText = "SELECT VehicleType.VehicleTypeName, Vehicle.VehicleName,  VehicleItem.SerialNumber FROM  VehicleItem INNER JOIN Vehicle 
 ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID"
         myReader = myCmd.ExecuteReader()
+        Try
         While myReader.Read
 
             ' One displayed owner per vehicle item, as serial, vehicle name and type name joined
@@ -435,7 +458,9 @@ ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.V
             CalendarView1.DisplayedOwners.AddRange(OwnersResources2)
         End While
         allUsers = CalendarView1.DisplayedOwners.ToArray()
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
 End Class
