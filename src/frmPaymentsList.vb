@@ -9,7 +9,7 @@ Public Class frmPaymentsList
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
         End Try
     End Sub
 
@@ -27,6 +27,7 @@ Public Class frmPaymentsList
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim app As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim strfilename As String
             Dim sdg As New SaveFileDialog
@@ -39,7 +40,7 @@ Public Class frmPaymentsList
             End If
             strfilename = sdg.FileName
 
-            Dim app As New Microsoft.Office.Interop.Excel.Application
+            app = New Microsoft.Office.Interop.Excel.Application
             ' Stops Excel from showing its own prompts while the workbook is filled and saved.
             app.DisplayAlerts = False
 
@@ -67,6 +68,10 @@ Public Class frmPaymentsList
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        Finally
+            If app IsNot Nothing Then
+                app.Quit()
+            End If
         End Try
     End Sub
 
