@@ -5,7 +5,7 @@ Public Class frmPickupSummary
         Me.AgreementTableAdapter.Connection.Close()
     End Sub
 
-    Private Sub frmPickupSummary_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmPickupSummary_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         MyBase.Dispose()
     End Sub
 End Class
