@@ -7,12 +7,14 @@ Partial Public Class frmPowers
         Me.YHDLJL1TableAdapter.Fill(Me.DataSet1.YHDLJL1)
         Me.YHDLJL1TableAdapter.Connection.Close()
         Try
-            ' Any error from this fill is caught without a message, so loading continues with
+            ' Any error from this fill is caught and shown in a message, then loading continues with
             ' whatever the Employee table holds.
             Me.EmployeeTableAdapter.Fill(Me.ECar2011DataSet.Employee)
             Me.EmployeeTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         Catch ex As System.Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         End Try
         Call ShowPower()
         Dim sTmp As String
@@ -42,14 +44,14 @@ Partial Public Class frmPowers
     Private Sub ShowPo(ByVal sEM As String)
         Try
 
-            Dim cn As New OleDbConnection(myConnection)
+            Using cn As New OleDbConnection(myConnection)
             cn.Open()
 
             Dim cm As New OleDbCommand("SELECT UserN,Powers,Password From employee where EmployeeName=?", cn)
             ' OleDb binds "?" placeholders by position, not by name. A Nothing name is sent as an
             ' empty string.
             cm.Parameters.AddWithValue("?", If(sEM, ""))
-            Dim dr As OleDbDataReader = cm.ExecuteReader()
+            Using dr As OleDbDataReader = cm.ExecuteReader()
             Dim intRed, SP, iq, intRed1 As Integer
             SP = 0
             iq = 0
@@ -67,7 +69,9 @@ Partial Public Class frmPowers
                 Me.TextBox2.Text = dr.GetValue(1).ToString
                 Me.TextBox3.Text = dr.GetValue(2).ToString
             End While
+            End Using
             cn.Close()
+            End Using
         Catch eex As System.Data.DBConcurrencyException
             MsgBox(eex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         Catch ex As System.Exception
