@@ -136,9 +136,14 @@ Partial Public Class frmPowers
 
 
         Dim tmpid As Int16
-        ' TextBox5 must hold a whole number from -32768 to 32767. CShort throws when the text is
-        ' empty, not numeric, or out of that range, so a grid row has to be selected before
-        ' saving.
+        ' TextBox5 must hold a whole number from -32768 to 32767. An empty box stops the save with
+        ' a message, and CShort throws when the text is not numeric or out of that range, so a
+        ' grid row has to be selected before saving.
+        If TextBox5.Text = "" Then
+            MsgBox("请先选择员工!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Message")
+            DataGridView1.Focus()
+            Exit Sub
+        End If
         tmpid = CShort(TextBox5.Text)
 
         Dim empid As Int16
