@@ -13,9 +13,15 @@ Public Class frmRefuelingOptionModify
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' Prices pass through Single before Decimal. An empty box makes CSng throw, and the ID is
-        ' read again from the list's current row.
-        Me.RefulOptionTableAdapter.UpdateQuery(Me.WZJETextBox.Text, CDec(CSng(TextBox1.Text)), CDec(CSng(TextBox2.Text)), CInt(frmRefuelingOption.DataGridView1.CurrentRow.Cells(0).Value))
+        ' Prices are read straight as Decimal. A box that does not hold a number is reported and
+        ' nothing is saved, and the ID is read again from the list's current row.
+        Dim price1 As Decimal
+        Dim price2 As Decimal
+        If Not Decimal.TryParse(TextBox1.Text, price1) OrElse Not Decimal.TryParse(TextBox2.Text, price2) Then
+            MsgBox("请输入有效的价格!", MsgBoxStyle.Exclamation, "Message")
+            Exit Sub
+        End If
+        Me.RefulOptionTableAdapter.UpdateQuery(Me.WZJETextBox.Text, price1, price2, CInt(frmRefuelingOption.DataGridView1.CurrentRow.Cells(0).Value))
         ' Refill the list form's table so its grid shows the saved values.
         frmRefuelingOption.RefulOptionTableAdapter.Fill(frmRefuelingOption.ECar2011DataSet.RefulOption)
         Me.RefulOptionTableAdapter.Connection.Close()
