@@ -10,9 +10,9 @@ Public Class frmRentalsByVehiclePrint
         ' AddDays(1 - 17) steps back 16 days to the 1st. Setting a picker value here fires its
         ' ValueChanged handler, which also reloads the report.
         DateTimePicker1.Value = DateTime.Today.AddDays(1 - DateTime.Today.Day)
-        ' Now keeps the time of day, so the end bound is the current moment even though the picker
-        ' shows only the date.
-        DateTimePicker2.Value = Now
+        ' The end of the range is the last second of today. The picker keeps this time of day when
+        ' another date is picked, so the whole chosen end day is included.
+        DateTimePicker2.Value = DateTime.Today.AddDays(1).AddSeconds(-1)
         ' Debug.Print calls are compiled only when DEBUG is defined.
         Debug.Print(DateTimePicker1.Value)
         Debug.Print(DateTimePicker2.Value)
