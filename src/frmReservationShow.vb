@@ -39,6 +39,7 @@ Public Class frmReservationShow
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim vExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim mySaveFileDialog As New SaveFileDialog
             mySaveFileDialog.Filter = "Excel(.xls)|*.xls"
@@ -48,7 +49,7 @@ Public Class frmReservationShow
 
             Dim fileName As String = mySaveFileDialog.FileName
 
-            Dim vExcel = New Microsoft.Office.Interop.Excel.Application
+            vExcel = New Microsoft.Office.Interop.Excel.Application
 
             vExcel.DisplayAlerts = False
             vExcel.Workbooks.Add(True) '本机装了office后开启
@@ -75,6 +76,10 @@ Public Class frmReservationShow
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
 
+        Finally
+            If vExcel IsNot Nothing Then
+                vExcel.Quit()
+            End If
         End Try
 
     End Sub
