@@ -168,7 +168,7 @@ Partial Public Class frmReservationsAgreement
         Dim dv3 As DateTime
         DateTimePicker7.ShowUpDown = True
         dv3 = DateTimePicker7.Value
-        Dim min1 As Integer = dv.Minute Mod 15
+        Dim min1 As Integer = dv3.Minute Mod 15
         If min1 > 0 Then
             DateTimePicker7.Value = DateTimePicker7.Value.AddMinutes(15 - min1).AddSeconds(-dv3.Second)
 
