@@ -17,10 +17,6 @@ Public Class frmSJKSZ
     Private Sub DealXML()
         Dim temp As New DataSet
         temp.ReadXml(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        TBCopy.Text = CStr(temp.Tables(1).Rows(0).Item(1))
-        TBCompany.Text = CStr(temp.Tables(1).Rows(1).Item(1))
-        TBComUrl.Text = CStr(temp.Tables(1).Rows(2).Item(1))
-
         temp.Tables(1).Rows(0).Item(1) = TBCopy.Text
         temp.Tables(1).Rows(1).Item(1) = TBCompany.Text
         temp.Tables(1).Rows(2).Item(1) = TBComUrl.Text
