@@ -36,11 +36,12 @@ Public Class frmTTYC
                 For Col = 0 To WZDataGridView.Columns.Count - 1
                     ' Excel cells are 1-based and row 1 holds the headers, so grid row 0 goes to
                     ' sheet row 2.
-                    excApp.Cells(row + 2, Col + 1) = WZDataGridView.Item(Col, row).Value.ToString
+                    excApp.Cells(row + 2, Col + 1) = Convert.ToString(WZDataGridView.Item(Col, row).Value)
                 Next
             Next
             ' Writes the workbook to the chosen path without renaming the open workbook.
             excApp.Workbooks(1).SaveCopyAs(savedFileName)
+            excApp.Quit()
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
