@@ -627,7 +627,7 @@ Partial Class frmVehicle
         'ColorComboBox
         '
         Me.ColorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "Color", True))
-        Me.ColorComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.ColorComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         Me.ColorComboBox.FormattingEnabled = True
         Me.ColorComboBox.Items.AddRange(New Object() {"黑", "红", "蓝", "银白", "黄", "白", "蓝"})
         Me.ColorComboBox.Location = New System.Drawing.Point(416, 104)
