@@ -153,7 +153,7 @@ Public Class frmVehicle
     End Sub
 
     ''' <summary>
-    ''' Fills the model list for one brand and sets Label4 to the ID of the last model listed.
+    ''' Fills the model list for one brand and sets Label4 to the ID of the listed model whose name is shown.
     ''' Picking a model afterwards replaces Label4 through VeIDShowByMC.
     ''' </summary>
     Public Sub CLMCShowByLX(ByVal sCPLXID As Integer)
@@ -169,7 +169,7 @@ Public Class frmVehicle
 
         For Each oVehicle In oCol
             VehicleNameComboBox.Items.Add(oVehicle.VehicleName)
-            Label4.Text = (oVehicle.ID)
+            If oVehicle.VehicleName = VehicleNameComboBox.Text Then Label4.Text = (oVehicle.ID)
         Next
 
 
@@ -326,10 +326,14 @@ Public Class frmVehicle
         Catch ex As DBConcurrencyException
 
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Me.DataTable1TableAdapter.Fill(Me.ECar2011DataSet.DataTable1)
+            DataTable1TableAdapter.Connection.Close()
 
         Catch ex As Exception
 
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Me.DataTable1TableAdapter.Fill(Me.ECar2011DataSet.DataTable1)
+            DataTable1TableAdapter.Connection.Close()
 
         End Try
         ' New-record mode ends whether the insert succeeded or failed.
@@ -426,11 +430,14 @@ Public Class frmVehicle
         jieguo = MsgBox("你是否确定删除该项记录?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Message")
 
         If jieguo = MsgBoxResult.Yes Then
-
-            DataTable1TableAdapter.DeleteQuery(CInt(VehicleItemIDTextBox.Text))
-            MsgBox("删除成功。", MsgBoxStyle.Exclamation, "Message")
-            Me.DataTable1TableAdapter.Fill(Me.ECar2011DataSet.DataTable1)
-            DataTable1TableAdapter.Connection.Close()
+            Try
+                DataTable1TableAdapter.DeleteQuery(CInt(VehicleItemIDTextBox.Text))
+                MsgBox("删除成功。", MsgBoxStyle.Exclamation, "Message")
+                Me.DataTable1TableAdapter.Fill(Me.ECar2011DataSet.DataTable1)
+                DataTable1TableAdapter.Connection.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            End Try
         Else
 
         End If
@@ -541,6 +548,7 @@ Public Class frmVehicle
             Path = savefile.FileName
 
             Dim ex As New Microsoft.Office.Interop.Excel.Application()
+            Try
             ' With alerts off, saving over an existing file gives no prompt.
             ex.DisplayAlerts = False
             ex.Workbooks.Add(True)
@@ -560,6 +568,10 @@ Public Class frmVehicle
             Next
 
             ex.Workbooks(1).SaveCopyAs(Path)
+            Finally
+                ex.Workbooks.Close()
+                ex.Quit()
+            End Try
 
         Catch ex As DBConcurrencyException
 
@@ -587,7 +599,9 @@ Public Class frmVehicle
     Private Sub VehicleNameComboBox_Click(sender As Object, e As EventArgs) Handles VehicleNameComboBox.Click
 
         Call CLLXShowByMC(VehicleTypeNameComboBox.Text)
-        Call CLMCShowByLX(CInt(Label3.Text))
+        If Label3.Text <> "" Then
+            Call CLMCShowByLX(CInt(Label3.Text))
+        End If
     End Sub
 
     Private Sub frmVehicle_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
