@@ -145,6 +145,7 @@ Partial Public Class frmYCDShow
             ' The copy is written to the chosen path while the workbook itself stays unsaved.
             CEstart.Workbooks(1).SaveCopyAs(fn)
             '另存为
+            CEstart.Quit()
         Catch DBCExp As DBConcurrencyException
             MsgBox(DBCExp.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         Catch ExDB As Exception
@@ -166,7 +167,17 @@ Partial Public Class frmYCDShow
         reply = MsgBox("您是否确定删除该项记录?", MsgBoxStyle.YesNo _
             + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Message")
         If reply = MsgBoxResult.Yes Then
-            YcdTableAdapter1.DeleteQuery(CInt(TextBox10.Text))
+            Dim id As Integer
+            Try
+                id = CInt(TextBox10.Text)
+            Catch ex As InvalidCastException
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+                Exit Sub
+            Catch ex As OverflowException
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+                Exit Sub
+            End Try
+            YcdTableAdapter1.DeleteQuery(id)
             ' Refill after the delete so the grid no longer shows the removed record.
             YcdTableAdapter1.Fill(ECar2011DataSet1.YCD)
             YcdTableAdapter1.Connection.Close()
@@ -252,7 +263,7 @@ Partial Public Class frmYCDShow
                 Button6.Enabled = True
                 Button5.Enabled = False
             End If
-            If CInt(TextBox8.Text) < 12 Then
+            If CInt(TextBox8.Text) > 0 AndAlso CInt(TextBox8.Text) < 12 Then
                 Button5.Enabled = True
             End If
         Catch DBCExp As DBConcurrencyException
@@ -311,12 +322,24 @@ Partial Public Class frmYCDShow
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The TextChanged handler of TextBox8 sets the buttons and the picture for the new value.
-        TextBox8.Text = CStr(CInt(TextBox8.Text) + 1)
+        Try
+            TextBox8.Text = CStr(CInt(TextBox8.Text) + 1)
+        Catch ex As InvalidCastException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        Catch ex As OverflowException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        End Try
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' A negative result is reset to 0 by the TextChanged handler.
-        TextBox8.Text = CStr(CInt(TextBox8.Text) - 1)
+        Try
+            TextBox8.Text = CStr(CInt(TextBox8.Text) - 1)
+        Catch ex As InvalidCastException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        Catch ex As OverflowException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        End Try
     End Sub
 
     Private Sub frmYCDShow_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
