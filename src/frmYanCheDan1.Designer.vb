@@ -1101,6 +1101,7 @@ Partial Class frmYanCheDan1
         '
         'Panel1
         '
+        Me.Panel1.AutoScroll = True
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Controls.Add(Label33)
         Me.Panel1.Controls.Add(Me.TextBox9)
