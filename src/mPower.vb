@@ -15,9 +15,9 @@ Public Class mPower
     End Function
 
     Public Sub GetPowerS(ByVal UserN As String)
-        Dim theConnection As OleDbConnection
+        Dim theConnection As OleDbConnection = Nothing
         Dim theCommand As OleDbCommand
-        Dim theDataReader As OleDbDataReader
+        Dim theDataReader As OleDbDataReader = Nothing
         Dim iPos As Integer
         Dim iRecords As Integer
         Dim iValue As Decimal
@@ -43,13 +43,16 @@ Public Class mPower
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
         Catch err As Exception
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
+        Finally
+            If theDataReader IsNot Nothing Then theDataReader.Close()
+            If theConnection IsNot Nothing Then theConnection.Close()
         End Try
     End Sub
 
     Public Function TestPwd(ByVal UserN As String, ByVal Pwd As String) As Boolean
-        Dim theConnection As OleDbConnection
+        Dim theConnection As OleDbConnection = Nothing
         Dim theCommand As OleDbCommand
-        Dim theDataReader As OleDbDataReader
+        Dim theDataReader As OleDbDataReader = Nothing
         Dim iPos As Integer
         Dim iRecords As Integer
         Dim iValue As Decimal
@@ -82,6 +85,9 @@ Public Class mPower
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
         Catch err As Exception
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
+        Finally
+            If theDataReader IsNot Nothing Then theDataReader.Close()
+            If theConnection IsNot Nothing Then theConnection.Close()
         End Try
     End Function
 End Class
