@@ -47,6 +47,10 @@ Namespace Microsoft.Office.Interop.Excel
             Return book
         End Function
 
+        Public Sub Close()
+            items.Clear()
+        End Sub
+
         Public ReadOnly Property Count As Integer
             Get
                 Return items.Count

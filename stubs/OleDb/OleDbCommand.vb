@@ -6,6 +6,7 @@ Imports System.Text
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
+        Implements IDisposable
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
         Public Property Connection As OleDbConnection
@@ -17,6 +18,9 @@ Namespace Global.System.Data.OleDb
         Public Sub New(cmdText As String, connection As OleDbConnection)
             CommandText = cmdText
             Me.Connection = connection
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
         Public Function ExecuteReader() As OleDbDataReader

@@ -5,6 +5,7 @@ Imports System.Text.RegularExpressions
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
+        Implements IDisposable
         Private _connectionString As String
         Friend SqlConnectionString As String
         Friend Sql As SqlConnection
@@ -34,6 +35,10 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Close()
+            Sql.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
             Sql.Close()
         End Sub
 

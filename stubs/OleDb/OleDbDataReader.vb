@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbDataReader
+        Implements IDisposable
         Private ReadOnly R As SqlDataReader
         ''' <summary>Read has returned False, so the reader can be closed for the next command.</summary>
         Friend Exhausted As Boolean
@@ -27,7 +28,15 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        Public Function IsDBNull(ordinal As Integer) As Boolean
+            Return R.IsDBNull(ordinal)
+        End Function
+
         Public Sub Close()
+            R.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
             R.Close()
         End Sub
 
