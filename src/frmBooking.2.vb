@@ -100,7 +100,7 @@ Partial Public Class frmBooking
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Error")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Error")
         End Try
 
     End Sub
