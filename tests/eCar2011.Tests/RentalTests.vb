@@ -242,4 +242,25 @@ Public Class RentalTests
             book.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CheckoutFromFrmBookStoresTheBarcodeOnItsAgreement()
+        Dim owner = AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P"))
+        Using d As New Dialogs
+            Dim book = OpenPlanner(owner)
+
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            f.ContractTextBox.Text = Unique("客户")
+            f.RadioButton3.Checked = True
+            f.Button3.PerformClick()
+
+            Assert.Equal(New String() {"预订完成."}, d.Messages.ToArray())
+            Assert.Equal("取车", Exec(db, "SELECT ActionType FROM Agreement WHERE AgreementNr = @p0", f.TextBox2.Text))
+            Assert.NotEmpty(CType(Exec(db, "SELECT TXM FROM Agreement WHERE AgreementNr = @p0", f.TextBox2.Text), Byte()))
+            Assert.Equal(f.TextBox2.Text, f.AxBarCodeWiz3.Barcode)
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
 End Class
