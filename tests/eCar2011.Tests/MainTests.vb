@@ -102,6 +102,21 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub ThePermissionsSideBarItemBringsUpTheOpenPermissionsScreen()
+        Dim main = OpenMain(AllPowers())
+        Dim home = eCar2011.My.MyProject.Forms.Form2
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(home.PictureBox102, {EventArgs.Empty})
+        Dim bar = home.sideBar1
+        bar.Controls.OfType(Of Button)().Single(Function(b) b.Text = "系统设置").PerformClick()
+        bar.Controls.OfType(Of Panel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "权限设置").PerformClick()
+        Dim powers = eCar2011.My.MyProject.Forms.frmPowers
+        Assert.Same(main, powers.MdiParent)
+        Assert.True(powers.Visible)
+        powers.Close()
+        CloseMain(main)
+    End Sub
+
+    <Fact>
     Public Sub TheBookingSideBarItemListsASavedHold()
         Dim plate = Fleet.Unique("P")
         HoldTests.SaveHold(db, Fleet.Unique("MK"), plate)
