@@ -30,8 +30,8 @@ Partial Public Class frmDashboard
 
         While rd.Read = True
             ' Each row becomes one slice, with the status as its label and the count passed as
-            ' text. A null status throws on the cast.
-            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(CType(rd.GetValue(1), String), CType(rd.GetValue(0), String))
+            ' text. A null status gets an empty label.
+            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(Convert.ToString(rd.GetValue(1)), CType(rd.GetValue(0), String))
             series1Point1.LegendText = labelFormat
             series1.SeriesPoints.Add(series1Point1)
 
@@ -93,7 +93,7 @@ Partial Public Class frmDashboard
         rd = cmd.ExecuteReader
 
         While rd.Read = True
-            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(CType(rd.GetValue(1), String), CType(rd.GetValue(0), String))
+            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(Convert.ToString(rd.GetValue(1)), CType(rd.GetValue(0), String))
             series1Point1.LegendText = labelFormat
             series1.SeriesPoints.Add(series1Point1)
 
@@ -153,7 +153,7 @@ Partial Public Class frmDashboard
         rd = cmd.ExecuteReader
 
         While rd.Read = True
-            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(CType(rd.GetValue(1), String), CType(rd.GetValue(0), String))
+            Dim series1Point1 As New DevComponents.DotNetBar.Charts.PieSeriesPoint(Convert.ToString(rd.GetValue(1)), CType(rd.GetValue(0), String))
             series1Point1.LegendText = labelFormat
             series1.SeriesPoints.Add(series1Point1)
 
@@ -231,11 +231,12 @@ Partial Public Class frmDashboard
         cmd = conn.CreateCommand
         Dim sql As String
 
-        sql = "SELECT  FName,LName,PickupDate,VeBrand,VeModel,PickupLocation FROM Agreement where  ActionType='预订'  AND (Status <> '完成') order by PickupDate"
+        sql = "SELECT  FName,LName,PickupDate,VeBrand,VeModel,PickupLocation FROM Agreement where  ActionType='预订'  AND (Status <> '完成' OR Status IS NULL) order by PickupDate"
 
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
             ' CType to String throws InvalidCastException when a column holds DBNull, so one null
@@ -254,8 +255,10 @@ Partial Public Class frmDashboard
         MetroTileItem2.Frames(1).Text = s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
 
     End Sub
     Public Sub Booking()
@@ -268,7 +271,7 @@ Partial Public Class frmDashboard
 
         ' count(VePlateNr) skips rows whose plate is null, so this figure can be lower than the
         ' number of rows BookingShow lists under the same condition.
-        sql = "SELECT  count(VePlateNr) as exptr1 FROM Agreement where  ActionType='预订' AND (Status <> '完成')"
+        sql = "SELECT  count(VePlateNr) as exptr1 FROM Agreement where  ActionType='预订' AND (Status <> '完成' OR Status IS NULL)"
 
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
@@ -298,6 +301,7 @@ Partial Public Class frmDashboard
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
             Dim s1 As String = CType(rd.GetValue(0), String)
@@ -312,8 +316,10 @@ Partial Public Class frmDashboard
         MetroTileItem5.Frames(1).Text = s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
     End Sub
 
     Public Sub TodayReturnShow()
@@ -329,6 +335,7 @@ Partial Public Class frmDashboard
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
             Dim s1 As String = CType(rd.GetValue(0), String)
@@ -343,8 +350,10 @@ Partial Public Class frmDashboard
         MetroTileItem6.Frames(1).Text = s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
     End Sub
 
     Public Sub OverDuesShow()
@@ -362,6 +371,7 @@ Partial Public Class frmDashboard
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
             Dim s1 As String = CType(rd.GetValue(0), String)
@@ -376,8 +386,10 @@ Partial Public Class frmDashboard
         MetroTileItem7.Frames(1).Text = s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
     End Sub
     Public Sub PendingPaymentShow()
 
@@ -391,6 +403,7 @@ Partial Public Class frmDashboard
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
             Dim s1 As String = CType(rd.GetValue(0), String)
@@ -404,8 +417,10 @@ Partial Public Class frmDashboard
         MetroTileItem8.Frames(1).Text = s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
     End Sub
     Public Sub PendingPayment()
 
@@ -549,6 +564,7 @@ Partial Public Class frmDashboard
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
         rd = cmd.ExecuteReader
+        Try
         Dim s3 As String
         While rd.Read = True
 
@@ -561,8 +577,10 @@ Partial Public Class frmDashboard
         MetroTileItem1.Frames(1).Text = "待租车辆总数：" & s3
 
 
-        rd.Close()
-        conn.Close()
+        Finally
+            rd.Close()
+            conn.Close()
+        End Try
     End Sub
 
 
