@@ -87,6 +87,7 @@ Partial Public Class frmReservationsAgreement
     ''' cell (i + 2, j + 1) because Excel cells are 1-based, so grid cell (0, 0) lands in A2.
     ''' </summary>
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Dim apList As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim odlg As New SaveFileDialog
             odlg.Filter = "Excel(.xls)|*.xls"
@@ -94,7 +95,7 @@ Partial Public Class frmReservationsAgreement
             If odlg.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim execelfilename As String = odlg.FileName
 
-            Dim apList As New Microsoft.Office.Interop.Excel.Application
+            apList = New Microsoft.Office.Interop.Excel.Application
             Dim i, j As Integer
 
             ' Keeps Excel from showing prompts while it runs hidden.
@@ -119,6 +120,10 @@ Partial Public Class frmReservationsAgreement
             MsgBox(dbcex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If apList IsNot Nothing Then
+                apList.Quit()
+            End If
         End Try
     End Sub
 
