@@ -4,9 +4,9 @@ Public Class frmRentalsByDatePrint
         ' before the checks below run. AddDays(1 - Day) moves back to the first of the month, so
         ' on the 17th it adds -16.
         DateTimePicker1.Value = Date.Today.AddDays(1 - Date.Today.Day)
-        ' Now keeps the time of day, while DateTimePicker1 holds midnight; both values go to
-        ' FillByDate as they are.
-        DateTimePicker2.Value = Now
+        ' The end of the range is the last second of today. The picker keeps this time of day when
+        ' another date is picked, so the whole chosen end day is included.
+        DateTimePicker2.Value = Date.Today.AddDays(1).AddSeconds(-1)
         If RadioButton1.Checked Then
             ' ClearBeforeFill is True, so each refill replaces the Agreement rows instead of
             ' adding to them.
