@@ -173,6 +173,25 @@ Public Class InvoicePaymentTests
     End Sub
 
     <Fact>
+    Public Sub OnOpeningThePaymentGridListsOnlyTheCurrentInvoicesPayments()
+        ' The latest invoice is the first row; another invoice of the same agreement has a payment too.
+        Dim first As String = AddInvoice(New Date(2095, 1, 2))
+        Dim other As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+        Exec(db, "INSERT INTO Invoice (AgreementNr, InvoiceNr, Billto, DateOn, Payments, AmountDue, BalanceDue) VALUES (@p0, @p1, '王五', @p2, 100, 500, 400)", "A" & first, other, New Date(2095, 1, 1))
+        AddPayment(first, Date.Now)
+        Exec(db, "INSERT INTO Payment (InvoiceNr, DateOn, PaymentType, PaymentAmount, AgreementNr) VALUES (@p0, @p1, '现金', 100, @p2)", other, Date.Now, "A" & first)
+        Using d As New Dialogs
+            Dim f = Forms.frmInvoiceShow
+            f.Show()
+            Dim current = f.DataGridView1.CurrentRow.Cells(2).Value
+            Dim shown = Column(f.DataGridView2, "InvoiceNr")
+            f.Close()
+            Assert.Equal(first, current)
+            Assert.Equal(New Object() {first}, shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub InvoicePrintShowsTheCurrentInvoiceAndItsPayments()
         Dim nr As String = AddInvoice(Date.Now)
         AddPayment(nr, Date.Now)
