@@ -101,4 +101,28 @@ Public Class VehicleTests
         End Using
         Assert.Equal("分店", Exec(db, "SELECT RShopName FROM VehicleItem WHERE SerialNumber = @p0", plate))
     End Sub
+
+    ''' <summary>Editing a vehicle whose model is not the brand's last: a click on the model box keeps its model ID.</summary>
+    <Fact>
+    Public Sub ClickingTheModelBoxInEditKeepsTheShownModel()
+        Dim tag As String = Unique("")
+        Dim typeId = Exec(Db, "INSERT INTO VehicleType (VehicleTypeName) VALUES (@p0); SELECT SCOPE_IDENTITY()", "B" & tag)
+        Dim model = CInt(Exec(Db, "INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", CInt(typeId), "M1" & tag))
+        Exec(Db, "INSERT INTO Vehicle (VehicleTypeID, VehicleName) VALUES (@p0, @p1)", CInt(typeId), "M2" & tag)
+        Call New eCar2011.eCar2011DataSetTableAdapters.DataTable1TableAdapter().InsertQuery("沪D" & tag, Today, "白", "待租", "", "", "", "总店", "", 0, 0, Today, "", Today, "5", model)
+        Using d As New Dialogs
+            Dim f = Forms.frmVehicle
+            f.Show()
+            f.TabControl1.SelectTab(f.TabPage1)
+            f.ToolStripComboBox1.SelectedItem = "车牌号"
+            f.ToolStripTextBox1.Text = "沪D" & tag
+            f.ToolStripButton5.PerformClick()
+            f.ToolStripButton2.PerformClick()
+            GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.VehicleNameComboBox, {EventArgs.Empty})
+            f.Button4.PerformClick()
+            Assert.Contains("修改成功。", d.Messages)
+            f.Close()
+        End Using
+        Assert.Equal(model, CInt(Exec(Db, "SELECT VehicleID FROM VehicleItem WHERE SerialNumber = @p0", "沪D" & tag)))
+    End Sub
 End Class
