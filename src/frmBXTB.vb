@@ -354,6 +354,7 @@ Public Class frmBXTB
             Next
             ' Writes a copy of the workbook to the chosen path.
             xlApp.Workbooks.Item(1).SaveCopyAs(saveFileName)
+            xlApp.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As System.Exception
