@@ -98,6 +98,7 @@ Public Class frmCompanyInfor
                 Next
             Next
             app.Workbooks(1).SaveCopyAs(_file)
+            app.Quit()
         Catch e1 As System.Data.DBConcurrencyException
             MsgBox(e1.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
