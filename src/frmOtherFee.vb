@@ -279,6 +279,7 @@ Public Class frmOtherFee
             ' SaveCopyAs writes the workbook to the chosen path. DisplayAlerts is off, so an
             ' existing file is overwritten without a prompt.
             Excel.Workbooks.Item(1).SaveCopyAs(fileName)
+            Excel.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
