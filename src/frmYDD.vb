@@ -191,6 +191,7 @@ Public Class frmYDD
             ' The copy is written to the chosen path. DisplayAlerts is off, so an existing file is
             ' replaced without asking.
             xlapp.Workbooks(1).SaveCopyAs(file)                     '保存文件
+            xlapp.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
