@@ -250,6 +250,7 @@ Public Class frmYDXQ
             Next
             '保存文档
             M_Excel.Workbooks(1).SaveCopyAs(M_FileName)
+            M_Excel.Quit()
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
