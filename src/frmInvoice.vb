@@ -20,7 +20,7 @@ Public Class frmInvoice
         If Me.ECar2011DataSet.Invoice.Count > 0 Then
             TextBox1.Text = Me.ECar2011DataSet.Invoice.Rows(0)("InvoiceNr")
         Else
-            TextBox1.Text = System.Math.Abs(GetRandomSeed).ToString
+            TextBox1.Text = System.Math.Abs(CLng(GetRandomSeed)).ToString
         End If
         GYSLYShow()
 
@@ -40,8 +40,9 @@ Public Class frmInvoice
 
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes(3) As Byte
-        Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
-        rng.GetBytes(bytes)
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+            rng.GetBytes(bytes)
+        End Using
         Return BitConverter.ToInt32(bytes, 0)
     End Function
 
