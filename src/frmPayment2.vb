@@ -50,8 +50,9 @@ Public Class frmPayment2
 
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes(3) As Byte
-        Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
-        rng.GetBytes(bytes)
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+            rng.GetBytes(bytes)
+        End Using
         Return BitConverter.ToInt32(bytes, 0)
     End Function
 
@@ -78,7 +79,7 @@ Public Class frmPayment2
 
         ' The invoice number comes from four random bytes, so it can be any non-negative Int32
         ' value and is not sequential.
-        Dim sInvoiceNr As String = Math.Abs(GetRandomSeed).ToString
+        Dim sInvoiceNr As String = Math.Abs(CLng(GetRandomSeed)).ToString
         Dim sSkylder As String = frmCheckIn.ContractTextBox.Text & " " & _
                         frmCheckIn.CustomerNameTextBox.Text
         Dim dSubTotal As Decimal = CSng(frmCheckIn.TextBox33.Text.Remove(0, 1)) + CSng(frmCheckIn.TextBox34.Text.Remove(0, 1))
