@@ -39,6 +39,7 @@ Public Class frmPaymentCheckinQuick
 FROM      Customer where DPhone=?"
         CMD.Parameters.AddWithValue("DPhone", sCell)
         dr = CMD.ExecuteReader()
+        Try
 
         While dr.Read
 
@@ -48,8 +49,10 @@ FROM      Customer where DPhone=?"
             TextBox17.Text = dr.GetValue(5) & "." & dr.GetValue(4)
             TextBox3.Text = dr.GetValue(2)
         End While
-        dr.Close()
-        objConn.Close()
+        Finally
+            dr.Close()
+            objConn.Close()
+        End Try
 
     End Sub
 
@@ -59,8 +62,9 @@ FROM      Customer where DPhone=?"
     ''' </summary>
     Private Shared Function GetRandomSeed() As Integer
         Dim bytes As Byte() = New Byte(3) {}
-        Dim rng As New RNGCryptoServiceProvider
-        rng.GetBytes(bytes)
+        Using rng As New RNGCryptoServiceProvider
+            rng.GetBytes(bytes)
+        End Using
         Return BitConverter.ToInt32(bytes, 0)
     End Function
 
@@ -84,7 +88,7 @@ FROM      Customer where DPhone=?"
 
         Dim rnOut As String
         ' A non-negative number string that keys the new invoice and links the payment to it.
-        rnOut = Math.Abs(GetRandomSeed()).ToString
+        rnOut = Math.Abs(CLng(GetRandomSeed())).ToString
 
 
 
