@@ -28,7 +28,7 @@ Partial Public Class frmBook
         DateTimePicker3.Value = Now
         DateTimePicker3.ShowUpDown = True
         Dim oldDate3 As Date = DateTimePicker3.Value
-        Dim flsj3 As Integer = oldDate.Minute Mod 15
+        Dim flsj3 As Integer = oldDate3.Minute Mod 15
         If flsj3 > 0 Then
             DateTimePicker3.Value = DateTimePicker3.Value.AddMinutes(15 - flsj3).AddSeconds(-oldDate3.Second)
         End If
@@ -133,6 +133,7 @@ Partial Public Class frmBook
                    VehicleItem ON Vehicle.VehicleID = VehicleItem.VehicleID INNER JOIN
                    BuySafety ON VehicleItem.SerialNumber = BuySafety.SN"
         Dim cursor As OleDbDataReader = cmd.ExecuteReader()
+        Try
         Dim sxx As String
         Dim sxxx As String
         Dim owner As String
@@ -158,8 +159,10 @@ Partial Public Class frmBook
             owner = cursor.GetValue(1) & Space(1) & cursor.GetValue(6) & Space(1) & cursor.GetValue(5)
             AddNewInstrunce(dstartdateyzx, denddateyzx, owner, sxx, sxxx, stooltipyzx)
         End While
-        cursor.Close()
-        cn.Close()
+        Finally
+            cursor.Close()
+            cn.Close()
+        End Try
 
     End Function
     Private Function ShowBook() As DevComponents.Schedule.Model.Appointment
@@ -167,11 +170,12 @@ Partial Public Class frmBook
         cn.Open()
         Dim cmd As New OleDbCommand
         cmd = cn.CreateCommand
-        ' Only booking rows not yet completed are loaded. A row whose Status is NULL also fails
-        ' the <> test in SQL and is skipped. Column positions matter to the GetValue calls below.
+        ' Only booking rows not yet completed are loaded; a row whose Status is still NULL is
+        ' loaded too. Column positions matter to the GetValue calls below.
         cmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
-                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成')"
+                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成' OR Status IS NULL)"
         Dim cursor As OleDbDataReader = cmd.ExecuteReader()
+        Try
         Dim sxx As String
         Dim sxxx As String
         Dim owner As String
@@ -192,7 +196,9 @@ Partial Public Class frmBook
             owner = cursor.GetValue(4) & Space(1) & cursor.GetValue(3) & Space(1) & cursor.GetValue(2)
             AddNewBooking(dstartdateyzx, denddateyzx, owner, sxx, sxxx, stooltipyzx)
         End While
-        cursor.Close()
-        cn.Close()
+        Finally
+            cursor.Close()
+            cn.Close()
+        End Try
     End Function
 End Class
