@@ -154,6 +154,7 @@ Partial Public Class frmChangeVehicle1
                    VehicleItem ON Vehicle.VehicleID = VehicleItem.VehicleID INNER JOIN
                    BuySafety ON VehicleItem.SerialNumber = BuySafety.SN"
         Dim myReader As OleDb.OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Dim strLabel As String
         Dim Gys As String
         Dim key As String
@@ -180,8 +181,10 @@ Partial Public Class frmChangeVehicle1
             ' Description. The last argument is TextBox3's text followed by the price.
             AddNewInstrunce(StartDate, EndDate, key, strTooltip, strLabel, Me.TextBox3.Text & strInvoiceTotal)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -193,8 +196,9 @@ Partial Public Class frmChangeVehicle1
         Dim myCmd As New OleDb.OleDbCommand
         myCmd = myConn.CreateCommand
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
-                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成')"
+                   Status FROM   Agreement where actiontype='预订' AND (Status <> '完成' OR Status IS NULL)"
         Dim myReader As OleDb.OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Dim strLabel As String
         Dim Gys As String
         Dim key As String
@@ -212,8 +216,10 @@ Partial Public Class frmChangeVehicle1
             strTooltip = "预订编号:" + CStr(myReader.GetValue(0)) + "   客户名称:" + Space(1) + Gys + Space(1) + "取车时间:" + StartDate + Space(1) + "还车时间:" + EndDate
             AddNewBooking(StartDate, EndDate, key, strTooltip, strLabel, Me.TextBox3.Text & strInvoiceTotal)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
 
 
@@ -227,6 +233,7 @@ Partial Public Class frmChangeVehicle1
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName,PickupDate, ReturnDate, GETDATE(), InvoiceTotal, 
                    Status FROM   Agreement where ReturnDate<GETDATE() AND (Status <> '完成')"
         Dim myReader As OleDb.OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Dim strLabel As String
         Dim Gys As String
         Dim key As String
@@ -253,8 +260,10 @@ Partial Public Class frmChangeVehicle1
             ' load until the agreement's Status becomes '完成'.
             AddNewOverDue(EndDate, ActualDate, key, strTooltip, strLabel, Me.TextBox3.Text & strInvoiceTotal)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
 
 
@@ -269,6 +278,7 @@ Partial Public Class frmChangeVehicle1
         myCmd.CommandText = "SELECT  AgreementNr, ActionType, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal, 
                    Status FROM   Agreement where ActionType='取车' AND (Status <> '完成')"
         Dim myReader As OleDb.OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Dim strLabel As String
         Dim Gys As String
         Dim key As String
@@ -286,8 +296,10 @@ Partial Public Class frmChangeVehicle1
             strTooltip = "合同编号:" + CStr(myReader.GetValue(0)) + "   " + Gys + Space(1) + "取车时间:" + StartDate + Space(1) + "还车时间:" + EndDate
             AddNewRental(StartDate, EndDate, key, strTooltip, strLabel, Me.TextBox3.Text & strInvoiceTotal)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
     End Function
 
 
@@ -301,6 +313,7 @@ Partial Public Class frmChangeVehicle1
             " VehicleItem INNER JOIN Vehicle ON VehicleItem.VehicleID = Vehicle.VehicleID INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID"
 
         Dim myReader As OleDb.OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Dim strLabel As String
         Dim V_type As String
         Dim key As String
@@ -310,6 +323,7 @@ Partial Public Class frmChangeVehicle1
         Dim strTooltip As String
         While myReader.Read()
             key = CStr(myReader.GetValue(2)) + Space(1) + CStr(myReader.GetValue(1)) + Space(1) + CStr(myReader.GetValue(0))
+            If myReader.IsDBNull(3) Then Continue While
             V_type = myReader.GetValue(3)
             StartDate = myReader.GetValue(3)
             EndDate = myReader.GetValue(3)
@@ -320,8 +334,10 @@ Partial Public Class frmChangeVehicle1
             ' AddNewService.
             AddNewService(StartDate, EndDate, key, strLabel, strTooltip, Me.TextBox3.Text & strInvoiceTotal)
         End While
-        myReader.Close()
-        myConn.Close()
+        Finally
+            myReader.Close()
+            myConn.Close()
+        End Try
 
     End Function
 
