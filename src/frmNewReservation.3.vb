@@ -53,6 +53,8 @@ Partial Public Class frmNewReservation
         ' With every user already displayed there is nothing to add, so the item is disabled.
         If count <= 0 Then
             InTabAddNewTab.Enabled = False
+        Else
+            InTabAddNewTab.Enabled = True
         End If
 
         InTabReplaceTab.Text = "Replace Tab '" & CalendarView1.SelectedOwner & "'"
@@ -62,6 +64,8 @@ Partial Public Class frmNewReservation
         count = AddAltUsersToMenu(index + 1, AddressOf Me.miReplaceTab_Click)
         If count <= 0 Then
             InTabReplaceTab.Enabled = False
+        Else
+            InTabReplaceTab.Enabled = True
         End If
 
         ShowContextMenu(InTabContextMenu)
@@ -457,7 +461,7 @@ Partial Public Class frmNewReservation
         ' any branch below matches.
         ReservationTableAdapter.InsertQuery(TextBox2.Text, TextBox9.Text, TextBox8.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, hsdh, heeh)
         MsgBox("预留完成.", MsgBoxStyle.Exclamation, "Message")
-        TextBox2.Text = Math.Abs(GetRandomSeed()).ToString
+        TextBox2.Text = Math.Abs(CLng(GetRandomSeed())).ToString
         ReservationTableAdapter.Connection.Close()
 
 
@@ -593,7 +597,7 @@ Partial Public Class frmNewReservation
         Dim heeh As Date = heedate & " " & heeats
         ReservationTableAdapter.InsertQuery(TextBox2.Text, TextBox9.Text, TextBox8.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, hsdh, heeh)
         MsgBox("预留完成.", MsgBoxStyle.Exclamation, "Message")
-        TextBox2.Text = Math.Abs(GetRandomSeed()).ToString
+        TextBox2.Text = Math.Abs(CLng(GetRandomSeed())).ToString
 
 
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" Then
@@ -720,7 +724,7 @@ Partial Public Class frmNewReservation
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
 
         End Try
 
