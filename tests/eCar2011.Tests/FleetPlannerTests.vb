@@ -39,6 +39,28 @@ Public Class FleetPlannerTests
     End Sub
 
     <Fact>
+    Public Sub AVehicleWithoutAnInspectionDateLeavesTheOverdueRentalsShown()
+        Dim make = Unique("MK"), plate = Unique("P")
+        Dim owner = AddVehicle(db, make, Unique("MD"), plate)
+        Exec(db, "INSERT INTO Agreement (AgreementNr, ActionType, Status, VeBrand, VeModel, VePlateNr, FName, LName, PickupDate, ReturnDate, InvoiceTotal) " &
+                 "SELECT @p0, '取车', '取车', VehicleTypeName, VehicleName, SerialNumber, '张', '三', @p1, @p2, 600 FROM VehicleItem INNER JOIN Vehicle ON VehicleItem.VehicleID = Vehicle.VehicleID " &
+                 "INNER JOIN VehicleType ON Vehicle.VehicleTypeID = VehicleType.VehicleTypeID WHERE SerialNumber = @p3", Unique("A"), Today.AddDays(-3), Today.AddDays(-1), plate)
+        Exec(db, "UPDATE VehicleItem SET EJWH = NULL WHERE SerialNumber = @p0", plate)
+        Try
+            Using f As New eCar2011.frmNewAgreement1, book As New eCar2011.frmBook
+                f.Show()
+                book.Show()
+                book.Button1.PerformClick()
+                For Each cv In {DirectCast(f.GetType().GetProperty("CalendarView1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), CalendarView), book.CalendarView1}
+                    Assert.Contains(cv.CalendarModel.Appointments, Function(a) a.OwnerKey = owner AndAlso a.CategoryColor = Appointment.CategoryRed)
+                Next
+            End Using
+        Finally
+            Exec(db, "UPDATE VehicleItem SET EJWH = @p0 WHERE SerialNumber = @p1", Today.AddMonths(6), plate)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FilterByMakeShowsOnlyThatMakesVehicles()
         Dim make = Unique("MK")
         Dim mine = AddVehicle(db, make, Unique("MD"), Unique("P"))
