@@ -21,7 +21,7 @@ Public Class DialectTests
         Return con
     End Function
 
-    ' frmDashboard.3.vb datename(week, ...) and datename(quarter, ...): 按周统计 (Button4) and 按季度统计 (Button6)
+    ' frmDashboard.RevenueCharts.vb datename(week, ...) and datename(quarter, ...): 按周统计 (Button4) and 按季度统计 (Button6)
     <Fact>
     Public Sub RevenuesByWeekAndQuarterGroupByDateName()
         Using f = DashboardTests.OpenDashboard(db)
@@ -37,7 +37,7 @@ Public Class DialectTests
         End Using
     End Sub
 
-    ' frmDashboard.3.vb year(), day(), and year(PickupDate) >= '2008': 按年统计 (Button7) and 按天统计 (Button3)
+    ' frmDashboard.RevenueCharts.vb year(), day(), and year(PickupDate) >= '2008': 按年统计 (Button7) and 按天统计 (Button3)
     <Fact>
     Public Sub RevenuesByYearAndDayGroupByDatePart()
         Using f = DashboardTests.OpenDashboard(db)
@@ -54,7 +54,7 @@ Public Class DialectTests
         End Using
     End Sub
 
-    ' eCar2011DataSet1TableAdapters/CustomerTableAdapter.2.Designer.vb:32 (command 3): birthdays by DATEPART
+    ' eCar2011DataSet1TableAdapters/CustomerTableAdapter.InitCommandCollection.Designer.vb:32 (command 3): birthdays by DATEPART
     <Fact>
     Public Sub CustomersByBirthdayMatchDatePartDayAndMonth()
         Const Sql As String = "SELECT Account, Address, AddressJ, Age, BDate, BankNumber, CType, Card, Charter, Contract, CustomerID, CustomerName, CustomerNumber, DBRMP, DBRName, DBRPhone, " &
