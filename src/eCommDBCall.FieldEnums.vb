@@ -497,7 +497,7 @@ Partial Public Class eCommDBCall
 
     End Enum
 
-    ' Field lengths passed to CorrectStringSyntax by the purchasing readers of eCommDBCall.4.vb.
+    ' Field lengths passed to CorrectStringSyntax by the purchasing readers of eCommDBCall.PurchaseRequests.vb.
     Private Enum BEfieldLenth
         pkCGSQID
         pkCGSQNRID
