@@ -10,7 +10,7 @@ Public Class eCar2011DataSetTests
         Me.Db = db
     End Sub
 
-    ''' <summary>An agreement as frmBooking.5.vb saves it (AgreementTableAdapter.InsertQuery).</summary>
+    ''' <summary>An agreement as frmBooking.Save.vb saves it (AgreementTableAdapter.InsertQuery).</summary>
     Private Shared Sub AddAgreement(nr As String, plate As String, pickup As Date)
         Call New AgreementTableAdapter().InsertQuery(nr, "租车", "经济型", "2020", "大众", "朗逸", plate, "C001", "张", "三", #1/1/1990#, "13800000000", "地址", "L001", #1/1/2030#,
             "", "", #1/1/1990#, "", "", #1/1/2030#, pickup, pickup.AddDays(3), "总店", "总店", "现金", 500D, "", "", 200D, 0D, 0D, 0D,
