@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>The typed datasets eCar2011DataSet1, DataSet1 and Dashboard against the SQL Server stand-in (issue 9).</summary>
+''' <summary>The typed datasets eCar2011DataSet1, DataSet1 and Dashboard against the SQL Server stand-in.</summary>
 <Collection("db")>
 Public Class DataLayerTests
     Private ReadOnly db As StandIn

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' A new rental (issue 15): frmBooking for the vehicle picked in frmNewAgreement1, frmBookingNew for frmBook's
+''' A new rental: frmBooking for the vehicle picked in frmNewAgreement1, frmBookingNew for frmBook's
 ''' choice, then the invoice, payment and agreement print opened from frmBooking.
 ''' </summary>
 <Collection("db")>
