@@ -19,7 +19,7 @@ Partial Class Form2
     ' Part 1 of the designer code: it creates every control, lays out the side bar and the tab pages
     ' that Part2 and Part3 do not, then runs Part2 and Part3 for the rest of the properties.
     ' Each picture button stands just above the caption that opens the same screen, and one with no
-    ' such caption is hidden; those that frmMain.DisableMenu switches on start disabled, as PictureBox131.
+    ' such caption is hidden; those that frmMain.EnableMenu switches on start disabled, as PictureBox131.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()

@@ -543,25 +543,25 @@ Partial Public Class Form2
 
 #Region "自动禁用窗体模块"
     ''' <summary>
-    ''' Turns off the menus whose numbers appear in the login form's comma-delimited list. It only
-    ''' calls DisableMenu and never enables anything, so menus not listed keep whatever state they
+    ''' Turns on the menus whose numbers appear in the login form's comma-delimited list. It only
+    ''' calls EnableMenu and never disables anything, so menus not listed keep whatever state they
     ''' already have.
     ''' </summary>
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim NoPower As String
+        Dim Powers As String
         Dim I As Integer
         ' The list is read from a label on frmLogin, so frmLogin must still exist with Label3
-        ' filled in when this runs. An empty string matches nothing and disables no menu.
-        NoPower = frmLogin.Label3.Text
+        ' filled in when this runs. An empty string matches nothing and enables no menu.
+        Powers = frmLogin.Label3.Text
         ' Only the single digits 0 to 9 are tested. A number such as 10 in the list is never
-        ' matched and never causes a DisableMenu call.
+        ' matched and never causes a EnableMenu call.
         For I = 0 To 9
             ' Wrapping the number in commas keeps 1 from matching inside 10 or 21. This also means
-            ' the list needs a comma at both ends. For example, ",2,5," disables menus 2 and 5,
-            ' but "2,5" disables none, because neither ",2," nor ",5," occurs in it. InStr is
+            ' the list needs a comma at both ends. For example, ",2,5," enables menus 2 and 5,
+            ' but "2,5" enables none, because neither ",2," nor ",5," occurs in it. InStr is
             ' 1-based and returns 0 when the text is absent, hence the > 0 test.
-            If InStr(1, NoPower, "," & I & ",", CompareMethod.Text) > 0 Then
-                DisableMenu(I)
+            If InStr(1, Powers, "," & I & ",", CompareMethod.Text) > 0 Then
+                EnableMenu(I)
             Else
             End If
         Next

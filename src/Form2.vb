@@ -25,11 +25,11 @@ Partial Public Class Form2
     Friend WithEvents ButtonItem26 As DevComponents.DotNetBar.ButtonItem
 
     ''' <summary>
-    ''' Despite its name, this only ever enables controls. Cases 3 and 8 set Enabled to True, and
+    ''' This only ever enables controls. Cases 3 and 8 set Enabled to True, and
     ''' every other value of i leaves all controls unchanged, including 6, 7, negatives and values
     ''' above 8. Nothing here sets Enabled back to False.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 0 ' Thuê xe
 
@@ -661,7 +661,7 @@ Partial Public Class Form2
 
     Private Sub PictureBox131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox131.Click
         ' frmCus opens as an MDI child. This click only fires while PictureBox131 is enabled,
-        ' which DisableMenu case 3 guarantees.
+        ' which EnableMenu case 3 guarantees.
         frmCus.MdiParent = frmMain
         frmCus.Show()
     End Sub
@@ -724,7 +724,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub PictureBox117_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox117.MouseEnter
-        ' PictureBox117 shows the hand cursor only after DisableMenu case 8 has enabled it, if it
+        ' PictureBox117 shows the hand cursor only after EnableMenu case 8 has enabled it, if it
         ' started disabled.
         PictureBox117.Cursor = Cursors.Hand
     End Sub

@@ -14,7 +14,7 @@ Public Class frmBXGS
         ' to match.
         For i = 154 To 158
             If InStr(1, ss, "," & i & ",", vbTextCompare) > 0 Then
-                Call DisableMenu(i)
+                Call EnableMenu(i)
             Else
             End If
         Next
@@ -24,7 +24,7 @@ Public Class frmBXGS
     ''' Maps a permission code to the toolbar buttons it turns on: 158 new, 156 edit, 155 print and
     ''' export, 154 delete. 157 and any other value change nothing.
     ''' </summary>
-    Private Sub DisableMenu(i As Integer)
+    Private Sub EnableMenu(i As Integer)
         Select Case i
             '保险公司信息
             Case 158

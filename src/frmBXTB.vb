@@ -9,7 +9,7 @@ Public Class frmBXTB
     ''' Turns on the one toolbar action tied to a permission code. The buttons start disabled, so a
     ''' code the user lacks leaves that action off.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 49
                 Me.ToolStripButton1.Enabled = True
@@ -91,12 +91,12 @@ Public Class frmBXTB
         Dim i As Integer
         Dim s As String
         s = frmLogin.Label3.Text
-        ' Codes 45 to 49 are checked; 48 has no case in DisableMenu, so it enables nothing here.
+        ' Codes 45 to 49 are checked; 48 has no case in EnableMenu, so it enables nothing here.
         For i = 45 To 49
             ' The permission string must carry each code wrapped in commas, so ",45,47," enables
             ' Delete and Edit; a bare "45" at either end would match nothing.
             If InStr(1, s, "," & i & ",", vbTextCompare) > 0 Then
-                Call DisableMenu(i)
+                Call EnableMenu(i)
             End If
         Next i
     End Sub

@@ -25,7 +25,7 @@ Public Class frmCus
     ''' Only enables toolbar buttons, which start disabled in the designer. Code 0 enables delete, 1
     ''' export and print, 2 edit and 4 add. Codes 3, 5 and any other code change nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 0
                 ToolStripButton8.Enabled = True
@@ -67,7 +67,7 @@ Public Class frmCus
         ' Only codes 0 to 6 are looked for; any other code in the list has no effect.
         For j As Integer = 0 To 6
             If InStr(1, xx, "," & j & ",", CompareMethod.Text) > 0 Then
-                Call DisableMenu(j)
+                Call EnableMenu(j)
             Else
             End If
         Next

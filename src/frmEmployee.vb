@@ -10,7 +10,7 @@ Public Class frmEmployee
     ''' Turns on the toolbar button tied to one permission code: 150 add, 148 modify, 147 print and
     ''' export, 146 delete. Any other code changes nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 150
                 ToolStripButton1.Enabled = True
@@ -30,7 +30,7 @@ Public Class frmEmployee
         ' matching inside 1470.
         Dim j As Integer = 143
         Do While j <= 155
-            If InStr(1, frmLogin.Label3.Text, "," + CStr(j) + ",", vbTextCompare) > 0 Then Call DisableMenu(j)
+            If InStr(1, frmLogin.Label3.Text, "," + CStr(j) + ",", vbTextCompare) > 0 Then Call EnableMenu(j)
             j = j + 1
         Loop
     End Sub

@@ -10,7 +10,7 @@ Public Class frmInvoiceShow
     ''' disabled in the designer, so a user without the code keeps them off. Codes 205, 206, 210 and
     ''' 212 fall through and change nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 211
                 ToolStripButton1.Enabled = True
@@ -37,7 +37,7 @@ Public Class frmInvoiceShow
             ' matches 208 but not 1208 or 2080. The permission text must therefore start and end
             ' with a comma for its first and last codes to match.
             If InStr(1, Permission, "," & i & ",", vbTextCompare) > 0 Then
-                DisableMenu(i)
+                EnableMenu(i)
             Else
 
             End If

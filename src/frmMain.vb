@@ -17,7 +17,7 @@ Partial Public Class frmMain
     ''' control ends enabled if any one of its numbers is granted, and calling order does not
     ''' matter. A number with no Case does nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             '---过户-----
             Case 0
@@ -377,7 +377,7 @@ Partial Public Class frmMain
             ' for ",2," then cannot match inside ",28,". A number with no comma on one side, such
             ' as the 3 in "3,28,", is never found. InStr returns 0 when the text is absent.
             If InStr(1, xMenu, "," & i & ",", CompareMethod.Text) > 0 Then
-                Call DisableMenu(i)
+                Call EnableMenu(i)
             End If
         Next
         ' This runs after the permission loop, so the Form2 shown is the instance whose controls

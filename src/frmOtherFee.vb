@@ -4,7 +4,7 @@ Public Class frmOtherFee
     ''' This only ever enables buttons. They start disabled in the designer, so any code other than
     ''' 55, 56, 57 or 59 leaves the menu untouched.
     ''' </summary>
-    Private Sub DisableMenu(i As Integer)
+    Private Sub EnableMenu(i As Integer)
         Select Case (i)
             Case 59
                 ToolStripButton1.Enabled = True
@@ -58,9 +58,9 @@ Public Class frmOtherFee
         For i = 55 To 59
             ' The permission string must be comma-delimited with a comma at both ends. For
             ' example, ",55,57," enables delete and edit, and a bare "55" at the start matches
-            ' nothing. Code 58 is checked but has no case in DisableMenu.
+            ' nothing. Code 58 is checked but has no case in EnableMenu.
             If InStr(1, StrWZ, "," & i & ",", vbTextCompare) > 0 Then
-                DisableMenu(i)
+                EnableMenu(i)
             End If
 
         Next

@@ -21,21 +21,21 @@ Partial Public Class frmPowers
         ' Masks the password that ShowPo writes into ToolStripTextBox3.
         ToolStripTextBox3.TextBox.PasswordChar = "*"c
         sTmp = frmLogin.Label3.Text
-        ' Only 199 has an action in DisableMenu. The other codes in this range pass through with
+        ' Only 199 has an action in EnableMenu. The other codes in this range pass through with
         ' no effect.
         For i As Integer = 197 To 200
             ' The commas around i keep 19 or 20 from matching inside a longer code such as 199,
             ' following the format SetPower builds.
             If InStr(1, sTmp, "," & CStr(i) & ",", CompareMethod.Text) > 0 Then
-                Call DisableMenu((i))
+                Call EnableMenu((i))
             Else
             End If
         Next i
     End Sub
     ''' <summary>
-    ''' Despite the name, the only case enables ToolStripButton2. Codes without a case do nothing.
+    ''' The only case enables ToolStripButton2. Codes without a case do nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         Select Case i
             Case 199
                 Me.ToolStripButton2.Enabled = True

@@ -49,7 +49,7 @@ Partial Public Class frmReservationsAgreement
     ''' without a matching code keeps its designer or Load state. Codes 211, 213, 221 and 222 have
     ''' no case and change nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
 
         Select Case i
             Case 218
@@ -75,8 +75,8 @@ Partial Public Class frmReservationsAgreement
     End Sub
 
     ''' <summary>
-    ''' The opposite of DisableMenu: turns buttons off for codes 213, 218 and 214. Code 218 disables
-    ''' ToolStripButton13 here, while in DisableMenu it enables ToolStripButton1 and
+    ''' The opposite of EnableMenu: turns buttons off for codes 213, 218 and 214. Code 218 disables
+    ''' ToolStripButton13 here, while in EnableMenu it enables ToolStripButton1 and
     ''' ToolStripButton6.
     ''' </summary>
     Private Sub DisableMenu1(ByVal i As Integer)
@@ -146,7 +146,7 @@ Partial Public Class frmReservationsAgreement
             ' ",212,218,". The commas stop 21 from matching inside 212, and a code at either end
             ' without its outer comma is not found.
             If InStr(1, Userlevel, "," & i & ",", CompareMethod.Text) > 0 Then
-                Call DisableMenu(i)
+                Call EnableMenu(i)
             Else
             End If
         Next i

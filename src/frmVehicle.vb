@@ -10,7 +10,7 @@ Public Class frmVehicle
     ''' Turns on the toolbar buttons tied to one permission code: 29 add, 27 edit, 26 print and
     ''' export, 25 delete. Any other code, such as 28, changes nothing.
     ''' </summary>
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
 
         Select Case i
             Case 29
@@ -54,7 +54,7 @@ Public Class frmVehicle
 
         For i = 25 To 29
             If InStr(1, s, "," & i & ",", vbTextCompare) > 0 Then
-                DisableMenu(i)
+                EnableMenu(i)
 
             End If
 

@@ -2,7 +2,7 @@ Public Class frmYDXQ
     '---------------------------------------------------------------------------------------------
     '功能：窗体装入时检查用户权限，处理菜单及工具栏的状态
     '---------------------------------------------------------------------------------------------
-    Private Sub DisableMenu(ByVal i As Integer)
+    Private Sub EnableMenu(ByVal i As Integer)
         '==========================从左向右 排列
         Select Case i
             ' This only ever sets Enabled to True. Every button it touches starts disabled in the
@@ -36,7 +36,7 @@ Public Class frmYDXQ
             ' Searching for the comma-wrapped code matches whole tokens only. The rights text must
             ' therefore begin and end with a comma, or its first and last codes are never found.
             If InStr(1, S, "," & i & ",", CompareMethod.Text) > 0 Then
-                Call DisableMenu(i)
+                Call EnableMenu(i)
             Else
             End If
         Next
