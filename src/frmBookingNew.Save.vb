@@ -8,7 +8,7 @@ Partial Public Class frmBookingNew
         Try
             ' Setting Text here raises TextChanged again on the formatted text; a failed
             ' conversion there, or on empty input, is swallowed and the text is left as it is.
-            TextBox42.Text = FormatCurrency(CStr(TextBox42.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox42.Text = FormatCurrency(TextBox42.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -17,7 +17,7 @@ Partial Public Class frmBookingNew
     Private Sub Amount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged, TextBox30.TextChanged, TextBox31.TextChanged, TextBox40.TextChanged, TextBox41.TextChanged, TextBox43.TextChanged, TextBox44.TextChanged, TextBox45.TextChanged, TextBox46.TextChanged, TextBox47.TextChanged, TextBox48.TextChanged, TextBox50.TextChanged, TextBox52.TextChanged, TextBox54.TextChanged, TextBox56.TextChanged, TextBox57.TextChanged
         Dim box As TextBox = CType(sender, TextBox)
         Try
-            box.Text = FormatCurrency(CStr(box.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            box.Text = FormatCurrency(box.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -250,15 +250,15 @@ Partial Public Class frmBookingNew
                 ' Prepaid fuel is capacity × level in twelfths × price. "/" divides as floating
                 ' point, so 60 × 6/12 × 7.5 = 225; "\" would truncate 6/12 to 0.
                 TextBox63.Text = CInt(TextBox62.Text) * (CInt(TextBox59.Text) / 12) * CSng(TextBox65.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
             If ComboBox7.Text = "柴油" Then
                 TextBox63.Text = CInt(TextBox62.Text) * (CInt(TextBox59.Text) / 12) * CSng(TextBox64.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
         Else
             TextBox63.Text = 0
-            TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         End If
 
     End Sub
@@ -323,16 +323,16 @@ Partial Public Class frmBookingNew
         If ComboBox6.Text = "预付" Then
             If ComboBox7.Text = "汽油" Then
                 TextBox63.Text = CInt(TextBox62.Text) * (CInt(TextBox59.Text) / 12) * CSng(TextBox61.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
             If ComboBox7.Text = "柴油" Then
                 TextBox63.Text = CInt(TextBox62.Text) * (CInt(TextBox59.Text) / 12) * CSng(TextBox60.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
         End If
         If ComboBox6.Text = "补差" Then
             TextBox63.Text = 0
-            TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         End If
         ' The level is mirrored into TextBox23, which the save passes to the insert.
         TextBox23.Text = TextBox59.Text
@@ -357,11 +357,11 @@ Partial Public Class frmBookingNew
             If ComboBox7.Text = "汽油" Then
                 ' The fraction is rounded to Single here, e.g. 5/12 becomes 0.4166667.
                 TextBox63.Text = CInt(TextBox62.Text) * CSng((CInt(TextBox59.Text) / 12)) * CSng(TextBox61.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
             If ComboBox7.Text = "柴油" Then
                 TextBox63.Text = CInt(TextBox62.Text) * CSng((CInt(TextBox59.Text) / 12)) * CSng(TextBox60.Text)
-                TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+                TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             End If
             ' The total is the sum of seven amounts, including the fuel charge. Assigning
             ' TextBox42 runs its handler, which formats it as currency before it is copied to
@@ -371,7 +371,7 @@ Partial Public Class frmBookingNew
         End If
         If ComboBox6.Text = "补差" Then
             TextBox63.Text = 0
-            TextBox63.Text = FormatCurrency(CStr(TextBox63.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox63.Text = FormatCurrency(TextBox63.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
             TextBox42.Text = (CDbl(TextBox45.Text.Remove(0, 1))) + CSng(TextBox63.Text.Remove(0, 1)) + (CDbl(TextBox43.Text.Remove(0, 1))) + (CDbl(TextBox44.Text.Remove(0, 1))) + (CDbl(TextBox47.Text.Remove(0, 1))) + (CDbl(TextBox46.Text.Remove(0, 1))) + (CDbl(TextBox52.Text.Remove(0, 1)))
             TextBox40.Text = TextBox42.Text
         End If
@@ -379,7 +379,7 @@ Partial Public Class frmBookingNew
 
     Private Sub TextBox16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox16.TextChanged
         Try
-            TextBox16.Text = FormatCurrency(CStr(TextBox16.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox16.Text = FormatCurrency(TextBox16.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -387,7 +387,7 @@ Partial Public Class frmBookingNew
 
     Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox19.TextChanged
         Try
-            TextBox19.Text = FormatCurrency(CStr(TextBox19.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox19.Text = FormatCurrency(TextBox19.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -395,7 +395,7 @@ Partial Public Class frmBookingNew
 
     Private Sub TextBox20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox20.TextChanged
         Try
-            TextBox20.Text = FormatCurrency(CStr(TextBox20.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox20.Text = FormatCurrency(TextBox20.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -403,7 +403,7 @@ Partial Public Class frmBookingNew
 
     Private Sub TextBox21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox21.TextChanged
         Try
-            TextBox21.Text = FormatCurrency(CStr(TextBox21.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox21.Text = FormatCurrency(TextBox21.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
@@ -411,7 +411,7 @@ Partial Public Class frmBookingNew
 
     Private Sub TextBox22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox22.TextChanged
         Try
-            TextBox22.Text = FormatCurrency(CStr(TextBox22.Text), 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
+            TextBox22.Text = FormatCurrency(TextBox22.Text, 2, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Catch ex As Exception
 
         End Try
