@@ -19,11 +19,11 @@ Imports System.Text
         ' throwing. A missing setting fails at ToString on Nothing.
         On Error GoTo heb
         Dim strCon As String
-        Dim path As String
-        path = System.Configuration.ConfigurationManager.AppSettings("eCar2011.My.MySettings.eCar2011ConnectionString").ToString()
+        Dim encoded As String
+        encoded = System.Configuration.ConfigurationManager.AppSettings("eCar2011.My.MySettings.eCar2011ConnectionString").ToString()
         ' The setting holds Base64 of a UTF-8 connection string; the SQLOLEDB provider is always
         ' prepended.
-        strCon = String.Concat("Provider=SQLOLEDB;", DecodeBase64(Encoding.UTF8, path))
+        strCon = String.Concat("Provider=SQLOLEDB;", DecodeBase64(Encoding.UTF8, encoded))
         If Len(strCon) > 0 Then
             cn = New OleDbConnection
             cn.ConnectionString = strCon
