@@ -51,6 +51,20 @@ Public Class PowersTests
     End Sub
 
     <Fact>
+    Public Sub SavingBeforeAnEmployeeIsPickedAsksForOne()
+        eCar2011.My.MyProject.Forms.frmLogin.Label3.Text = AllPowers()
+        Dim f = eCar2011.My.MyProject.Forms.frmPowers
+        f.Show()
+        f.ToolStripTextBox2.Text = Unique("P")
+        f.ToolStripTextBox3.Text = "pw"
+        Using d As New Dialogs
+            f.ToolStripButton2.PerformClick()
+            f.Close()
+            Assert.Equal({"请先选择员工!"}, d.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoginNameBoxHasItsWidth()
         eCar2011.My.MyProject.Forms.frmLogin.Label3.Text = AllPowers()
         Dim f = eCar2011.My.MyProject.Forms.frmPowers
