@@ -62,6 +62,22 @@ Public Class RefuelingOptionTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyPriceIsRefusedAndNothingIsSaved()
+        Dim name As String = "燃油" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using d As New Dialogs
+            Dim f = OpenOn(name)
+            Dim m = Forms.frmRefuelingOptionModify
+            m.Show()
+            m.TextBox1.Text = ""
+            m.Button4.PerformClick()
+            m.Close()
+            f.Close()
+            Assert.Equal({"请输入有效的价格!"}, d.Messages)
+        End Using
+        Assert.Equal(7.1D, CDec(Exec(db, "SELECT GasPrice FROM RefulOption WHERE MC = @p0", name)))
+    End Sub
+
+    <Fact>
     Public Sub DeleteAnOption()
         Dim name As String = "燃油" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Using d As New Dialogs
