@@ -116,6 +116,7 @@ Public Class frmPayment3
         ' OleDb binds ? placeholders by position, and the parameter name is ignored.
         myCmd.Parameters.AddWithValue("@DPhone", sCell)
         Dim myReader As OleDbDataReader = myCmd.ExecuteReader()
+        Try
         Do While myReader.Read()
             ' The indexes follow the SELECT column order: 3 is Sex, 5 and 4 are Contract and
             ' CustomerName, and 2 is LJGLS. When several customers share the phone, the last row
@@ -125,8 +126,10 @@ Public Class frmPayment3
             TextBox3.Text = myReader.GetValue(2)
 
         Loop
-        myReader.Close()
-        myConnect.Close()
+        Finally
+            myReader.Close()
+            myConnect.Close()
+        End Try
 
     End Sub
 
