@@ -111,114 +111,7 @@ Partial Public Class eCar2011DataSet
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("DataTable1")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable1DataTable(ds.Tables("DataTable1")))
-            End If
-            If (Not (ds.Tables("YZHS")) Is Nothing) Then
-                MyBase.Tables.Add(New YZHSDataTable(ds.Tables("YZHS")))
-            End If
-            If (Not (ds.Tables("Fix")) Is Nothing) Then
-                MyBase.Tables.Add(New FixDataTable(ds.Tables("Fix")))
-            End If
-            If (Not (ds.Tables("BuySafety")) Is Nothing) Then
-                MyBase.Tables.Add(New BuySafetyDataTable(ds.Tables("BuySafety")))
-            End If
-            If (Not (ds.Tables("DataTable2")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable2DataTable(ds.Tables("DataTable2")))
-            End If
-            If (Not (ds.Tables("YuDing")) Is Nothing) Then
-                MyBase.Tables.Add(New YuDingDataTable(ds.Tables("YuDing")))
-            End If
-            If (Not (ds.Tables("Vehicle")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleDataTable(ds.Tables("Vehicle")))
-            End If
-            If (Not (ds.Tables("Vehicle1")) Is Nothing) Then
-                MyBase.Tables.Add(New Vehicle1DataTable(ds.Tables("Vehicle1")))
-            End If
-            If (Not (ds.Tables("DataTable3")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable3DataTable(ds.Tables("DataTable3")))
-            End If
-            If (Not (ds.Tables("OtherFee")) Is Nothing) Then
-                MyBase.Tables.Add(New OtherFeeDataTable(ds.Tables("OtherFee")))
-            End If
-            If (Not (ds.Tables("BXGS")) Is Nothing) Then
-                MyBase.Tables.Add(New BXGSDataTable(ds.Tables("BXGS")))
-            End If
-            If (Not (ds.Tables("YCD")) Is Nothing) Then
-                MyBase.Tables.Add(New YCDDataTable(ds.Tables("YCD")))
-            End If
-            If (Not (ds.Tables("VehicleItem")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItemDataTable(ds.Tables("VehicleItem")))
-            End If
-            If (Not (ds.Tables("ZFFS")) Is Nothing) Then
-                MyBase.Tables.Add(New ZFFSDataTable(ds.Tables("ZFFS")))
-            End If
-            If (Not (ds.Tables("Employee")) Is Nothing) Then
-                MyBase.Tables.Add(New EmployeeDataTable(ds.Tables("Employee")))
-            End If
-            If (Not (ds.Tables("DataTable4")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable4DataTable(ds.Tables("DataTable4")))
-            End If
-            If (Not (ds.Tables("DataTable5")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable5DataTable(ds.Tables("DataTable5")))
-            End If
-            If (Not (ds.Tables("YHDLJL")) Is Nothing) Then
-                MyBase.Tables.Add(New YHDLJLDataTable(ds.Tables("YHDLJL")))
-            End If
-            If (Not (ds.Tables("DataTable6")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable6DataTable(ds.Tables("DataTable6")))
-            End If
-            If (Not (ds.Tables("TaxAndCharges")) Is Nothing) Then
-                MyBase.Tables.Add(New TaxAndChargesDataTable(ds.Tables("TaxAndCharges")))
-            End If
-            If (Not (ds.Tables("RepairShop")) Is Nothing) Then
-                MyBase.Tables.Add(New RepairShopDataTable(ds.Tables("RepairShop")))
-            End If
-            If (Not (ds.Tables("CanIn")) Is Nothing) Then
-                MyBase.Tables.Add(New CanInDataTable(ds.Tables("CanIn")))
-            End If
-            If (Not (ds.Tables("GeneralOptions")) Is Nothing) Then
-                MyBase.Tables.Add(New GeneralOptionsDataTable(ds.Tables("GeneralOptions")))
-            End If
-            If (Not (ds.Tables("DataTable7")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable7DataTable(ds.Tables("DataTable7")))
-            End If
-            If (Not (ds.Tables("Agreement")) Is Nothing) Then
-                MyBase.Tables.Add(New AgreementDataTable(ds.Tables("Agreement")))
-            End If
-            If (Not (ds.Tables("ChargesTax")) Is Nothing) Then
-                MyBase.Tables.Add(New ChargesTaxDataTable(ds.Tables("ChargesTax")))
-            End If
-            If (Not (ds.Tables("Invoice")) Is Nothing) Then
-                MyBase.Tables.Add(New InvoiceDataTable(ds.Tables("Invoice")))
-            End If
-            If (Not (ds.Tables("Payment")) Is Nothing) Then
-                MyBase.Tables.Add(New PaymentDataTable(ds.Tables("Payment")))
-            End If
-            If (Not (ds.Tables("FuelLevel")) Is Nothing) Then
-                MyBase.Tables.Add(New FuelLevelDataTable(ds.Tables("FuelLevel")))
-            End If
-            If (Not (ds.Tables("RefulOption")) Is Nothing) Then
-                MyBase.Tables.Add(New RefulOptionDataTable(ds.Tables("RefulOption")))
-            End If
-            If (Not (ds.Tables("VehicleItem1")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItem1DataTable(ds.Tables("VehicleItem1")))
-            End If
-            If (Not (ds.Tables("Agreement1")) Is Nothing) Then
-                MyBase.Tables.Add(New Agreement1DataTable(ds.Tables("Agreement1")))
-            End If
-            If (Not (ds.Tables("Agreement2")) Is Nothing) Then
-                MyBase.Tables.Add(New Agreement2DataTable(ds.Tables("Agreement2")))
-            End If
-            If (Not (ds.Tables("VehicleItem2")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItem2DataTable(ds.Tables("VehicleItem2")))
-            End If
-            If (Not (ds.Tables("WelraLio")) Is Nothing) Then
-                MyBase.Tables.Add(New WelraLioDataTable(ds.Tables("WelraLio")))
-            End If
-            If (Not (ds.Tables("YDXQ")) Is Nothing) Then
-                MyBase.Tables.Add(New YDXQDataTable(ds.Tables("YDXQ")))
-            End If
+            Me.AddTypedTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -663,114 +556,7 @@ Partial Public Class eCar2011DataSet
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables("DataTable1")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable1DataTable(ds.Tables("DataTable1")))
-            End If
-            If (Not (ds.Tables("YZHS")) Is Nothing) Then
-                MyBase.Tables.Add(New YZHSDataTable(ds.Tables("YZHS")))
-            End If
-            If (Not (ds.Tables("Fix")) Is Nothing) Then
-                MyBase.Tables.Add(New FixDataTable(ds.Tables("Fix")))
-            End If
-            If (Not (ds.Tables("BuySafety")) Is Nothing) Then
-                MyBase.Tables.Add(New BuySafetyDataTable(ds.Tables("BuySafety")))
-            End If
-            If (Not (ds.Tables("DataTable2")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable2DataTable(ds.Tables("DataTable2")))
-            End If
-            If (Not (ds.Tables("YuDing")) Is Nothing) Then
-                MyBase.Tables.Add(New YuDingDataTable(ds.Tables("YuDing")))
-            End If
-            If (Not (ds.Tables("Vehicle")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleDataTable(ds.Tables("Vehicle")))
-            End If
-            If (Not (ds.Tables("Vehicle1")) Is Nothing) Then
-                MyBase.Tables.Add(New Vehicle1DataTable(ds.Tables("Vehicle1")))
-            End If
-            If (Not (ds.Tables("DataTable3")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable3DataTable(ds.Tables("DataTable3")))
-            End If
-            If (Not (ds.Tables("OtherFee")) Is Nothing) Then
-                MyBase.Tables.Add(New OtherFeeDataTable(ds.Tables("OtherFee")))
-            End If
-            If (Not (ds.Tables("BXGS")) Is Nothing) Then
-                MyBase.Tables.Add(New BXGSDataTable(ds.Tables("BXGS")))
-            End If
-            If (Not (ds.Tables("YCD")) Is Nothing) Then
-                MyBase.Tables.Add(New YCDDataTable(ds.Tables("YCD")))
-            End If
-            If (Not (ds.Tables("VehicleItem")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItemDataTable(ds.Tables("VehicleItem")))
-            End If
-            If (Not (ds.Tables("ZFFS")) Is Nothing) Then
-                MyBase.Tables.Add(New ZFFSDataTable(ds.Tables("ZFFS")))
-            End If
-            If (Not (ds.Tables("Employee")) Is Nothing) Then
-                MyBase.Tables.Add(New EmployeeDataTable(ds.Tables("Employee")))
-            End If
-            If (Not (ds.Tables("DataTable4")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable4DataTable(ds.Tables("DataTable4")))
-            End If
-            If (Not (ds.Tables("DataTable5")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable5DataTable(ds.Tables("DataTable5")))
-            End If
-            If (Not (ds.Tables("YHDLJL")) Is Nothing) Then
-                MyBase.Tables.Add(New YHDLJLDataTable(ds.Tables("YHDLJL")))
-            End If
-            If (Not (ds.Tables("DataTable6")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable6DataTable(ds.Tables("DataTable6")))
-            End If
-            If (Not (ds.Tables("TaxAndCharges")) Is Nothing) Then
-                MyBase.Tables.Add(New TaxAndChargesDataTable(ds.Tables("TaxAndCharges")))
-            End If
-            If (Not (ds.Tables("RepairShop")) Is Nothing) Then
-                MyBase.Tables.Add(New RepairShopDataTable(ds.Tables("RepairShop")))
-            End If
-            If (Not (ds.Tables("CanIn")) Is Nothing) Then
-                MyBase.Tables.Add(New CanInDataTable(ds.Tables("CanIn")))
-            End If
-            If (Not (ds.Tables("GeneralOptions")) Is Nothing) Then
-                MyBase.Tables.Add(New GeneralOptionsDataTable(ds.Tables("GeneralOptions")))
-            End If
-            If (Not (ds.Tables("DataTable7")) Is Nothing) Then
-                MyBase.Tables.Add(New DataTable7DataTable(ds.Tables("DataTable7")))
-            End If
-            If (Not (ds.Tables("Agreement")) Is Nothing) Then
-                MyBase.Tables.Add(New AgreementDataTable(ds.Tables("Agreement")))
-            End If
-            If (Not (ds.Tables("ChargesTax")) Is Nothing) Then
-                MyBase.Tables.Add(New ChargesTaxDataTable(ds.Tables("ChargesTax")))
-            End If
-            If (Not (ds.Tables("Invoice")) Is Nothing) Then
-                MyBase.Tables.Add(New InvoiceDataTable(ds.Tables("Invoice")))
-            End If
-            If (Not (ds.Tables("Payment")) Is Nothing) Then
-                MyBase.Tables.Add(New PaymentDataTable(ds.Tables("Payment")))
-            End If
-            If (Not (ds.Tables("FuelLevel")) Is Nothing) Then
-                MyBase.Tables.Add(New FuelLevelDataTable(ds.Tables("FuelLevel")))
-            End If
-            If (Not (ds.Tables("RefulOption")) Is Nothing) Then
-                MyBase.Tables.Add(New RefulOptionDataTable(ds.Tables("RefulOption")))
-            End If
-            If (Not (ds.Tables("VehicleItem1")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItem1DataTable(ds.Tables("VehicleItem1")))
-            End If
-            If (Not (ds.Tables("Agreement1")) Is Nothing) Then
-                MyBase.Tables.Add(New Agreement1DataTable(ds.Tables("Agreement1")))
-            End If
-            If (Not (ds.Tables("Agreement2")) Is Nothing) Then
-                MyBase.Tables.Add(New Agreement2DataTable(ds.Tables("Agreement2")))
-            End If
-            If (Not (ds.Tables("VehicleItem2")) Is Nothing) Then
-                MyBase.Tables.Add(New VehicleItem2DataTable(ds.Tables("VehicleItem2")))
-            End If
-            If (Not (ds.Tables("WelraLio")) Is Nothing) Then
-                MyBase.Tables.Add(New WelraLioDataTable(ds.Tables("WelraLio")))
-            End If
-            If (Not (ds.Tables("YDXQ")) Is Nothing) Then
-                MyBase.Tables.Add(New YDXQDataTable(ds.Tables("YDXQ")))
-            End If
+            Me.AddTypedTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -782,6 +568,118 @@ Partial Public Class eCar2011DataSet
         Else
             Me.ReadXml(reader)
             Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub AddTypedTables(ByVal ds As Global.System.Data.DataSet)
+        If (Not (ds.Tables("DataTable1")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable1DataTable(ds.Tables("DataTable1")))
+        End If
+        If (Not (ds.Tables("YZHS")) Is Nothing) Then
+            MyBase.Tables.Add(New YZHSDataTable(ds.Tables("YZHS")))
+        End If
+        If (Not (ds.Tables("Fix")) Is Nothing) Then
+            MyBase.Tables.Add(New FixDataTable(ds.Tables("Fix")))
+        End If
+        If (Not (ds.Tables("BuySafety")) Is Nothing) Then
+            MyBase.Tables.Add(New BuySafetyDataTable(ds.Tables("BuySafety")))
+        End If
+        If (Not (ds.Tables("DataTable2")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable2DataTable(ds.Tables("DataTable2")))
+        End If
+        If (Not (ds.Tables("YuDing")) Is Nothing) Then
+            MyBase.Tables.Add(New YuDingDataTable(ds.Tables("YuDing")))
+        End If
+        If (Not (ds.Tables("Vehicle")) Is Nothing) Then
+            MyBase.Tables.Add(New VehicleDataTable(ds.Tables("Vehicle")))
+        End If
+        If (Not (ds.Tables("Vehicle1")) Is Nothing) Then
+            MyBase.Tables.Add(New Vehicle1DataTable(ds.Tables("Vehicle1")))
+        End If
+        If (Not (ds.Tables("DataTable3")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable3DataTable(ds.Tables("DataTable3")))
+        End If
+        If (Not (ds.Tables("OtherFee")) Is Nothing) Then
+            MyBase.Tables.Add(New OtherFeeDataTable(ds.Tables("OtherFee")))
+        End If
+        If (Not (ds.Tables("BXGS")) Is Nothing) Then
+            MyBase.Tables.Add(New BXGSDataTable(ds.Tables("BXGS")))
+        End If
+        If (Not (ds.Tables("YCD")) Is Nothing) Then
+            MyBase.Tables.Add(New YCDDataTable(ds.Tables("YCD")))
+        End If
+        If (Not (ds.Tables("VehicleItem")) Is Nothing) Then
+            MyBase.Tables.Add(New VehicleItemDataTable(ds.Tables("VehicleItem")))
+        End If
+        If (Not (ds.Tables("ZFFS")) Is Nothing) Then
+            MyBase.Tables.Add(New ZFFSDataTable(ds.Tables("ZFFS")))
+        End If
+        If (Not (ds.Tables("Employee")) Is Nothing) Then
+            MyBase.Tables.Add(New EmployeeDataTable(ds.Tables("Employee")))
+        End If
+        If (Not (ds.Tables("DataTable4")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable4DataTable(ds.Tables("DataTable4")))
+        End If
+        If (Not (ds.Tables("DataTable5")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable5DataTable(ds.Tables("DataTable5")))
+        End If
+        If (Not (ds.Tables("YHDLJL")) Is Nothing) Then
+            MyBase.Tables.Add(New YHDLJLDataTable(ds.Tables("YHDLJL")))
+        End If
+        If (Not (ds.Tables("DataTable6")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable6DataTable(ds.Tables("DataTable6")))
+        End If
+        If (Not (ds.Tables("TaxAndCharges")) Is Nothing) Then
+            MyBase.Tables.Add(New TaxAndChargesDataTable(ds.Tables("TaxAndCharges")))
+        End If
+        If (Not (ds.Tables("RepairShop")) Is Nothing) Then
+            MyBase.Tables.Add(New RepairShopDataTable(ds.Tables("RepairShop")))
+        End If
+        If (Not (ds.Tables("CanIn")) Is Nothing) Then
+            MyBase.Tables.Add(New CanInDataTable(ds.Tables("CanIn")))
+        End If
+        If (Not (ds.Tables("GeneralOptions")) Is Nothing) Then
+            MyBase.Tables.Add(New GeneralOptionsDataTable(ds.Tables("GeneralOptions")))
+        End If
+        If (Not (ds.Tables("DataTable7")) Is Nothing) Then
+            MyBase.Tables.Add(New DataTable7DataTable(ds.Tables("DataTable7")))
+        End If
+        If (Not (ds.Tables("Agreement")) Is Nothing) Then
+            MyBase.Tables.Add(New AgreementDataTable(ds.Tables("Agreement")))
+        End If
+        If (Not (ds.Tables("ChargesTax")) Is Nothing) Then
+            MyBase.Tables.Add(New ChargesTaxDataTable(ds.Tables("ChargesTax")))
+        End If
+        If (Not (ds.Tables("Invoice")) Is Nothing) Then
+            MyBase.Tables.Add(New InvoiceDataTable(ds.Tables("Invoice")))
+        End If
+        If (Not (ds.Tables("Payment")) Is Nothing) Then
+            MyBase.Tables.Add(New PaymentDataTable(ds.Tables("Payment")))
+        End If
+        If (Not (ds.Tables("FuelLevel")) Is Nothing) Then
+            MyBase.Tables.Add(New FuelLevelDataTable(ds.Tables("FuelLevel")))
+        End If
+        If (Not (ds.Tables("RefulOption")) Is Nothing) Then
+            MyBase.Tables.Add(New RefulOptionDataTable(ds.Tables("RefulOption")))
+        End If
+        If (Not (ds.Tables("VehicleItem1")) Is Nothing) Then
+            MyBase.Tables.Add(New VehicleItem1DataTable(ds.Tables("VehicleItem1")))
+        End If
+        If (Not (ds.Tables("Agreement1")) Is Nothing) Then
+            MyBase.Tables.Add(New Agreement1DataTable(ds.Tables("Agreement1")))
+        End If
+        If (Not (ds.Tables("Agreement2")) Is Nothing) Then
+            MyBase.Tables.Add(New Agreement2DataTable(ds.Tables("Agreement2")))
+        End If
+        If (Not (ds.Tables("VehicleItem2")) Is Nothing) Then
+            MyBase.Tables.Add(New VehicleItem2DataTable(ds.Tables("VehicleItem2")))
+        End If
+        If (Not (ds.Tables("WelraLio")) Is Nothing) Then
+            MyBase.Tables.Add(New WelraLioDataTable(ds.Tables("WelraLio")))
+        End If
+        If (Not (ds.Tables("YDXQ")) Is Nothing) Then
+            MyBase.Tables.Add(New YDXQDataTable(ds.Tables("YDXQ")))
         End If
     End Sub
     
