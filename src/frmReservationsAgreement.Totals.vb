@@ -73,6 +73,8 @@ Partial Public Class frmReservationsAgreement
         tbr = 0.0
         Dim dect As Decimal
         dect = 0.0
+        Dim tgc As Decimal
+        tgc = 0.0
 
 
         ' The fee fields hold currency-formatted text from their TextChanged handlers, so CSng
@@ -80,21 +82,18 @@ Partial Public Class frmReservationsAgreement
         ' it.
         tbr = CSng(TextBox46.Text) + CSng(TextBox47.Text) + CSng(TextBox43.Text) + CSng(TextBox45.Text) + CSng(TextBox44.Text) + CSng(TextBox52.Text) + CSng(TextBox58.Text) + CSng(TextBox54.Text) + CSng(TextBox56.Text)
 
-        For t = 1 To DataGridView1.RowCount - 1 Step +1
+        For t = 0 To DataGridView1.RowCount - 1 Step +1
 
             ' The grid columns are read as: 1 = row type, 3 = amount or percent, 4 = sign. Any row
             ' that is not 税金 or 折扣 counts as a charge.
             If (DataGridView1.Rows(t).Cells(1).Value) <> "税金" And (DataGridView1.Rows(t).Cells(1).Value) <> "折扣" Then
 
                 If (DataGridView1.Rows(t).Cells(4).Value) = "-" Then
-                    Dim tgc As Decimal
-
-                    tgc = 0.0
                     pr = "Charges"
 
                     ' A 按天计费 amount is multiplied by the day count in TextBox34. For example,
-                    ' 15 a day for 3 days gives 45 (or -45 under "-"). A type other than 按天计费
-                    ' or 按次计费 gives 0.
+                    ' 15 a day for 3 days adds 45 to the running charge total (or takes 45 off
+                    ' under "-"). A type other than 按天计费 or 按次计费 changes nothing.
                     If (DataGridView1.Rows(t).Cells(1).Value) = "按天计费" Then
                         tgc = System.Convert.ToSingle(tgc) - CSng(DataGridView1.Rows(t).Cells(3).Value) * CInt(TextBox34.Text)
                         Debug.Print(tgc)
@@ -110,9 +109,6 @@ Partial Public Class frmReservationsAgreement
                 End If
 
                 If (DataGridView1.Rows(t).Cells(4).Value) = "+" Then
-                    Dim tgc As Decimal
-
-                    tgc = 0.0
                     pr = "Charges"
 
 
@@ -153,7 +149,6 @@ Partial Public Class frmReservationsAgreement
                 TextBox40.Text = trow
             End If
 
-            t = t + 1
         Next t
 
         TextBox42.Text = System.Convert.ToSingle(dect) + CSng(TextBox30.Text)
