@@ -151,7 +151,7 @@ Partial Public Class frmReservationsAgreement
 
         Next t
 
-        TextBox42.Text = System.Convert.ToSingle(dect) + CSng(TextBox30.Text)
+        TextBox42.Text = System.Convert.ToSingle(tbr) + CSng(TextBox28.Text) - CSng(TextBox48.Text) + CSng(TextBox30.Text)
         ' Setting TextBox40 fires its handler, which enables or disables ToolStripButton11 from
         ' the new balance.
         TextBox40.Text = CSng(TextBox42.Text) - CSng(TextBox41.Text)
