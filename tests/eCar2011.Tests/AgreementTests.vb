@@ -211,6 +211,37 @@ Public Class AgreementTests
     End Sub
 
     <Fact>
+    Public Sub TotallingCountsEveryChargeRowFromTheFirstAndTheDiscountAndTaxAfterThem()
+        Dim nr = AddAgreement(Unique("P"), "取车")
+        For Each row In {({"按次计费", 20}), ({"按天计费", 10}), ({"折扣", 10}), ({"税金", 5})}
+            Exec(db, "INSERT INTO ChargesTax (AgreementNr, Descri, Calculation, ValuesIn, Rate, Applicable, Amount, CTType) VALUES (@p0, @p1, @p1, '总额', @p2, '+', 0, '其它费用')", nr, row(0), row(1))
+        Next
+        Using f = ShowAgreements()
+            Search(f, "合同编号", nr)
+            ' 合计: charges 20 + 10 × 3 days = 50, discount 10% of 650 = 65, tax 5% of 585 = 29.25.
+            f.Button7.PerformClick()
+            Assert.Equal(50D, CDec(f.TextBox28.Text))
+            Assert.Equal(65D, CDec(f.TextBox48.Text))
+            Assert.Equal(29.25D, CDec(f.TextBox30.Text))
+            Assert.Equal(614.25D, CDec(f.TextBox42.Text))
+            Assert.Equal(614.25D, CDec(f.TextBox40.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TotallingAnAgreementWithAChargeButNoTaxRowKeepsItsFees()
+        Dim nr = AddAgreementWithCharge()
+        Exec(db, "UPDATE Agreement SET AmountPaid = 100 WHERE AgreementNr = @p0", nr)
+        Using f = ShowAgreements()
+            Search(f, "合同编号", nr)
+            ' 合计: the 600 of fees and the charge of 30, of which 100 is paid.
+            f.Button7.PerformClick()
+            Assert.Equal(630D, CDec(f.TextBox42.Text))
+            Assert.Equal(530D, CDec(f.TextBox40.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PayingTheAgreementsInvoiceWritesTheInvoiceAndThePayment()
         Dim nr = AddAgreement(Unique("P"), "取车")
         Using f = ShowAgreements(), d As New Dialogs
