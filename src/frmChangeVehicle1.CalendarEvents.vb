@@ -545,7 +545,7 @@ Private Sub bi_CondensedClick(ByVal sender As Object, ByVal e As System.EventArg
         End If
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
 
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
 
             ShowInsurance() : ShowBook()
