@@ -328,7 +328,7 @@ Partial Public Class frmNewAgreement1
 
 
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
@@ -460,7 +460,7 @@ Partial Public Class frmNewAgreement1
 
         ' Location, make and model, with no class.
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
