@@ -549,7 +549,7 @@ Partial Public Class frmNewReservation
         End If
 
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
@@ -681,7 +681,7 @@ Partial Public Class frmNewReservation
         End If
 
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()
