@@ -781,7 +781,7 @@ Partial Public Class frmBook
 
 
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             ShowAgreenment()
             ShowInsurance()
             ShowBook()

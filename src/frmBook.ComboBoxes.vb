@@ -484,8 +484,8 @@ Partial Public Class frmBook
         End If
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
             ' This branch covers make, model and shop with no class. The shop text is passed as
-            ' the third argument.
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            ' the location.
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             Call ShowAgreenment()
             Call ShowInsurance()
             Call ShowBook()
@@ -606,7 +606,7 @@ Partial Public Class frmBook
             Call ShowOverDue()
         End If
         If ComboBox2.Text <> "" And ComboBox1.Text = "" And ComboBox4.Text <> "" And ComboBox3.Text <> "" Then
-            AddAppointmentByMakeModelClass(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
+            AddAppointmentByMakeModelLocation(ComboBox3.Text, ComboBox4.Text, ComboBox2.Text)
             Call ShowAgreenment()
             Call ShowInsurance()
             Call ShowBook()
