@@ -40,6 +40,19 @@ Public Class ChangeVehicleTests
     End Sub
 
     <Fact>
+    Public Sub ShopMakeAndModelWithoutClassShowOnlyTheVehicleAtThatShop()
+        Dim make = Unique("MK"), model = Unique("MD"), shop = Unique("S")
+        Dim mine = AddVehicleAt(db, make, model, shop)
+        AddVehicle(db, make, model, Unique("P"))
+        Using f As New eCar2011.frmChangeVehicle1
+            f.Show()
+            f.ComboBox3.Text = make : f.ComboBox4.Text = model : f.ComboBox2.Text = shop
+            f.Button2.PerformClick()
+            Assert.Equal(New String() {mine}, f.CalendarView1.DisplayedOwners.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RightClickOnAVehicleNameOffersTheVehicleAFilterHid()
         Dim make = Unique("MK")
         AddVehicle(db, make, Unique("MD"), Unique("P"))

@@ -34,6 +34,14 @@ Friend Module Fleet
         Return plate & " " & model & " " & make
     End Function
 
+    ''' <summary>Adds one vehicle as AddVehicle does, kept at the given shop instead of 总店.</summary>
+    Friend Function AddVehicleAt(db As StandIn, make As String, model As String, shop As String) As String
+        Dim plate = Unique("P")
+        Dim owner = AddVehicle(db, make, model, plate)
+        Exec(db, "UPDATE VehicleItem SET RShopName = @p0 WHERE SerialNumber = @p1", shop, plate)
+        Return owner
+    End Function
+
     ''' <summary>Presses, releases and clicks the given button at a point of the calendar.</summary>
     Friend Sub ClickAt(cv As CalendarView, pt As Drawing.Point, button As MouseButtons)
         Dim e As New MouseEventArgs(button, 1, pt.X, pt.Y, 0)

@@ -75,6 +75,27 @@ Public Class FleetPlannerTests
     End Sub
 
     <Fact>
+    Public Sub ShopMakeAndModelWithoutClassShowOnlyTheVehicleAtThatShop()
+        Dim make = Unique("MK"), model = Unique("MD"), shop = Unique("S")
+        Dim mine = AddVehicleAt(db, make, model, shop)
+        AddVehicle(db, make, model, Unique("P"))
+
+        Using f As New eCar2011.frmBook, agreement As New eCar2011.frmNewAgreement1
+            f.Show()
+            f.ComboBox3.Text = make : f.ComboBox4.Text = model : f.ComboBox2.Text = shop
+            f.Button2.PerformClick()
+            Assert.Equal(New String() {mine}, f.CalendarView1.DisplayedOwners.ToArray())
+
+            agreement.Show()
+            Dim cv = DirectCast(agreement.GetType().GetProperty("CalendarView1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(agreement), CalendarView)
+            agreement.ComboBox2.Text = shop : agreement.ComboBox4.Text = model : agreement.ComboBox3.Text = make
+            Assert.Equal(New String() {mine}, cv.DisplayedOwners.ToArray())
+            agreement.Button2.PerformClick()
+            Assert.Equal(New String() {mine}, cv.DisplayedOwners.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RightClickOnAVehicleNameOffersTheVehicleAFilterHid()
         Dim make = Unique("MK")
         AddVehicle(db, make, Unique("MD"), Unique("P"))

@@ -31,6 +31,23 @@ Public Class HoldTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AHoldWithShopMakeAndModelButNoClassShowsOnlyTheVehicleAtThatShop()
+        Dim make = Unique("MK"), model = Unique("MD"), shop = Unique("S")
+        Dim mine = AddVehicleAt(db, make, model, shop)
+        AddVehicle(db, make, model, Unique("P"))
+        Using f As New eCar2011.frmNewReservation, d As New Dialogs
+            f.Show()
+            f.ComboBox3.Text = make : f.ComboBox4.Text = model : f.ComboBox2.Text = shop
+            f.DateTimePicker1.Value = Today.AddDays(10)
+            f.DateTimePicker2.Value = Today.AddDays(12)
+            f.TextBox6.Text = mine.Split(" "c)(0)
+            f.Button4.PerformClick()
+            Assert.Equal(New String() {"预留完成."}, d.Messages.ToArray())
+            Assert.Equal(New String() {mine}, f.CalendarView1.DisplayedOwners.ToArray())
+        End Using
+    End Sub
+
     ''' <summary>Holds a new vehicle of the make, chosen on frmNewReservation's calendar, for days 10 to 12 from now, the given number of times in one opening; returns the first reservation number.</summary>
     Friend Shared Function SaveHold(db As StandIn, make As String, plate As String, Optional holds As Integer = 1) As String
         AddVehicle(db, make, Unique("MD"), plate)
