@@ -74,12 +74,12 @@ Public Class frmPayment3
                     End If
                 Catch ex As DBConcurrencyException
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+                    Exit Sub
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+                    Exit Sub
                 End Try
 
-                ' This refresh and the success message run even when a write above failed, because
-                ' any other exception is discarded.
                 frmInvoice1.AgreementTableAdapter.FillByNr(frmInvoice1.ECar2011DataSet.Agreement, frmBooking.TextBox2.Text)
                 frmInvoice1.AgreementTableAdapter.Connection.Close()
                 frmInvoice1.TextBox16.Text = frmBooking.TextBox2.Text
