@@ -144,8 +144,10 @@ Public Class frmPayment2
 
         Catch ex As Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         End Try
         ' Reloads the agreement on the check-in form so it shows the new paid total.
         frmCheckIn.AgreementTableAdapter.FillByNr(frmCheckIn.ECar2011DataSet.Agreement, frmCheckIn.TextBox2.Text)
