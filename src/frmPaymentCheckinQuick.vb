@@ -137,12 +137,12 @@ FROM      Customer where DPhone=?"
             End If
         Catch dcx As DBConcurrencyException
             MsgBox(dcx.Message, MsgBoxStyle.Exclamation, "Error")
+            Return
         Catch ex As Exception
-
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Return
         End Try
-        ' Reloads the check-in form's agreement so it shows the new paid amount. This runs whether
-        ' or not the save threw.
+        ' Reloads the check-in form's agreement so it shows the new paid amount.
         frmCheckIn1.AgreementTableAdapter.FillByNr(frmCheckIn1.ECar2011DataSet.Agreement, frmCheckIn1.TextBox2.Text)
         frmCheckIn1.AgreementTableAdapter.Connection.Close()
         ' Disabling stops a second click from recording the same payment again.
