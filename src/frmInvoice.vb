@@ -92,8 +92,10 @@ Public Class frmInvoice
             Me.AgreementTableAdapter.Connection.Close()
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         End Try
 
         Me.AgreementTableAdapter.FillByNr(Me.ECar2011DataSet.Agreement, TextBox16.Text)
