@@ -264,6 +264,67 @@ Public Class AgreementTests
         Assert.Equal(0D, CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", nr)))
     End Sub
 
+    ''' <summary>
+    ''' A card number typed into the amount box is too large for the money columns, so the save fails
+    ''' in each form that takes an agreement's payment: the error is shown instead of 付款成功, the pay
+    ''' button stays on, and no payment is written.
+    ''' </summary>
+    <Theory>
+    <InlineData("frmPayment2")>
+    <InlineData("frmPaymentCheckinQuick")>
+    <InlineData("frmInvoice")>
+    Public Sub APaymentThatCannotBeSavedIsNotReportedAsPaid(form As String)
+        Dim plate = Unique("P")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Dim nr = AddAgreement(plate, "取车")
+        Dim enabled As Boolean = False
+        Dim pay = Sub(type As ComboBox, amount As TextBox, button As Button)
+                      type.Text = "现金"
+                      amount.Text = "6222021234567890"
+                      button.PerformClick()
+                      enabled = button.Enabled
+                  End Sub
+        Using d As New Dialogs
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmCheckIn Then
+                                 CType(dialog, eCar2011.frmCheckIn).Button3.PerformClick()
+                             ElseIf TypeOf dialog Is eCar2011.frmPayment2 Then
+                                 Dim p = CType(dialog, eCar2011.frmPayment2)
+                                 pay(p.ComboBox4, p.TextBox1, p.Button1)
+                             ElseIf TypeOf dialog Is eCar2011.frmPaymentCheckinQuick Then
+                                 Dim p = CType(dialog, eCar2011.frmPaymentCheckinQuick)
+                                 pay(p.ComboBox4, p.TextBox1, p.Button1)
+                             ElseIf TypeOf dialog Is eCar2011.frmInvoice Then
+                                 Dim p = CType(dialog, eCar2011.frmInvoice)
+                                 pay(p.ComboBox4, p.TextBox9, p.Button1)
+                             End If
+                             If Not dialog.IsDisposed Then dialog.Close()
+                         End Sub
+            Select Case form
+                Case "frmPayment2"
+                    Using f = ShowAgreements()
+                        Search(f, "合同编号", nr)
+                        f.ToolStripButton13.PerformClick()
+                    End Using
+                Case "frmPaymentCheckinQuick"
+                    Using f = eCar2011.My.MyProject.Forms.frmCheckIn1
+                        f.Show()
+                        f.TextBox1.Text = nr
+                        f.Button1.PerformClick()
+                        f.Button3.PerformClick()
+                    End Using
+                Case "frmInvoice"
+                    Using f = ShowAgreements()
+                        Search(f, "合同编号", nr)
+                        f.ToolStripButton11.PerformClick()
+                    End Using
+            End Select
+            Assert.DoesNotContain("付款成功", d.Messages)
+            Assert.True(enabled)
+        End Using
+        Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE AgreementNr = @p0", nr)))
+    End Sub
+
     <Fact>
     Public Sub SavingAnEditOfTheAgreementShownOnOpeningKeepsItsTimes()
         ' The screen opens on the latest pickup not yet complete.

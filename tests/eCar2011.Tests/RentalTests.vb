@@ -134,6 +134,38 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub APaymentThatCannotBeSavedIsNotReportedAsPaid()
+        Dim plate As String = Nothing
+        Dim enabled As Boolean = False
+        Using d As New Dialogs, f = OpenRental(plate)
+            f.Button3.PerformClick()
+            ' A card number typed into the amount box: too large for a money column, so the save fails.
+            d.OnDialog = Sub(dialog)
+                             If TypeOf dialog Is eCar2011.frmInvoice1 Then
+                                 CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
+                                 CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
+                             Else
+                                 Dim pay = CType(dialog, eCar2011.frmPayment3)
+                                 pay.ComboBox4.Text = "信用卡"
+                                 pay.TextBox1.Text = "6222021234567890"
+                                 pay.Button1.PerformClick()
+                                 enabled = pay.Button1.Enabled
+                                 pay.Button4.PerformClick()
+                             End If
+                         End Sub
+            f.Button9.PerformClick()
+
+            Dim nr = f.TextBox2.Text
+            Assert.Equal("操作成功.", d.Messages(0))
+            Assert.DoesNotContain("付款成功", d.Messages)
+            Assert.Equal(2, d.Messages.Count)
+            Assert.True(enabled)
+            Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE AgreementNr = @p0", nr)))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AgreementPrintShowsTheSavedAgreement()
         Dim plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
