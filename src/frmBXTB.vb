@@ -320,6 +320,7 @@ Public Class frmBXTB
 
 #Region "DataGridView 到EXCEL的导出"
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             '声明保存对话框 
             Dim dlg As New SaveFileDialog()
@@ -333,7 +334,6 @@ Public Class frmBXTB
             Dim saveFileName As String = ""
             '获得路经
             saveFileName = dlg.FileName
-            Dim xlApp As Microsoft.Office.Interop.Excel.Application
             xlApp = New Microsoft.Office.Interop.Excel.Application
             ' Stops Excel from prompting while it runs hidden.
             xlApp.DisplayAlerts = False            '不显示任何警告信息，如果为true那么在关闭是会出现类似“文件已修改，是否保存”的提示 
@@ -354,11 +354,14 @@ Public Class frmBXTB
             Next
             ' Writes a copy of the workbook to the chosen path.
             xlApp.Workbooks.Item(1).SaveCopyAs(saveFileName)
-            xlApp.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If xlApp IsNot Nothing Then
+                xlApp.Quit()
+            End If
         End Try
     End Sub
 #End Region
