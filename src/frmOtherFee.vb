@@ -116,8 +116,10 @@ Public Class frmOtherFee
             Me.OtherFeeTableAdapter1.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Exit Sub
         End Try
         MsgBox("新增成功.", MsgBoxStyle.Exclamation, "Message ")
         Button1.Visible = False
@@ -151,8 +153,10 @@ Public Class frmOtherFee
             Me.OtherFeeTableAdapter1.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+            Exit Sub
         End Try
         MsgBox("修改成功.", MsgBoxStyle.Exclamation, "Message ")
         Button3.Visible = False
