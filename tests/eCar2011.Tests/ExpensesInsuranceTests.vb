@@ -46,6 +46,27 @@ Public Class ExpensesInsuranceTests
     End Sub
 
     <Fact>
+    Public Sub SavingAnEditWithNoExpenseBoundReportsNoSuccessAndStaysInEditMode()
+        Dim plate As String = "苏C" & Guid.NewGuid().ToString("N").Substring(0, 5)
+        ' No expense recorded yet, so none is bound and there is no ID to update.
+        Exec(Db, "DELETE FROM OtherFee")
+        Using d As New Dialogs
+            Dim f = Forms.frmOtherFee
+            f.Show()
+            f.ToolStripButton2.PerformClick()
+            f.SNComboBox.Text = plate
+            f.WZJETextBox.Text = "350"
+            f.ZRRComboBox.Text = "保养"
+            f.Button4.PerformClick()
+            Dim stillEditing As Boolean = f.Button4.Visible
+            f.Close()
+            Assert.Single(d.Messages)
+            Assert.DoesNotContain("修改成功.", d.Messages)
+            Assert.True(stillEditing)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExpensesIdPrintShowsTheCurrentExpense()
         Dim plate As String = "苏B" & Guid.NewGuid().ToString("N").Substring(0, 5)
         Dim shown As New List(Of Object)
