@@ -258,6 +258,7 @@ Public Class frmOtherFee
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim Excel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim fileName As String
             Dim SaveFileDialog1 As New SaveFileDialog()
@@ -266,7 +267,7 @@ Public Class frmOtherFee
                 Exit Sub
             End If
             fileName = SaveFileDialog1.FileName
-            Dim Excel As Microsoft.Office.Interop.Excel.Application, i As Integer, j As Integer
+            Dim i As Integer, j As Integer
             Excel = New Microsoft.Office.Interop.Excel.Application()
             Excel.DisplayAlerts = False
             Excel.Workbooks.Add(True)
@@ -283,11 +284,14 @@ Public Class frmOtherFee
             ' SaveCopyAs writes the workbook to the chosen path. DisplayAlerts is off, so an
             ' existing file is overwritten without a prompt.
             Excel.Workbooks.Item(1).SaveCopyAs(fileName)
-            Excel.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If Excel IsNot Nothing Then
+                Excel.Quit()
+            End If
         End Try
     End Sub
 
