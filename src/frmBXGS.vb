@@ -211,6 +211,7 @@ Public Class frmBXGS
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim objExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim objDialog As New SaveFileDialog
             objDialog.Filter = "Excel(.xls)|*.xls"
@@ -218,7 +219,7 @@ Public Class frmBXGS
                 Exit Sub
             End If
             Dim fileName As String = objDialog.FileName
-            Dim objExcel As New Microsoft.Office.Interop.Excel.Application
+            objExcel = New Microsoft.Office.Interop.Excel.Application
             Dim index, index_col As Integer
             ' Stops Excel prompts from blocking the hidden instance.
             objExcel.DisplayAlerts = False
@@ -237,11 +238,14 @@ Public Class frmBXGS
                 Next
             Next
             objExcel.Workbooks(1).SaveCopyAs(fileName)
-            objExcel.Quit()
         Catch eD As System.Data.DBConcurrencyException
             MsgBox(eD.Message, vbExclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "Message")
+        Finally
+            If objExcel IsNot Nothing Then
+                objExcel.Quit()
+            End If
         End Try
     End Sub
 
