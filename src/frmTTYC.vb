@@ -14,6 +14,7 @@ Public Class frmTTYC
         If ZRRComboBox.Text = "" Then ZRRComboBox.SelectedIndex = -1
     End Sub
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim excApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim mySaveFileDialog As SaveFileDialog = New SaveFileDialog()
             mySaveFileDialog.Filter = "Excel(.xls)|*.xls"
@@ -22,7 +23,7 @@ Public Class frmTTYC
             End If
             Dim savedFileName As String = mySaveFileDialog.FileName
 
-            Dim excApp As New Microsoft.Office.Interop.Excel.Application
+            excApp = New Microsoft.Office.Interop.Excel.Application
             ' Stops Excel prompts, such as overwriting an existing file, from blocking the export.
             excApp.DisplayAlerts = False
 
@@ -41,11 +42,14 @@ Public Class frmTTYC
             Next
             ' Writes the workbook to the chosen path without renaming the open workbook.
             excApp.Workbooks(1).SaveCopyAs(savedFileName)
-            excApp.Quit()
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If excApp IsNot Nothing Then
+                excApp.Quit()
+            End If
         End Try
     End Sub
 
