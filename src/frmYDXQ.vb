@@ -215,6 +215,7 @@ Public Class frmYDXQ
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
+        Dim M_Excel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim M_i, M_j As Integer
             Dim M_Result As DialogResult
@@ -228,7 +229,7 @@ Public Class frmYDXQ
                 Exit Sub
             End If
             M_FileName = SaveFileDialog.FileName
-            Dim M_Excel As New Microsoft.Office.Interop.Excel.Application
+            M_Excel = New Microsoft.Office.Interop.Excel.Application
             M_Excel.DisplayAlerts = False           'DisplayAlerts设置为false，可以不弹出是否替换的对话框
             M_Excel.Workbooks.Add(True)         '创建一个新的Excel文档
             M_Excel.Visible = False               'visible设置为flase, 可以不在屏幕上看到这个excel
@@ -250,11 +251,14 @@ Public Class frmYDXQ
             Next
             '保存文档
             M_Excel.Workbooks(1).SaveCopyAs(M_FileName)
-            M_Excel.Quit()
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If M_Excel IsNot Nothing Then
+                M_Excel.Quit()
+            End If
         End Try
     End Sub
 
