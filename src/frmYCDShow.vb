@@ -112,6 +112,7 @@ Partial Public Class frmYCDShow
     '将表格的数据添加到Excel表中
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Dim CEstart As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim svfd As SaveFileDialog = New SaveFileDialog
             svfd.Filter = "Excel(.xls)|*.xls"
@@ -119,7 +120,7 @@ Partial Public Class frmYCDShow
             If svfd.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim fn As String = svfd.FileName
 
-            Dim CEstart As New Microsoft.Office.Interop.Excel.Application
+            CEstart = New Microsoft.Office.Interop.Excel.Application
             ' With alerts off, SaveCopyAs overwrites an existing file of the same name without
             ' asking.
             CEstart.DisplayAlerts = False
@@ -145,12 +146,15 @@ Partial Public Class frmYCDShow
             ' The copy is written to the chosen path while the workbook itself stays unsaved.
             CEstart.Workbooks(1).SaveCopyAs(fn)
             '另存为
-            CEstart.Quit()
         Catch DBCExp As DBConcurrencyException
             MsgBox(DBCExp.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
         Catch ExDB As Exception
             '捕获任何消息
             MsgBox(ExDB.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Message")
+        Finally
+            If CEstart IsNot Nothing Then
+                CEstart.Quit()
+            End If
         End Try
     End Sub
 
