@@ -71,6 +71,7 @@ Public Class frmCompanyInfor
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Dim app As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim saveFileDialog1 As New SaveFileDialog()
             saveFileDialog1.Filter = "Excel(.xls)|*.xls"
@@ -80,7 +81,7 @@ Public Class frmCompanyInfor
             End If
 
             Dim _file As String = saveFileDialog1.FileName
-            Dim app As New Microsoft.Office.Interop.Excel.Application()
+            app = New Microsoft.Office.Interop.Excel.Application()
             app.DisplayAlerts = False
             app.Workbooks.Add(True)
             app.Visible = False
@@ -98,11 +99,14 @@ Public Class frmCompanyInfor
                 Next
             Next
             app.Workbooks(1).SaveCopyAs(_file)
-            app.Quit()
         Catch e1 As System.Data.DBConcurrencyException
             MsgBox(e1.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If app IsNot Nothing Then
+                app.Quit()
+            End If
         End Try
     End Sub
 
