@@ -163,6 +163,7 @@ Public Class frmYDD
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
+        Dim xlapp As Excel.Application = Nothing
         Try
             '打开另存为对话框
             Dim savefile As New SaveFileDialog
@@ -170,7 +171,7 @@ Public Class frmYDD
             If savefile.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub        '如果取消保存,直接退出
             Dim file = savefile.FileName
 
-            Dim xlapp As Excel.Application = New Excel.Application  '创建EXCEL应用实例
+            xlapp = New Excel.Application                           '创建EXCEL应用实例
             xlapp.DisplayAlerts = False                             '关闭一般性警告（文件是否覆盖、或需要转换等警告）
             xlapp.Workbooks.Add(True)                               '添加一个工作簿（Excel文件）
             xlapp.Visible = False                                   '设置EXCEL不可见
@@ -191,11 +192,14 @@ Public Class frmYDD
             ' The copy is written to the chosen path. DisplayAlerts is off, so an existing file is
             ' replaced without asking.
             xlapp.Workbooks(1).SaveCopyAs(file)                     '保存文件
-            xlapp.Quit()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
+        Finally
+            If xlapp IsNot Nothing Then
+                xlapp.Quit()
+            End If
         End Try
 
     End Sub
