@@ -47,6 +47,26 @@ Public Class RentalTests
         Return book
     End Function
 
+    ''' <summary>frmBooking's Button9 opens the invoice, whose Button1 opens the payment; pays the amount by card there, each dialog closing with its own button, and returns whether the pay button was still on after paying.</summary>
+    Private Shared Function PayByCard(d As Dialogs, f As eCar2011.frmBooking, amount As String) As Boolean
+        Dim enabled As Boolean = False
+        d.OnDialog = Sub(dialog)
+                         If TypeOf dialog Is eCar2011.frmInvoice1 Then
+                             CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
+                             CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
+                         Else
+                             Dim pay = CType(dialog, eCar2011.frmPayment3)
+                             pay.ComboBox4.Text = "信用卡"
+                             pay.TextBox1.Text = amount
+                             pay.Button1.PerformClick()
+                             enabled = pay.Button1.Enabled
+                             pay.Button4.PerformClick()
+                         End If
+                     End Sub
+        f.Button9.PerformClick()
+        Return enabled
+    End Function
+
     Private Shared Sub Click(grid As DataGridView, row As DataGridViewRow)
         grid.CurrentCell = row.Cells(1)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
@@ -107,21 +127,8 @@ Public Class RentalTests
         Dim plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
             f.Button3.PerformClick()
-            ' frmBooking's Button9 opens the invoice, whose Button1 opens the payment: 2915 by card, which reaches
-            ' the invoice's money column as the text "2,915.00". Each closes with its own button.
-            d.OnDialog = Sub(dialog)
-                             If TypeOf dialog Is eCar2011.frmInvoice1 Then
-                                 CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
-                                 CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
-                             Else
-                                 Dim pay = CType(dialog, eCar2011.frmPayment3)
-                                 pay.ComboBox4.Text = "信用卡"
-                                 pay.TextBox1.Text = "2915"
-                                 pay.Button1.PerformClick()
-                                 pay.Button4.PerformClick()
-                             End If
-                         End Sub
-            f.Button9.PerformClick()
+            ' 2915 by card reaches the invoice's money column as the text "2,915.00".
+            PayByCard(d, f, "2915")
 
             Dim nr = f.TextBox2.Text
             Assert.Equal(New String() {"操作成功.", "付款成功"}, d.Messages.ToArray())
@@ -136,24 +143,10 @@ Public Class RentalTests
     <Fact>
     Public Sub APaymentThatCannotBeSavedIsNotReportedAsPaid()
         Dim plate As String = Nothing
-        Dim enabled As Boolean = False
         Using d As New Dialogs, f = OpenRental(plate)
             f.Button3.PerformClick()
             ' A card number typed into the amount box: too large for a money column, so the save fails.
-            d.OnDialog = Sub(dialog)
-                             If TypeOf dialog Is eCar2011.frmInvoice1 Then
-                                 CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
-                                 CType(dialog, eCar2011.frmInvoice1).Button4.PerformClick()
-                             Else
-                                 Dim pay = CType(dialog, eCar2011.frmPayment3)
-                                 pay.ComboBox4.Text = "信用卡"
-                                 pay.TextBox1.Text = "6222021234567890"
-                                 pay.Button1.PerformClick()
-                                 enabled = pay.Button1.Enabled
-                                 pay.Button4.PerformClick()
-                             End If
-                         End Sub
-            f.Button9.PerformClick()
+            Dim enabled = PayByCard(d, f, "6222021234567890")
 
             Dim nr = f.TextBox2.Text
             Assert.Equal("操作成功.", d.Messages(0))
