@@ -29,9 +29,9 @@ Public Class frmPayment3
         Else
             ErrorProvider1.SetError(ComboBox4, "")
             ' The first character of TextBox1 is the currency symbol added by TextBox1_TextChanged
-            ' and is stripped before use, e.g. "$120.00" gives "120.00". An empty box makes Remove
-            ' throw.
-            If IsNumeric(TextBox1.Text.Remove(0, 1)) = False Then
+            ' and is stripped before use, e.g. "$120.00" gives "120.00". An empty box counts as not
+            ' numeric.
+            If TextBox1.Text = "" OrElse IsNumeric(TextBox1.Text.Remove(0, 1)) = False Then
                 ErrorProvider1.SetError(TextBox1, "请输入付款金额")
                 ' An amount that is not numeric is replaced by the full invoice total, so the
                 ' balance on frmInvoice1 is recomputed as zero.
