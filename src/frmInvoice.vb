@@ -73,7 +73,7 @@ Public Class frmInvoice
             Exit Sub
         End If
         ErrorProvider1.SetError(ComboBox4, "")
-        If IsNumeric(TextBox9.Text.Remove(0, 1)) = False Then
+        If TextBox9.Text = "" OrElse IsNumeric(TextBox9.Text.Remove(0, 1)) = False Then
             ErrorProvider1.SetError(TextBox9, "请输入付款金额")
             TextBox9.Text = CSng(TextBox13.Text.Remove(0, 1))
             Exit Sub
