@@ -278,52 +278,79 @@ Public Class AgreementTests
         AddVehicle(db, Unique("MK"), Unique("MD"), plate)
         Dim nr = AddAgreement(plate, "取车")
         Dim enabled As Boolean = False
-        Dim pay = Sub(type As ComboBox, amount As TextBox, button As Button)
-                      type.Text = "现金"
-                      amount.Text = "6222021234567890"
-                      button.PerformClick()
-                      enabled = button.Enabled
-                  End Sub
         Using d As New Dialogs
-            d.OnDialog = Sub(dialog)
-                             If TypeOf dialog Is eCar2011.frmCheckIn Then
-                                 CType(dialog, eCar2011.frmCheckIn).Button3.PerformClick()
-                             ElseIf TypeOf dialog Is eCar2011.frmPayment2 Then
-                                 Dim p = CType(dialog, eCar2011.frmPayment2)
-                                 pay(p.ComboBox4, p.TextBox1, p.Button1)
-                             ElseIf TypeOf dialog Is eCar2011.frmPaymentCheckinQuick Then
-                                 Dim p = CType(dialog, eCar2011.frmPaymentCheckinQuick)
-                                 pay(p.ComboBox4, p.TextBox1, p.Button1)
-                             ElseIf TypeOf dialog Is eCar2011.frmInvoice Then
-                                 Dim p = CType(dialog, eCar2011.frmInvoice)
-                                 pay(p.ComboBox4, p.TextBox9, p.Button1)
-                             End If
-                             If Not dialog.IsDisposed Then dialog.Close()
-                         End Sub
-            Select Case form
-                Case "frmPayment2"
-                    Using f = ShowAgreements()
-                        Search(f, "合同编号", nr)
-                        f.ToolStripButton13.PerformClick()
-                    End Using
-                Case "frmPaymentCheckinQuick"
-                    Using f = eCar2011.My.MyProject.Forms.frmCheckIn1
-                        f.Show()
-                        f.TextBox1.Text = nr
-                        f.Button1.PerformClick()
-                        f.Button3.PerformClick()
-                    End Using
-                Case "frmInvoice"
-                    Using f = ShowAgreements()
-                        Search(f, "合同编号", nr)
-                        f.ToolStripButton11.PerformClick()
-                    End Using
-            End Select
+            Pay(d, form, nr, "6222021234567890", Sub(amount, button) enabled = button.Enabled)
             Assert.DoesNotContain("付款成功", d.Messages)
             Assert.True(enabled)
         End Using
         Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE AgreementNr = @p0", nr)))
     End Sub
+
+    ''' <summary>A cleared amount box on the invoice is taken as no amount: pay refills it with the amount due.</summary>
+    <Fact>
+    Public Sub AClearedInvoiceAmountIsRefilledWithTheAmountDue()
+        Dim plate = Unique("P")
+        AddVehicle(db, Unique("MK"), Unique("MD"), plate)
+        Dim nr = AddAgreement(plate, "取车")
+        Dim refilled As String = Nothing
+        Using d As New Dialogs
+            Assert.Null(Pay(d, "frmInvoice", nr, "", Sub(amount, button) refilled = amount.Text))
+        End Using
+        Assert.Equal(600D, CDec(refilled))
+    End Sub
+
+    ''' <summary>
+    ''' Opens the payment form named by form for agreement nr as the program does, pays amount in cash
+    ''' there, hands the amount box and pay button to paid, and returns what the pay button threw.
+    ''' </summary>
+    Private Function Pay(d As Dialogs, form As String, nr As String, amount As String, paid As Action(Of TextBox, Button)) As Exception
+        Dim thrown As Exception = Nothing
+        Dim click = Sub(type As ComboBox, box As TextBox, button As Button)
+                        type.Text = "现金"
+                        box.Text = amount
+                        Try
+                            button.PerformClick()
+                            paid(box, button)
+                        Catch ex As Exception
+                            thrown = ex
+                        End Try
+                    End Sub
+        d.OnDialog = Sub(dialog)
+                         If TypeOf dialog Is eCar2011.frmCheckIn Then
+                             CType(dialog, eCar2011.frmCheckIn).Button3.PerformClick()
+                         ElseIf TypeOf dialog Is eCar2011.frmPayment2 Then
+                             Dim p = CType(dialog, eCar2011.frmPayment2)
+                             click(p.ComboBox4, p.TextBox1, p.Button1)
+                         ElseIf TypeOf dialog Is eCar2011.frmPaymentCheckinQuick Then
+                             Dim p = CType(dialog, eCar2011.frmPaymentCheckinQuick)
+                             click(p.ComboBox4, p.TextBox1, p.Button1)
+                         ElseIf TypeOf dialog Is eCar2011.frmInvoice Then
+                             Dim p = CType(dialog, eCar2011.frmInvoice)
+                             click(p.ComboBox4, p.TextBox9, p.Button1)
+                         End If
+                         If Not dialog.IsDisposed Then dialog.Close()
+                     End Sub
+        Select Case form
+            Case "frmPayment2"
+                Using f = ShowAgreements()
+                    Search(f, "合同编号", nr)
+                    f.ToolStripButton13.PerformClick()
+                End Using
+            Case "frmPaymentCheckinQuick"
+                Using f = eCar2011.My.MyProject.Forms.frmCheckIn1
+                    f.Show()
+                    f.TextBox1.Text = nr
+                    f.Button1.PerformClick()
+                    f.Button3.PerformClick()
+                End Using
+            Case "frmInvoice"
+                Using f = ShowAgreements()
+                    Search(f, "合同编号", nr)
+                    f.ToolStripButton11.PerformClick()
+                End Using
+        End Select
+        Return thrown
+    End Function
 
     <Fact>
     Public Sub SavingAnEditOfTheAgreementShownOnOpeningKeepsItsTimes()

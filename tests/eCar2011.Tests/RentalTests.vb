@@ -47,9 +47,9 @@ Public Class RentalTests
         Return book
     End Function
 
-    ''' <summary>frmBooking's Button9 opens the invoice, whose Button1 opens the payment; pays the amount by card there, each dialog closing with its own button, and returns whether the pay button was still on after paying.</summary>
+    ''' <summary>frmBooking's Button9 opens the invoice, whose Button1 opens the payment; pays the amount by card there, each dialog closing with its own button, and returns whether the pay button was still on after paying. What paying threw is thrown again once the dialogs are closed.</summary>
     Private Shared Function PayByCard(d As Dialogs, f As eCar2011.frmBooking, amount As String) As Boolean
-        Dim enabled As Boolean = False
+        Dim enabled As Boolean = False, thrown As Exception = Nothing
         d.OnDialog = Sub(dialog)
                          If TypeOf dialog Is eCar2011.frmInvoice1 Then
                              CType(dialog, eCar2011.frmInvoice1).Button1.PerformClick()
@@ -58,12 +58,17 @@ Public Class RentalTests
                              Dim pay = CType(dialog, eCar2011.frmPayment3)
                              pay.ComboBox4.Text = "信用卡"
                              pay.TextBox1.Text = amount
-                             pay.Button1.PerformClick()
+                             Try
+                                 pay.Button1.PerformClick()
+                             Catch ex As Exception
+                                 thrown = ex
+                             End Try
                              enabled = pay.Button1.Enabled
                              pay.Button4.PerformClick()
                          End If
                      End Sub
         f.Button9.PerformClick()
+        If thrown IsNot Nothing Then Throw thrown
         Return enabled
     End Function
 
@@ -154,6 +159,19 @@ Public Class RentalTests
             Assert.Equal(2, d.Messages.Count)
             Assert.True(enabled)
             Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE AgreementNr = @p0", nr)))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AClearedAmountIsTakenAsNoAmountAndNothingIsPaid()
+        Dim plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            f.Button3.PerformClick()
+            PayByCard(d, f, "")
+
+            Assert.Equal(New String() {"操作成功."}, d.Messages.ToArray())
+            Assert.Equal(0, CInt(Exec(db, "SELECT COUNT(*) FROM Payment WHERE AgreementNr = @p0", f.TextBox2.Text)))
             f.Close()
         End Using
     End Sub
