@@ -74,9 +74,9 @@ Public Class frmOtherFee
         QK()
         SN()
         Em()
-        ' The parts are joined without zero padding, so the length varies. For example, month 3,
-        ' day 5, hour 9, minute 7 and second 2 add "35972" after the year.
-        BHTextBox.Text = "QTD" & Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second
+        ' The parts are zero-padded to a fixed width, so entries made in different seconds never share
+        ' a key. For example, 2026-03-05 09:07:02 adds "20260305090702".
+        BHTextBox.Text = "QTD" & Format(Now, "yyyyMMddHHmmss")
         ' Button1 and Button2 are the add-mode save and close pair. Button3 and Button4 are the
         ' edit-mode pair, so the edit pair is hidden here.
         Button1.Visible = True

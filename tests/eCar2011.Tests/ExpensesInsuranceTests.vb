@@ -27,6 +27,20 @@ Public Class ExpensesInsuranceTests
         Return f
     End Function
 
+    ''' <summary>Runs act with the local clock in a zone where it is now five o'clock, an hour of one digit.</summary>
+    Private Shared Sub AtFiveOClock(act As Action)
+        Dim zone As String = Environment.GetEnvironmentVariable("TZ")
+        Dim offset As Integer = (5 - DateTime.UtcNow.Hour + 36) Mod 24 - 12
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & If(offset < 0, "+", "-") & Math.Abs(offset))
+        TimeZoneInfo.ClearCachedData()
+        Try
+            act()
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AddAndDeleteAnExpense()
         Dim plate As String = "苏A" & Guid.NewGuid().ToString("N").Substring(0, 5)
@@ -43,6 +57,20 @@ Public Class ExpensesInsuranceTests
             Assert.Equal(0, CInt(Exec(Db, "SELECT COUNT(*) FROM OtherFee WHERE SN = @p0", plate)))
             Assert.Equal(0, CInt(Exec(Db, "SELECT COUNT(*) FROM YZHS WHERE BH = @p0", bh)))
         End Using
+    End Sub
+
+    ''' <summary>The key ties the ledger row to its fee; unpadded, 2026-1-11 and 2026-11-1 at the same time give one key.</summary>
+    <Fact>
+    Public Sub NewExpenseKeyIsTheZeroPaddedTime()
+        Dim bh As String = Nothing
+        AtFiveOClock(Sub()
+                         Dim f = Forms.frmOtherFee
+                         f.Show()
+                         f.ToolStripButton1.PerformClick()
+                         bh = f.BHTextBox.Text
+                         f.Close()
+                     End Sub)
+        Assert.Matches("^QTD\d{8}05\d{4}$", bh)
     End Sub
 
     <Fact>
