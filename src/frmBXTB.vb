@@ -113,9 +113,9 @@ Public Class frmBXTB
         Call QK()
         Call SN()
         Call Em()
-        ' The fields are joined without zero padding, so a one-digit month, day, hour, minute or
-        ' second adds a single digit and the length of the number varies.
-        Me.BHTextBox.Text = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second
+        ' The fields are zero-padded to a fixed width, so policies made in different seconds never
+        ' share a number.
+        Me.BHTextBox.Text = Format(Now, "yyyyMMddHHmmss")
         Me.Button1.Visible = True
         Me.Button2.Visible = True
         Me.Button3.Visible = False

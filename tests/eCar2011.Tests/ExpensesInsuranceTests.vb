@@ -133,4 +133,18 @@ Public Class ExpensesInsuranceTests
             Assert.Contains(plate, plates)
         End Using
     End Sub
+
+    ''' <summary>Unpadded, policies made at 2026-1-11 and 2026-11-1 at the same time get one number.</summary>
+    <Fact>
+    Public Sub NewPolicyNumberIsTheZeroPaddedTime()
+        Dim bh As String = Nothing
+        AtFiveOClock(Sub()
+                         Dim f = Forms.frmBXTB
+                         f.Show()
+                         f.ToolStripButton1.PerformClick()
+                         bh = f.BHTextBox.Text
+                         f.Close()
+                     End Sub)
+        Assert.Matches("^\d{8}05\d{4}$", bh)
+    End Sub
 End Class
