@@ -123,7 +123,8 @@ Partial Public Class frmBookingNew
                         If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                             ' A per-day deduction changes only the totals and leaves the extras
                             ' field untouched.
-                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + F
+                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
+                            TextBox40.Text = TextBox42.Text
                             Return
                         End If
                     End If
@@ -180,7 +181,8 @@ Partial Public Class frmBookingNew
                 If DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                     If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - F
+                            TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                            TextBox40.Text = TextBox42.Text
                             Return
                         End If
                     End If

@@ -306,4 +306,37 @@ Public Class RentalTests
             book.Close()
         End Using
     End Sub
+
+    ''' <summary>A charge row of the given kind, rate and sign on the whole amount, as frmTaxandCharges saves it; returns its description.</summary>
+    Private Function AddCharge(kind As String, rate As Integer, sign As String) As String
+        Dim name = Unique("费")
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, @p1, '总额', @p2, @p3)", name, kind, rate, sign)
+        Return name
+    End Function
+
+    Private Shared Function RowOf(f As eCar2011.frmBookingNew, name As String) As DataGridViewRow
+        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = name)
+    End Function
+
+    <Fact>
+    Public Sub APerDayDeductionTickedInFrmBookingNewLowersTotalAndAmountDueOnce()
+        Dim cut = AddCharge("按天计费", 10, "-")
+        Using d As New Dialogs
+            Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            ' 2 days at 200, less 10 a day; unticked, the 400 is back.
+            Click(f.DataGridView1, RowOf(f, cut))
+            Assert.Equal({380D, 380D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            Click(f.DataGridView1, RowOf(f, cut))
+            Assert.Equal({400D, 400D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            Click(f.DataGridView1, RowOf(f, cut))
+            f.ContractTextBox.Text = Unique("客户")
+            f.RadioButton2.Checked = True
+            f.Button3.PerformClick()
+            Assert.Equal({380D, 380D}, {CDec(Exec(db, "SELECT InvoiceTotal FROM Agreement WHERE AgreementNr = @p0", f.TextBox1.Text)), CDec(Exec(db, "SELECT AmountDue FROM Agreement WHERE AgreementNr = @p0", f.TextBox1.Text))})
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
 End Class
