@@ -109,6 +109,7 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                             If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                     TextBox42.Text = CSng(TextBox42.Text) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
+                                    TextBox40.Text = TextBox42.Text
                                     Exit Sub
                                 End If
                             End If
@@ -311,7 +312,8 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                         If DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                             If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                                 If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                    TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + CSng(CarRate)
+                                    TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
+                                    TextBox40.Text = TextBox42.Text
                                     Exit Sub
                                 End If
                             End If
@@ -490,7 +492,8 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
                     If DataGridView1.CurrentRow.Cells(2).Value = "按天计费" Then
                         If DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                             If DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + CSng(CarRate)
+                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If

@@ -339,4 +339,24 @@ Public Class RentalTests
             book.Close()
         End Using
     End Sub
+
+    ''' <summary>Button2 prices the booking again and applies the selected charge row: 8 days are a week at 1200 and a day at 200, 31 days a month at 4000 and a day at 200, and 0 days nothing, charged as one day; less 10 a day.</summary>
+    <Theory>
+    <InlineData(8, 1320)>
+    <InlineData(31, 3890)>
+    <InlineData(0, -10)>
+    Public Sub RecalculatingFrmBookingNewWithAPerDayDeductionSelectedTakesItOffTotalAndAmountDueOnce(days As Integer, total As Integer)
+        Dim cut = AddCharge("按天计费", 10, "-")
+        Using d As New Dialogs
+            Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(days)
+            f.DataGridView1.CurrentCell = RowOf(f, cut).Cells(1)
+            f.Button2.PerformClick()
+            Assert.Equal({CDec(total), CDec(total)}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
 End Class
