@@ -313,6 +313,7 @@ Partial Public Class frmBookingNew
                 TextBox52.Text = F
                 D = D + 1
             Loop
+            Discount = Total + CSng(TextBox52.Text.Remove(0, 1)) - CSng(TextBox48.Text.Remove(0, 1))
             TextBox42.Text = Discount + CSng(TextBox50.Text.Remove(0, 1))
             TextBox40.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(TextBox41.Text.Remove(0, 1))
         Catch ex As Exception
