@@ -414,6 +414,7 @@ Partial Public Class frmBookingNew
                 A = A + 1
             Loop
 
+            NetAmount = Total + CSng(TextBox52.Text.Remove(0, 1)) - CSng(TextBox48.Text.Remove(0, 1))
             TextBox42.Text = NetAmount + CSng(TextBox50.Text.Remove(0, 1))
             TextBox40.Text = CSng(TextBox42.Text.Remove(0, 1)) - CSng(TextBox41.Text.Remove(0, 1))
 

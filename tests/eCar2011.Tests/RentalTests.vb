@@ -359,4 +359,23 @@ Public Class RentalTests
             book.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FrmBookingNewChargesAndDiscountRoutinesKeepTheBaseDiscountAndTaxInTheTotal()
+        Dim discount = AddCharge("折扣", 10, "+"), tax = AddCharge("税金", 5, "+")
+        Using d As New Dialogs
+            Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            ' 400 less 10% is 360, and 5% tax on that makes 378.
+            Click(f.DataGridView1, RowOf(f, discount))
+            Click(f.DataGridView1, RowOf(f, tax))
+            For Each routine In {"ChargesTax", "Discount"}
+                GetType(eCar2011.frmBookingNew).GetMethod(routine, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                Assert.Equal({378D, 378D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            Next
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
 End Class
