@@ -77,9 +77,13 @@ Partial Public Class frmReservationsAgreement
         tgc = 0.0
 
 
+        ' An empty box counts as 0, as in TextBox40_TextChanged.
+        For Each tb As TextBox In {TextBox46, TextBox47, TextBox43, TextBox45, TextBox44, TextBox52, TextBox58, TextBox54, TextBox56, TextBox28, TextBox48, TextBox30, TextBox41}
+            If tb.Text = "" Then tb.Text = 0.0
+        Next
+
         ' The fee fields hold currency-formatted text from their TextChanged handlers, so CSng
-        ' must read that text back. An empty or non-numeric field throws here and nothing catches
-        ' it.
+        ' must read that text back. A non-numeric field throws here and nothing catches it.
         tbr = CSng(TextBox46.Text) + CSng(TextBox47.Text) + CSng(TextBox43.Text) + CSng(TextBox45.Text) + CSng(TextBox44.Text) + CSng(TextBox52.Text) + CSng(TextBox58.Text) + CSng(TextBox54.Text) + CSng(TextBox56.Text)
 
         For t = 0 To DataGridView1.RowCount - 1 Step +1
