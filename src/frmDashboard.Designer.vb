@@ -439,7 +439,7 @@ Partial Class frmDashboard
         'MetroTileItem2
         '
         Me.MetroTileItem2.AutoRotateFramesInterval = 3900
-        Me.MetroTileItem2.Frames.Add(MetroTileFrame2)
+        Me.MetroTileItem2.Frames.Add(New DevComponents.DotNetBar.Metro.MetroTileFrame())
         Me.MetroTileItem2.Image = My.Resources.Resources.icons8_agreement_64
         Me.MetroTileItem2.Name = "MetroTileItem2"
         Me.MetroTileItem2.SymbolColor = System.Drawing.Color.Empty
