@@ -296,7 +296,7 @@ Partial Public Class frmDashboard
         cmd = conn.CreateCommand
         Dim sql As String
 
-        sql = "SELECT  FName,LName,Format(PickupDate,'hh:mm:ss'),VeBrand,VeModel,PickupLocation FROM Agreement where  Format(PickupDate,'yyyy/MM/dd')=Format(GETDATE(),'yyyy/MM/dd')"
+        sql = "SELECT  FName,LName,Format(PickupDate,'HH:mm:ss'),VeBrand,VeModel,PickupLocation FROM Agreement where  Format(PickupDate,'yyyy/MM/dd')=Format(GETDATE(),'yyyy/MM/dd')"
 
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
@@ -330,7 +330,7 @@ Partial Public Class frmDashboard
         cmd = conn.CreateCommand
         Dim sql As String
 
-        sql = "SELECT  FName,LName,Format(ReturnDate,'hh:mm:ss'),VeBrand,VeModel,ReturnLocation FROM Agreement where  Format(ReturnDate,'yyyy/MM/dd')=Format(GETDATE(),'yyyy/MM/dd')"
+        sql = "SELECT  FName,LName,Format(ReturnDate,'HH:mm:ss'),VeBrand,VeModel,ReturnLocation FROM Agreement where  Format(ReturnDate,'yyyy/MM/dd')=Format(GETDATE(),'yyyy/MM/dd')"
 
         cmd.CommandText = sql
         Dim rd As OleDbDataReader
