@@ -114,6 +114,17 @@ Public Class DashboardTests
         Assert.DoesNotContain(paid, plates)
     End Sub
 
+    <Fact>
+    Public Sub TodaysPickupAndReturnTilesShowAfternoonTimesOnTheTwentyFourHourClock()
+        Dim picked = Unique("MD"), returned = Unique("MD")
+        AddAgreement(db, Unique("P"), Today.AddHours(15.5), 0D, 0D, model:=picked)
+        AddAgreement(db, Unique("P"), Today.AddDays(-2).AddHours(15.5), 0D, 0D, model:=returned)
+        Using f = OpenDashboard(db)
+            Assert.Contains("张 三 15:30:00 大众 " & picked & " 总店", f.MetroTileItem5.Frames(1).Text)
+            Assert.Contains("张 三 15:30:00 大众 " & returned & " 总店", f.MetroTileItem6.Frames(1).Text)
+        End Using
+    End Sub
+
     ''' <summary>Clicks the control a MetroTilePanel shows for the tile.</summary>
     Private Shared Sub ClickTile(panel As Control, item As Object)
         For Each c As Control In panel.Controls
