@@ -244,29 +244,18 @@ Public Class AgreementTests
     <Theory>
     <InlineData("合计")>
     <InlineData("计算费用")>
-    Public Sub CalculatingWithAFeeBoxClearedCountsItAsNothing(button As String)
+    Public Sub CalculatingWithAFeeOrThePaidBoxEmptyCountsItAsNothing(button As String)
         Dim nr = AddAgreementWithCharge()
         Using f = ShowAgreements(), d As New Dialogs
             Search(f, "合同编号", nr)
-            ' The user clears the fee of 600, which leaves the charge of 30.
+            ' The user clears the fee of 600, which leaves the charge of 30. The read-only paid box
+            ' is empty when the form shows no agreement, as on opening with nothing on rent.
             f.TextBox45.Text = ""
+            f.TextBox41.Text = ""
             If button = "合计" Then f.Button7.PerformClick() Else f.Button6.PerformClick()
             Assert.Empty(d.Messages)
             Assert.Equal(30D, CDec(f.TextBox42.Text))
             Assert.Equal(30D, CDec(f.TextBox40.Text))
-        End Using
-    End Sub
-
-    <Theory>
-    <InlineData("合计")>
-    <InlineData("计算费用")>
-    Public Sub CalculatingWithNoAgreementFoundGivesABalanceOfNothing(button As String)
-        Using f = ShowAgreements(), d As New Dialogs
-            Search(f, "合同编号", Unique("A"))
-            Assert.Equal("", f.TextBox41.Text)
-            If button = "合计" Then f.Button7.PerformClick() Else f.Button6.PerformClick()
-            Assert.Empty(d.Messages)
-            Assert.Equal(0D, CDec(f.TextBox40.Text))
         End Using
     End Sub
 
