@@ -280,7 +280,7 @@ Partial Public Class frmBooking
                                 Exit Sub
                                 'If it has -, e.g. FEE - 99.9%, then no need a reminder
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + total7
+                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
 
                                 Exit Sub
                             End If
@@ -331,7 +331,7 @@ Partial Public Class frmBooking
                                 TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - total7
+                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
 
                                 Exit Sub
                             End If
@@ -441,7 +441,7 @@ Partial Public Class frmBooking
                                 Exit Sub
                                 'If it has -, e.g. FEE - 99.9%, then no need a reminder
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)) + total30
+                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
 
                                 Exit Sub
                             End If
@@ -492,7 +492,7 @@ Partial Public Class frmBooking
                                 TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
-                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text) - total30
+                                TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
 
                                 Exit Sub
                             End If

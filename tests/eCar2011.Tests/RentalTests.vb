@@ -77,6 +77,17 @@ Public Class RentalTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A row of frmBooking's charge grid, put in TaxAndCharges before the form opens, and its name.</summary>
+    Private Function AddCharge(kind As String, basis As String, rate As Integer, sign As String) As String
+        Dim fee = Unique("F")
+        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, @p1, @p2, @p3, @p4)", fee, kind, basis, rate, sign)
+        Return fee
+    End Function
+
+    Private Shared Function Row(f As eCar2011.frmBooking, fee As String) As DataGridViewRow
+        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee)
+    End Function
+
     <Fact>
     Public Sub ThreeDayRentalWithADailyChargeSavesAgreementBarcodeChargeAndVehicleOnRent()
         Dim fee = Unique("GPS"), plate As String = Nothing
@@ -188,6 +199,19 @@ Public Class RentalTests
                          End Sub
             f.Button10.PerformClick()
             Assert.Equal(f.TextBox2.Text, shown)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TickingAPerDayDeductionTakesItOffTheTotalOnce()
+        Dim fee = AddCharge("按天计费", "总额", 10, "-"), plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            ' 3 days at 200, less 10 a day; unticking puts it back.
+            Click(f.DataGridView1, Row(f, fee))
+            Assert.Equal(570D, CDec(f.TextBox42.Text))
+            Click(f.DataGridView1, Row(f, fee))
+            Assert.Equal(600D, CDec(f.TextBox42.Text))
             f.Close()
         End Using
     End Sub
