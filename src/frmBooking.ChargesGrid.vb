@@ -198,6 +198,7 @@ Partial Public Class frmBooking
                     If Me.DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If Me.DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                             Me.TextBox42.Text = CSng(Me.TextBox42.Text.Remove(0, 1)) - CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(Me.TextBox34.Text)
+                            Me.TextBox40.Text = Me.TextBox42.Text
                             Exit Sub
                         End If
                     End If
@@ -246,6 +247,7 @@ Partial Public Class frmBooking
                     If Me.DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If Me.DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                             Me.TextBox42.Text = CSng(Me.TextBox42.Text.Remove(0, 1)) + CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(Me.TextBox34.Text)
+                            Me.TextBox40.Text = Me.TextBox42.Text
                             Exit Sub
                         End If
                     End If

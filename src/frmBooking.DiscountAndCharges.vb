@@ -178,6 +178,7 @@ Partial Public Class frmBooking
                     If Me.DataGridView1.CurrentRow.Cells(3).Value = "总额" Then
                         If Me.DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                             TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(Me.DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
+                            TextBox40.Text = TextBox42.Text
                             Exit Sub
                         End If
                     End If

@@ -176,7 +176,7 @@ Partial Public Class frmBooking
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                 TextBox42.Text = CSng(TextBox42.Text) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
-
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If
@@ -281,7 +281,7 @@ Partial Public Class frmBooking
                                 'If it has -, e.g. FEE - 99.9%, then no need a reminder
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                 TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
-
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If
@@ -332,7 +332,7 @@ Partial Public Class frmBooking
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                 TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
-
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If
@@ -442,7 +442,7 @@ Partial Public Class frmBooking
                                 'If it has -, e.g. FEE - 99.9%, then no need a reminder
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                 TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) - (CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text))
-
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If
@@ -493,7 +493,7 @@ Partial Public Class frmBooking
                                 Exit Sub
                             ElseIf DataGridView1.CurrentRow.Cells(5).Value = "-" Then
                                 TextBox42.Text = CSng(TextBox42.Text.Remove(0, 1)) + CSng(DataGridView1.CurrentRow.Cells(4).Value) * CSng(TextBox34.Text)
-
+                                TextBox40.Text = TextBox42.Text
                                 Exit Sub
                             End If
                         End If

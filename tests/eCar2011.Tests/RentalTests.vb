@@ -207,11 +207,13 @@ Public Class RentalTests
     Public Sub TickingAPerDayDeductionTakesItOffTheTotalOnce()
         Dim fee = AddCharge("按天计费", "总额", 10, "-"), plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
-            ' 3 days at 200, less 10 a day; unticking puts it back.
+            ' 3 days at 200, less 10 a day, due as well as charged; unticking puts it back.
             Click(f.DataGridView1, Row(f, fee))
             Assert.Equal(570D, CDec(f.TextBox42.Text))
+            Assert.Equal(570D, CDec(f.TextBox40.Text))
             Click(f.DataGridView1, Row(f, fee))
             Assert.Equal(600D, CDec(f.TextBox42.Text))
+            Assert.Equal(600D, CDec(f.TextBox40.Text))
             f.Close()
         End Using
     End Sub
