@@ -227,8 +227,8 @@ Partial Public Class frmBooking
             TextBox36.Text = DateDiff("w", DateTimePicker5.Value, DateTimePicker6.Value) & "周 @" & TextBox30.Text
             TextBox43.Text = DateDiff("w", DateTimePicker5.Value, DateTimePicker6.Value) * CDbl(TextBox30.Text)
             TextBox45.Text = CDbl(A * CDbl(TextBox31.Text.Remove(0, 1)))
-
-
+            TextBox42.Text = CDbl(TextBox45.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1)) + CDbl(TextBox43.Text.Remove(0, 1)) + CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(TextBox46.Text.Remove(0, 1)) + CDbl(TextBox52.Text.Remove(0, 1))
+            TextBox40.Text = TextBox42.Text
             'Calculate the extra amount
 
             If DataGridView1.RowCount = 0 Then
@@ -387,8 +387,8 @@ Partial Public Class frmBooking
             TextBox47.Text = CDbl(Int(B)) * CDbl(TextBox29.Text)
 
             TextBox45.Text = CDbl(A * CDbl(TextBox31.Text.Remove(0, 1)))
-
-
+            TextBox42.Text = CDbl(TextBox45.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1)) + CDbl(TextBox43.Text.Remove(0, 1)) + CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(TextBox46.Text.Remove(0, 1)) + CDbl(TextBox52.Text.Remove(0, 1))
+            TextBox40.Text = TextBox42.Text
             If DataGridView1.RowCount = 0 Then
                 Exit Sub
             End If

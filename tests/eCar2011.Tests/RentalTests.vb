@@ -219,6 +219,29 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub AWeekOrAMonthIsChargedAtItsOwnRate()
+        Dim odd = AddCharge("按天计费", "总额", 7, ""), ded = AddCharge("按天计费", "总额", 10, "-"), plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            ' 计算租金 with a row current that no branch prices, so that row stays unticked: 10 days
+            ' are 1 week at 1200 and 3 days at 200; 65 days are 2 months at 4000 and 5 days at 200.
+            f.DataGridView1.CurrentCell = Row(f, odd).Cells(1)
+            f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(10)
+            f.Button2.PerformClick()
+            Assert.Equal({1800D, 1800D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(65)
+            f.Button2.PerformClick()
+            Assert.Equal({9000D, 9000D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            ' With the per-day deduction current instead, 计算租金 ticks it: 10 a day off 10 days.
+            f.DataGridView1.CurrentCell = Row(f, ded).Cells(1)
+            f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(10)
+            f.Button2.PerformClick()
+            Assert.Equal({1700D, 1700D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            Assert.False(CBool(Row(f, odd).Cells(0).Value))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BookingModeWritesABookingAndMarksTheOnlineOrderPlanned()
         Dim make = Unique("MK"), model = Unique("MD"), contact = Unique("C")
         Dim owner = AddVehicle(db, make, model, Unique("P"))
