@@ -395,6 +395,9 @@ Partial Public Class frmBooking
 
             oldtotal = CSng(Me.TextBox46.Text.Remove(0, 1)) + CSng(Me.TextBox47.Text.Remove(0, 1)) + CSng(Me.TextBox43.Text.Remove(0, 1)) + CSng(Me.TextBox45.Text.Remove(0, 1)) + CSng(Me.TextBox44.Text.Remove(0, 1)) + CSng(Me.TextBox63.Text.Remove(0, 1))
 
+            ' The taxable base is the fees plus the extra charges minus the discount, for example
+            ' 500 + 100 - 60 = 540.
+            tax1 = (CSng(oldtotal) + CSng(Me.TextBox52.Text.Remove(0, 1))) - CSng(Me.TextBox48.Text.Remove(0, 1))
 
             Do While intTax < Me.DataGridView1.RowCount
 
@@ -410,10 +413,6 @@ Partial Public Class frmBooking
 
                     ItemNameA = InStr(invalue, ItemNametax)
                     ItemNameB = InStr(invalue, ItemNametax1)
-
-                    ' The taxable base is the fees plus the extra charges minus the discount, for
-                    ' example 500 + 100 - 60 = 540. It stays 0 if no row is ticked.
-                    tax1 = (CSng(oldtotal) + CSng(Me.TextBox52.Text.Remove(0, 1))) - CSng(Me.TextBox48.Text.Remove(0, 1))
 
                     ' Only the last ticked row whose name holds "税金" sets the tax, because each
                     ' match overwrites TextBox50. With a base of 540 and a rate of 5 the tax is

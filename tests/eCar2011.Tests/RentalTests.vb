@@ -242,6 +242,19 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub TotalWithNothingTickedKeepsTheFees()
+        Dim plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            ' 补差 picked as the refuel option and the box left; then 合计 with nothing ticked: 3 days at 200.
+            f.ComboBox6.SelectedIndex = 1
+            GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.ComboBox6, New Object() {EventArgs.Empty})
+            f.Button6.PerformClick()
+            Assert.Equal({600D, 600D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BookingModeWritesABookingAndMarksTheOnlineOrderPlanned()
         Dim make = Unique("MK"), model = Unique("MD"), contact = Unique("C")
         Dim owner = AddVehicle(db, make, model, Unique("P"))
