@@ -255,15 +255,14 @@ CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(Tex
             End If
 
 
-            ' With an empty grid, this band does not recompute the totals.
+            TextBox42.Text = CDbl(TextBox45.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1)) + CDbl(TextBox43.Text.Remove(0, 1)) +
+CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(TextBox46.Text.Remove(0, 1)) + CDbl(TextBox52.Text.Remove(0, 1))
+
+            TextBox40.Text = TextBox42.Text
+
             If DataGridView1.RowCount = 0 Then
 
             Else
-
-                TextBox42.Text = CDbl(TextBox45.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1)) + CDbl(TextBox43.Text.Remove(0, 1)) +
-CDbl(TextBox44.Text.Remove(0, 1)) + CDbl(TextBox47.Text.Remove(0, 1)) + CDbl(TextBox46.Text.Remove(0, 1)) + CDbl(TextBox52.Text.Remove(0, 1))
-
-                TextBox40.Text = TextBox42.Text
 
 
                 Dim i As Integer = 0
