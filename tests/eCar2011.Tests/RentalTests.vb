@@ -84,8 +84,8 @@ Public Class RentalTests
         Return fee
     End Function
 
-    Private Shared Function Row(f As eCar2011.frmBooking, fee As String) As DataGridViewRow
-        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee)
+    Private Shared Function Row(grid As DataGridView, fee As String) As DataGridViewRow
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = fee)
     End Function
 
     <Fact>
@@ -208,10 +208,10 @@ Public Class RentalTests
         Dim fee = AddCharge("按天计费", "总额", 10, "-"), plate As String = Nothing
         Using d As New Dialogs, f = OpenRental(plate)
             ' 3 days at 200, less 10 a day, due as well as charged; unticking puts it back.
-            Click(f.DataGridView1, Row(f, fee))
+            Click(f.DataGridView1, Row(f.DataGridView1, fee))
             Assert.Equal(570D, CDec(f.TextBox42.Text))
             Assert.Equal(570D, CDec(f.TextBox40.Text))
-            Click(f.DataGridView1, Row(f, fee))
+            Click(f.DataGridView1, Row(f.DataGridView1, fee))
             Assert.Equal(600D, CDec(f.TextBox42.Text))
             Assert.Equal(600D, CDec(f.TextBox40.Text))
             f.Close()
@@ -224,7 +224,7 @@ Public Class RentalTests
         Using d As New Dialogs, f = OpenRental(plate)
             ' 计算租金 with a row current that no branch prices, so that row stays unticked: 10 days
             ' are 1 week at 1200 and 3 days at 200; 65 days are 2 months at 4000 and 5 days at 200.
-            f.DataGridView1.CurrentCell = Row(f, odd).Cells(1)
+            f.DataGridView1.CurrentCell = Row(f.DataGridView1, odd).Cells(1)
             f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(10)
             f.Button2.PerformClick()
             Assert.Equal({1800D, 1800D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
@@ -232,11 +232,11 @@ Public Class RentalTests
             f.Button2.PerformClick()
             Assert.Equal({9000D, 9000D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
             ' With the per-day deduction current instead, 计算租金 ticks it: 10 a day off 10 days.
-            f.DataGridView1.CurrentCell = Row(f, ded).Cells(1)
+            f.DataGridView1.CurrentCell = Row(f.DataGridView1, ded).Cells(1)
             f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(10)
             f.Button2.PerformClick()
             Assert.Equal({1700D, 1700D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
-            Assert.False(CBool(Row(f, odd).Cells(0).Value))
+            Assert.False(CBool(Row(f.DataGridView1, odd).Cells(0).Value))
             f.Close()
         End Using
     End Sub
@@ -369,30 +369,19 @@ Public Class RentalTests
         End Using
     End Sub
 
-    ''' <summary>A charge row of the given kind, rate and sign on the whole amount, as frmTaxandCharges saves it; returns its description.</summary>
-    Private Function AddCharge(kind As String, rate As Integer, sign As String) As String
-        Dim name = Unique("费")
-        Exec(db, "INSERT INTO TaxAndCharges (Descri, Calculation, ValuesIn, Rate, Applicable) VALUES (@p0, @p1, '总额', @p2, @p3)", name, kind, rate, sign)
-        Return name
-    End Function
-
-    Private Shared Function RowOf(f As eCar2011.frmBookingNew, name As String) As DataGridViewRow
-        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = name)
-    End Function
-
     <Fact>
     Public Sub APerDayDeductionTickedInFrmBookingNewLowersTotalAndAmountDueOnce()
-        Dim cut = AddCharge("按天计费", 10, "-")
+        Dim cut = AddCharge("按天计费", "总额", 10, "-")
         Using d As New Dialogs
             Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
             Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
             f.Show()
             ' 2 days at 200, less 10 a day; unticked, the 400 is back.
-            Click(f.DataGridView1, RowOf(f, cut))
+            Click(f.DataGridView1, Row(f.DataGridView1, cut))
             Assert.Equal({380D, 380D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
-            Click(f.DataGridView1, RowOf(f, cut))
+            Click(f.DataGridView1, Row(f.DataGridView1, cut))
             Assert.Equal({400D, 400D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
-            Click(f.DataGridView1, RowOf(f, cut))
+            Click(f.DataGridView1, Row(f.DataGridView1, cut))
             f.ContractTextBox.Text = Unique("客户")
             f.RadioButton2.Checked = True
             f.Button3.PerformClick()
@@ -408,13 +397,13 @@ Public Class RentalTests
     <InlineData(31, 3890)>
     <InlineData(0, -10)>
     Public Sub RecalculatingFrmBookingNewWithAPerDayDeductionSelectedTakesItOffTotalAndAmountDueOnce(days As Integer, total As Integer)
-        Dim cut = AddCharge("按天计费", 10, "-")
+        Dim cut = AddCharge("按天计费", "总额", 10, "-")
         Using d As New Dialogs
             Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
             Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
             f.Show()
             f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(days)
-            f.DataGridView1.CurrentCell = RowOf(f, cut).Cells(1)
+            f.DataGridView1.CurrentCell = Row(f.DataGridView1, cut).Cells(1)
             f.Button2.PerformClick()
             Assert.Equal({CDec(total), CDec(total)}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
             f.Close()
@@ -423,15 +412,31 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub AWeekInFrmBookingNewWithNoChargesSetUpIsChargedAtTheWeeklyRate()
+        Exec(db, "DELETE FROM TaxAndCharges")
+        Using d As New Dialogs
+            Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            ' 8 days are a week at 1200 and a day at 200.
+            f.DateTimePicker6.Value = f.DateTimePicker5.Value.AddDays(8)
+            f.Button2.PerformClick()
+            Assert.Equal({1400D, 1400D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmBookingNewChargesAndDiscountRoutinesKeepTheBaseDiscountAndTaxInTheTotal()
-        Dim discount = AddCharge("折扣", 10, "+"), tax = AddCharge("税金", 5, "+")
+        Dim discount = AddCharge("折扣", "总额", 10, "+"), tax = AddCharge("税金", "总额", 5, "+")
         Using d As New Dialogs
             Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
             Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
             f.Show()
             ' 400 less 10% is 360, and 5% tax on that makes 378.
-            Click(f.DataGridView1, RowOf(f, discount))
-            Click(f.DataGridView1, RowOf(f, tax))
+            Click(f.DataGridView1, Row(f.DataGridView1, discount))
+            Click(f.DataGridView1, Row(f.DataGridView1, tax))
             For Each routine In {"ChargesTax", "Discount"}
                 GetType(eCar2011.frmBookingNew).GetMethod(routine, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
                 Assert.Equal({378D, 378D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
