@@ -80,10 +80,7 @@ Partial Public Class frmReservationsAgreement
             Dim txt As String
             Dim rateM As Decimal = 0
             Dim b As Decimal = 0
-            ' An empty box counts as 0, as in TextBox40_TextChanged.
-            For Each tb As TextBox In {TextBox46, TextBox47, TextBox43, TextBox45, TextBox44, TextBox52, TextBox58, TextBox54, TextBox56, TextBox28, TextBox48, TextBox30, TextBox41}
-                If tb.Text = "" Then tb.Text = 0.0
-            Next
+            ZeroEmptyAmounts()
             ' Sum of nine fee boxes, all of which must hold numbers.
             rateM = CSng(TextBox46.Text) + CSng(TextBox47.Text) + CSng(TextBox43.Text) + CSng(TextBox45.Text) + CSng(TextBox44.Text) + CSng(TextBox52.Text) + CSng(TextBox58.Text) + CSng(TextBox54.Text) + CSng(TextBox56.Text)
             Do While (i < DataGridView1.RowCount)

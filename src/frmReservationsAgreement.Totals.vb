@@ -77,10 +77,7 @@ Partial Public Class frmReservationsAgreement
         tgc = 0.0
 
 
-        ' An empty box counts as 0, as in TextBox40_TextChanged.
-        For Each tb As TextBox In {TextBox46, TextBox47, TextBox43, TextBox45, TextBox44, TextBox52, TextBox58, TextBox54, TextBox56, TextBox28, TextBox48, TextBox30, TextBox41}
-            If tb.Text = "" Then tb.Text = 0.0
-        Next
+        ZeroEmptyAmounts()
 
         ' The fee fields hold currency-formatted text from their TextChanged handlers, so CSng
         ' must read that text back. A non-numeric field throws here and nothing catches it.
@@ -160,6 +157,13 @@ Partial Public Class frmReservationsAgreement
         ' the new balance.
         TextBox40.Text = CSng(TextBox42.Text) - CSng(TextBox41.Text)
 
+    End Sub
+
+    ''' <summary>Sets each empty fee, charge, discount, tax or paid box to 0, as TextBox40_TextChanged treats an empty box.</summary>
+    Private Sub ZeroEmptyAmounts()
+        For Each tb As TextBox In {TextBox46, TextBox47, TextBox43, TextBox45, TextBox44, TextBox52, TextBox58, TextBox54, TextBox56, TextBox28, TextBox48, TextBox30, TextBox41}
+            If tb.Text = "" Then tb.Text = 0.0
+        Next
     End Sub
 
     Private Sub TextBox46_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox46.TextChanged
