@@ -74,9 +74,14 @@ Partial Public Class frmBookingNew
             Dim F, X As Decimal
             F = 0
             X = 0
-            ' F is the base total of six fields, each with its first character dropped. Remove(0,
-            ' 1) throws on an empty field, and nothing in this handler catches that.
-            F = CSng(TextBox46.Text.Remove(0, 1)) + CSng(TextBox47.Text.Remove(0, 1)) + CSng(TextBox43.Text.Remove(0, 1)) + CSng(TextBox45.Text.Remove(0, 1)) + CSng(TextBox44.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1))
+            ' F is the base total of six fields, each with its first character dropped. An empty
+            ' field makes Remove(0, 1) throw, which is shown and ends the click before any tick.
+            Try
+                F = CSng(TextBox46.Text.Remove(0, 1)) + CSng(TextBox47.Text.Remove(0, 1)) + CSng(TextBox43.Text.Remove(0, 1)) + CSng(TextBox45.Text.Remove(0, 1)) + CSng(TextBox44.Text.Remove(0, 1)) + CSng(TextBox63.Text.Remove(0, 1))
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Error")
+                Exit Sub
+            End Try
 
             ' Cells(0) is the on/off flag. Every matching branch returns, so one click applies at
             ' most one adjustment. A row that matches no branch here falls through to the

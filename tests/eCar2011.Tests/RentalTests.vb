@@ -445,4 +445,21 @@ Public Class RentalTests
             book.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AClearedFeeInFrmBookingNewIsShownAndTheClickedChargeIsNotApplied()
+        Dim fee = AddCharge("按天计费", "总额", 10, "+")
+        Using d As New Dialogs
+            Dim book = OpenPlanner(AddVehicle(db, Unique("MK"), Unique("MD"), Unique("P")))
+            Dim f = eCar2011.My.MyProject.Forms.frmBookingNew
+            f.Show()
+            f.TextBox46.Text = ""
+            Click(f.DataGridView1, Row(f.DataGridView1, fee))
+            Assert.Single(d.Messages)
+            Assert.False(CBool(Row(f.DataGridView1, fee).Cells(0).Value))
+            Assert.Equal({400D, 400D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.Close()
+            book.Close()
+        End Using
+    End Sub
 End Class
