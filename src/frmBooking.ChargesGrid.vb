@@ -150,11 +150,12 @@ Partial Public Class frmBooking
             Dim taxAmount As Decimal = 0
             Try
                 ' The first character of each amount box is stripped before conversion, so every
-                ' box must carry a one-character prefix. An empty box throws. The error is only
-                ' shown, and oldtotal then stays 0 for the rest of the click.
+                ' box must carry a one-character prefix. An empty box throws; the error is shown
+                ' and the click stops, so no row is ticked and no total is written.
                 oldtotal = CSng(Me.TextBox46.Text.Remove(0, 1)) + CSng(Me.TextBox47.Text.Remove(0, 1)) + CSng(Me.TextBox43.Text.Remove(0, 1)) + CSng(Me.TextBox45.Text.Remove(0, 1)) + CSng(Me.TextBox44.Text.Remove(0, 1)) + CSng(Me.TextBox63.Text.Remove(0, 1))
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Error")
+                Exit Sub
             End Try
 
             ' Column 0 is the tick, column 2 the charge kind, column 3 the basis, column 4 the

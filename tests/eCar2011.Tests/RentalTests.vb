@@ -255,6 +255,20 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub ClickingAChargeWithAFeeBoxEmptyShowsTheErrorAndLeavesRowAndTotals()
+        Dim discount = AddCharge("折扣", "总额", 10, "+"), plate As String = Nothing
+        Using d As New Dialogs, f = OpenRental(plate)
+            ' 其它租金 (TextBox46) cleared: the error is shown, the 10% 折扣 stays unticked and 3 days at 200 stay the total.
+            f.TextBox46.Text = ""
+            Click(f.DataGridView1, Row(f.DataGridView1, discount))
+            Assert.Single(d.Messages)
+            Assert.False(CBool(Row(f.DataGridView1, discount).Cells(0).Value))
+            Assert.Equal({600D, 600D}, {CDec(f.TextBox42.Text), CDec(f.TextBox40.Text)})
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BookingModeWritesABookingAndMarksTheOnlineOrderPlanned()
         Dim make = Unique("MK"), model = Unique("MD"), contact = Unique("C")
         Dim owner = AddVehicle(db, make, model, Unique("P"))
